@@ -1,0 +1,137 @@
+''' <summary>
+''' Dialog that sets the status of the tblPara row given by ParaID; the caller sets ParaID before
+''' showing it.
+''' </summary>
+Public Class frmCekSenetSecenek
+    Public ParaID As Integer
+
+    Private myLocation As Point
+    Private myDataset As DataSet
+    Private myAdapter As SqlClient.SqlDataAdapter
+    Private taHareket As SqlClient.SqlDataAdapter 'biz de kendimiz oluşturmuştuk
+    Private cbHareket As SqlClient.SqlCommandBuilder 'biz oluşturmuştuk
+    Private lngPrintID As Integer
+
+    Private Sub frmCekSenetSecenek_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+        Select Case e.KeyCode
+            Case Keys.F5
+                If MsgBox("Değişiklikleri kaydetmek istediğinize emin misiniz?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Kayıt Onay") = MsgBoxResult.No Then Exit Sub
+
+                If rbCiroEdildi.Checked And cbKasa.Text = "" Then
+                    MsgBox("Evrağın ciro edildiği kasa giderini seçmelisiniz.", MsgBoxStyle.Exclamation)
+                    cbKasa.Focus()
+                    Exit Sub
+                End If
+
+
+                Dim SQLString As String
+                Dim mycmd As SqlClient.SqlCommand
+                Dim myBIFID As Integer
+                Cursor.Current = Cursors.WaitCursor
+
+                ' Status codes: 0 collected, 1 awaiting due date, 2 at bank, 3 endorsed, 4
+                ' bounced. TahsilatTarihi is written whatever option is chosen.
+                SQLString = "Update tblPara Set TahsilatTarihi=@TahsilatTarihi , Durumu=" & _
+                Switch(rbTahsilat.Checked, 0, rbVadede.Checked, 1, rbBankada.Checked, 2, rbCiroEdildi.Checked, 3, rbKarsiliksiz.Checked, 4) & " Where ParaID=" & ParaID
+                mycmd = New SqlClient.SqlCommand(SQLString, sConBag)
+                mycmd.Parameters.AddWithValue("@TahsilatTarihi", dtTarih.Value)
+                mycmd.ExecuteNonQuery()
+                ' Cleared so @TahsilatTarihi is not passed to the stored procedures below.
+                mycmd.Parameters.Clear()
+                If rbCiroEdildi.Checked Then
+                    mycmd.CommandText = "spFindMaxPrintID"
+                    mycmd.CommandType = CommandType.StoredProcedure
+                    ' A new print ID is fetched only when none is held yet.
+                    If lngPrintID = 0 Then
+                        If Not IsDBNull(mycmd.ExecuteScalar) And Not IsNothing(mycmd.ExecuteScalar) Then lngPrintID = mycmd.ExecuteScalar
+                    End If
+                    mycmd.CommandType = CommandType.StoredProcedure
+                    mycmd.CommandText = "spConvertBankaToBankalar"
+                    mycmd.Parameters.AddWithValue("@ParaID", frmVadedekiler.dgVadedekiler.Item("cParaID", frmVadedekiler.dgVadedekiler.CurrentRow.Index).Value)
+                    ' If the procedure returns DBNull, bank ID 1 is used.
+                    myBIFID = IIf(IsDBNull(mycmd.ExecuteScalar), 1, mycmd.ExecuteScalar)
+                    ' The endorsement is booked as a new outgoing row copying due date, amount,
+                    ' payment type, document number and Kasasiz from the original row, tagged with
+                    ' lngPrintID for the receipt.
+                    SQLString = "INSERT INTO tblPara (IslemTipi, Tarih, Vade, Islem,Aciklama, Miktar, OdemeTipi, Cikis, PosID, Durumu, BelgeNo, BankaID, Kasasiz, PrintID) "
+                    SQLString = SQLString + "SELECT 3, GetDate(), Vade, @Islem, @Aciklama,Miktar,OdemeTipi,1,0,1, " _
+                                          & "BelgeNo," & myBIFID & ", Kasasiz," & lngPrintID & " FROM tblPara Where ParaID=" & ParaID
+                    mycmd.Parameters.AddWithValue("@Islem", cbKasa.Text)
+                    mycmd.Parameters.AddWithValue("@Aciklama", frmVadedekiler.dgVadedekiler.Item("cAdi", frmVadedekiler. _
+                                                    dgVadedekiler.CurrentRow.Index).Value _
+                                                    & " Hesabından ciro edilen evrak")
+                    mycmd.CommandType = CommandType.Text
+                    mycmd.CommandText = SQLString
+                    mycmd.ExecuteNonQuery()
+                    SQLString = "Update tblPara Set Aciklama=@Aciklama Where ParaID=" & ParaID
+                    ' The same @Aciklama parameter is reused with a new value for the original
+                    ' row.
+                    mycmd.Parameters("@Aciklama").Value = cbKasa.Text & " Hesabına ciro edildi"
+                    mycmd.CommandText = SQLString
+                    mycmd.CommandType = CommandType.Text
+                    mycmd.ExecuteNonQuery()
+                End If
+                frmVadedekiler.SuckDatas()
+                Cursor.Current = Cursors.Default
+                ' lngPrintID is only set by an endorsement, and it is reset to 0 once printing
+                ' succeeds or is declined.
+                If lngPrintID > 0 Then
+                    If MsgBox("Ödeme kaydettiniz ancak makbuzunu kesmediniz. Şimdi bu işlem(ler)in makbuzunu yazıcıya" & _
+                      " dökmek istemisiniz?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Yazdırma Tercihi") = MsgBoxResult.Yes Then
+                        If PrintTahsilatTediye(lngPrintID) = True Then lngPrintID = 0
+                    Else
+                        lngPrintID = 0
+                    End If
+                End If
+                Me.Close()
+            Case Keys.Escape
+                Me.Close()
+        End Select
+    End Sub
+
+    Private Sub frmCekSenetSecenek_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+        ' Binding Visible to the radio buttons shows only the panel for the chosen status.
+        gbBanka.DataBindings.Add("Visible", rbBankada, "Checked")
+        gbTahsilat.DataBindings.Add("Visible", rbTahsilat, "Checked")
+        gbCiro.DataBindings.Add("Visible", rbCiroEdildi, "Checked")
+
+        myAdapter.Fill(myDataset, "tblBanka")
+        cbBanka.DataSource = myDataset
+        cbBanka.ValueMember = "tblBanka.BankaID"
+        cbBanka.DisplayMember = "tblBanka.Hesap"
+        If myDataset.Tables("tblBanka").Rows.Count = 0 Then
+            rbBankada.Enabled = False
+        Else
+            cbBanka.SelectedIndex = 0
+        End If
+        myAdapter.SelectCommand.CommandText = "Select distinct(Islem) as Islemler from tblPara"
+        myAdapter.Fill(myDataset, "tblIslem")
+        cbKasa.DataSource = myDataset
+        cbKasa.DisplayMember = "tblIslem.Islemler"
+        ' Nothing is preselected, so an endorsement cannot be saved until an account is picked.
+        cbKasa.SelectedIndex = -1
+
+        taHareket.UpdateCommand = cbHareket.GetUpdateCommand
+        taHareket.DeleteCommand = cbHareket.GetDeleteCommand
+        taHareket.InsertCommand = cbHareket.GetInsertCommand
+
+        taHareket.Fill(myDataset, "tblHareket")
+
+
+    End Sub
+
+    ''' <summary>
+    ''' All three panels share one location, so whichever is visible takes the same spot.
+    ''' </summary>
+    Private Sub myGroup_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles gbTahsilat.VisibleChanged, gbCiro.VisibleChanged, gbBanka.VisibleChanged
+        Dim GrupBox As GroupBox
+        GrupBox = sender
+        GrupBox.Location = myLocation
+    End Sub
+
+    Private Sub tsBar_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles tsBar.ItemClicked
+        ' Each toolbar button sends its Tag ({F5}, {ESC}) as a keystroke, and KeyPreview routes it
+        ' to KeyDown, so saving and closing live only there.
+        SendKeys.Send(e.ClickedItem.Tag)
+    End Sub
+End Class

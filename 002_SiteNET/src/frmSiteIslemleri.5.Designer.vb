@@ -1,0 +1,4 @@
+Partial Class frmSiteIslemleri
+    Inherits System.Windows.Forms.Form
+
+End Class
