@@ -32,7 +32,7 @@ Public Class frmCekSenetSecenek
                 ' Status codes: 0 collected, 1 awaiting due date, 2 at bank, 3 endorsed, 4
                 ' bounced. TahsilatTarihi is written whatever option is chosen.
                 SQLString = "Update tblPara Set TahsilatTarihi=@TahsilatTarihi , Durumu=" & _
-                Switch(rbTahsilat.Checked, 0, rbVadede.Checked, 1, rbBankada.Checked, 2, rbCiroEdildi.Checked, 3, rbKarsiliksiz.Checked, 4) & " Where ParaID=" & ParaID
+                Microsoft.VisualBasic.Switch(rbTahsilat.Checked, 0, rbVadede.Checked, 1, rbBankada.Checked, 2, rbCiroEdildi.Checked, 3, rbKarsiliksiz.Checked, 4) & " Where ParaID=" & ParaID
                 mycmd = New SqlClient.SqlCommand(SQLString, sConBag)
                 mycmd.Parameters.AddWithValue("@TahsilatTarihi", dtTarih.Value)
                 mycmd.ExecuteNonQuery()

@@ -43,7 +43,7 @@ Public Class frmLogin
         If Not (System.IO.File.Exists(ServerXml) And System.IO.File.Exists(UsersXml) And System.IO.File.Exists(FirmaXml)) Then
 
             If MsgBox("Programı ilk defa kullanıyorsanız, Sezon yılını , Kullanıcı adınınızı, şifrenizi oluşturmanız gerekiyor. Şimdi Oluşturmak istermisiniz?", MsgBoxStyle.Question Or MsgBoxStyle.YesNo) = vbYes Then
-                frmYeniFirma.ShowDialog()
+                frmFirmaIslemleri.ShowDialog()
             End If
         End If
         TipString = "Yeni Sezon Oluşturmak için buraya tıklayınız."
@@ -280,7 +280,7 @@ Public Class frmLogin
 
             Exit Sub
         End If
-        frmYeniFirma.ShowDialog()
+        frmFirmaIslemleri.ShowDialog()
 
     End Sub
 End Class

@@ -14,7 +14,7 @@ Public Class ucAidat
                 i = 4
                 ' Interval 4 is Day: the first of next month minus one day gives this month's last
                 ' day, and month 13 rolls into January.
-                dateVal = DateAdd(i, -1, d)
+                dateVal = DateAdd(CType(i, DateInterval), -1, d)
                 dgUyeBorc.Item("cVade", dgUyeBorc.CurrentRow.Index).Value = dateVal.ToString
                 dgUyeBorc.Item("cBorcAdi", dgUyeBorc.CurrentRow.Index).Value = MonthName(Month(dateVal)) & " Aidatı"
             End If
@@ -33,7 +33,7 @@ Public Class ucAidat
             e.Row.Cells("cMiktar").Value = "100"
             i = 4
             d = DateSerial(Year(Now()), dgUyeBorc.Rows.Count + 1, 1)
-            e.Row.Cells("cVade").Value = DateAdd(i, -1, d)
+            e.Row.Cells("cVade").Value = DateAdd(CType(i, DateInterval), -1, d)
             e.Row.Cells("cFaiz").Value = "0"
         Catch ex As Exception
             Cursor.Current = Cursors.Default

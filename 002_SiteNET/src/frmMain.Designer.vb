@@ -1,0 +1,76 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container
+        Me.ssMain = New System.Windows.Forms.StatusStrip
+        Me.tssFirma = New System.Windows.Forms.ToolStripStatusLabel
+        Me.tssUser = New System.Windows.Forms.ToolStripStatusLabel
+        Me.tmrUpdate = New System.Windows.Forms.Timer(Me.components)
+        Me.ssMain.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'ssMain
+        '
+        Me.ssMain.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tssFirma, Me.tssUser})
+        Me.ssMain.Location = New System.Drawing.Point(0, 544)
+        Me.ssMain.Name = "ssMain"
+        Me.ssMain.Size = New System.Drawing.Size(792, 22)
+        Me.ssMain.TabIndex = 0
+        '
+        'tssFirma
+        '
+        Me.tssFirma.Name = "tssFirma"
+        Me.tssFirma.Size = New System.Drawing.Size(0, 17)
+        '
+        'tssUser
+        '
+        Me.tssUser.Name = "tssUser"
+        Me.tssUser.Size = New System.Drawing.Size(0, 17)
+        '
+        'tmrUpdate
+        '
+        Me.tmrUpdate.Interval = 1000
+        '
+        'frmMain
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(792, 566)
+        Me.Controls.Add(Me.ssMain)
+        Me.IsMdiContainer = True
+        Me.Name = "frmMain"
+        Me.Text = "Site.NET3"
+        Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
+        Me.ssMain.ResumeLayout(False)
+        Me.ssMain.PerformLayout()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents ssMain As System.Windows.Forms.StatusStrip
+    Friend WithEvents tssFirma As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents tssUser As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents tmrUpdate As System.Windows.Forms.Timer
+
+End Class

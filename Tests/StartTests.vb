@@ -1,0 +1,21 @@
+''' <summary>
+''' The main program's start: the login window over the empty main window.
+''' </summary>
+Public Class StartTests
+
+    <Fact>
+    Public Sub ShowsTheLoginOverTheMainWindow()
+        Dim folder As String = NewProgramFolder("Site.NET.exe", "System.Resources.Extensions.dll", "System.Memory.dll", "System.Buffers.dll", "System.Numerics.Vectors.dll", "System.Runtime.CompilerServices.Unsafe.dll")
+        Dim p As Process = StartProgram("Site.NET.exe", folder)
+        Try
+            Assert.NotEqual("", WaitForWindow("Oturum Aç", 60))
+            Assert.Contains("Site.NET3", WindowNames())
+            ' İptal before connecting ends the program.
+            Assert.True(Click("İp&tal"))
+            Assert.True(p.WaitForExit(30000))
+        Finally
+            If Not p.HasExited Then p.Kill()
+        End Try
+    End Sub
+
+End Class

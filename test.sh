@@ -1,0 +1,13 @@
+#!/bin/bash
+# Builds both programs and the tests, then runs every test under Mono. Needs an X display:
+# run it as `xvfb-run -a ./test.sh`.
+cd "$(dirname "$0")"
+dotnet build SiteNET.slnx -nologo -v q || exit 1
+export MONO_IOMAP=all
+runner="${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe"
+mono "$runner" Tests/bin/Debug/Tests.dll -parallel none -noshadow "$@" | tee /tmp/sitenet-tests.log
+status=${PIPESTATUS[0]}
+summary=$(grep -o "Total: [0-9]*, Errors: [0-9]*, Failed: [0-9]*, Skipped: [0-9]*" /tmp/sitenet-tests.log | tail -1)
+read total errors failed skipped <<< "$(echo "$summary" | grep -o "[0-9]*" | tr '\n' ' ')"
+echo "tests: $((total - errors - failed - skipped)) passed, $((errors + failed)) failed, ${skipped:-0} skipped"
+exit $status
