@@ -4,6 +4,13 @@
 cd "$(dirname "$0")"
 dotnet build SiteNET.slnx -nologo -v q || exit 1
 export MONO_IOMAP=all
+# The SQL Server stand-in on loopback port 1433, with a fresh data folder, and osql on PATH.
+data=$(mktemp -d)
+mono stubs/SqlServer/bin/Debug/SqlServer.exe --data "$data" --sa-password SA_PASSWORD_PLACEHOLDER > "$data/server.log" 2>&1 &
+server=$!
+trap 'kill $server 2>/dev/null' EXIT
+export PATH="$PWD/stubs/osql:$PATH"
+sleep 2
 runner="${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe"
 mono "$runner" Tests/bin/Debug/Tests.dll -parallel none -noshadow "$@" | tee /tmp/sitenet-tests.log
 status=${PIPESTATUS[0]}

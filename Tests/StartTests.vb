@@ -8,6 +8,8 @@ Public Class StartTests
         Dim folder As String = NewProgramFolder("Site.NET.exe", "System.Resources.Extensions.dll", "System.Memory.dll", "System.Buffers.dll", "System.Numerics.Vectors.dll", "System.Runtime.CompilerServices.Unsafe.dll")
         Dim p As Process = StartProgram("Site.NET.exe", folder)
         Try
+            ' With SQL Server installed and no saved choices, the login first offers a new season.
+            Assert.True(Click("No"))
             Assert.NotEqual("", WaitForWindow("Oturum Aç", 60))
             Assert.Contains("Site.NET3", WindowNames())
             ' İptal before connecting ends the program.
