@@ -61,39 +61,9 @@ Public Module Lexer
                 i = If(e < 0, n, e + 2)
             ElseIf c = "'"c OrElse ((c = "N"c OrElse c = "n"c) AndAlso i + 1 < n AndAlso sql(i + 1) = "'"c) Then
                 If c <> "'"c Then i += 1
-                Dim sb As New StringBuilder
-                i += 1
-                While i < n
-                    If sql(i) = "'"c Then
-                        If i + 1 < n AndAlso sql(i + 1) = "'"c Then
-                            sb.Append("'"c)
-                            i += 2
-                            Continue While
-                        End If
-                        Exit While
-                    End If
-                    sb.Append(sql(i))
-                    i += 1
-                End While
-                i += 1
-                list.Add(New Token(TokenKind.Str, sb.ToString()))
+                list.Add(New Token(TokenKind.Str, Enclosed(sql, i, "'"c)))
             ElseIf c = "["c Then
-                Dim sb As New StringBuilder
-                i += 1
-                While i < n
-                    If sql(i) = "]"c Then
-                        If i + 1 < n AndAlso sql(i + 1) = "]"c Then
-                            sb.Append("]"c)
-                            i += 2
-                            Continue While
-                        End If
-                        Exit While
-                    End If
-                    sb.Append(sql(i))
-                    i += 1
-                End While
-                i += 1
-                list.Add(New Token(TokenKind.Quoted, sb.ToString()))
+                list.Add(New Token(TokenKind.Quoted, Enclosed(sql, i, "]"c)))
             ElseIf c = """"c Then
                 Dim e As Integer = sql.IndexOf(""""c, i + 1)
                 If e < 0 Then e = n
@@ -125,6 +95,27 @@ Public Module Lexer
             End If
         End While
         Return list
+    End Function
+
+    ''' <summary>The text after the opening character at i up to closing (doubled to escape
+    ''' it); i moves past the closing character.</summary>
+    Private Function Enclosed(ByVal sql As String, ByRef i As Integer, ByVal closing As Char) As String
+        Dim sb As New StringBuilder
+        i += 1
+        While i < sql.Length
+            If sql(i) = closing Then
+                If i + 1 < sql.Length AndAlso sql(i + 1) = closing Then
+                    sb.Append(closing)
+                    i += 2
+                    Continue While
+                End If
+                Exit While
+            End If
+            sb.Append(sql(i))
+            i += 1
+        End While
+        i += 1
+        Return sb.ToString()
     End Function
 
     Public Function Join(ByVal tokens As IEnumerable(Of Token)) As String
