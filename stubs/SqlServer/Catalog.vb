@@ -4,13 +4,15 @@
 Public Class MasterCatalog
     Public ReadOnly MasterFile As String
     Private ReadOnly _lock As New Object
+    ''' <summary>The stand-in's record of each column's SQL Server type, in every database.</summary>
+    Private Const ColumnsTable As String = "CREATE TABLE IF NOT EXISTS __columns (tbl TEXT COLLATE NOCASE, col TEXT COLLATE NOCASE, ordinal INTEGER, type TEXT, isidentity INTEGER, nullable INTEGER, ispk INTEGER)"
 
     Public Sub New(ByVal folder As String, ByVal saPassword As String)
         MasterFile = Path.Combine(folder, "master.db")
         Run("CREATE TABLE IF NOT EXISTS sysdatabases (name TEXT PRIMARY KEY COLLATE NOCASE, database_id INTEGER, filename TEXT, create_date TEXT)")
         Run("CREATE TABLE IF NOT EXISTS syslogins (name TEXT PRIMARY KEY COLLATE NOCASE, password TEXT, dbname TEXT, language TEXT)")
         Run("CREATE TABLE IF NOT EXISTS sysusers (dbname TEXT COLLATE NOCASE, name TEXT COLLATE NOCASE, role TEXT, PRIMARY KEY (dbname, name))")
-        Run("CREATE TABLE IF NOT EXISTS __columns (tbl TEXT COLLATE NOCASE, col TEXT COLLATE NOCASE, ordinal INTEGER, type TEXT, isidentity INTEGER, nullable INTEGER, ispk INTEGER)")
+        Run(ColumnsTable)
         Run("INSERT OR REPLACE INTO sysdatabases VALUES ('master', 1, @f, @d)", "@f", MasterFile, "@d", FormatDate(Now))
         Run("INSERT OR REPLACE INTO syslogins VALUES ('sa', @p, 'master', 'us_english')", "@p", saPassword)
         For Each c As String() In {New String() {"name", "nvarchar(128)"}, New String() {"database_id", "int"}, New String() {"filename", "nvarchar(260)"}, New String() {"create_date", "datetime"}}
@@ -99,7 +101,7 @@ Public Class MasterCatalog
     Public Sub CreateFile(ByVal file As String)
         Directory.CreateDirectory(Path.GetDirectoryName(file))
         If IO.File.Exists(file) Then IO.File.Delete(file)
-        Using c As SqliteConnection = Open(file), cmd As New SqliteCommand("CREATE TABLE __columns (tbl TEXT COLLATE NOCASE, col TEXT COLLATE NOCASE, ordinal INTEGER, type TEXT, isidentity INTEGER, nullable INTEGER, ispk INTEGER)", c)
+        Using c As SqliteConnection = Open(file), cmd As New SqliteCommand(ColumnsTable, c)
             cmd.ExecuteNonQuery()
         End Using
     End Sub
