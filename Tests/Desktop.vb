@@ -43,9 +43,54 @@ Public Module Desktop
     Public Function Click(ByVal text As String, Optional ByVal seconds As Integer = 60) As Boolean
         Dim id As String = WaitForWindow(text, seconds)
         If id = "" Then Return False
+        ' A window that has just appeared may not take a click yet.
+        Threading.Thread.Sleep(400)
         Xdo("mousemove --window " & id & " 4 4 click 1")
         Threading.Thread.Sleep(500)
         Return True
+    End Function
+
+    ''' <summary>Types text into the control that has the keyboard focus.</summary>
+    Public Sub TypeText(ByVal text As String)
+        Xdo("type --delay 30 """ & text & """")
+        Threading.Thread.Sleep(300)
+    End Sub
+
+    ''' <summary>Gives the keyboard to the window named name (a closed message box leaves it nowhere).</summary>
+    Public Function Focus(ByVal name As String) As Boolean
+        Dim id As String = WaitForWindow(name)
+        If id = "" Then Return False
+        Xdo("windowfocus " & id)
+        Threading.Thread.Sleep(300)
+        Return True
+    End Function
+
+    ''' <summary>Presses keys, such as "Tab Tab" or "ctrl+a", in the focused window.</summary>
+    Public Sub Keys(ByVal names As String)
+        Xdo("key --delay 100 " & names)
+        Threading.Thread.Sleep(300)
+    End Sub
+
+    ''' <summary>Clicks at x, y inside the window named name (for controls without text).</summary>
+    Public Function ClickAt(ByVal name As String, ByVal x As Integer, ByVal y As Integer) As Boolean
+        Dim id As String = WaitForWindow(name)
+        If id = "" Then Return False
+        Dim position() As String = Xdo("getwindowgeometry --shell " & id).Split({ControlChars.Lf}, StringSplitOptions.RemoveEmptyEntries)
+        Dim left As Integer = CInt(position.First(Function(l) l.StartsWith("X=")).Substring(2))
+        Dim top As Integer = CInt(position.First(Function(l) l.StartsWith("Y=")).Substring(2))
+        ' Mono sends the click to the control the pointer last moved over, so move inside first.
+        Xdo("mousemove " & (left + x + 4) & " " & (top + y - 12))
+        Threading.Thread.Sleep(500)
+        Xdo("mousemove " & (left + x) & " " & (top + y))
+        Threading.Thread.Sleep(500)
+        Xdo("click 1")
+        Threading.Thread.Sleep(700)
+        Return True
+    End Function
+
+    ''' <summary>Chooses the index-th entry of the main window's Sezon menu.</summary>
+    Public Function MenuItem(ByVal index As Integer) As Boolean
+        Return ClickAt("Site.NET3", 40, 12) AndAlso ClickAt("Site.NET3", 100, 40 + 22 * index)
     End Function
 
     ''' <summary>Starts a copy of a built program in folder under Mono.</summary>

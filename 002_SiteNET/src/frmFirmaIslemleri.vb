@@ -92,6 +92,9 @@ Public Class frmFirmaIslemleri
     End Sub
 
     Private Sub frmFirmaIslemleri_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' On first use the login opens this form before any connection exists, so the season list
+        ' is read from master as sa, the way mdlSQLServer connects.
+        If sConBag.ConnectionString = "" Then sConBag.ConnectionString = "Data Source=(local);Initial Catalog=master; User ID=sa;Password=SA_PASSWORD_PLACEHOLDER;"
         Call FillDatabaseList()
     End Sub
 
@@ -101,15 +104,15 @@ Public Class frmFirmaIslemleri
 
         ds = New DataSet
         ' Only databases whose name starts with cSite3 are listed as seasons.
-        da = New SqlClient.SqlDataAdapter("Select Substring(name,6,len(name)-5) as Name from sys.databases Where Name like 'cSite3%'", sConBag)
+        da = New SqlClient.SqlDataAdapter("Select Substring(name,7,len(name)-6) as Name from sys.databases Where Name like 'cSite3%'", sConBag)
         If ds.Tables.Contains("Database") Then ds.Tables("Databases").Clear()
         da.Fill(ds, "Database")
 
-        ' The DataSource is the whole DataSet, so the members must name the table given to Fill,
-        ' as in "Database.Name".
-        cbFirma.DataSource = ds
-        cbFirma.DisplayMember = "Database.Name"
-        cbFirma.ValueMember = "Database.Name"
+        ' The DataSource is the table given to Fill; Mono's list controls do not follow a
+        ' "Database.Name" path into a whole DataSet.
+        cbFirma.DataSource = ds.Tables("Database")
+        cbFirma.DisplayMember = "Name"
+        cbFirma.ValueMember = "Name"
         ' This starts with nothing selected, so the delete button stays hidden until a listed
         ' season is picked.
         cbFirma.SelectedIndex = -1

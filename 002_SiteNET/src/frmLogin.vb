@@ -26,6 +26,12 @@ Public Class frmLogin
         If cbSunucu.Items.Count = 0 Then
             AddDefaultServer()
         End If
+        If cbUsers.Items.Count = 0 Then
+            AddDefaultUser()
+        End If
+        If cbFirma.Items.Count = 0 Then
+            AddDefaultFirma()
+        End If
 
         dvUsers.Sort = "Default Desc,UserID Asc"
         dvServers.Sort = "Default Desc,ServerName Asc"

@@ -27,7 +27,15 @@ Partial Class frmMain
         Me.tssFirma = New System.Windows.Forms.ToolStripStatusLabel
         Me.tssUser = New System.Windows.Forms.ToolStripStatusLabel
         Me.tmrUpdate = New System.Windows.Forms.Timer(Me.components)
+        Me.msMain = New System.Windows.Forms.MenuStrip
+        Me.tsmSezon = New System.Windows.Forms.ToolStripMenuItem
+        Me.tsmSezonIslemleri = New System.Windows.Forms.ToolStripMenuItem
+        Me.tsmGeriYukle = New System.Windows.Forms.ToolStripMenuItem
+        Me.tsmKullaniciEkle = New System.Windows.Forms.ToolStripMenuItem
+        Me.tsmSifreDegistir = New System.Windows.Forms.ToolStripMenuItem
+        Me.tsmCikis = New System.Windows.Forms.ToolStripMenuItem
         Me.ssMain.SuspendLayout()
+        Me.msMain.SuspendLayout()
         Me.SuspendLayout()
         '
         'ssMain
@@ -52,18 +60,58 @@ Partial Class frmMain
         '
         Me.tmrUpdate.Interval = 1000
         '
+        'msMain
+        '
+        Me.msMain.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsmSezon})
+        Me.msMain.Name = "msMain"
+        '
+        'tsmSezon
+        '
+        Me.tsmSezon.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsmSezonIslemleri, Me.tsmGeriYukle, Me.tsmKullaniciEkle, Me.tsmSifreDegistir, Me.tsmCikis})
+        Me.tsmSezon.Name = "tsmSezon"
+        Me.tsmSezon.Text = "&Sezon"
+        '
+        'tsmSezonIslemleri
+        '
+        Me.tsmSezonIslemleri.Name = "tsmSezonIslemleri"
+        Me.tsmSezonIslemleri.Text = "Sezon &İşlemleri"
+        '
+        'tsmGeriYukle
+        '
+        Me.tsmGeriYukle.Name = "tsmGeriYukle"
+        Me.tsmGeriYukle.Text = "&Yedekten Geri Yükle"
+        '
+        'tsmKullaniciEkle
+        '
+        Me.tsmKullaniciEkle.Name = "tsmKullaniciEkle"
+        Me.tsmKullaniciEkle.Text = "&Kullanıcı Ekle"
+        '
+        'tsmSifreDegistir
+        '
+        Me.tsmSifreDegistir.Name = "tsmSifreDegistir"
+        Me.tsmSifreDegistir.Text = "Şifre &Değiştir"
+        '
+        'tsmCikis
+        '
+        Me.tsmCikis.Name = "tsmCikis"
+        Me.tsmCikis.Text = "&Çıkış"
+        '
         'frmMain
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(792, 566)
         Me.Controls.Add(Me.ssMain)
+        Me.Controls.Add(Me.msMain)
+        Me.MainMenuStrip = Me.msMain
         Me.IsMdiContainer = True
         Me.Name = "frmMain"
         Me.Text = "Site.NET3"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         Me.ssMain.ResumeLayout(False)
         Me.ssMain.PerformLayout()
+        Me.msMain.ResumeLayout(False)
+        Me.msMain.PerformLayout()
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
@@ -72,5 +120,12 @@ Partial Class frmMain
     Friend WithEvents tssFirma As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents tssUser As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents tmrUpdate As System.Windows.Forms.Timer
+    Friend WithEvents msMain As System.Windows.Forms.MenuStrip
+    Friend WithEvents tsmSezon As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmSezonIslemleri As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmGeriYukle As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmKullaniciEkle As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmSifreDegistir As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmCikis As System.Windows.Forms.ToolStripMenuItem
 
 End Class

@@ -25,4 +25,35 @@ Public Class frmMain
         End If
     End Sub
 
+    Private Sub tsmSezonIslemleri_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmSezonIslemleri.Click
+        frmFirmaIslemleri.ShowDialog()
+    End Sub
+
+    Private Sub tsmGeriYukle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmGeriYukle.Click
+        Dim ofdYedek As New OpenFileDialog
+        ofdYedek.Title = "Yedekten Geri Yükle"
+        ofdYedek.Filter = "Yedek Dosyaları (*.bak)|*.bak|Tüm Dosyalar (*.*)|*.*"
+        If ofdYedek.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
+        If RestoreDatabase(tssFirma.Text, ofdYedek.FileName) Then
+            MsgBox("Sezon yedekten geri yüklendi.", MsgBoxStyle.Information)
+        End If
+    End Sub
+
+    Private Sub tsmKullaniciEkle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmKullaniciEkle.Click
+        Dim sUser As String = InputBox("Kullanıcı adı:", "Kullanıcı Ekle")
+        If sUser = "" Then Exit Sub
+        Dim sPassword As String = InputBox("Parola:", "Kullanıcı Ekle")
+        If CreateUser(tssFirma.Text, sUser, sPassword) Then
+            MsgBox("Kullanıcı sezona eklendi.", MsgBoxStyle.Information)
+        End If
+    End Sub
+
+    Private Sub tsmSifreDegistir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmSifreDegistir.Click
+        frmChangePassword.ShowDialog()
+    End Sub
+
+    Private Sub tsmCikis_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmCikis.Click
+        Me.Close()
+    End Sub
+
 End Class

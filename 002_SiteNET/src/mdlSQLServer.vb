@@ -397,6 +397,9 @@ Module mdlSQLServer
 
             sCommandSql.CommandText = String.Format("Use {0} set identity_insert dbo.tblPosFaiz Off", DestinationDatabase)
             sCommandSql.ExecuteNonQuery()
+            ' Each Use above stays on the shared connection, so it goes back to the open season.
+            sCommandSql.CommandText = "Use " & SourceDatabase
+            sCommandSql.ExecuteNonQuery()
 
 
             Return True

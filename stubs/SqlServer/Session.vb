@@ -15,6 +15,10 @@ Public Module Parser
         "SELECT", "INSERT", "UPDATE", "DELETE", "CREATE", "ALTER", "DROP", "IF", "ELSE", "BEGIN", "END", "DECLARE", "SET",
         "EXEC", "EXECUTE", "USE", "RETURN", "PRINT", "WHILE", "BACKUP", "RESTORE", "TRUNCATE", "GRANT", "COMMIT", "ROLLBACK"}
 
+    Public Function IsStarter(ByVal word As String) As Boolean
+        Return Starters.Contains(word)
+    End Function
+
     Public Function Parse(ByVal t As List(Of Token)) As List(Of Stmt)
         Dim list As New List(Of Stmt)
         Dim i As Integer = 0
@@ -270,7 +274,10 @@ Public Class Session
 #Region " Statements "
 
     Public Sub ExecuteText(ByVal sql As String)
-        For Each s As Stmt In Parser.Parse(Lexer.Tokenize(sql))
+        Dim t As List(Of Token) = Lexer.Tokenize(sql)
+        ' A batch that begins with a procedure's name runs it, as if EXEC stood before it.
+        If t.Count > 0 AndAlso t(0).Kind = TokenKind.Word AndAlso Not Parser.IsStarter(t(0).Text) Then t.Insert(0, New Token(TokenKind.Word, "EXEC"))
+        For Each s As Stmt In Parser.Parse(t)
             Execute(s)
             If _returning Then Exit For
         Next

@@ -1,0 +1,376 @@
+-- The season database: tables, the member ledger view, functions and procedures.
+-- frmFirmaIslemleri runs it through osql after CREATE DATABASE; every {0} becomes the
+-- season's database name, such as cSite32007. Saved as Windows-1254.
+USE [{0}]
+GO
+CREATE TABLE tblSystem (
+	SystemID tinyint NOT NULL PRIMARY KEY,
+	Sifre varchar(50) NULL,
+	DatabaseVersion int NULL,
+	Sezon datetime NULL,
+	AylikFaiz real NULL,
+	BilesikFaiz bit NULL DEFAULT 0,
+	TahakkukYuvarla bit NULL DEFAULT 0)
+GO
+CREATE TABLE tblSite (
+	SiteID int NOT NULL PRIMARY KEY,
+	SiteAdi varchar(100) NULL,
+	Adres varchar(250) NULL,
+	IlILce varchar(50) NULL,
+	MahalleKoy varchar(50) NULL,
+	CaddeSokak varchar(100) NULL,
+	Telefon varchar(30) NULL,
+	Fax varchar(30) NULL,
+	Yonetici varchar(50) NULL)
+GO
+CREATE TABLE tblGelir (
+	GelirID tinyint NOT NULL PRIMARY KEY,
+	Gelir varchar(50) NULL,
+	Silindi bit NULL DEFAULT 0)
+GO
+CREATE TABLE tblBlok (
+	BlokID int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+	BlokAdi varchar(50) NULL,
+	KatSayisi tinyint NULL,
+	IlkKat tinyint NULL,
+	KatBasiDaire tinyint NULL,
+	BaslangicKapiNo tinyint NULL,
+	TekKat bit NULL DEFAULT 0,
+	Dukkan bit NULL DEFAULT 0,
+	Silindi bit NULL DEFAULT 0)
+GO
+CREATE TABLE tblDaire (
+	DaireID int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+	BlokID int NULL,
+	Kat tinyint NULL,
+	KapiNo varchar(10) NULL,
+	DaireSahibi varchar(100) NULL,
+	KimlikNo varchar(11) NULL,
+	IsTel varchar(20) NULL,
+	CepTel varchar(20) NULL,
+	EvTel varchar(20) NULL,
+	IlkBakiye money NULL DEFAULT 0,
+	Dukkan bit NULL DEFAULT 0,
+	Avukatta bit NULL DEFAULT 0,
+	IslemTarihi datetime NULL,
+	IslemMiktari money NULL DEFAULT 0,
+	Aciklama varchar(250) NULL)
+GO
+CREATE TABLE tblKisi (
+	KisiID int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+	DaireID int NULL,
+	Adi varchar(50) NULL,
+	Soyadi varchar(50) NULL,
+	KimlikNo varchar(11) NULL,
+	BabaAdi varchar(50) NULL,
+	AnaAdi varchar(50) NULL,
+	OncekiSoyadi varchar(50) NULL,
+	DogumYeri varchar(50) NULL,
+	DogumTarihi varchar(10) NULL,
+	Cinsiyeti varchar(10) NULL,
+	CuzdanSeri varchar(10) NULL,
+	CuzdanNo varchar(20) NULL,
+	CuzdanKayitNo varchar(20) NULL,
+	Il varchar(50) NULL,
+	Ilce varchar(50) NULL,
+	Mahalle varchar(50) NULL,
+	CiltNo varchar(10) NULL,
+	AileSiraNo varchar(10) NULL,
+	BireySiraNo varchar(10) NULL,
+	VerildigiYer varchar(50) NULL,
+	VerilisTarihi varchar(10) NULL,
+	VerilisNedeni varchar(50) NULL,
+	Uyrugu varchar(50) NULL,
+	MedeniHali varchar(20) NULL,
+	Dini varchar(20) NULL,
+	KanGrubu varchar(10) NULL,
+	EvAdresi varchar(250) NULL,
+	IsAdresi varchar(250) NULL,
+	EvTel varchar(20) NULL,
+	IsTel varchar(20) NULL,
+	CepTel varchar(20) NULL,
+	AileReisi bit NULL DEFAULT 0,
+	DaireSahibi bit NULL DEFAULT 0,
+	Meslegi varchar(50) NULL,
+	PlakaNo varchar(20) NULL)
+GO
+CREATE TABLE tblUyeBorc (
+	BorcID int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+	Tarih datetime NULL,
+	BorcTipi varchar(50) NULL,
+	Aciklama varchar(250) NULL,
+	Miktar money NULL DEFAULT 0,
+	Faiz real NULL DEFAULT 0,
+	Vade datetime NULL,
+	GelirID tinyint NULL DEFAULT 1)
+GO
+CREATE TABLE tblTahakkuk (
+	TahakkukID int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+	Tahakkuk varchar(50) NULL,
+	BirimFiyat money NULL DEFAULT 0,
+	Aciklama varchar(250) NULL,
+	Gun int NULL DEFAULT 0,
+	Faiz real NULL DEFAULT 0)
+GO
+CREATE TABLE tblDaireTahakkuk (
+	KayitID int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+	DaireID int NULL,
+	TahakkukID int NULL,
+	Tarih datetime NULL,
+	IlkEndex int NULL DEFAULT 0,
+	SonEndex int NULL DEFAULT 0,
+	BirimFiyat money NULL DEFAULT 0,
+	OdemeTarihi datetime NULL,
+	FaizOrani real NULL DEFAULT 0,
+	Yazdir bit NULL DEFAULT 0)
+GO
+-- IslemTipi 0 is a member's collection or payment (CariID the flat, IslemID the debt's
+-- tblUyeDefteri.IslemID), 3 a cash operation. Cikis 1 is money going out.
+CREATE TABLE tblPara (
+	ParaID int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+	CariID int NULL,
+	IslemID bigint NULL,
+	IslemTipi tinyint NULL DEFAULT 0,
+	Islem varchar(100) NULL,
+	Tarih datetime NULL,
+	Vade datetime NULL,
+	TahsilatTarihi datetime NULL,
+	Aciklama varchar(250) NULL,
+	Miktar money NULL DEFAULT 0,
+	Iskonto money NULL DEFAULT 0,
+	OdemeTipi tinyint NULL DEFAULT 1,
+	Cikis bit NULL DEFAULT 0,
+	PosID int NULL,
+	Durumu tinyint NULL DEFAULT 0,
+	BelgeNo varchar(50) NULL,
+	BankaID int NULL,
+	SeriNo varchar(50) NULL,
+	Kasasiz bit NULL DEFAULT 0,
+	PrintID int NULL)
+GO
+CREATE TABLE tblPosUst (
+	PosID int NOT NULL PRIMARY KEY,
+	Tarih datetime NULL,
+	CariID int NULL,
+	KartNo varchar(30) NULL,
+	BankaID int NULL,
+	KesintiMiktari money NULL DEFAULT 0,
+	TaksitAdedi tinyint NULL DEFAULT 1,
+	Tutar money NULL DEFAULT 0,
+	Aciklama varchar(250) NULL)
+GO
+CREATE TABLE tblPosAlt (
+	PosAltID int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+	PosID int NULL,
+	Tarih datetime NULL,
+	Miktar money NULL DEFAULT 0)
+GO
+CREATE TABLE tblBanka (
+	BankaID int NOT NULL PRIMARY KEY,
+	Adi varchar(50) NULL,
+	Tipi tinyint NULL DEFAULT 0,
+	HesapNo varchar(50) NULL,
+	Aciklama varchar(250) NULL,
+	Pos bit NULL DEFAULT 0,
+	DefaultPos bit NULL DEFAULT 0,
+	UserID varchar(50) NULL,
+	ProcessDate datetime NULL DEFAULT GETDATE(),
+	Silindi bit NULL DEFAULT 0)
+GO
+CREATE TABLE tblBankalar (
+	BankalarID int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+	Adi varchar(50) NULL,
+	UserID varchar(50) NULL,
+	ProcessDate datetime NULL DEFAULT GETDATE(),
+	Silindi bit NULL DEFAULT 0)
+GO
+CREATE TABLE tblPosFaiz (
+	FaizID int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+	BankaID int NULL,
+	Taksit tinyint NULL,
+	Vadeli real NULL DEFAULT 0,
+	VadeliGun int NULL DEFAULT 0,
+	Vadesiz real NULL DEFAULT 0,
+	VadesizGun int NULL DEFAULT 0)
+GO
+CREATE TABLE tblBankaHareket (
+	HareketID int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+	Tarih datetime NULL,
+	BankaID int NULL,
+	CariID int NULL,
+	HesapNo varchar(50) NULL,
+	Yatan money NULL DEFAULT 0,
+	Cekilen money NULL DEFAULT 0,
+	Masraf money NULL DEFAULT 0,
+	Aciklama varchar(250) NULL,
+	Tipi tinyint NULL DEFAULT 0)
+GO
+CREATE TABLE tblCariHareket (
+	HareketID int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+	CariID int NULL,
+	BankaID int NULL,
+	Tarih datetime NULL,
+	Aciklama varchar(250) NULL,
+	Borc money NULL DEFAULT 0,
+	Alacak money NULL DEFAULT 0)
+GO
+CREATE TABLE tblCari (
+	CariID int NOT NULL PRIMARY KEY,
+	Adi varchar(100) NULL,
+	Yetkili varchar(50) NULL,
+	Grup varchar(50) NULL,
+	Grup2 varchar(50) NULL,
+	Donem int NULL,
+	Vade int NULL,
+	Adres varchar(250) NULL,
+	Semt varchar(50) NULL,
+	Telefon varchar(20) NULL,
+	Mobil varchar(20) NULL,
+	Fax varchar(20) NULL,
+	VergiDairesi varchar(50) NULL,
+	VergiNo varchar(20) NULL,
+	email varchar(100) NULL,
+	FiyatGrubu tinyint NULL,
+	Tipi tinyint NULL,
+	MaxBakiye money NULL,
+	GunlukFaiz real NULL,
+	AylikFaiz real NULL,
+	Resim image NULL,
+	Aciklama varchar(250) NULL,
+	AciklamaGoster bit NULL DEFAULT 0,
+	UrunAdi varchar(50) NULL,
+	TarlaMiktari real NULL,
+	BelgeTarihi datetime NULL,
+	BelgeNo varchar(50) NULL,
+	Gorevi varchar(50) NULL,
+	Maasi money NULL,
+	MaasTipi tinyint NULL,
+	GirisTarihi datetime NULL,
+	CikisTarihi datetime NULL,
+	UserID varchar(50) NULL,
+	ProcessDate datetime NULL DEFAULT GETDATE(),
+	Silindi bit NULL DEFAULT 0)
+GO
+CREATE TABLE tblStok (
+	StokID int NOT NULL PRIMARY KEY,
+	StokUstID int NULL,
+	Firma varchar(50) NULL,
+	Adi varchar(100) NULL,
+	Tipi tinyint NULL,
+	Grup varchar(50) NULL,
+	Grup2 varchar(50) NULL,
+	Birimi varchar(20) NULL,
+	Kdv real NULL,
+	KdvDahil bit NULL DEFAULT 0,
+	Alis money NULL,
+	Fiyat1 money NULL,
+	Fiyat2 money NULL,
+	Fiyat3 money NULL,
+	Fiyat4 money NULL,
+	Kar real NULL,
+	Iskonto1 real NULL,
+	Iskonto2 real NULL,
+	Iskonto3 real NULL,
+	Reyon varchar(20) NULL,
+	Minimum real NULL,
+	Standart real NULL,
+	Ambalaji varchar(50) NULL,
+	Aciklama varchar(250) NULL,
+	Tartili bit NULL DEFAULT 0,
+	IlacGrubu varchar(50) NULL,
+	AktifMadde varchar(100) NULL,
+	MaddeMiktari varchar(50) NULL,
+	RuhsatTarihi datetime NULL,
+	RuhsatNo varchar(50) NULL,
+	Formulasyonu varchar(50) NULL,
+	Ilac bit NULL DEFAULT 0,
+	UserID varchar(50) NULL,
+	ProcessDate datetime NULL DEFAULT GETDATE(),
+	Silindi bit NULL DEFAULT 0)
+GO
+CREATE TABLE tblDepo (
+	DepoID int NOT NULL PRIMARY KEY,
+	Adi varchar(50) NULL,
+	Yetkili varchar(50) NULL,
+	Adres varchar(250) NULL,
+	Aciklama varchar(250) NULL,
+	DefaultDepo bit NULL DEFAULT 0,
+	UserID varchar(50) NULL,
+	ProcessDate datetime NULL DEFAULT GETDATE(),
+	Silindi bit NULL DEFAULT 0)
+GO
+CREATE TABLE tblKasa (
+	KasaID int NOT NULL PRIMARY KEY,
+	Adi varchar(50) NULL,
+	Yetkili varchar(50) NULL,
+	Aciklama varchar(250) NULL,
+	DefaultKasa bit NULL DEFAULT 0,
+	UserID varchar(50) NULL,
+	ProcessDate datetime NULL DEFAULT GETDATE(),
+	Silindi bit NULL DEFAULT 0)
+GO
+-- The payment type's name, as the reports show it.
+CREATE FUNCTION dbo.fnOdemeTipi (@OdemeTipi tinyint)
+RETURNS varchar(20)
+AS
+BEGIN
+	RETURN CASE @OdemeTipi WHEN 1 THEN 'Nakit' WHEN 2 THEN 'Çek' WHEN 3 THEN 'Senet'
+		WHEN 4 THEN 'Kredi Kartý' WHEN 5 THEN 'Banka Havalesi' END
+END
+GO
+-- Interest on the unpaid part of a debt past its due date: the debt's own monthly rate, or the
+-- season's (tblSystem.AylikFaiz) when it has none, for each 30 days overdue; compounded when
+-- tblSystem.BilesikFaiz is set.
+CREATE FUNCTION dbo.fnFaiz (@Anapara money, @Vade datetime, @Oran real)
+RETURNS money
+AS
+BEGIN
+	DECLARE @Ay float, @Bilesik bit
+	IF @Anapara IS NULL OR @Anapara <= 0 OR @Vade IS NULL OR @Vade >= GETDATE() RETURN 0
+	IF ISNULL(@Oran, 0) = 0 SELECT @Oran = ISNULL(AylikFaiz, 0) FROM tblSystem
+	SELECT @Bilesik = ISNULL(BilesikFaiz, 0) FROM tblSystem
+	SET @Ay = DATEDIFF(day, @Vade, GETDATE()) / 30.0
+	IF @Bilesik = 1 RETURN ROUND(@Anapara * (POWER(1 + @Oran / 100.0, @Ay) - 1), 2)
+	RETURN ROUND(@Anapara * @Oran / 100.0 * @Ay, 2)
+END
+GO
+-- Each flat's ledger: one row per flat per debt -- every due of tblUyeBorc, every accrual of
+-- tblDaireTahakkuk and the opening balance tblDaire.IlkBakiye -- with what tblPara paid
+-- against it. IslemID is unique across flats: the last digit says where the debt comes from
+-- (1 a due, 2 an accrual, 3 an opening balance), the digits before it its keys.
+CREATE VIEW dbo.tblUyeDefteri
+AS
+SELECT IslemID, DaireID, Tarih, BorcTipi, Aciklama, Miktar, FaizOrani, Faiz,
+	Miktar + Faiz AS Toplam, Odenen, Miktar + Faiz - Odenen AS Kalan, TahakkukID, Vade, GelirID
+FROM (SELECT IslemID, DaireID, Tarih, BorcTipi, Aciklama, Miktar, FaizOrani, Odenen, TahakkukID, Vade, GelirID,
+		dbo.fnFaiz(Miktar - Odenen, Vade, FaizOrani) AS Faiz
+	FROM (SELECT b.*, ISNULL((SELECT SUM(CASE p.Cikis WHEN 1 THEN -1 ELSE 1 END * (ISNULL(p.Miktar, 0) + ISNULL(p.Iskonto, 0)))
+			FROM tblPara p WHERE p.IslemTipi = 0 AND p.IslemID = b.IslemID), 0) AS Odenen
+		FROM (SELECT (CAST(u.BorcID AS bigint) * 100000 + d.DaireID) * 10 + 1 AS IslemID, d.DaireID, u.Tarih,
+				u.BorcTipi, u.Aciklama, ISNULL(u.Miktar, 0) AS Miktar, u.Faiz AS FaizOrani, NULL AS TahakkukID,
+				u.Vade, u.GelirID
+			FROM tblDaire d CROSS JOIN tblUyeBorc u
+			UNION ALL
+			SELECT CAST(k.KayitID AS bigint) * 10 + 2, k.DaireID, k.Tarih, t.Tahakkuk, t.Aciklama,
+				CASE WHEN (SELECT TahakkukYuvarla FROM tblSystem) = 1
+					THEN CEILING((ISNULL(k.SonEndex, 0) - ISNULL(k.IlkEndex, 0)) * k.BirimFiyat)
+					ELSE ROUND((ISNULL(k.SonEndex, 0) - ISNULL(k.IlkEndex, 0)) * k.BirimFiyat, 2) END,
+				k.FaizOrani, k.TahakkukID, k.OdemeTarihi, 2
+			FROM tblDaireTahakkuk k LEFT OUTER JOIN tblTahakkuk t ON k.TahakkukID = t.TahakkukID
+			UNION ALL
+			SELECT CAST(d.DaireID AS bigint) * 10 + 3, d.DaireID, ISNULL(d.IslemTarihi, s.Sezon), 'Devir', d.Aciklama,
+				d.IlkBakiye, 0, NULL, ISNULL(d.IslemTarihi, s.Sezon), 3
+			FROM tblDaire d LEFT OUTER JOIN tblSystem s ON 1 = 1
+			WHERE ISNULL(d.IlkBakiye, 0) <> 0) b) o) f
+GO
+-- Run by the login after connecting: the one tblSystem row and the fixed income types.
+CREATE PROCEDURE spInsertSystemItems
+AS
+	IF NOT EXISTS (SELECT * FROM tblSystem)
+		INSERT INTO tblSystem (SystemID, Sifre, DatabaseVersion, AylikFaiz, BilesikFaiz, TahakkukYuvarla)
+		VALUES (1, '', 1, 0, 0, 0)
+	IF NOT EXISTS (SELECT * FROM tblGelir WHERE GelirID = 1) INSERT INTO tblGelir (GelirID, Gelir, Silindi) VALUES (1, 'Aidat', 0)
+	IF NOT EXISTS (SELECT * FROM tblGelir WHERE GelirID = 2) INSERT INTO tblGelir (GelirID, Gelir, Silindi) VALUES (2, 'Tahakkuk', 0)
+	IF NOT EXISTS (SELECT * FROM tblGelir WHERE GelirID = 3) INSERT INTO tblGelir (GelirID, Gelir, Silindi) VALUES (3, 'Devir', 0)
+	IF NOT EXISTS (SELECT * FROM tblGelir WHERE GelirID = 4) INSERT INTO tblGelir (GelirID, Gelir, Silindi) VALUES (4, 'Diðer Gelirler', 0)
+GO

@@ -1,0 +1,94 @@
+''' <summary>
+''' The season databases on the SQL Server stand-in, read and prepared as sa, and the main
+''' program started and logged in as a user would.
+''' </summary>
+Public Module Season
+
+    Public Const SaPassword As String = "SA_PASSWORD_PLACEHOLDER"
+
+    Public Function Connect(ByVal database As String) As SqlClient.SqlConnection
+        Dim c As New SqlClient.SqlConnection("Data Source=(local);Initial Catalog=" & database & ";User ID=sa;Password=" & SaPassword & ";Pooling=false")
+        c.Open()
+        Return c
+    End Function
+
+    ''' <summary>The first value of a query in a database, or Nothing.</summary>
+    Public Function Scalar(ByVal database As String, ByVal sql As String) As Object
+        Using c As SqlClient.SqlConnection = Connect(database)
+            Dim v As Object = New SqlClient.SqlCommand(sql, c).ExecuteScalar()
+            Return If(IsDBNull(v), Nothing, v)
+        End Using
+    End Function
+
+    Public Sub Execute(ByVal database As String, ByVal sql As String)
+        Using c As SqlClient.SqlConnection = Connect(database)
+            Dim cmd As New SqlClient.SqlCommand(sql, c)
+            cmd.ExecuteNonQuery()
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' A new season database made from the program's Database.sql, as frmFirmaIslemleri makes
+    ''' it.
+    ''' </summary>
+    Public Sub NewSeason(ByVal name As String)
+        DropSeason(name)
+        Execute("master", "CREATE DATABASE [cSite3" & name & "]")
+        Dim script As String = File.ReadAllText(Path.Combine(TestFolder(), "Database.sql"), System.Text.Encoding.GetEncoding(1254)).Replace("{0}", "cSite3" & name)
+        ' One connection for the whole script, so that its USE holds for every batch, as in osql.
+        Using c As SqlClient.SqlConnection = Connect("master")
+            For Each batch As String In Text.RegularExpressions.Regex.Split(script, "^GO\s*$", Text.RegularExpressions.RegexOptions.Multiline)
+                If batch.Trim() <> "" Then Call New SqlClient.SqlCommand(batch, c).ExecuteNonQuery()
+            Next
+        End Using
+    End Sub
+
+    Public Sub DropSeason(ByVal name As String)
+        Execute("master", "IF DB_ID('cSite3" & name & "') IS NOT NULL DROP DATABASE [cSite3" & name & "]")
+    End Sub
+
+    Public Function TestFolder() As String
+        Return Path.GetDirectoryName(GetType(Season).Assembly.Location)
+    End Function
+
+    ''' <summary>A folder with the main program and what it needs beside it.</summary>
+    Public Function MainProgramFolder() As String
+        Return NewProgramFolder("Site.NET.exe", "Database.sql", "System.Resources.Extensions.dll", "System.Memory.dll", "System.Buffers.dll", "System.Numerics.Vectors.dll", "System.Runtime.CompilerServices.Unsafe.dll")
+    End Function
+
+    ''' <summary>
+    ''' Starts the main program in folder and logs in as sa to the season: declines the first-use
+    ''' offer when the login's files are missing, then types the season and the password.
+    ''' </summary>
+    Public Function LogIn(ByVal folder As String, ByVal name As String, Optional ByVal password As String = SaPassword) As Process
+        Dim firstUse As Boolean = Not File.Exists(Path.Combine(folder, "Firma.xml"))
+        Dim p As Process = StartProgram("Site.NET.exe", folder)
+        If firstUse Then Click("No")
+        WaitForWindow("Oturum Aç")
+        ' The season box shows the remembered season, or 2007 the first time; focus goes on
+        ' through the user name to the password.
+        Click(If(firstUse, "2007", WindowNames().First(Function(n) IsNumeric(n))))
+        Keys("ctrl+a")
+        TypeText(name)
+        Keys("Tab Tab")
+        TypeText(password)
+        Keys("Return")
+        Return p
+    End Function
+
+    ''' <summary>Waits until the login has written its files, which it does last, and closed.</summary>
+    Public Function LoggedIn(ByVal folder As String) As Boolean
+        Dim until As Date = Now.AddSeconds(60)
+        While Now < until
+            If File.Exists(Path.Combine(folder, "Firma.xml")) AndAlso Not WindowNames().Contains("Oturum Aç") Then Return True
+            Threading.Thread.Sleep(300)
+        End While
+        Return False
+    End Function
+
+    Public Sub Close(ByVal p As Process)
+        If Not p.HasExited Then p.Kill()
+        p.WaitForExit()
+    End Sub
+
+End Module
