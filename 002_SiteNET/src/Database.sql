@@ -374,3 +374,10 @@ AS
 	IF NOT EXISTS (SELECT * FROM tblGelir WHERE GelirID = 3) INSERT INTO tblGelir (GelirID, Gelir, Silindi) VALUES (3, 'Devir', 0)
 	IF NOT EXISTS (SELECT * FROM tblGelir WHERE GelirID = 4) INSERT INTO tblGelir (GelirID, Gelir, Silindi) VALUES (4, 'Diðer Gelirler', 0)
 GO
+-- The wizard and Site Ýþlemleri run this with the ids of the dues they changed (@Depts, such as
+-- '3, 7'). Every flat's rows of a due are read from tblUyeBorc by the tblUyeDefteri view, so
+-- they already follow the change and nothing is copied here.
+CREATE PROCEDURE spUpdateDepts @Depts varchar(max)
+AS
+	RETURN 0
+GO

@@ -28,6 +28,7 @@ Partial Class frmMain
         Me.tssUser = New System.Windows.Forms.ToolStripStatusLabel
         Me.tmrUpdate = New System.Windows.Forms.Timer(Me.components)
         Me.msMain = New System.Windows.Forms.MenuStrip
+        Me.tvSite = New System.Windows.Forms.TreeView
         Me.tsmSezon = New System.Windows.Forms.ToolStripMenuItem
         Me.tsmSezonIslemleri = New System.Windows.Forms.ToolStripMenuItem
         Me.tsmGeriYukle = New System.Windows.Forms.ToolStripMenuItem
@@ -59,6 +60,13 @@ Partial Class frmMain
         'tmrUpdate
         '
         Me.tmrUpdate.Interval = 1000
+        '
+        'tvSite
+        '
+        Me.tvSite.Dock = System.Windows.Forms.DockStyle.Left
+        Me.tvSite.Name = "tvSite"
+        Me.tvSite.Size = New System.Drawing.Size(200, 498)
+        Me.tvSite.TabIndex = 1
         '
         'msMain
         '
@@ -101,6 +109,7 @@ Partial Class frmMain
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(792, 566)
+        Me.Controls.Add(Me.tvSite)
         Me.Controls.Add(Me.ssMain)
         Me.Controls.Add(Me.msMain)
         Me.MainMenuStrip = Me.msMain
@@ -120,6 +129,7 @@ Partial Class frmMain
     Friend WithEvents tssFirma As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents tssUser As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents tmrUpdate As System.Windows.Forms.Timer
+    Friend WithEvents tvSite As System.Windows.Forms.TreeView
     Friend WithEvents msMain As System.Windows.Forms.MenuStrip
     Friend WithEvents tsmSezon As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents tsmSezonIslemleri As System.Windows.Forms.ToolStripMenuItem

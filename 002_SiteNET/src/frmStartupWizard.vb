@@ -147,6 +147,7 @@ Public Class frmStartupWizard
         cmdDelete.CommandText = "Delete from tblTahakkuk"
         cmdDelete.ExecuteNonQuery()
         UcElektrik.taTahakkuk.Update(UcElektrik.tblTahakkuk)
+        UcElektrik.bsSystem.EndEdit()
         UcElektrik.taSystem.Update(UcElektrik.tblSystem)
         My.Application.DoEvents()
         UcSon.pbBar.Value = 80

@@ -29,6 +29,35 @@ Module mdlMain
             End If
         End Using
         My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Site.Net3", "Version", My.Application.Info.Version.Revision)
+        ' A new season has no site row: the wizard sets it up.
+        cmd.CommandText = "Select Count(*) from tblSite"
+        If cmd.ExecuteScalar() = 0 Then frmStartupWizard.ShowDialog()
+        PrepareSiteTree()
+    End Sub
+
+    ''' <summary>
+    ''' Fills the main window's tree of the site: each block of tblBlok with its flats of tblDaire.
+    ''' </summary>
+    Public Sub PrepareSiteTree()
+        Dim dsTree As New DataSet
+        Dim daTree As New SqlDataAdapter("Select BlokID, BlokAdi from tblBlok Where Silindi=0 Order by BlokAdi", sConBag)
+        daTree.Fill(dsTree, "tblBlok")
+        daTree.SelectCommand.CommandText = "Select DaireID, BlokID, KapiNo, DaireSahibi from tblDaire Order by DaireID"
+        daTree.Fill(dsTree, "tblDaire")
+        With frmMain.tvSite
+            .BeginUpdate()
+            .Nodes.Clear()
+            For Each drBlok As DataRow In dsTree.Tables("tblBlok").Rows
+                Dim nBlok As TreeNode = .Nodes.Add(drBlok("BlokAdi").ToString)
+                nBlok.Tag = drBlok("BlokID")
+                For Each drDaire As DataRow In dsTree.Tables("tblDaire").Select("BlokID=" & drBlok("BlokID").ToString)
+                    Dim nDaire As TreeNode = nBlok.Nodes.Add("Kapı " & drDaire("KapiNo").ToString & " " & drDaire("DaireSahibi").ToString)
+                    nDaire.Tag = drDaire("DaireID")
+                Next
+            Next
+            .ExpandAll()
+            .EndUpdate()
+        End With
     End Sub
 
 End Module

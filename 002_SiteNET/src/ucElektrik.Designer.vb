@@ -273,7 +273,7 @@ Partial Class ucElektrik
 
     End Sub
     Friend WithEvents chkYuvarla As System.Windows.Forms.CheckBox
-    Private WithEvents bsSystem As System.Windows.Forms.BindingSource
+    Friend WithEvents bsSystem As System.Windows.Forms.BindingSource
     Private WithEvents dsSite As System.Data.DataSet
     Friend WithEvents tblTahakkuk As System.Data.DataTable
     Friend WithEvents DataColumn28 As System.Data.DataColumn

@@ -69,6 +69,9 @@ Public Class ucElektrik
 
         ' This call is required by the Windows Form Designer.
         InitializeComponent()
+        ' Mono looks the DataMember up before the designer's table has its name, so it is set again.
+        bsSystem.DataMember = ""
+        bsSystem.DataMember = "tblSystem"
 
         ' Add any initialization after the InitializeComponent() call.
 
