@@ -117,3 +117,38 @@ Public Module Desktop
     End Function
 
 End Module
+
+''' <summary>
+''' A form of the main program run in this process on its own UI thread, so that a test can
+''' click it on the display and look into it.
+''' </summary>
+Public Class UiForm
+    Public Form As Form
+    Private ReadOnly _thread As Threading.Thread
+
+    Public Sub New(ByVal make As Func(Of Form))
+        Dim shown As New Threading.ManualResetEvent(False)
+        _thread = New Threading.Thread(Sub()
+                                           Form = make()
+                                           AddHandler Form.Shown, Sub() shown.Set()
+                                           Application.Run(Form)
+                                       End Sub)
+        _thread.SetApartmentState(Threading.ApartmentState.STA)
+        _thread.Start()
+        If Not shown.WaitOne(60000) Then Throw New TimeoutException("The form did not show.")
+    End Sub
+
+    ''' <summary>Runs work on the form's UI thread.</summary>
+    Public Sub Run(ByVal work As Action)
+        Form.Invoke(work)
+    End Sub
+
+    ''' <summary>True when the form has closed within the seconds.</summary>
+    Public Function Ended(ByVal seconds As Integer) As Boolean
+        Return _thread.Join(seconds * 1000)
+    End Function
+
+    Public Sub Abort()
+        If _thread.IsAlive Then _thread.Abort()
+    End Sub
+End Class

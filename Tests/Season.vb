@@ -29,9 +29,9 @@ Public Module Season
 
     ''' <summary>
     ''' A new season database made from the program's Database.sql, as frmFirmaIslemleri makes
-    ''' it.
+    ''' it, and with its site row unless withSite is False (a new season opens the wizard).
     ''' </summary>
-    Public Sub NewSeason(ByVal name As String)
+    Public Sub NewSeason(ByVal name As String, Optional ByVal withSite As Boolean = True)
         DropSeason(name)
         Execute("master", "CREATE DATABASE [cSite3" & name & "]")
         Dim script As String = File.ReadAllText(Path.Combine(TestFolder(), "Database.sql"), System.Text.Encoding.GetEncoding(1254)).Replace("{0}", "cSite3" & name)
@@ -41,6 +41,13 @@ Public Module Season
                 If batch.Trim() <> "" Then Call New SqlClient.SqlCommand(batch, c).ExecuteNonQuery()
             Next
         End Using
+        If withSite Then Execute("cSite3" & name, "INSERT INTO tblSite (SiteID, SiteAdi) VALUES (1, 'Deneme Sitesi')")
+    End Sub
+
+    ''' <summary>Opens the main program's shared connection on the season, as its login does.</summary>
+    Public Sub UseSeason(ByVal name As String)
+        Global.Site.NET.mdlMain.myConnectionString = "Data Source=(local);Initial Catalog=cSite3" & name & ";uid=sa;password=" & SaPassword & ";"
+        Global.Site.NET.mdlMain.main()
     End Sub
 
     Public Sub DropSeason(ByVal name As String)

@@ -5,10 +5,11 @@
 ''' </summary>
 Public Class WizardTests
 
+    Private _ui As UiForm
     Private _wizard As Global.Site.NET.frmStartupWizard
 
     Private Sub OnUi(ByVal work As Action)
-        _wizard.Invoke(work)
+        _ui.Run(work)
     End Sub
 
     ''' <summary>Clicks İleri, which shows the code's message when the step is not filled in.</summary>
@@ -20,20 +21,12 @@ Public Class WizardTests
 
     <Fact>
     Public Sub SetsUpANewSeason()
-        NewSeason("3202")
+        NewSeason("3202", False)
         Execute("cSite33202", "EXEC spInsertSystemItems")
-        Global.Site.NET.mdlMain.myConnectionString = "Data Source=(local);Initial Catalog=cSite33202;uid=sa;password=" & SaPassword & ";"
-        Global.Site.NET.mdlMain.main()
-        Dim shown As New Threading.ManualResetEvent(False)
-        Dim ui As New Threading.Thread(Sub()
-                                           _wizard = New Global.Site.NET.frmStartupWizard
-                                           AddHandler _wizard.Shown, Sub() shown.Set()
-                                           Application.Run(_wizard)
-                                       End Sub)
-        ui.SetApartmentState(Threading.ApartmentState.STA)
-        ui.Start()
+        UseSeason("3202")
+        _ui = New UiForm(Function() New Global.Site.NET.frmStartupWizard)
+        _wizard = CType(_ui.Form, Global.Site.NET.frmStartupWizard)
         Try
-            Assert.True(shown.WaitOne(60000))
             Assert.True(Click("İleri >"))
             NextRefused("Site Genel Bilgileri.")
             OnUi(Sub()
@@ -106,9 +99,9 @@ Public Class WizardTests
                  End Sub)
             Assert.Equal("A Blok:6 B Blok:2 ", flats)
             Assert.True(Click("Kapat"))
-            Assert.True(ui.Join(30000))
+            Assert.True(_ui.Ended(30))
         Finally
-            If ui.IsAlive Then ui.Abort()
+            _ui.Abort()
         End Try
 
         Assert.Equal("Gül Sitesi", Scalar("cSite33202", "SELECT SiteAdi FROM tblSite"))

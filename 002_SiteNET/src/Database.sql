@@ -381,3 +381,20 @@ CREATE PROCEDURE spUpdateDepts @Depts varchar(max)
 AS
 	RETURN 0
 GO
+-- The member trial balance (frmMizan): one row per flat with its debts, interest, total, paid and
+-- left over the ledger rows of the income types sent (@Gelir0 to @Gelir7, each a GelirID; only
+-- the checked ones come), of one block or of all.
+CREATE PROCEDURE spMizan @BlokID smallint = NULL,
+	@Gelir0 smallint = NULL, @Gelir1 smallint = NULL, @Gelir2 smallint = NULL, @Gelir3 smallint = NULL,
+	@Gelir4 smallint = NULL, @Gelir5 smallint = NULL, @Gelir6 smallint = NULL, @Gelir7 smallint = NULL
+AS
+	SELECT b.BlokAdi, d.Kat, d.KapiNo, d.DaireSahibi, d.EvTel, d.CepTel,
+		ISNULL(SUM(u.Miktar), 0) AS Miktar, ISNULL(SUM(u.Faiz), 0) AS Faiz, ISNULL(SUM(u.Toplam), 0) AS Toplam,
+		ISNULL(SUM(u.Odenen), 0) AS Odenen, ISNULL(SUM(u.Kalan), 0) AS Kalan
+	FROM tblDaire d INNER JOIN tblBlok b ON d.BlokID = b.BlokID
+		LEFT OUTER JOIN tblUyeDefteri u ON u.DaireID = d.DaireID
+			AND u.GelirID IN (@Gelir0, @Gelir1, @Gelir2, @Gelir3, @Gelir4, @Gelir5, @Gelir6, @Gelir7)
+	WHERE @BlokID IS NULL OR d.BlokID = @BlokID
+	GROUP BY d.DaireID, b.BlokAdi, d.Kat, d.KapiNo, d.DaireSahibi, d.EvTel, d.CepTel
+	ORDER BY b.BlokAdi, d.DaireID
+GO
