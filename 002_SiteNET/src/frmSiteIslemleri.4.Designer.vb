@@ -1,4 +1,0 @@
-Partial Class frmSiteIslemleri
-    Inherits System.Windows.Forms.Form
-
-End Class
