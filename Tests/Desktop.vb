@@ -148,7 +148,23 @@ Public Class UiForm
         Return _thread.Join(seconds * 1000)
     End Function
 
-    Public Sub Abort()
-        If _thread.IsAlive Then _thread.Abort()
+    ''' <summary>
+    ''' Disposes every form the thread made (the main program's default instances through
+    ''' dispose) and ends the thread: Mono's finalizer of an undisposed control ends the process.
+    ''' </summary>
+    Public Sub Close(Optional ByVal dispose As Action = Nothing)
+        If _thread.IsAlive Then
+            Form.Invoke(Sub()
+                            If dispose IsNot Nothing Then dispose()
+                            For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                f.Dispose()
+                            Next
+                            Application.ExitThread()
+                        End Sub)
+            _thread.Join(30000)
+        End If
+        ' Any finalizer left to run does so now, inside this test.
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
     End Sub
 End Class

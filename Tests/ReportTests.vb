@@ -33,7 +33,10 @@ Public Class ReportTests
             Assert.Contains("[tblSite]", report)
             Assert.Contains("Deneme Sitesi", report)
         Finally
-            ui.Abort()
+            ui.Close(Sub()
+                         Global.Site.NET.My.MyProject.Forms.frmReportViewer.Dispose()
+                         Global.Site.NET.My.MyProject.Forms.frmMain.Dispose()
+                     End Sub)
             DropSeason("3301")
         End Try
     End Sub

@@ -96,12 +96,13 @@ Public Class WizardTests
                      For Each nBlok As TreeNode In Global.Site.NET.My.MyProject.Forms.frmMain.tvSite.Nodes
                          flats &= nBlok.Text & ":" & nBlok.Nodes.Count & " "
                      Next
+                     Global.Site.NET.My.MyProject.Forms.frmMain.Dispose()
                  End Sub)
             Assert.Equal("A Blok:6 B Blok:2 ", flats)
             Assert.True(Click("Kapat"))
             Assert.True(_ui.Ended(30))
         Finally
-            _ui.Abort()
+            _ui.Close(Sub() Global.Site.NET.My.MyProject.Forms.frmMain.Dispose())
         End Try
 
         Assert.Equal("Gül Sitesi", Scalar("cSite33202", "SELECT SiteAdi FROM tblSite"))

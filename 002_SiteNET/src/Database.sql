@@ -398,3 +398,17 @@ AS
 	GROUP BY d.DaireID, b.BlokAdi, d.Kat, d.KapiNo, d.DaireSahibi, d.EvTel, d.CepTel
 	ORDER BY b.BlokAdi, d.DaireID
 GO
+-- Member collections (frmCariHareket): the flat's owner, the next free receipt number and the
+-- next free POS id.
+CREATE PROCEDURE spFindDaireWithID @DaireID bigint
+AS
+	SELECT DaireSahibi, KimlikNo, EvTel, CepTel FROM tblDaire WHERE DaireID = @DaireID
+GO
+CREATE PROCEDURE spFindMaxPrintID
+AS
+	SELECT ISNULL(MAX(PrintID), 0) + 1 FROM tblPara
+GO
+CREATE PROCEDURE spFindMaxPosUstID
+AS
+	SELECT ISNULL(MAX(PosID), 0) + 1 FROM tblPosUst
+GO

@@ -6,7 +6,8 @@ Public Class Test
     ''' before it, so every text must be assigned before its own Fill.
     ''' </summary>
     Dim myAdapter As SqlClient.SqlDataAdapter = New SqlClient.SqlDataAdapter("", sConBag)
-    Const HareketID As Byte = 1
+    ''' <summary>The PrintID whose entries the receipt shows; PrintTahsilatTediye (mdlMain) sets it.</summary>
+    Friend HareketID As Long = 1
 
     Public Sub PrintTahsilatTediye(ByVal e As System.Windows.Forms.PaintEventArgs)
         ' Paint runs on every repaint, and Fill appends to existing tables, so without this clear
@@ -182,7 +183,7 @@ Public Class Test
     End Sub
 
     Private Sub pdDocument_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles pdDocument.PrintPage
-
+        PrintTahsilatTediye(New PaintEventArgs(e.Graphics, e.MarginBounds))
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click

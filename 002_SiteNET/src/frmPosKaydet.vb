@@ -51,7 +51,7 @@ Public Class frmPosKaydet
         KesintiHesapla()
     End Sub
 
-    Private Sub mskVade_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub mskVade_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles mskVade.LostFocus
         If Not IsDate(mskVade.Text) Then
             mskVade.Text = Now.ToShortDateString
         End If

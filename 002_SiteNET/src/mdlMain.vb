@@ -36,6 +36,68 @@ Module mdlMain
     End Sub
 
     ''' <summary>
+    ''' The flat's address from its block, floor and door, e.g. "A Blok Kat: 2 No: 4".
+    ''' </summary>
+    Public Function DaireAdresi(ByVal DaireID As Long) As String
+        Dim cmd As New SqlCommand("Select b.BlokAdi, d.Kat, d.KapiNo from tblDaire d inner join tblBlok b on d.BlokID = b.BlokID Where d.DaireID=@DaireID", sConBag)
+        cmd.Parameters.AddWithValue("@DaireID", DaireID)
+        Using rReader As SqlDataReader = cmd.ExecuteReader()
+            If Not rReader.Read() Then Return ""
+            Return rReader("BlokAdi").ToString & " Kat: " & rReader("Kat").ToString & " No: " & rReader("KapiNo").ToString
+        End Using
+    End Function
+
+    ''' <summary>
+    ''' Writes the flat's standing from its ledger into two labels: a title that says debt or
+    ''' credit, and the amount.
+    ''' </summary>
+    Public Sub CalculatePeriodRemainder(ByVal DaireID As Long, ByVal lblTitle As Label, ByVal lblValue As Label)
+        Dim cmd As New SqlCommand("Select ISNULL(SUM(Kalan), 0) from tblUyeDefteri Where DaireID=@DaireID", sConBag)
+        cmd.Parameters.AddWithValue("@DaireID", DaireID)
+        Dim decKalan As Decimal = cmd.ExecuteScalar()
+        If decKalan > 0 Then
+            lblTitle.Text = "Borç Bakiyesi:"
+            lblTitle.ForeColor = Color.Red
+        ElseIf decKalan < 0 Then
+            lblTitle.Text = "Alacak Bakiyesi:"
+            lblTitle.ForeColor = Color.Green
+        Else
+            lblTitle.Text = "Bakiye:"
+            lblTitle.ForeColor = Color.Black
+        End If
+        lblValue.Text = Format(Math.Abs(decKalan), "N2")
+    End Sub
+
+    ''' <summary>
+    ''' Prints the receipt of the entries saved under PrintID with the Test form's drawing. False
+    ''' when the printing was cancelled or failed.
+    ''' </summary>
+    Public Function PrintTahsilatTediye(ByVal PrintID As Long) As Boolean
+        Dim frmMakbuz As New Test
+        Try
+            frmMakbuz.HareketID = PrintID
+            If frmMakbuz.psSetup.ShowDialog() = DialogResult.Cancel Then Return False
+            frmMakbuz.pdDocument.Print()
+            Return True
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
+            Return False
+        Finally
+            frmMakbuz.Dispose()
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' The receipt number (PrintID) of a tblPara row, or 0.
+    ''' </summary>
+    Public Function FindPrintID(ByVal ParaID As Long) As Long
+        Dim cmd As New SqlCommand("Select PrintID from tblPara Where ParaID=@ParaID", sConBag)
+        cmd.Parameters.AddWithValue("@ParaID", ParaID)
+        Dim oPrintID As Object = cmd.ExecuteScalar()
+        Return IIf(IsNothing(oPrintID) OrElse IsDBNull(oPrintID), 0, oPrintID)
+    End Function
+
+    ''' <summary>
     ''' Fills the main window's tree of the site: each block of tblBlok with its flats of tblDaire.
     ''' </summary>
     Public Sub PrepareSiteTree()
