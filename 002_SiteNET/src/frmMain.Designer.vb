@@ -31,7 +31,6 @@ Partial Class frmMain
         Me.tvSite = New System.Windows.Forms.TreeView
         Me.tsmSezon = New System.Windows.Forms.ToolStripMenuItem
         Me.tsmSezonIslemleri = New System.Windows.Forms.ToolStripMenuItem
-        Me.tsmSiteIslemleri = New System.Windows.Forms.ToolStripMenuItem
         Me.tsmGeriYukle = New System.Windows.Forms.ToolStripMenuItem
         Me.tsmKullaniciEkle = New System.Windows.Forms.ToolStripMenuItem
         Me.tsmSifreDegistir = New System.Windows.Forms.ToolStripMenuItem
@@ -76,7 +75,7 @@ Partial Class frmMain
         '
         'tsmSezon
         '
-        Me.tsmSezon.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsmSezonIslemleri, Me.tsmSiteIslemleri, Me.tsmGeriYukle, Me.tsmKullaniciEkle, Me.tsmSifreDegistir, Me.tsmCikis})
+        Me.tsmSezon.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsmSezonIslemleri, Me.tsmGeriYukle, Me.tsmKullaniciEkle, Me.tsmSifreDegistir, Me.tsmCikis})
         Me.tsmSezon.Name = "tsmSezon"
         Me.tsmSezon.Text = "&Sezon"
         '
@@ -84,11 +83,6 @@ Partial Class frmMain
         '
         Me.tsmSezonIslemleri.Name = "tsmSezonIslemleri"
         Me.tsmSezonIslemleri.Text = "Sezon &İşlemleri"
-        '
-        'tsmSiteIslemleri
-        '
-        Me.tsmSiteIslemleri.Name = "tsmSiteIslemleri"
-        Me.tsmSiteIslemleri.Text = "Si&te İşlemleri"
         '
         'tsmGeriYukle
         '
@@ -139,7 +133,6 @@ Partial Class frmMain
     Friend WithEvents msMain As System.Windows.Forms.MenuStrip
     Friend WithEvents tsmSezon As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents tsmSezonIslemleri As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents tsmSiteIslemleri As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents tsmGeriYukle As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents tsmKullaniciEkle As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents tsmSifreDegistir As System.Windows.Forms.ToolStripMenuItem

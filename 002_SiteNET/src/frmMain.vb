@@ -29,11 +29,6 @@ Public Class frmMain
         frmFirmaIslemleri.ShowDialog()
     End Sub
 
-    Private Sub tsmSiteIslemleri_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmSiteIslemleri.Click
-        frmSiteIslemleri.MdiParent = Me
-        frmSiteIslemleri.Show()
-    End Sub
-
     Private Sub tsmGeriYukle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmGeriYukle.Click
         Dim ofdYedek As New OpenFileDialog
         ofdYedek.Title = "Yedekten Geri Yükle"
