@@ -88,6 +88,32 @@ Public Module Desktop
         Return True
     End Function
 
+    ''' <summary>
+    ''' Clicks dx pixels right of the label named name, on the box beside it (xwininfo gives the
+    ''' label's true place; xdotool's is off for controls inside a dialog).
+    ''' </summary>
+    Public Function ClickBeside(ByVal name As String, ByVal dx As Integer) As Boolean
+        Dim id As String = WaitForWindow(name)
+        If id = "" Then Return False
+        Dim p As New Process
+        p.StartInfo.FileName = "xwininfo"
+        p.StartInfo.Arguments = "-id " & id
+        p.StartInfo.UseShellExecute = False
+        p.StartInfo.RedirectStandardOutput = True
+        p.Start()
+        Dim info() As String = p.StandardOutput.ReadToEnd().Split({ControlChars.Lf}, StringSplitOptions.RemoveEmptyEntries)
+        p.WaitForExit()
+        Dim left As Integer = CInt(info.First(Function(l) l.Contains("Absolute upper-left X:")).Split(":"c)(1).Trim())
+        Dim top As Integer = CInt(info.First(Function(l) l.Contains("Absolute upper-left Y:")).Split(":"c)(1).Trim())
+        Xdo("mousemove " & (left + dx + 4) & " " & (top - 3))
+        Threading.Thread.Sleep(400)
+        Xdo("mousemove " & (left + dx) & " " & (top + 7))
+        Threading.Thread.Sleep(400)
+        Xdo("click 1")
+        Threading.Thread.Sleep(500)
+        Return True
+    End Function
+
     ''' <summary>Chooses the index-th entry of the main window's Sezon menu.</summary>
     Public Function MenuItem(ByVal index As Integer) As Boolean
         Return ClickAt("Site.NET3", 40, 12) AndAlso ClickAt("Site.NET3", 100, 40 + 22 * index)

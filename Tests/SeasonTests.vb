@@ -176,10 +176,8 @@ Public Class SeasonTests
             Assert.True(Click("&Kaydet"))
             Assert.True(Click("OK"))
             Assert.Equal("eski", Scalar("cSite33105", "SELECT Sifre FROM tblSystem"))
-            ' The focus stays on Kaydet; back over the new ones to the old password.
-            Threading.Thread.Sleep(1000)
-            Assert.True(Focus("Yönetici Şifresi"))
-            Keys("shift+Tab shift+Tab shift+Tab")
+            Assert.True(ClickBeside("Eski Şifre:", 150))
+            Keys("ctrl+a")
             TypeText("eski")
             Assert.True(Click("&Kaydet"))
             Assert.True(Click("OK"))
