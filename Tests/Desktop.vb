@@ -5,8 +5,13 @@
 Public Module Desktop
 
     Public Function Xdo(ByVal args As String) As String
+        Return RunTool("xdotool", args)
+    End Function
+
+    ''' <summary>Runs an X tool (xdotool, xwininfo) and returns what it printed.</summary>
+    Private Function RunTool(ByVal tool As String, ByVal args As String) As String
         Dim p As New Process
-        p.StartInfo.FileName = "xdotool"
+        p.StartInfo.FileName = tool
         p.StartInfo.Arguments = args
         p.StartInfo.UseShellExecute = False
         p.StartInfo.RedirectStandardOutput = True
@@ -18,21 +23,26 @@ Public Module Desktop
         Return output
     End Function
 
+    ''' <summary>The ids and names of all windows on the display that are mapped.</summary>
+    Private Function VisibleWindows() As List(Of KeyValuePair(Of String, String))
+        Dim windows As New List(Of KeyValuePair(Of String, String))
+        For Each id As String In Xdo("search --onlyvisible --name .").Split({ControlChars.Lf}, StringSplitOptions.RemoveEmptyEntries)
+            windows.Add(New KeyValuePair(Of String, String)(id, Xdo("getwindowname " & id).TrimEnd(ControlChars.Lf)))
+        Next
+        Return windows
+    End Function
+
     ''' <summary>The names of all windows on the display that are mapped.</summary>
     Public Function WindowNames() As List(Of String)
-        Dim names As New List(Of String)
-        For Each id As String In Xdo("search --onlyvisible --name .").Split({ControlChars.Lf}, StringSplitOptions.RemoveEmptyEntries)
-            names.Add(Xdo("getwindowname " & id).TrimEnd(ControlChars.Lf))
-        Next
-        Return names
+        Return VisibleWindows().Select(Function(w) w.Value).ToList()
     End Function
 
     ''' <summary>Waits for a visible window named exactly name and returns its id, or "".</summary>
     Public Function WaitForWindow(ByVal name As String, Optional ByVal seconds As Integer = 60) As String
         Dim until As Date = Now.AddSeconds(seconds)
         Do
-            For Each id As String In Xdo("search --onlyvisible --name .").Split({ControlChars.Lf}, StringSplitOptions.RemoveEmptyEntries)
-                If Xdo("getwindowname " & id).TrimEnd(ControlChars.Lf) = name Then Return id
+            For Each w As KeyValuePair(Of String, String) In VisibleWindows()
+                If w.Value = name Then Return w.Key
             Next
             Threading.Thread.Sleep(300)
         Loop While Now < until
@@ -78,15 +88,22 @@ Public Module Desktop
         Dim position() As String = Xdo("getwindowgeometry --shell " & id).Split({ControlChars.Lf}, StringSplitOptions.RemoveEmptyEntries)
         Dim left As Integer = CInt(position.First(Function(l) l.StartsWith("X=")).Substring(2))
         Dim top As Integer = CInt(position.First(Function(l) l.StartsWith("Y=")).Substring(2))
-        ' Mono sends the click to the control the pointer last moved over, so move inside first.
-        Xdo("mousemove " & (left + x + 4) & " " & (top + y - 12))
+        ClickScreen(left + x, top + y)
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' Clicks the screen at x, y. Mono sends a click to the control the pointer last moved over,
+    ''' so the pointer moves inside first.
+    ''' </summary>
+    Private Sub ClickScreen(ByVal x As Integer, ByVal y As Integer)
+        Xdo("mousemove " & (x + 4) & " " & (y - 12))
         Threading.Thread.Sleep(500)
-        Xdo("mousemove " & (left + x) & " " & (top + y))
+        Xdo("mousemove " & x & " " & y)
         Threading.Thread.Sleep(500)
         Xdo("click 1")
         Threading.Thread.Sleep(700)
-        Return True
-    End Function
+    End Sub
 
     ''' <summary>
     ''' Clicks dx pixels right of the label named name, on the box beside it (xwininfo gives the
@@ -95,22 +112,10 @@ Public Module Desktop
     Public Function ClickBeside(ByVal name As String, ByVal dx As Integer) As Boolean
         Dim id As String = WaitForWindow(name)
         If id = "" Then Return False
-        Dim p As New Process
-        p.StartInfo.FileName = "xwininfo"
-        p.StartInfo.Arguments = "-id " & id
-        p.StartInfo.UseShellExecute = False
-        p.StartInfo.RedirectStandardOutput = True
-        p.Start()
-        Dim info() As String = p.StandardOutput.ReadToEnd().Split({ControlChars.Lf}, StringSplitOptions.RemoveEmptyEntries)
-        p.WaitForExit()
+        Dim info() As String = RunTool("xwininfo", "-id " & id).Split({ControlChars.Lf}, StringSplitOptions.RemoveEmptyEntries)
         Dim left As Integer = CInt(info.First(Function(l) l.Contains("Absolute upper-left X:")).Split(":"c)(1).Trim())
         Dim top As Integer = CInt(info.First(Function(l) l.Contains("Absolute upper-left Y:")).Split(":"c)(1).Trim())
-        Xdo("mousemove " & (left + dx + 4) & " " & (top - 3))
-        Threading.Thread.Sleep(400)
-        Xdo("mousemove " & (left + dx) & " " & (top + 7))
-        Threading.Thread.Sleep(400)
-        Xdo("click 1")
-        Threading.Thread.Sleep(500)
+        ClickScreen(left + dx, top + 7)
         Return True
     End Function
 
