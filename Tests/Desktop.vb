@@ -124,14 +124,18 @@ Public Module Desktop
         Return ClickAt("Site.NET3", 40, 12) AndAlso ClickAt("Site.NET3", 100, 40 + 22 * index)
     End Function
 
-    ''' <summary>Starts a copy of a built program in folder under Mono.</summary>
-    Public Function StartProgram(ByVal exe As String, ByVal folder As String) As Process
+    ''' <summary>Starts a copy of a built program in folder under Mono, with its own registry folder when one is given.</summary>
+    Public Function StartProgram(ByVal exe As String, ByVal folder As String, Optional ByVal registry As String = Nothing) As Process
         Dim p As New Process
         p.StartInfo.FileName = "mono"
         p.StartInfo.Arguments = """" & Path.Combine(folder, exe) & """"
         p.StartInfo.WorkingDirectory = folder
         p.StartInfo.UseShellExecute = False
         p.StartInfo.EnvironmentVariables("MONO_IOMAP") = "all"
+        If registry IsNot Nothing Then p.StartInfo.EnvironmentVariables("MONO_REGISTRY_PATH") = registry
+        ' Mono finalizes forms still open at End after GDI+ is gone; the exception that throws on
+        ' the finalizer thread can hang the exit, so it is only printed.
+        File.WriteAllText(Path.Combine(folder, exe & ".config"), "<configuration><runtime><legacyUnhandledExceptionPolicy enabled=""1""/></runtime></configuration>")
         p.Start()
         Return p
     End Function

@@ -200,14 +200,8 @@ Public Class SeasonTests
         Dim stubs As String = Path.GetFullPath(Path.Combine(TestFolder(), "..", "..", "..", "stubs"))
         IO.File.Copy(Path.Combine(stubs, "SqlExpress", "bin", "Debug", "sqlexpr32.exe"), Path.Combine(setup, "sqlexpr32.exe"))
         IO.File.Copy(Path.Combine(stubs, "SqlServer", "bin", "Debug", "SqlServer.exe"), Path.Combine(setup, "SqlServer.exe"))
-        Dim p As New Process
-        p.StartInfo.FileName = "mono"
-        p.StartInfo.Arguments = """" & Path.Combine(folder, "Site.NET.exe") & """"
-        p.StartInfo.UseShellExecute = False
-        p.StartInfo.EnvironmentVariables("MONO_IOMAP") = "all"
         ' An empty machine registry: no SQL Server Express recorded.
-        p.StartInfo.EnvironmentVariables("MONO_REGISTRY_PATH") = Path.Combine(folder, "registry")
-        p.Start()
+        Dim p As Process = StartProgram("Site.NET.exe", folder, Path.Combine(folder, "registry"))
         Try
             Assert.NotEqual("", WaitForWindow("Oturum Aç"))
             ' The login's tip covers the picture from the 2nd to the 6th second.
