@@ -35,7 +35,7 @@ Public Class SeasonTests
                 Threading.Thread.Sleep(300)
             End While
             Assert.Contains("name=""Version""", IO.File.ReadAllText(versionFile))
-            Assert.True(MenuItem(4))
+            Assert.True(MenuItem(5))
             Assert.True(p.WaitForExit(30000))
         Finally
             Close(p)
@@ -138,7 +138,7 @@ Public Class SeasonTests
         Dim p As Process = LogIn(folder, "3105")
         Try
             Assert.True(LoggedIn(folder))
-            Assert.True(MenuItem(1))
+            Assert.True(MenuItem(2))
             Assert.NotEqual("", WaitForWindow("Yedekten Geri Yükle"))
             TypeText(backup)
             Keys("Return")
@@ -147,7 +147,7 @@ Public Class SeasonTests
             Assert.True(Click("OK"))
             Assert.Null(Scalar("cSite33105", "SELECT Gelir FROM tblGelir WHERE GelirID = 9"))
 
-            Assert.True(MenuItem(2))
+            Assert.True(MenuItem(3))
             Assert.NotEqual("", WaitForWindow("Kullanıcı Ekle"))
             TypeText("kat1")
             Keys("Return")
@@ -161,7 +161,7 @@ Public Class SeasonTests
 
             ' The password: new ones that differ, then a wrong old one, then the right one.
             Execute("cSite33105", "UPDATE tblSystem SET Sifre = 'eski'")
-            Assert.True(MenuItem(3))
+            Assert.True(MenuItem(4))
             Assert.NotEqual("", WaitForWindow("Yönetici Şifresi"))
             ' The old password box has the focus; Tab goes on to the new ones.
             Keys("Tab")
@@ -184,7 +184,7 @@ Public Class SeasonTests
             Assert.Equal("yeni", Scalar("cSite33105", "SELECT Sifre FROM tblSystem"))
             Assert.True(Click("&Kapat"))
 
-            Assert.True(MenuItem(4))
+            Assert.True(MenuItem(5))
             Assert.True(p.WaitForExit(30000))
         Finally
             Close(p)

@@ -468,10 +468,11 @@ Public Class frmCariHareket
                 myDataset.Tables("tblUyeDefteri").Clear()
             End If
             myAdapter.Fill(myDataset, "tblUyeDefteri")
+            ' Bound to the table itself: Mono's list controls do not follow "table.column" paths.
             With cbBorc
-                .DataSource = myDataset
-                .DisplayMember = "tblUyeDefteri.BorcTipi"
-                .ValueMember = "tblUyeDefteri.IslemID"
+                .DataSource = myDataset.Tables("tblUyeDefteri")
+                .DisplayMember = "BorcTipi"
+                .ValueMember = "IslemID"
             End With
         End If
         blnLoadMode = False

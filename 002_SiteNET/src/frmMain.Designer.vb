@@ -31,6 +31,7 @@ Partial Class frmMain
         Me.tvSite = New System.Windows.Forms.TreeView
         Me.tsmSezon = New System.Windows.Forms.ToolStripMenuItem
         Me.tsmSezonIslemleri = New System.Windows.Forms.ToolStripMenuItem
+        Me.tsmSiteIslemleri = New System.Windows.Forms.ToolStripMenuItem
         Me.tsmGeriYukle = New System.Windows.Forms.ToolStripMenuItem
         Me.tsmKullaniciEkle = New System.Windows.Forms.ToolStripMenuItem
         Me.tsmSifreDegistir = New System.Windows.Forms.ToolStripMenuItem
@@ -75,7 +76,7 @@ Partial Class frmMain
         '
         'tsmSezon
         '
-        Me.tsmSezon.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsmSezonIslemleri, Me.tsmGeriYukle, Me.tsmKullaniciEkle, Me.tsmSifreDegistir, Me.tsmCikis})
+        Me.tsmSezon.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsmSezonIslemleri, Me.tsmSiteIslemleri, Me.tsmGeriYukle, Me.tsmKullaniciEkle, Me.tsmSifreDegistir, Me.tsmCikis})
         Me.tsmSezon.Name = "tsmSezon"
         Me.tsmSezon.Text = "&Sezon"
         '
@@ -83,6 +84,11 @@ Partial Class frmMain
         '
         Me.tsmSezonIslemleri.Name = "tsmSezonIslemleri"
         Me.tsmSezonIslemleri.Text = "Sezon &İşlemleri"
+        '
+        'tsmSiteIslemleri
+        '
+        Me.tsmSiteIslemleri.Name = "tsmSiteIslemleri"
+        Me.tsmSiteIslemleri.Text = "Si&te İşlemleri"
         '
         'tsmGeriYukle
         '
@@ -133,6 +139,7 @@ Partial Class frmMain
     Friend WithEvents msMain As System.Windows.Forms.MenuStrip
     Friend WithEvents tsmSezon As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents tsmSezonIslemleri As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmSiteIslemleri As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents tsmGeriYukle As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents tsmKullaniciEkle As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents tsmSifreDegistir As System.Windows.Forms.ToolStripMenuItem

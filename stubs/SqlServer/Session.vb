@@ -220,6 +220,8 @@ Public Class Session
             _returnValue = 0
             If name.Equals("sp_executesql", StringComparison.OrdinalIgnoreCase) Then
                 Dim saved As Dictionary(Of String, Object) = Vars
+                ' SET options made inside the statement end with it, as they do in SQL Server.
+                Dim savedOptions() As Boolean = {NoCount, FmtOnly, Browse}
                 Vars = New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase)
                 For k As Integer = 2 To args.Count - 1
                     Vars(args(k).Key) = args(k).Value
@@ -228,6 +230,7 @@ Public Class Session
                     ExecuteText(CStr(args(0).Value))
                 Finally
                     Vars = saved
+                    NoCount = savedOptions(0) : FmtOnly = savedOptions(1) : Browse = savedOptions(2)
                 End Try
             Else
                 CallProcedure(name, args)

@@ -1,0 +1,128 @@
+''' <summary>
+''' Site İşlemleri on a season with a site, a block, a flat and a due, run in this process as the
+''' main program's default instance, so that its dialogs add their rows to it.
+''' </summary>
+Public Class SiteTests
+
+    Private _ui As UiForm
+
+    Private Function Site() As Global.Site.NET.frmSiteIslemleri
+        Return CType(_ui.Form, Global.Site.NET.frmSiteIslemleri)
+    End Function
+
+    ''' <summary>Gives the named grid the focus and sends the keys to the window.</summary>
+    Private Sub KeysIn(ByVal grid As Func(Of DataGridView), ByVal names As String)
+        _ui.Run(Sub() grid().Focus())
+        Assert.True(Focus("Site İşlemleri"))
+        Keys(names)
+    End Sub
+
+    ''' <summary>F5, and the OK of the message that says saved (or why not).</summary>
+    Private Sub Saved()
+        KeysIn(Function() Site.dgDaire, "F5")
+        Assert.True(Click("OK"))
+    End Sub
+
+    <Fact>
+    Public Sub KeepsBlocksFlatsDuesAndResidentsAndTakesACollection()
+        NewSeason("3401")
+        Execute("cSite33401", "EXEC spInsertSystemItems")
+        Execute("cSite33401", "INSERT INTO tblBlok (BlokAdi, KatSayisi, IlkKat, KatBasiDaire, BaslangicKapiNo) VALUES ('A Blok', 1, 1, 2, 1)")
+        Execute("cSite33401", "INSERT INTO tblDaire (BlokID, Kat, KapiNo, IlkBakiye, DaireSahibi) VALUES (1, 1, '1', 0, 'Ali Veli')")
+        Execute("cSite33401", "INSERT INTO tblUyeBorc (Tarih, BorcTipi, Miktar, Faiz, Vade, GelirID) VALUES ('2026-01-01 00:00:00.000', 'Ocak Aidatı', 100, 0, '2026-01-28 00:00:00.000', 1)")
+        UseSeason("3401")
+        _ui = New UiForm(Function() Global.Site.NET.My.MyProject.Forms.frmSiteIslemleri)
+        Try
+            ' The chosen flat: its owner, address, ledger and totals.
+            _ui.Run(Sub()
+                        Assert.Equal("Ali Veli", Site.lblAdiSoyadi.Text)
+                        Assert.Equal("A Blok Kat: 1 No: 1", Site.lblAdres.Text)
+                        Assert.Equal(1, Site.tblUyeDefteri.Rows.Count)
+                        Assert.Equal(Format(100, "N2"), Site.lblBorcToplami.Text)
+                        Assert.Equal(Format(100, "N2"), Site.lblGecikenBorc.Text)
+                    End Sub)
+
+            ' F3 on the blocks adds a block through its dialog, F3 on the flats a flat of the
+            ' chosen block; F5 saves both.
+            KeysIn(Function() Site.dgBlok, "F3")
+            Assert.NotEqual("", WaitForWindow("Yeni Blok Bilgileri", 20))
+            _ui.Run(Sub() Global.Site.NET.My.MyProject.Forms.frmBlokTanitimi.txtBlokAdi.Text = "B Blok")
+            Assert.True(Click("&Kaydet"))
+            KeysIn(Function() Site.dgDaire, "F3")
+            Assert.NotEqual("", WaitForWindow("Yeni Daire Tanıtımı", 20))
+            _ui.Run(Sub() Global.Site.NET.My.MyProject.Forms.frmDaireTanitimi.txtKapiNo.Text = "2")
+            Assert.True(Click("&Kaydet"))
+            Saved()
+            Assert.Equal("B Blok", Scalar("cSite33401", "SELECT BlokAdi FROM tblBlok WHERE BlokID = 2"))
+            Assert.Equal(1, Scalar("cSite33401", "SELECT BlokID FROM tblDaire WHERE KapiNo = '2'"))
+            ' The new flat owes the due too.
+            Assert.Equal(2, Scalar("cSite33401", "SELECT COUNT(*) FROM tblUyeDefteri"))
+
+            ' A changed due reaches every flat's ledger.
+            _ui.Run(Sub() Site.tblUyeBorc.Rows(0).Item("Miktar") = 120)
+            Saved()
+            Assert.Equal(240, CInt(Scalar("cSite33401", "SELECT SUM(Miktar) FROM tblUyeDefteri")))
+
+            ' A resident of the chosen flat, as the grid would add it.
+            _ui.Run(Sub()
+                        Site.dgDaire.CurrentCell = Site.dgDaire.Rows(0).Cells(1)
+                        For Each sAdi As String In New String() {"Zeynep", "Can"}
+                            Dim dr As DataRow = Site.tblKisi.NewRow
+                            dr("DaireID") = 1
+                            dr("Adi") = sAdi
+                            Site.tblKisi.Rows.Add(dr)
+                        Next
+                    End Sub)
+            Saved()
+            Assert.Equal(2, Scalar("cSite33401", "SELECT COUNT(*) FROM tblKisi WHERE DaireID = 1"))
+
+            ' F4 deletes the current row of the focused grid: a flat with no admin password, a
+            ' block with one only after the right password.
+            _ui.Run(Sub() Site.dgDaire.CurrentCell = Site.dgDaire.Rows(1).Cells(1))
+            KeysIn(Function() Site.dgDaire, "F4")
+            Assert.True(Click("Yes"))
+            Saved()
+            Assert.Equal(0, Scalar("cSite33401", "SELECT COUNT(*) FROM tblDaire WHERE KapiNo = '2'"))
+            Global.Site.NET.ProgramParametreleri.AdminPassword = "1234"
+            _ui.Run(Sub() Site.dgBlok.CurrentCell = Site.dgBlok.Rows(1).Cells(0))
+            KeysIn(Function() Site.dgBlok, "F4")
+            Assert.True(Click("Yes"))
+            Assert.NotEqual("", WaitForWindow("Yönetici Onayı", 20))
+            Assert.True(Click("İ&ptal"))
+            _ui.Run(Sub() Assert.Equal(2, Site.tblBlok.Rows.Count))
+            KeysIn(Function() Site.dgBlok, "F4")
+            Assert.True(Click("Yes"))
+            Assert.NotEqual("", WaitForWindow("Yönetici Onayı", 20))
+            _ui.Run(Sub() Global.Site.NET.My.MyProject.Forms.frmConfirmPassword.txtPassword.Text = "1234")
+            Assert.True(Click("&Tamam"))
+            Saved()
+            Global.Site.NET.ProgramParametreleri.AdminPassword = ""
+            Assert.Equal(0, Scalar("cSite33401", "SELECT COUNT(*) FROM tblBlok WHERE BlokAdi = 'B Blok'"))
+
+            ' F8 takes a collection for the chosen flat; closing that form reloads the ledger here.
+            KeysIn(Function() Site.dgDaire, "F8")
+            Assert.NotEqual("", WaitForWindow("Ödeme / Tahsilat Kaydet", 20))
+            _ui.Run(Sub()
+                        With Global.Site.NET.My.MyProject.Forms.frmCariHareket
+                            Assert.Equal("Ali Veli", .lblDaireSahibi.Text)
+                            Assert.Equal(Format(120, "N2"), .txtIslemMiktari.Text)
+                        End With
+                    End Sub)
+            Assert.True(Focus("Ödeme / Tahsilat Kaydet"))
+            Keys("F5")
+            Dim until As Date = Now.AddSeconds(20)
+            While Now < until AndAlso IsDBNull(Scalar("cSite33401", "SELECT SUM(Miktar) FROM tblPara WHERE CariID = 1"))
+                Threading.Thread.Sleep(300)
+            End While
+            Assert.Equal(120, CInt(Scalar("cSite33401", "SELECT SUM(Miktar) FROM tblPara WHERE CariID = 1")))
+            Keys("Escape")
+            Assert.NotEqual("", WaitForWindow("Yazdırma Tercihi", 20))
+            Assert.True(Click("No"))
+            _ui.Run(Sub() Assert.Equal(Format(120, "N2"), Site.lblTahsilatToplami.Text))
+        Finally
+            _ui.Close(Sub() Global.Site.NET.My.MyProject.Forms.frmMain.Dispose())
+            DropSeason("3401")
+        End Try
+    End Sub
+
+End Class
