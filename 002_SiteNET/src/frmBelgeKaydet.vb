@@ -11,9 +11,9 @@ Public Class frmBelgeKaydet
                 Me.Close()
             Case Keys.F5
                 blnEvrakOK = True
-                ' Hide rather than Close, so the caller can still read the entered fields and
-                ' blnEvrakOK.
-                Me.Hide()
+                ' Closing a dialog shown with ShowDialog only hides it, so the caller can still read
+                ' the entered fields and blnEvrakOK (Hide would leave Mono's next dialog unseen).
+                Me.Close()
             Case Keys.Enter
                 System.Windows.Forms.SendKeys.SendWait("{TAB}")
         End Select
@@ -33,14 +33,14 @@ Public Class frmBelgeKaydet
 
         myAdapter.SelectCommand.CommandText = strSQL
         myAdapter.Fill(myDataset, "tblBankalar")
-        cbBanka.DataSource = myDataset
+        ' Bound to the table itself: Mono's list controls do not follow "table.column" paths.
+        cbBanka.DataSource = myDataset.Tables("tblBankalar")
         If blnTahsilat Then
-            ' The binding source is the whole DataSet, so members are table-qualified.
-            cbBanka.ValueMember = "tblBankalar.BankalarID"
+            cbBanka.ValueMember = "BankalarID"
         Else
-            cbBanka.ValueMember = "tblBankalar.BankaID"
+            cbBanka.ValueMember = "BankaID"
         End If
-        cbBanka.DisplayMember = "tblBankalar.Adi"
+        cbBanka.DisplayMember = "Adi"
 
     End Sub
 

@@ -8,10 +8,11 @@ Public Class frmPosKaydet
             Case Keys.Escape
                 Me.Close()
             Case Keys.F5
-                ' Only a bank with an ID above zero marks the entry as accepted. The form is
-                ' hidden, not closed, so the caller can still read its fields.
+                ' Only a bank with an ID above zero marks the entry as accepted. Closing a dialog shown
+                ' with ShowDialog only hides it, so the caller can still read its fields (Hide would
+                ' leave Mono's next dialog unseen).
                 If cbBanka.SelectedValue > 0 Then blnEvrakOK = True
-                Call Me.Hide()
+                Call Me.Close()
             Case Keys.Enter
                 ' Enter moves focus to the next control. The KeyPress handler swallows the same
                 ' key so it is not typed.
@@ -32,9 +33,10 @@ Public Class frmPosKaydet
         myAdapter.Fill(myDataset, "tblBanka")
 
         ' The source is the DataSet itself, so both members are qualified with the table name.
-        cbBanka.DataSource = myDataset
-        cbBanka.ValueMember = "tblBanka.BankaID"
-        cbBanka.DisplayMember = "tblBanka.Adi"
+        ' Bound to the table itself: Mono's list controls do not follow "table.column" paths.
+        cbBanka.DataSource = myDataset.Tables("tblBanka")
+        cbBanka.ValueMember = "BankaID"
+        cbBanka.DisplayMember = "Adi"
         If myDataset.Tables("tblBanka").Rows.Count > 0 Then cbBanka.SelectedIndex = 0
     End Sub
 

@@ -617,6 +617,7 @@ Public Class Session
                 End Using
             End Using
         End If
+        If c Is Nothing AndAlso rows.Count = 0 AndAlso table = "" Then c = FromViews(name)
         If c Is Nothing Then c = Infer(rows, i)
         If table <> "" AndAlso catalog <> "temp" Then
             c.BaseTable = table
@@ -624,6 +625,37 @@ Public Class Session
         End If
         c.Name = name
         Return c
+    End Function
+
+    ''' <summary>
+    ''' An expression column of an empty result, such as a view's computed amount, has no values
+    ''' to type it by: the type comes from the first value of a view column of that name, as SQL
+    ''' Server would give the expression's type whatever the rows.
+    ''' </summary>
+    Private Function FromViews(ByVal name As String) As TdsColumn
+        Dim views As New List(Of String)
+        Using cmd As New SqliteCommand("SELECT name FROM sqlite_master WHERE type = 'view'", Conn), r As SqliteDataReader = cmd.ExecuteReader()
+            While r.Read()
+                views.Add(r.GetString(0))
+            End While
+        End Using
+        For Each view As String In views
+            Dim found As Boolean = False
+            Using cmd As New SqliteCommand("SELECT name FROM pragma_table_info(@v)", Conn)
+                cmd.Parameters.AddWithValue("@v", view)
+                Using r As SqliteDataReader = cmd.ExecuteReader()
+                    While r.Read()
+                        If r.GetString(0).Equals(name, StringComparison.OrdinalIgnoreCase) Then found = True
+                    End While
+                End Using
+            End Using
+            If Not found Then Continue For
+            Using cmd As New SqliteCommand("SELECT " & Quote(name) & " FROM " & Quote(view) & " WHERE " & Quote(name) & " IS NOT NULL LIMIT 1", Conn)
+                Dim v As Object = cmd.ExecuteScalar()
+                If v IsNot Nothing AndAlso Not IsDBNull(v) Then Return Infer(New List(Of Object()) From {New Object() {v}}, 0)
+            End Using
+        Next
+        Return Nothing
     End Function
 
     Public Shared Function Infer(ByVal rows As List(Of Object()), ByVal i As Integer) As TdsColumn

@@ -1,0 +1,200 @@
+''' <summary>
+''' Member collections and payments (frmCariHareket, run in this process as the main program's
+''' default instance), the receipt's drawing, the member list, and the collections report.
+''' </summary>
+Public Class CollectionTests
+
+    Private Const Db As String = "cSite33501"
+    Private _ui As UiForm
+
+    Private Function Cari() As Global.Site.NET.frmCariHareket
+        Return CType(_ui.Form, Global.Site.NET.frmCariHareket)
+    End Function
+
+    ''' <summary>A season with two flats of one block, two dues, a bank for cheques and a POS bank.</summary>
+    Private Shared Sub NewSite()
+        NewSeason("3501")
+        Execute(Db, "EXEC spInsertSystemItems")
+        Execute(Db, "INSERT INTO tblBlok (BlokAdi, KatSayisi, IlkKat, KatBasiDaire, BaslangicKapiNo) VALUES ('A Blok', 1, 1, 2, 1)")
+        Execute(Db, "INSERT INTO tblDaire (BlokID, Kat, KapiNo, IlkBakiye, DaireSahibi, KimlikNo, EvTel) VALUES (1, 1, '1', 0, 'Ali Veli', '12345678901', '2125550001')")
+        Execute(Db, "INSERT INTO tblDaire (BlokID, Kat, KapiNo, IlkBakiye, DaireSahibi) VALUES (1, 1, '2', 0, 'Ayşe Kara')")
+        Execute(Db, "INSERT INTO tblUyeBorc (Tarih, BorcTipi, Aciklama, Miktar, Faiz, Vade, GelirID) VALUES ('2026-01-01 00:00:00.000', 'Ocak Aidatı', 'Aidat', 100, 0, '2099-01-28 00:00:00.000', 1)")
+        Execute(Db, "INSERT INTO tblUyeBorc (Tarih, BorcTipi, Aciklama, Miktar, Faiz, Vade, GelirID) VALUES ('2026-02-01 00:00:00.000', 'Şubat Aidatı', 'Aidat', 100, 0, '2099-02-28 00:00:00.000', 1)")
+        Execute(Db, "INSERT INTO tblBankalar (Adi) VALUES ('Ziraat')")
+        Execute(Db, "INSERT INTO tblBanka (BankaID, Adi, Pos, DefaultPos, Silindi) VALUES (7, 'Pos Bankası', 1, 1, 0)")
+        Execute(Db, "INSERT INTO tblPosFaiz (BankaID, Taksit, Vadeli, VadeliGun, Vadesiz, VadesizGun) VALUES (7, 3, 2, 30, 1, 1)")
+        UseSeason("3501")
+    End Sub
+
+    Private Sub Open(ByVal blnTahsilat As Boolean)
+        _ui = New UiForm(Function()
+                             Global.Site.NET.My.MyProject.Forms.frmCariHareket.blnTahsilat = blnTahsilat
+                             Return Global.Site.NET.My.MyProject.Forms.frmCariHareket
+                         End Function)
+    End Sub
+
+    ''' <summary>Types the flat's id and Enter, as the user does.</summary>
+    Private Sub LoadFlat(ByVal id As String)
+        _ui.Run(Sub()
+                    Cari.txtDaireKodu.Text = id
+                    Cari.txtDaireKodu.Focus()
+                End Sub)
+        Assert.True(Focus("Ödeme / Tahsilat Kaydet"))
+        Keys("Return")
+    End Sub
+
+    ''' <summary>F5 after a click in the amount box, which makes the form active again after a dialog.</summary>
+    Private Sub PressF5()
+        Assert.True(ClickBeside("İşlem Miktarı:", 140))
+        Keys("F5")
+    End Sub
+
+    ''' <summary>Chooses the first open debt again, which shows its remainder (a save clears it).</summary>
+    Private Sub ChooseDebt()
+        Cari.cbBorc.SelectedIndex = -1
+        Cari.cbBorc.SelectedIndex = 0
+    End Sub
+
+    Private Shared Function WaitForRows(ByVal sql As String, ByVal count As Integer) As Integer
+        Dim until As Date = Now.AddSeconds(20)
+        While Now < until AndAlso CInt(Scalar(Db, sql)) < count
+            Threading.Thread.Sleep(300)
+        End While
+        Return CInt(Scalar(Db, sql))
+    End Function
+
+    Private Sub CloseForms()
+        _ui.Close(Sub() Global.Site.NET.My.MyProject.Forms.frmMain.Dispose())
+        DropSeason("3501")
+    End Sub
+
+    <Fact>
+    Public Sub TakesCashChequeAndCardCollectionsOnOneReceipt()
+        NewSite()
+        Open(True)
+        Try
+            LoadFlat("1")
+            _ui.Run(Sub()
+                        Assert.Equal("Ali Veli", Cari.lblDaireSahibi.Text)
+                        Assert.Equal("A Blok Kat: 1 No: 1", Cari.lblAdresi.Text)
+                        Assert.Equal("Borç Bakiyesi:", Cari.lblBakiyeBaslik.Text)
+                        Assert.Equal(Format(200, "N2"), Cari.lblBakiye.Text)
+                        ' The first open debt, with its remainder as the amount.
+                        Assert.Equal(Format(100, "N2"), Cari.txtIslemMiktari.Text)
+                    End Sub)
+
+            ' Cash: collected today against January's due.
+            PressF5()
+            Assert.Equal(1, WaitForRows("SELECT COUNT(*) FROM tblPara", 1))
+            Assert.Equal(1, Scalar(Db, "SELECT COUNT(*) FROM tblPara WHERE OdemeTipi = 1 AND Miktar = 100 AND TahsilatTarihi IS NOT NULL AND Cikis = 0 AND IslemID = 1000011"))
+            _ui.Run(Sub() Assert.Equal(Format(100, "N2"), Cari.lblBakiye.Text))
+
+            ' A card in three instalments: one POS header and a monthly instalment from its due date.
+            _ui.Run(Sub()
+                        ChooseDebt()
+                        Cari.cbOdemeTipi.SelectedValue = 4
+                        Cari.txtIslemMiktari.Text = Format(30, "N2")
+                    End Sub)
+            PressF5()
+            Assert.True(Focus("Pos Kayıt Bilgileri"))
+            _ui.Run(Sub()
+                        With Global.Site.NET.My.MyProject.Forms.frmPosKaydet
+                            .nuTaksit.Value = 3
+                            .txtEvrakNo.Text = "4000"
+                            .mskVade.Text = New Date(2027, 1, 31).ToShortDateString
+                        End With
+                    End Sub)
+            Keys("F5")
+            Assert.Equal(2, WaitForRows("SELECT COUNT(*) FROM tblPara", 2))
+            Assert.Equal(1, Scalar(Db, "SELECT COUNT(*) FROM tblPosUst WHERE TaksitAdedi = 3 AND Tutar = 30 AND BankaID = 7 AND CariID = 1"))
+            Assert.Equal(1, Scalar(Db, "SELECT COUNT(*) FROM tblPara WHERE OdemeTipi = 4 AND PosID = (SELECT PosID FROM tblPosUst)"))
+            Assert.Equal(3, Scalar(Db, "SELECT COUNT(*) FROM tblPosAlt WHERE Miktar = 10"))
+            Assert.Equal("2027-02-28", CDate(Scalar(Db, "SELECT Tarih FROM tblPosAlt WHERE Tarih > '2027-02-01'")).ToString("yyyy-MM-dd"))
+
+            ' A cheque with its document: due date, number and bank; not collected yet.
+            _ui.Run(Sub()
+                        ChooseDebt()
+                        Cari.cbOdemeTipi.SelectedValue = 2
+                        Cari.txtIslemMiktari.Text = Format(50, "N2")
+                    End Sub)
+            PressF5()
+            Assert.True(Focus("Evrak Kayıt Bilgiler"))
+            _ui.Run(Sub()
+                        With Global.Site.NET.My.MyProject.Forms.frmBelgeKaydet
+                            .txtEvrakNo.Text = "CK-1"
+                            .mskVade.Text = New Date(2027, 3, 1).ToShortDateString
+                        End With
+                    End Sub)
+            Keys("F5")
+            Assert.Equal(3, WaitForRows("SELECT COUNT(*) FROM tblPara", 3))
+            Assert.Equal(1, Scalar(Db, "SELECT COUNT(*) FROM tblPara WHERE OdemeTipi = 2 AND BelgeNo = 'CK-1' AND BankaID = 1 AND Durumu = 1 AND TahsilatTarihi IS NULL AND Vade = '2027-03-01 00:00:00.000' AND IslemID = 2000011"))
+
+            ' All three went under one receipt number; its drawing lists them with their total,
+            ' the owner and the address.
+            Assert.Equal(1, Scalar(Db, "SELECT COUNT(DISTINCT PrintID) FROM tblPara"))
+            Dim printID As Long = CLng(Scalar(Db, "SELECT MAX(PrintID) FROM tblPara"))
+            _ui.Run(Sub()
+                        Dim makbuz As New Global.Site.NET.Test
+                        makbuz.HareketID = printID
+                        Using bmp As New Bitmap(800, 600), g As Graphics = Graphics.FromImage(bmp)
+                            makbuz.PrintTahsilatTediye(New PaintEventArgs(g, New Rectangle(0, 0, 800, 600)))
+                        End Using
+                        Dim ds As DataSet = CType(GetType(Global.Site.NET.Test).GetField("myDataset", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(makbuz), DataSet)
+                        Assert.Equal(3, ds.Tables("tblPara").Rows.Count)
+                        Assert.Equal(180D, CDec(ds.Tables("tblPara").Compute("Sum(Miktar)", "")))
+                        Assert.Equal("CK-1", ds.Tables("tblPara").Select("Tipi = 'Çek '")(0)("EvrakNo"))
+                        Assert.Equal("Ali Veli", ds.Tables("tblCari").Rows(0)("DaireSahibi"))
+                        Assert.Equal("A Blok Kat: 1 No: 1", Global.Site.NET.DaireAdresi(ds.Tables("tblCari").Rows(0)("DaireID")))
+                        makbuz.Dispose()
+                    End Sub)
+        Finally
+            CloseForms()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub RefusesAMissingFlatAndAZeroAmountAndRecordsAPayment()
+        NewSite()
+        Open(False)
+        Try
+            ' No such flat: nothing to collect against.
+            LoadFlat("99")
+            _ui.Run(Sub() Assert.Equal("", Cari.lblDaireSahibi.Text))
+            PressF5()
+            Assert.True(Click("OK"))
+            ' An amount of zero with no discount is refused.
+            LoadFlat("2")
+            _ui.Run(Sub() Cari.txtIslemMiktari.Text = Format(0, "N2"))
+            PressF5()
+            Assert.NotEqual("", WaitForWindow("Uyarı", 20))
+            Assert.True(Click("OK"))
+            Assert.Equal(0, Scalar(Db, "SELECT COUNT(*) FROM tblPara"))
+
+            ' A payment (Tediye) goes out, and more than the debt needs no confirmation.
+            _ui.Run(Sub() Cari.txtIslemMiktari.Text = Format(250, "N2"))
+            PressF5()
+            Assert.Equal(1, WaitForRows("SELECT COUNT(*) FROM tblPara", 1))
+            Assert.Equal(1, Scalar(Db, "SELECT COUNT(*) FROM tblPara WHERE Cikis = 1 AND Miktar = 250 AND CariID = 2"))
+
+            ' F1 lists the members; choosing one loads it here.
+            Assert.True(Focus("Ödeme / Tahsilat Kaydet"))
+            Keys("F1")
+            Assert.NotEqual("", WaitForWindow("Üye Listesi", 20))
+            _ui.Run(Sub()
+                        With Global.Site.NET.My.MyProject.Forms.frmUyeListesi.dgUyeler
+                            .CurrentCell = .Rows(0).Cells(0)
+                        End With
+                    End Sub)
+            Assert.True(Focus("Üye Listesi"))
+            Keys("Return")
+            Threading.Thread.Sleep(1000)
+            _ui.Run(Sub()
+                        Assert.Equal("1", Cari.txtDaireKodu.Text)
+                        Assert.Equal("Ali Veli", Cari.lblDaireSahibi.Text)
+                    End Sub)
+        Finally
+            CloseForms()
+        End Try
+    End Sub
+
+End Class
