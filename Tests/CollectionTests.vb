@@ -197,4 +197,50 @@ Public Class CollectionTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub TheCollectionsReportFiltersTotalsAndShowsItsReport()
+        NewSite()
+        Execute(Db, "INSERT INTO tblPara (CariID, IslemID, IslemTipi, Tarih, TahsilatTarihi, Miktar, Iskonto, OdemeTipi, Cikis, PrintID) VALUES (1, 1000011, 0, '2026-03-10 00:00:00.000', '2026-03-10 00:00:00.000', 100, 0, 1, 0, 1)")
+        Execute(Db, "INSERT INTO tblPara (CariID, IslemID, IslemTipi, Tarih, TahsilatTarihi, Miktar, Iskonto, OdemeTipi, Cikis, PrintID) VALUES (1, 2000011, 0, '2026-03-12 00:00:00.000', '2026-03-12 00:00:00.000', 50, 0, 2, 0, 1)")
+        Execute(Db, "INSERT INTO tblPara (CariID, IslemID, IslemTipi, Tarih, TahsilatTarihi, Miktar, Iskonto, OdemeTipi, Cikis, PrintID) VALUES (2, 1000021, 0, '2026-05-01 00:00:00.000', '2026-05-01 00:00:00.000', 70, 0, 1, 0, 2)")
+        _ui = New UiForm(Function() Global.Site.NET.My.MyProject.Forms.frmTahsilatOdeme)
+        Dim report As Global.Site.NET.frmTahsilatOdeme = CType(_ui.Form, Global.Site.NET.frmTahsilatOdeme)
+        Try
+            _ui.Run(Sub()
+                        Assert.Equal("3 kayıt listelendi.", report.tssAciklama.Text)
+                        Assert.Equal(Format(220, "N2"), report.tssMiktar.Text)
+                        ' Cash only, collected from March to the end of May.
+                        report.chkOdemeTipi.SetItemChecked(1, False)
+                        report.dtTarih1.Checked = True
+                        report.dtTarih1.Value = New Date(2026, 3, 1)
+                        report.dtTarih2.Checked = True
+                        report.dtTarih2.Value = New Date(2026, 5, 31)
+                        Assert.Equal("2 kayıt listelendi.", report.tssAciklama.Text)
+                        Assert.Equal(Format(170, "N2"), report.tssMiktar.Text)
+                    End Sub)
+
+            ' F9: the listed rows in the report viewer.
+            Assert.True(Focus("Ödeme ve Tahsilatlar Raporu"))
+            Keys("F9")
+            Dim text As String = ""
+            Dim until As Date = Now.AddSeconds(30)
+            While text = "" AndAlso Now < until
+                Threading.Thread.Sleep(500)
+                _ui.Run(Sub()
+                            Dim source As Object = Global.Site.NET.My.MyProject.Forms.frmReportViewer.crvReport.ReportSource
+                            If source IsNot Nothing Then text = source.ToText()
+                        End Sub)
+            End While
+            Assert.Contains("rptOdemeTahsilatlar", text)
+            Assert.Contains("[spOdemeTahsilatlar]", text)
+            Assert.Contains("Ayşe Kara", text)
+        Finally
+            _ui.Close(Sub()
+                          Global.Site.NET.My.MyProject.Forms.frmReportViewer.Dispose()
+                          Global.Site.NET.My.MyProject.Forms.frmMain.Dispose()
+                      End Sub)
+            DropSeason("3501")
+        End Try
+    End Sub
+
 End Class
