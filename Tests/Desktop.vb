@@ -124,6 +124,21 @@ Public Module Desktop
         Return ClickAt("Site.NET3", 40, 12) AndAlso ClickAt("Site.NET3", 100, 40 + 22 * index)
     End Function
 
+    ''' <summary>
+    ''' True when the program has ended within 30 seconds: its process exited, or all its windows
+    ''' closed (Mono can linger in its shutdown after End while finalizing the forms it left).
+    ''' </summary>
+    Public Function ProgramEnded(ByVal p As Process, ByVal ParamArray windows() As String) As Boolean
+        Dim until As Date = Now.AddSeconds(30)
+        Do
+            If p.HasExited Then Return True
+            Dim names As List(Of String) = WindowNames()
+            If Not windows.Any(Function(w) names.Contains(w)) Then Return True
+            Threading.Thread.Sleep(300)
+        Loop While Now < until
+        Return p.HasExited
+    End Function
+
     ''' <summary>Starts a copy of a built program in folder under Mono, with its own registry folder when one is given.</summary>
     Public Function StartProgram(ByVal exe As String, ByVal folder As String, Optional ByVal registry As String = Nothing) As Process
         Dim p As New Process

@@ -36,7 +36,7 @@ Public Class SeasonTests
             End While
             Assert.Contains("name=""Version""", IO.File.ReadAllText(versionFile))
             Assert.True(MenuItem(5))
-            Assert.True(p.WaitForExit(30000))
+            Assert.True(ProgramEnded(p, "Site.NET3"))
         Finally
             Close(p)
             DropSeason("3101")
@@ -185,7 +185,7 @@ Public Class SeasonTests
             Assert.True(Click("&Kapat"))
 
             Assert.True(MenuItem(5))
-            Assert.True(p.WaitForExit(30000))
+            Assert.True(ProgramEnded(p, "Site.NET3"))
         Finally
             Close(p)
             DropSeason("3105")
@@ -208,7 +208,7 @@ Public Class SeasonTests
             Threading.Thread.Sleep(7000)
             Assert.True(ClickAt("Oturum Aç", 40, 300))
             Assert.True(Click("OK"))
-            Assert.True(p.WaitForExit(30000))
+            Assert.True(ProgramEnded(p, "Oturum Aç", "Site.NET3"))
             ' The installer started the server beside it, which made its master catalog there.
             Dim until As Date = Now.AddSeconds(30)
             While Now < until AndAlso Not IO.File.Exists(Path.Combine(setup, "Data", "master.db"))

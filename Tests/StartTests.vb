@@ -14,7 +14,7 @@ Public Class StartTests
             Assert.Contains("Site.NET3", WindowNames())
             ' İptal before connecting ends the program.
             Assert.True(Click("İp&tal"))
-            Assert.True(p.WaitForExit(30000))
+            Assert.True(ProgramEnded(p, "Oturum Aç", "Site.NET3"))
         Finally
             If Not p.HasExited Then p.Kill()
         End Try
