@@ -12,7 +12,9 @@ Public Class StartTests
             Assert.True(Click("No"))
             Assert.NotEqual("", WaitForWindow("Oturum Aç", 60))
             Assert.Contains("Site.NET3", WindowNames())
-            ' İptal before connecting ends the program.
+            ' İptal before connecting ends the program (clicked after the login's tip, which shows
+            ' from the 2nd to the 6th second).
+            Threading.Thread.Sleep(7000)
             Assert.True(Click("İp&tal"))
             Assert.True(ProgramEnded(p, "Oturum Aç", "Site.NET3"))
         Finally
