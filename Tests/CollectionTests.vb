@@ -55,14 +55,6 @@ Public Class CollectionTests
         Cari.cbBorc.SelectedIndex = 0
     End Sub
 
-    Private Shared Function WaitForRows(ByVal sql As String, ByVal count As Integer) As Integer
-        Dim until As Date = Now.AddSeconds(20)
-        While Now < until AndAlso CInt(Scalar(Db, sql)) < count
-            Threading.Thread.Sleep(300)
-        End While
-        Return CInt(Scalar(Db, sql))
-    End Function
-
     Private Sub CloseForms()
         _ui.Close(Sub() Global.Site.NET.My.MyProject.Forms.frmMain.Dispose())
         DropSeason("3501")
@@ -85,7 +77,7 @@ Public Class CollectionTests
 
             ' Cash: collected today against January's due.
             PressF5()
-            Assert.Equal(1, WaitForRows("SELECT COUNT(*) FROM tblPara", 1))
+            Assert.Equal(1, WaitForCount(Db, "SELECT COUNT(*) FROM tblPara", 1))
             Assert.Equal(1, Scalar(Db, "SELECT COUNT(*) FROM tblPara WHERE OdemeTipi = 1 AND Miktar = 100 AND TahsilatTarihi IS NOT NULL AND Cikis = 0 AND IslemID = 1000011"))
             _ui.Run(Sub() Assert.Equal(Format(100, "N2"), Cari.lblBakiye.Text))
 
@@ -105,7 +97,7 @@ Public Class CollectionTests
                         End With
                     End Sub)
             Keys("F5")
-            Assert.Equal(2, WaitForRows("SELECT COUNT(*) FROM tblPara", 2))
+            Assert.Equal(2, WaitForCount(Db, "SELECT COUNT(*) FROM tblPara", 2))
             Assert.Equal(1, Scalar(Db, "SELECT COUNT(*) FROM tblPosUst WHERE TaksitAdedi = 3 AND Tutar = 30 AND BankaID = 7 AND CariID = 1"))
             Assert.Equal(1, Scalar(Db, "SELECT COUNT(*) FROM tblPara WHERE OdemeTipi = 4 AND PosID = (SELECT PosID FROM tblPosUst)"))
             Assert.Equal(3, Scalar(Db, "SELECT COUNT(*) FROM tblPosAlt WHERE Miktar = 10"))
@@ -126,7 +118,7 @@ Public Class CollectionTests
                         End With
                     End Sub)
             Keys("F5")
-            Assert.Equal(3, WaitForRows("SELECT COUNT(*) FROM tblPara", 3))
+            Assert.Equal(3, WaitForCount(Db, "SELECT COUNT(*) FROM tblPara", 3))
             Assert.Equal(1, Scalar(Db, "SELECT COUNT(*) FROM tblPara WHERE OdemeTipi = 2 AND BelgeNo = 'CK-1' AND BankaID = 1 AND Durumu = 1 AND TahsilatTarihi IS NULL AND Vade = '2027-03-01 00:00:00.000' AND IslemID = 2000011"))
 
             ' All three went under one receipt number; its drawing lists them with their total,
@@ -173,7 +165,7 @@ Public Class CollectionTests
             ' A payment (Tediye) goes out, and more than the debt needs no confirmation.
             _ui.Run(Sub() Cari.txtIslemMiktari.Text = Format(250, "N2"))
             PressF5()
-            Assert.Equal(1, WaitForRows("SELECT COUNT(*) FROM tblPara", 1))
+            Assert.Equal(1, WaitForCount(Db, "SELECT COUNT(*) FROM tblPara", 1))
             Assert.Equal(1, Scalar(Db, "SELECT COUNT(*) FROM tblPara WHERE Cikis = 1 AND Miktar = 250 AND CariID = 2"))
 
             ' F1 lists the members; choosing one loads it here.
@@ -222,15 +214,7 @@ Public Class CollectionTests
             ' F9: the listed rows in the report viewer.
             Assert.True(Focus("Ödeme ve Tahsilatlar Raporu"))
             Keys("F9")
-            Dim text As String = ""
-            Dim until As Date = Now.AddSeconds(30)
-            While text = "" AndAlso Now < until
-                Threading.Thread.Sleep(500)
-                _ui.Run(Sub()
-                            Dim source As Object = Global.Site.NET.My.MyProject.Forms.frmReportViewer.crvReport.ReportSource
-                            If source IsNot Nothing Then text = source.ToText()
-                        End Sub)
-            End While
+            Dim text As String = ViewerText(_ui)
             Assert.Contains("rptOdemeTahsilatlar", text)
             Assert.Contains("[spOdemeTahsilatlar]", text)
             Assert.Contains("Ayşe Kara", text)

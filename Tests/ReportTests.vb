@@ -16,15 +16,7 @@ Public Class ReportTests
         Try
             Assert.True(Focus("Üye Mizanı"))
             Keys("F9")
-            Dim report As String = ""
-            Dim until As Date = Now.AddSeconds(30)
-            While report = "" AndAlso Now < until
-                Threading.Thread.Sleep(500)
-                ui.Run(Sub()
-                           Dim source As Object = Global.Site.NET.My.MyProject.Forms.frmReportViewer.crvReport.ReportSource
-                           If source IsNot Nothing Then report = source.ToText()
-                       End Sub)
-            End While
+            Dim report As String = ViewerText(ui)
             Assert.Contains("rptMizan", report)
             Assert.Contains("Criteria: """"", report)
             Assert.Contains("[spMizan]", report)

@@ -20,6 +20,29 @@ Public Module Season
         End Using
     End Function
 
+    ''' <summary>Waits up to 20 seconds for a count query to reach count, and returns its last value.</summary>
+    Public Function WaitForCount(ByVal database As String, ByVal sql As String, ByVal count As Integer) As Integer
+        Dim until As Date = Now.AddSeconds(20)
+        While Now < until AndAlso CInt(Scalar(database, sql)) < count
+            Threading.Thread.Sleep(300)
+        End While
+        Return CInt(Scalar(database, sql))
+    End Function
+
+    ''' <summary>The text of the report in the viewer, once a screen on ui's thread has shown one.</summary>
+    Public Function ViewerText(ByVal ui As UiForm) As String
+        Dim text As String = ""
+        Dim until As Date = Now.AddSeconds(30)
+        While text = "" AndAlso Now < until
+            Threading.Thread.Sleep(500)
+            ui.Run(Sub()
+                       Dim source As Object = Global.Site.NET.My.MyProject.Forms.frmReportViewer.crvReport.ReportSource
+                       If source IsNot Nothing Then text = source.ToText()
+                   End Sub)
+        End While
+        Return text
+    End Function
+
     Public Sub Execute(ByVal database As String, ByVal sql As String)
         Using c As SqlClient.SqlConnection = Connect(database)
             Dim cmd As New SqlClient.SqlCommand(sql, c)

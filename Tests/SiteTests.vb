@@ -110,10 +110,7 @@ Public Class SiteTests
                     End Sub)
             Assert.True(Focus("Ödeme / Tahsilat Kaydet"))
             Keys("F5")
-            Dim until As Date = Now.AddSeconds(20)
-            While Now < until AndAlso IsDBNull(Scalar("cSite33401", "SELECT SUM(Miktar) FROM tblPara WHERE CariID = 1"))
-                Threading.Thread.Sleep(300)
-            End While
+            Assert.Equal(1, WaitForCount("cSite33401", "SELECT COUNT(*) FROM tblPara WHERE CariID = 1", 1))
             Assert.Equal(120, CInt(Scalar("cSite33401", "SELECT SUM(Miktar) FROM tblPara WHERE CariID = 1")))
             Keys("Escape")
             Assert.NotEqual("", WaitForWindow("Yazdırma Tercihi", 20))

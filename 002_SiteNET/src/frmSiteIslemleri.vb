@@ -49,7 +49,6 @@ Public Class frmSiteIslemleri
         taSystem.Fill(tblSystem)
         taTahakkuk.Fill(tblTahakkuk)
         taUyeBorc.Fill(tblUyeBorc)
-        taKisi.Fill(tblKisi)
         blnLoadMode = False
         Me.WindowState = FormWindowState.Maximized
         ProcessDatas()
