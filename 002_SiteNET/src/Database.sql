@@ -412,3 +412,28 @@ CREATE PROCEDURE spFindMaxPosUstID
 AS
 	SELECT ISNULL(MAX(PosID), 0) + 1 FROM tblPosUst
 GO
+-- Accrual slips (frmTahakkukOlustur): the block's flats for a new accrual of one type. A flat's
+-- first reading is the last reading of its previous accrual of that type, and the new reading
+-- starts there, so a flat that is not read has no consumption.
+CREATE PROCEDURE spEndexTable @TahakkukID int, @BlokID int
+AS
+	SELECT d.Kat AS KatNo, d.KapiNo, d.DaireSahibi, d.DaireID, ISNULL(k.SonEndex, 0) AS IlkEndex,
+		ISNULL(k.SonEndex, 0) AS SonEndex, 0 AS Fark, 0 AS Tutar, t.BirimFiyat, GETDATE() AS Tarih,
+		DATEADD(day, ISNULL(t.Gun, 0), GETDATE()) AS SonOdeme, CAST(1 AS bit) AS Yazdir
+	FROM tblDaire d INNER JOIN tblTahakkuk t ON t.TahakkukID = @TahakkukID
+		LEFT OUTER JOIN tblDaireTahakkuk k ON k.KayitID = (SELECT MAX(KayitID) FROM tblDaireTahakkuk
+			WHERE DaireID = d.DaireID AND TahakkukID = @TahakkukID)
+	WHERE d.BlokID = @BlokID
+	ORDER BY d.Kat, d.DaireID
+GO
+-- The slips marked for printing (Yazdir 1) for rptTahakkukFisiKes, with the amount the ledger owes.
+CREATE PROCEDURE spTahakkukYazdir
+AS
+	SELECT k.KayitID, b.BlokAdi, d.Kat, d.KapiNo, d.DaireSahibi, u.BorcTipi AS Tahakkuk, k.Tarih,
+		k.IlkEndex, k.SonEndex, k.SonEndex - k.IlkEndex AS Fark, k.BirimFiyat, u.Miktar AS Tutar, k.OdemeTarihi
+	FROM tblDaireTahakkuk k INNER JOIN tblDaire d ON k.DaireID = d.DaireID
+		INNER JOIN tblBlok b ON d.BlokID = b.BlokID
+		INNER JOIN tblUyeDefteri u ON u.IslemID = CAST(k.KayitID AS bigint) * 10 + 2
+	WHERE k.Yazdir = 1
+	ORDER BY b.BlokAdi, d.Kat, d.DaireID
+GO

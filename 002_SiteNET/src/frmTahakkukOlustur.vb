@@ -133,7 +133,7 @@ Public Class frmTahakkukOlustur
             Select Case dgTahakkuk.Columns(e.ColumnIndex).Name
                 Case "cTarih"
                     myDate = .Item("cTarih", e.RowIndex).Value
-                    .Item("cTarih", e.RowIndex).Value = myDate.AddDays(Convert.ToDouble(nudGun.Value))
+                    .Item("cSonOdeme", e.RowIndex).Value = myDate.AddDays(Convert.ToDouble(nudGun.Value))
                 Case "cIlkEndex"
                     ' An empty first reading becomes 0, and a negative one is reset to 0.
                     If IsDBNull(.Item("cIlkEndex", e.RowIndex).Value) Then .Item("cIlkEndex", e.RowIndex).Value = "0"
