@@ -25,7 +25,8 @@ Public Class frmMizan
             oFormulas = myReport.DataDefinition.FormulaFields
             My.Application.DoEvents()
             ' The names "spMizan" and "tblSite" must match the tables defined in rptMizan.
-            myReport.Database.Tables("spMizan").SetDataSource(dvMizan.Table)
+            ' The view, so that the report lists the flats the screen lists.
+            myReport.Database.Tables("spMizan").SetDataSource(dvMizan)
             myReport.Database.Tables("tblSite").SetDataSource(dsMizan.Tables("tblSite"))
             ' Quoted so that the formula evaluates as a string literal.
             oFormulas("Criteria").Text = """" & cbBlok.Text & """"
@@ -72,9 +73,10 @@ Public Class frmMizan
              .Fill(dsMizan, "tblBlok")
         End With
 
-        ' The DataSource is the whole DataSet, so the members need the "tblBlok." prefix.
-        cbBlok.DisplayMember = "tblBlok.BlokAdi"
-        cbBlok.ValueMember = "tblBlok.BlokID"
+        ' Bound to the table itself: Mono's list controls do not follow "table.column" paths.
+        cbBlok.DataSource = dsMizan.Tables("tblBlok")
+        cbBlok.DisplayMember = "BlokAdi"
+        cbBlok.ValueMember = "BlokID"
         ' No selection means all blocks. SuckDatas then sends no @BlokID.
         cbBlok.SelectedIndex = -1
     End Sub
@@ -147,7 +149,9 @@ Public Class frmMizan
         tssStatus.Text = CStr(e.RowIndex + 1) & " / " & tblMizan.Rows.Count
     End Sub
     Private Sub llTemizle_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles llTemizle.LinkClicked
-        ' This raises SelectedIndexChanged, which reloads the list for all blocks.
+        ' This raises SelectedIndexChanged, which reloads the list for all blocks. A bound combo box
+        ' goes back to its list's first row on the first -1, so it is set twice.
+        cbBlok.SelectedIndex = -1
         cbBlok.SelectedIndex = -1
     End Sub
     Private Sub Gelir_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Gelir0.CheckedChanged, Gelir1.CheckedChanged, Gelir2.CheckedChanged, Gelir3.CheckedChanged, Gelir4.CheckedChanged, Gelir5.CheckedChanged, Gelir6.CheckedChanged, Gelir7.CheckedChanged
