@@ -227,4 +227,32 @@ Public Class CollectionTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub TheDebtPaymentReportShowsWhatWasPaidAgainstEachDebt()
+        NewSite()
+        Execute(Db, "INSERT INTO tblPara (CariID, IslemID, IslemTipi, Tarih, TahsilatTarihi, Miktar, Iskonto, OdemeTipi, Cikis) VALUES (1, 1000011, 0, '2026-03-10 00:00:00.000', '2026-03-10 00:00:00.000', 60, 0, 1, 0)")
+        Execute(Db, "INSERT INTO tblPara (CariID, IslemID, IslemTipi, Tarih, TahsilatTarihi, Miktar, Iskonto, OdemeTipi, Cikis) VALUES (1, 1000011, 0, '2026-03-12 00:00:00.000', '2026-03-12 00:00:00.000', 40, 0, 2, 0)")
+        ' More than the debt: the part above it is paid interest.
+        Execute(Db, "INSERT INTO tblPara (CariID, IslemID, IslemTipi, Tarih, TahsilatTarihi, Miktar, Iskonto, OdemeTipi, Cikis) VALUES (2, 2000021, 0, '2026-05-01 00:00:00.000', '2026-05-01 00:00:00.000', 110, 0, 1, 0)")
+        _ui = New UiForm(Function() Global.Site.NET.My.MyProject.Forms.frmUyeBorcOdeme)
+        Try
+            _ui.Run(Sub()
+                        Dim rows As New List(Of String)
+                        For Each r As DataGridViewRow In CType(_ui.Form, Global.Site.NET.frmUyeBorcOdeme).dgUyeBorcOdeme.Rows
+                            rows.Add(r.Cells("DaireSahibi").Value & " | " & r.Cells("BorcTipi").Value & " | " & Format(r.Cells("Borc").Value, "0.##") & " | " &
+                                     Format(r.Cells("Odenen").Value, "0.##") & " | " & Format(r.Cells("OdenenFaiz").Value, "0.##") & " | " & r.Cells("IslemID").Value)
+                        Next
+                        Assert.Equal({"Ali Veli | Ocak Aidatı | 100 | 100 | 0 | 1000011",
+                                      "Ali Veli | Şubat Aidatı | 100 | 0 | 0 | 2000011",
+                                      "Ayşe Kara | Ocak Aidatı | 100 | 0 | 0 | 1000021",
+                                      "Ayşe Kara | Şubat Aidatı | 100 | 110 | 10 | 2000021"}, rows)
+                    End Sub)
+            Assert.True(Focus("Üye Borç Ödeme Raporu"))
+            Keys("Escape")
+            Assert.True(_ui.Ended(20))
+        Finally
+            CloseForms()
+        End Try
+    End Sub
+
 End Class

@@ -35,6 +35,14 @@ Public Class SeasonTests
                 Threading.Thread.Sleep(300)
             End While
             Assert.Contains("name=""Version""", IO.File.ReadAllText(versionFile))
+            ' The member panel beside the site tree opens its screens inside the main window.
+            Assert.True(Click("Üye Borç Ödeme Raporu"))
+            Dim opened As Date = Now.AddSeconds(20)
+            While Now < opened AndAlso WindowNames().Where(Function(n) n = "Üye Borç Ödeme Raporu").Count() < 2
+                Threading.Thread.Sleep(300)
+            End While
+            Assert.Equal(2, WindowNames().Where(Function(n) n = "Üye Borç Ödeme Raporu").Count())
+            Keys("Escape")
             Assert.True(MenuItem(5))
             Assert.True(ProgramEnded(p, "Site.NET3"))
         Finally

@@ -29,6 +29,7 @@ Partial Class frmMain
         Me.tmrUpdate = New System.Windows.Forms.Timer(Me.components)
         Me.msMain = New System.Windows.Forms.MenuStrip
         Me.tvSite = New System.Windows.Forms.TreeView
+        Me.UcUyeIslemleri = New Site.NET.ucUyeIslemleri
         Me.tsmSezon = New System.Windows.Forms.ToolStripMenuItem
         Me.tsmSezonIslemleri = New System.Windows.Forms.ToolStripMenuItem
         Me.tsmSiteIslemleri = New System.Windows.Forms.ToolStripMenuItem
@@ -68,6 +69,13 @@ Partial Class frmMain
         Me.tvSite.Name = "tvSite"
         Me.tvSite.Size = New System.Drawing.Size(200, 498)
         Me.tvSite.TabIndex = 1
+        '
+        'UcUyeIslemleri
+        '
+        Me.UcUyeIslemleri.Dock = System.Windows.Forms.DockStyle.Left
+        Me.UcUyeIslemleri.Name = "UcUyeIslemleri"
+        Me.UcUyeIslemleri.Size = New System.Drawing.Size(170, 498)
+        Me.UcUyeIslemleri.TabIndex = 2
         '
         'msMain
         '
@@ -115,6 +123,7 @@ Partial Class frmMain
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(792, 566)
+        Me.Controls.Add(Me.UcUyeIslemleri)
         Me.Controls.Add(Me.tvSite)
         Me.Controls.Add(Me.ssMain)
         Me.Controls.Add(Me.msMain)
@@ -136,6 +145,7 @@ Partial Class frmMain
     Friend WithEvents tssUser As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents tmrUpdate As System.Windows.Forms.Timer
     Friend WithEvents tvSite As System.Windows.Forms.TreeView
+    Friend WithEvents UcUyeIslemleri As Site.NET.ucUyeIslemleri
     Friend WithEvents msMain As System.Windows.Forms.MenuStrip
     Friend WithEvents tsmSezon As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents tsmSezonIslemleri As System.Windows.Forms.ToolStripMenuItem

@@ -1,0 +1,20 @@
+''' <summary>
+''' Each flat's debts from its ledger with what was paid against them: the part of the payments
+''' above the debt counts as paid interest. ESC closes.
+''' </summary>
+Public Class frmUyeBorcOdeme
+    Private tblUyeBorcOdeme As New dsSite.tblUyeBorcOdemeDataTable
+
+    Private Sub frmUyeBorcOdeme_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Dim taUyeBorcOdeme As New SqlClient.SqlDataAdapter("Select u.Tarih, d.DaireSahibi, u.BorcTipi, u.Miktar as Borc, u.Faiz, u.Toplam, u.Odenen, Case When u.Odenen > u.Miktar Then u.Odenen - u.Miktar Else 0 End as OdenenFaiz, u.IslemID from tblUyeDefteri u inner join tblDaire d on u.DaireID = d.DaireID Order by d.DaireID, u.Tarih", sConBag)
+        tblUyeBorcOdeme.Clear()
+        taUyeBorcOdeme.Fill(tblUyeBorcOdeme)
+        dgUyeBorcOdeme.DataSource = tblUyeBorcOdeme
+        Me.WindowState = FormWindowState.Maximized
+    End Sub
+
+    Private Sub frmUyeBorcOdeme_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+        If e.KeyCode = Keys.Escape Then Me.Close()
+    End Sub
+
+End Class
