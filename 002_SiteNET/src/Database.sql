@@ -437,3 +437,81 @@ AS
 	WHERE k.Yazdir = 1
 	ORDER BY b.BlokAdi, d.Kat, d.DaireID
 GO
+-- Day-end (frmGunSonu): the money movements, tblPara rows (TableID 1, the flat's owner for a
+-- member's collection or payment, 'Kasa Ýþlemi' for a cash operation) and the cash-bank transfers
+-- of tblBankaHareket (TableID 2: money taken to the bank goes out of the cash, money drawn comes
+-- in). Kasa 1 marks what passed through the cash.
+CREATE VIEW dbo.vwGunSonu
+AS
+SELECT p.Tarih, CASE p.IslemTipi WHEN 3 THEN 'Kasa' ELSE 'Üye' END AS CariTipi,
+	ISNULL(p.Islem, CASE p.Cikis WHEN 1 THEN 'Üye Ödemesi' ELSE 'Üye Tahsilatý' END) AS Islem,
+	CASE p.IslemTipi WHEN 3 THEN 'Kasa Ýþlemi' ELSE d.DaireSahibi END AS AdiSoyadi, p.Aciklama,
+	CASE p.Cikis WHEN 1 THEN 0 ELSE p.Miktar END AS Gelir, CASE p.Cikis WHEN 1 THEN p.Miktar ELSE 0 END AS Gider,
+	p.OdemeTipi AS TipID, p.ParaID AS IslemID, 1 AS TableID,
+	CASE WHEN p.OdemeTipi = 1 AND ISNULL(p.Kasasiz, 0) = 0 THEN 1 ELSE 0 END AS Kasa
+FROM tblPara p LEFT OUTER JOIN tblDaire d ON p.IslemTipi = 0 AND d.DaireID = p.CariID
+UNION ALL
+SELECT h.Tarih, 'Banka', 'Kasa-Banka Transferi', b.Adi, h.Aciklama, h.Cekilen, h.Yatan, 0, h.HareketID, 2, 1
+FROM tblBankaHareket h LEFT OUTER JOIN tblBanka b ON b.BankaID = h.BankaID
+WHERE h.Tipi = 2
+GO
+-- Both day-end lists run from the day after @Tarih1 through the day of @Tarih2, optionally of
+-- one operation: every movement, or only those of the cash.
+CREATE PROCEDURE spGunSonuDetayli @Tarih1 datetime, @Tarih2 datetime, @Islem varchar(100) = NULL
+AS
+	SELECT Tarih, CariTipi, Islem, AdiSoyadi, Aciklama, Gelir, Gider, TipID, IslemID, TableID FROM vwGunSonu
+	WHERE DATEDIFF(day, @Tarih1, Tarih) > 0 AND DATEDIFF(day, Tarih, @Tarih2) >= 0 AND (@Islem IS NULL OR Islem = @Islem)
+	ORDER BY Tarih
+GO
+CREATE PROCEDURE spGunSonuKasa @Tarih1 datetime, @Tarih2 datetime, @Islem varchar(100) = NULL
+AS
+	SELECT Tarih, CariTipi, Islem, AdiSoyadi, Aciklama, Gelir, Gider, TipID AS TipiID, IslemID, TableID FROM vwGunSonu
+	WHERE Kasa = 1 AND DATEDIFF(day, @Tarih1, Tarih) > 0 AND DATEDIFF(day, Tarih, @Tarih2) >= 0
+		AND (@Islem IS NULL OR Islem = @Islem)
+	ORDER BY Tarih
+GO
+-- Bank ledger (frmBankaHesapDefteri, and the day-end's bank balances): one bank's or every bank's
+-- movements from the day after @Tarih1 through the day of @Tarih2. Tipi says where a row comes
+-- from and HareketID is its key there: 0 tblBankaHareket (a bank-to-bank transfer is deposited
+-- into BankaID from the bank in CariID), 1 a POS instalment of tblPosAlt with its share of the
+-- commission, 2 tblCariHareket.
+CREATE PROCEDURE spBankaHesapDefteri @BankaID int = NULL, @Tarih1 datetime, @Tarih2 datetime
+AS
+	SELECT Tarih, DAY(Tarih) AS Gun, Islem, Yatan, Cekilen, Aciklama, Masraf, HareketID, Tipi
+	FROM (SELECT h.Tarih, CASE h.Tipi WHEN 2 THEN 'Kasa-Banka Transferi' WHEN 3 THEN 'Bankadan Bankaya Transfer'
+			ELSE 'Hesaba Para Yatýr-Çek' END AS Islem, h.Yatan, h.Cekilen, h.Aciklama, h.Masraf, h.HareketID,
+			0 AS Tipi, h.BankaID
+		FROM tblBankaHareket h
+		UNION ALL
+		SELECT h.Tarih, 'Bankadan Bankaya Transfer', 0, h.Yatan, h.Aciklama, 0, h.HareketID, 0, h.CariID
+		FROM tblBankaHareket h WHERE h.Tipi = 3
+		UNION ALL
+		SELECT a.Tarih, 'Pos Cihazý', a.Miktar, 0, u.Aciklama, u.KesintiMiktari / u.TaksitAdedi, a.PosAltID, 1, u.BankaID
+		FROM tblPosAlt a INNER JOIN tblPosUst u ON u.PosID = a.PosID
+		UNION ALL
+		SELECT c.Tarih, 'Cari Hesap', c.Borc, c.Alacak, c.Aciklama, 0, c.HareketID, 2, c.BankaID
+		FROM tblCariHareket c) r
+	WHERE (@BankaID IS NULL OR BankaID = @BankaID)
+		AND DATEDIFF(day, @Tarih1, Tarih) > 0 AND DATEDIFF(day, Tarih, @Tarih2) >= 0
+	ORDER BY Tarih
+GO
+-- Cheques and notes not yet collected (Durumu 1 waiting for the due date, 2 at the bank), falling
+-- due by @Tarih or all of them: ParaID, the party's name (Adi), and the amount to collect
+-- (Tahsilat) or to pay (Odeme).
+CREATE PROCEDURE spVadedekiler @Tarih datetime = NULL
+AS
+	SELECT p.ParaID, ISNULL(d.DaireSahibi, p.Islem) AS Adi, p.Vade, dbo.fnOdemeTipi(p.OdemeTipi) AS OdemeTipi,
+		p.BelgeNo, CASE p.Cikis WHEN 1 THEN 0 ELSE p.Miktar END AS Tahsilat,
+		CASE p.Cikis WHEN 1 THEN p.Miktar ELSE 0 END AS Odeme, p.Durumu
+	FROM tblPara p LEFT OUTER JOIN tblDaire d ON p.IslemTipi = 0 AND d.DaireID = p.CariID
+	WHERE p.OdemeTipi IN (2, 3) AND p.Durumu IN (1, 2) AND (@Tarih IS NULL OR DATEDIFF(day, p.Vade, @Tarih) >= 0)
+	ORDER BY p.Vade
+GO
+-- The tblBankalar id of a cheque's bank: a collected cheque holds it already, one of ours holds a
+-- tblBanka id whose bank has the same name.
+CREATE PROCEDURE spConvertBankaToBankalar @ParaID int
+AS
+	SELECT l.BankalarID FROM tblPara p LEFT OUTER JOIN tblBanka b ON p.Cikis = 1 AND b.BankaID = p.BankaID
+		INNER JOIN tblBankalar l ON (p.Cikis = 0 AND l.BankalarID = p.BankaID) OR l.Adi = b.Adi
+	WHERE p.ParaID = @ParaID
+GO

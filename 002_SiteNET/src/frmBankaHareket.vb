@@ -174,17 +174,18 @@ Public Class frmBankaHareket
         dsCommand.Fill(myDataset, "tblBanka")   'Banka bilgilerini aktar
         dsCommand.Fill(myDataset, "tblBanka2")  'Banka 2 bilgilerini aktar
 
-        cbBanka.DataSource = myDataset
-        cbBanka.DisplayMember = "tblBanka.Hesap"
-        cbBanka.ValueMember = "tblBanka.BankaID"
+        ' Bound to the table itself: Mono's list controls do not follow "table.column" paths.
+        cbBanka.DataSource = myDataset.Tables("tblBanka")
+        cbBanka.DisplayMember = "Hesap"
+        cbBanka.ValueMember = "BankaID"
 
         If myDataset.Tables("tblBanka").Rows.Count = 0 Then
             gbBanka.Enabled = False
         End If
 
-        cbBanka2.DataSource = myDataset
-        cbBanka2.DisplayMember = "tblBanka2.Hesap"
-        cbBanka2.ValueMember = "tblBanka2.BankaID"
+        cbBanka2.DataSource = myDataset.Tables("tblBanka2")
+        cbBanka2.DisplayMember = "Hesap"
+        cbBanka2.ValueMember = "BankaID"
         cbBanka2.SelectedIndex = -1
 
     End Sub

@@ -17,9 +17,10 @@ Public Class frmBankaHesapDefteri
         myAdapter.SelectCommand.CommandText = "Select Adi + ' ' + HesapNo as BankaAdi,BankaID from tblBanka Where Silindi=0"
         myAdapter.Fill(dsBanka, "tblBankaHesap")
 
-        ' The DataSource is the DataSet, so member paths must include the table name.
-        cbBanka.DisplayMember = "tblBankaHesap.BankaAdi"
-        cbBanka.ValueMember = "tblBankaHesap.BankaID"
+        ' Bound to the table itself: Mono's list controls do not follow "table.column" paths.
+        cbBanka.DataSource = dsBanka.Tables("tblBankaHesap")
+        cbBanka.DisplayMember = "BankaAdi"
+        cbBanka.ValueMember = "BankaID"
         cbBanka.SelectedIndex = -1
 
         dtTarih1.Value = Now

@@ -95,10 +95,18 @@ Public Class frmCekSenetSecenek
         gbTahsilat.DataBindings.Add("Visible", rbTahsilat, "Checked")
         gbCiro.DataBindings.Add("Visible", rbCiroEdildi, "Checked")
 
+        ' The three panels stand where the designer put the first.
+        myLocation = gbTahsilat.Location
+        myDataset = New DataSet
+        myAdapter = New SqlClient.SqlDataAdapter("Select BankaID,Adi + ' ' + HesapNo as Hesap from tblBanka Where Silindi=0 order by Adi", sConBag)
+        taHareket = New SqlClient.SqlDataAdapter("Select HareketID, Tarih, BankaID, CariID, HesapNo, Yatan, Cekilen, Masraf, Aciklama, Tipi from tblBankaHareket Where HareketID=0", sConBag)
+        cbHareket = New SqlClient.SqlCommandBuilder(taHareket)
+
         myAdapter.Fill(myDataset, "tblBanka")
-        cbBanka.DataSource = myDataset
-        cbBanka.ValueMember = "tblBanka.BankaID"
-        cbBanka.DisplayMember = "tblBanka.Hesap"
+        ' Bound to the table itself: Mono's list controls do not follow "table.column" paths.
+        cbBanka.DataSource = myDataset.Tables("tblBanka")
+        cbBanka.ValueMember = "BankaID"
+        cbBanka.DisplayMember = "Hesap"
         If myDataset.Tables("tblBanka").Rows.Count = 0 Then
             rbBankada.Enabled = False
         Else
@@ -106,8 +114,8 @@ Public Class frmCekSenetSecenek
         End If
         myAdapter.SelectCommand.CommandText = "Select distinct(Islem) as Islemler from tblPara"
         myAdapter.Fill(myDataset, "tblIslem")
-        cbKasa.DataSource = myDataset
-        cbKasa.DisplayMember = "tblIslem.Islemler"
+        cbKasa.DataSource = myDataset.Tables("tblIslem")
+        cbKasa.DisplayMember = "Islemler"
         ' Nothing is preselected, so an endorsement cannot be saved until an account is picked.
         cbKasa.SelectedIndex = -1
 

@@ -384,9 +384,9 @@ Public Class frmGunSonu
             dsSite.Tables("tblKasaIslem").Clear()
         End If
         sdaAuto.Fill(dsSite, "tblKasaIslem")
-        ' DisplayMember names "table.column" because the source is the whole dataset.
-        cbIslemTipi.DataSource = dsSite
-        cbIslemTipi.DisplayMember = "tblKasaIslem.KasaIslem"
+        ' Bound to the table itself: Mono's list controls do not follow "table.column" paths.
+        cbIslemTipi.DataSource = dsSite.Tables("tblKasaIslem")
+        cbIslemTipi.DisplayMember = "KasaIslem"
         ' Starting with no selection leaves the type empty, so no @Islem is sent and no type
         ' clause is added.
         cbIslemTipi.SelectedIndex = -1

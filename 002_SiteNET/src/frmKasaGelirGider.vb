@@ -324,8 +324,9 @@ Public Class frmKasaGelirGider
         sDA.Fill(dsSite, "tblIslem")
 
 
-        cbIslem.DataSource = dsSite
-        cbIslem.DisplayMember = "tblIslem.Islemler"
+        ' Bound to the table itself: Mono's list controls do not follow "table.column" paths.
+        cbIslem.DataSource = dsSite.Tables("tblIslem")
+        cbIslem.DisplayMember = "Islemler"
         ' Binding would select the first operation, so -1 leaves it blank and the empty-text check
         ' on F5 forces a choice.
         cbIslem.SelectedIndex = -1

@@ -30,6 +30,8 @@ Partial Class frmMain
         Me.msMain = New System.Windows.Forms.MenuStrip
         Me.tvSite = New System.Windows.Forms.TreeView
         Me.UcUyeIslemleri = New Site.NET.ucUyeIslemleri
+        Me.UcKasaIslemleri = New Site.NET.ucKasaIslemleri
+        Me.pnlIslemler = New System.Windows.Forms.Panel
         Me.tsmSezon = New System.Windows.Forms.ToolStripMenuItem
         Me.tsmSezonIslemleri = New System.Windows.Forms.ToolStripMenuItem
         Me.tsmSiteIslemleri = New System.Windows.Forms.ToolStripMenuItem
@@ -72,10 +74,25 @@ Partial Class frmMain
         '
         'UcUyeIslemleri
         '
-        Me.UcUyeIslemleri.Dock = System.Windows.Forms.DockStyle.Left
+        Me.UcUyeIslemleri.Dock = System.Windows.Forms.DockStyle.Top
         Me.UcUyeIslemleri.Name = "UcUyeIslemleri"
-        Me.UcUyeIslemleri.Size = New System.Drawing.Size(170, 498)
-        Me.UcUyeIslemleri.TabIndex = 2
+        Me.UcUyeIslemleri.Size = New System.Drawing.Size(170, 150)
+        Me.UcUyeIslemleri.TabIndex = 0
+        '
+        'UcKasaIslemleri
+        '
+        Me.UcKasaIslemleri.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.UcKasaIslemleri.Name = "UcKasaIslemleri"
+        Me.UcKasaIslemleri.TabIndex = 1
+        '
+        'pnlIslemler
+        '
+        Me.pnlIslemler.Controls.Add(Me.UcKasaIslemleri)
+        Me.pnlIslemler.Controls.Add(Me.UcUyeIslemleri)
+        Me.pnlIslemler.Dock = System.Windows.Forms.DockStyle.Left
+        Me.pnlIslemler.Name = "pnlIslemler"
+        Me.pnlIslemler.Size = New System.Drawing.Size(170, 498)
+        Me.pnlIslemler.TabIndex = 2
         '
         'msMain
         '
@@ -123,7 +140,7 @@ Partial Class frmMain
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(792, 566)
-        Me.Controls.Add(Me.UcUyeIslemleri)
+        Me.Controls.Add(Me.pnlIslemler)
         Me.Controls.Add(Me.tvSite)
         Me.Controls.Add(Me.ssMain)
         Me.Controls.Add(Me.msMain)
@@ -146,6 +163,8 @@ Partial Class frmMain
     Friend WithEvents tmrUpdate As System.Windows.Forms.Timer
     Friend WithEvents tvSite As System.Windows.Forms.TreeView
     Friend WithEvents UcUyeIslemleri As Site.NET.ucUyeIslemleri
+    Friend WithEvents UcKasaIslemleri As Site.NET.ucKasaIslemleri
+    Friend WithEvents pnlIslemler As System.Windows.Forms.Panel
     Friend WithEvents msMain As System.Windows.Forms.MenuStrip
     Friend WithEvents tsmSezon As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents tsmSezonIslemleri As System.Windows.Forms.ToolStripMenuItem

@@ -1,0 +1,75 @@
+''' <summary>
+''' The site's bank accounts (tblBanka) and, below, the commission rates of the chosen account's
+''' POS instalments (tblPosFaiz), which frmPosKaydet reads. F5 saves both, ESC closes.
+''' </summary>
+Public Class frmBankaTanitimi
+    Private dsBanka As New DataSet
+    Private taBanka As New SqlClient.SqlDataAdapter("Select BankaID,Adi,Tipi,HesapNo,Aciklama,Pos,DefaultPos,Silindi from tblBanka", sConBag)
+    Private taPosFaiz As New SqlClient.SqlDataAdapter("Select FaizID,BankaID,Taksit,Vadeli,VadeliGun,Vadesiz,VadesizGun from tblPosFaiz", sConBag)
+    Private cbdBanka As New SqlClient.SqlCommandBuilder(taBanka)
+    Private cbdPosFaiz As New SqlClient.SqlCommandBuilder(taPosFaiz)
+    Private dvPosFaiz As DataView
+
+    Private Sub frmBankaTanitimi_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        taBanka.Fill(dsBanka, "tblBanka")
+        taPosFaiz.Fill(dsBanka, "tblPosFaiz")
+        dvPosFaiz = New DataView(dsBanka.Tables("tblPosFaiz"))
+        dgBanka.DataSource = dsBanka.Tables("tblBanka")
+        dgPosFaiz.DataSource = dvPosFaiz
+        dgBanka.Columns("BankaID").Visible = False
+        dgPosFaiz.Columns("FaizID").Visible = False
+        dgPosFaiz.Columns("BankaID").Visible = False
+        ShowPosFaiz()
+    End Sub
+
+    Private Function CurrentBankaID() As Object
+        If IsNothing(dgBanka.CurrentRow) OrElse dgBanka.CurrentRow.IsNewRow Then Return Nothing
+        Return dgBanka.CurrentRow.Cells("BankaID").Value
+    End Function
+
+    ''' <summary>The rates of the chosen account only.</summary>
+    Private Sub ShowPosFaiz()
+        Dim id As Object = CurrentBankaID()
+        dvPosFaiz.RowFilter = "BankaID=" & IIf(IsNothing(id) OrElse IsDBNull(id), 0, id)
+    End Sub
+
+    Private Sub dgBanka_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgBanka.CurrentCellChanged
+        If Not IsNothing(dvPosFaiz) Then ShowPosFaiz()
+    End Sub
+
+    ''' <summary>BankaID is no identity: a new account takes the next number.</summary>
+    Private Sub dgBanka_DefaultValuesNeeded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dgBanka.DefaultValuesNeeded
+        Dim max As Object = dsBanka.Tables("tblBanka").Compute("Max(BankaID)", "")
+        e.Row.Cells("BankaID").Value = IIf(IsDBNull(max), 0, max) + 1
+        e.Row.Cells("Tipi").Value = 0
+        e.Row.Cells("Pos").Value = False
+        e.Row.Cells("DefaultPos").Value = False
+        e.Row.Cells("Silindi").Value = False
+    End Sub
+
+    Private Sub dgPosFaiz_DefaultValuesNeeded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dgPosFaiz.DefaultValuesNeeded
+        e.Row.Cells("BankaID").Value = CurrentBankaID()
+    End Sub
+
+    Private Sub frmBankaTanitimi_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+        Select Case e.KeyCode
+            Case Keys.F5
+                Try
+                    Me.Validate()
+                    dgBanka.EndEdit()
+                    dgPosFaiz.EndEdit()
+                    taBanka.Update(dsBanka, "tblBanka")
+                    taPosFaiz.Update(dsBanka, "tblPosFaiz")
+                    MsgBox("Bilgiler başarıyla kaydedildi", MsgBoxStyle.Information)
+                Catch ex As Exception
+                    MsgBox(ex.Message)
+                End Try
+            Case Keys.Escape
+                Me.Close()
+        End Select
+    End Sub
+
+    Private Sub tsBar_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles tsBar.ItemClicked
+        SendKeys.Send(e.ClickedItem.Tag)
+    End Sub
+End Class
