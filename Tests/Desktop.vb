@@ -37,13 +37,15 @@ Public Module Desktop
         Return VisibleWindows().Select(Function(w) w.Value).ToList()
     End Function
 
-    ''' <summary>Waits for a visible window named exactly name and returns its id, or "".</summary>
+    ''' <summary>
+    ''' Waits for a visible window named exactly name and returns its id, or "". Of several, the
+    ''' newest (Mono can leave a closed message box's buttons mapped).
+    ''' </summary>
     Public Function WaitForWindow(ByVal name As String, Optional ByVal seconds As Integer = 60) As String
         Dim until As Date = Now.AddSeconds(seconds)
         Do
-            For Each w As KeyValuePair(Of String, String) In VisibleWindows()
-                If w.Value = name Then Return w.Key
-            Next
+            Dim ids As List(Of Long) = VisibleWindows().Where(Function(w) w.Value = name).Select(Function(w) CLng(w.Key)).ToList()
+            If ids.Count > 0 Then Return ids.Max().ToString()
             Threading.Thread.Sleep(300)
         Loop While Now < until
         Return ""

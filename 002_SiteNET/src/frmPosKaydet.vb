@@ -32,7 +32,6 @@ Public Class frmPosKaydet
         End If
         myAdapter.Fill(myDataset, "tblBanka")
 
-        ' The source is the DataSet itself, so both members are qualified with the table name.
         ' Bound to the table itself: Mono's list controls do not follow "table.column" paths.
         cbBanka.DataSource = myDataset.Tables("tblBanka")
         cbBanka.ValueMember = "BankaID"

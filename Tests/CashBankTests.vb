@@ -1,0 +1,125 @@
+''' <summary>
+''' Cash income and expenses, the day-end, bank accounts and bank names, bank movements and the
+''' bank ledger, and maturing cheques: the main program's screens run in this process.
+''' </summary>
+Public Class CashBankTests
+
+    Private Const Db As String = "cSite33701"
+    Private _ui As UiForm
+
+    ''' <summary>A season with a flat, a POS bank account, a second account and a bank name.</summary>
+    Private Shared Sub NewSite()
+        NewSeason("3701")
+        Execute(Db, "EXEC spInsertSystemItems")
+        Execute(Db, "INSERT INTO tblBlok (BlokAdi, KatSayisi, IlkKat, KatBasiDaire, BaslangicKapiNo) VALUES ('A Blok', 1, 1, 1, 1)")
+        Execute(Db, "INSERT INTO tblDaire (BlokID, Kat, KapiNo, IlkBakiye, DaireSahibi) VALUES (1, 1, '1', 0, 'Ali Veli')")
+        Execute(Db, "INSERT INTO tblUyeBorc (Tarih, BorcTipi, Aciklama, Miktar, Faiz, Vade, GelirID) VALUES ('2026-01-01 00:00:00.000', 'Ocak Aidatı', 'Aidat', 100, 0, '2099-01-28 00:00:00.000', 1)")
+        Execute(Db, "INSERT INTO tblBanka (BankaID, Adi, HesapNo, Pos, DefaultPos, Silindi) VALUES (1, 'Ziraat', '111', 1, 1, 0)")
+        Execute(Db, "INSERT INTO tblBanka (BankaID, Adi, HesapNo, Pos, DefaultPos, Silindi) VALUES (2, 'Garanti', '222', 0, 0, 0)")
+        Execute(Db, "INSERT INTO tblPosFaiz (BankaID, Taksit, Vadeli, VadeliGun, Vadesiz, VadesizGun) VALUES (1, 1, 0, 0, 2, 1)")
+        Execute(Db, "INSERT INTO tblBankalar (Adi) VALUES ('Ziraat')")
+        UseSeason("3701")
+    End Sub
+
+    Private Sub CloseForms()
+        _ui.Close(Sub()
+                      Global.Site.NET.My.MyProject.Forms.frmReportViewer.Dispose()
+                      Global.Site.NET.My.MyProject.Forms.frmMain.Dispose()
+                  End Sub)
+        DropSeason("3701")
+    End Sub
+
+    ''' <summary>Answers a message box or dialog by its title with the keys, such as Return for its default button.</summary>
+    Private Sub Answer(ByVal title As String, ByVal keyNames As String)
+        Assert.True(Focus(title))
+        Keys(keyNames)
+    End Sub
+
+    ''' <summary>Keys on a form's control (a closed message box leaves the keyboard nowhere).</summary>
+    Private Sub Press(ByVal control As Control, ByVal title As String, ByVal keyNames As String)
+        _ui.Run(Sub() control.Focus())
+        Answer(title, keyNames)
+    End Sub
+
+    <Fact>
+    Public Sub RecordsCashIncomeAndExpensesOfEachPaymentTypeAndPrintsASlip()
+        NewSite()
+        _ui = New UiForm(Function() Global.Site.NET.My.MyProject.Forms.frmKasaGelirGider)
+        Dim kasa As Global.Site.NET.frmKasaGelirGider = CType(_ui.Form, Global.Site.NET.frmKasaGelirGider)
+        Dim output As IO.TextWriter = Console.Out
+        Try
+            ' No amount, then no operation: the code's messages, nothing saved.
+            Press(kasa.txtAciklama, "Kasa Gelir Giderleri", "F5")
+            Answer("Uyarı", "Return")
+            _ui.Run(Sub() kasa.txtTahsilat.Text = Format(500, "N2"))
+            Press(kasa.txtAciklama, "Kasa Gelir Giderleri", "F5")
+            Assert.True(Click("OK"))
+
+            ' Cash income, its slip printed.
+            _ui.Run(Sub() kasa.cbIslem.Text = "Kira Geliri")
+            Dim printed As New IO.StringWriter
+            Console.SetOut(printed)
+            Press(kasa.txtAciklama, "Kasa Gelir Giderleri", "F5")
+            Answer("İşlem Onay", "Return")
+            Answer("Print", "Return")
+            Assert.Equal(1, WaitForCount(Db, "SELECT COUNT(*) FROM tblPara WHERE IslemTipi = 3 AND Cikis = 0 AND OdemeTipi = 1 AND Miktar = 500 AND Islem = 'Kira Geliri' AND TahsilatTarihi IS NOT NULL", 1))
+            Dim until As Date = Now.AddSeconds(20)
+            While Not printed.ToString().Contains("[tblSite]") AndAlso Now < until
+                Threading.Thread.Sleep(300)
+            End While
+            Console.SetOut(output)
+            Assert.Contains("rptKasaIslemFisi", printed.ToString())
+            Assert.Contains("Kira Geliri |  | 500 | 0 | Nakit", printed.ToString())
+
+            ' A cheque paid out, with its document and our bank.
+            _ui.Run(Sub()
+                        kasa.cbIslem.Text = "Boya"
+                        kasa.txtOdenen.Text = Format(300, "N2")
+                        kasa.cbOdemeTipi.SelectedValue = 2
+                    End Sub)
+            Press(kasa.txtAciklama, "Kasa Gelir Giderleri", "F5")
+            Assert.True(Focus("Evrak Kayıt Bilgiler"))
+            _ui.Run(Sub()
+                        With Global.Site.NET.My.MyProject.Forms.frmBelgeKaydet
+                            .txtEvrakNo.Text = "CK-9"
+                            .mskVade.Text = New Date(2027, 2, 1).ToShortDateString
+                            .cbBanka.SelectedValue = 2
+                        End With
+                    End Sub)
+            Keys("F5")
+            Answer("İşlem Onay", "Tab Return")
+            Assert.Equal(1, WaitForCount(Db, "SELECT COUNT(*) FROM tblPara WHERE OdemeTipi = 2 AND Cikis = 1 AND Miktar = 300 AND BelgeNo = 'CK-9' AND BankaID = 2 AND Durumu = 1 AND TahsilatTarihi IS NULL", 1))
+
+            ' A card income on the POS account.
+            _ui.Run(Sub()
+                        kasa.cbIslem.Text = "Kira Geliri"
+                        kasa.txtTahsilat.Text = Format(200, "N2")
+                        kasa.cbOdemeTipi.SelectedValue = 4
+                    End Sub)
+            Press(kasa.txtAciklama, "Kasa Gelir Giderleri", "F5")
+            Assert.True(Focus("Pos Kayıt Bilgileri"))
+            Keys("F5")
+            Answer("İşlem Onay", "Tab Return")
+            Assert.Equal(1, WaitForCount(Db, "SELECT COUNT(*) FROM tblPara WHERE OdemeTipi = 4 AND Cikis = 0 AND Miktar = 200 AND BankaID = 1 AND PosID IS NOT NULL", 1))
+            Assert.Equal(1, Scalar(Db, "SELECT COUNT(*) FROM tblPosUst WHERE Tutar = 200 AND BankaID = 1 AND CariID = 0"))
+
+            ' A transfer paid out of a bank account.
+            _ui.Run(Sub()
+                        kasa.cbIslem.Text = "Elektrik Faturası"
+                        kasa.txtOdenen.Text = Format(150, "N2")
+                        kasa.cbOdemeTipi.SelectedValue = 5
+                    End Sub)
+            Press(kasa.txtAciklama, "Kasa Gelir Giderleri", "F5")
+            Assert.True(Focus("Evrak Kayıt Bilgiler"))
+            _ui.Run(Sub() Global.Site.NET.My.MyProject.Forms.frmBelgeKaydet.cbBanka.SelectedValue = 2)
+            Keys("F5")
+            Answer("İşlem Onay", "Tab Return")
+            Assert.Equal(1, WaitForCount(Db, "SELECT COUNT(*) FROM tblPara WHERE OdemeTipi = 5 AND Cikis = 1 AND Miktar = 150 AND BankaID = 2 AND Durumu = 0 AND TahsilatTarihi IS NOT NULL", 1))
+            Assert.Equal(4, Scalar(Db, "SELECT COUNT(*) FROM tblPara WHERE IslemTipi = 3"))
+        Finally
+            Console.SetOut(output)
+            CloseForms()
+        End Try
+    End Sub
+
+End Class
