@@ -122,4 +122,57 @@ Public Class CashBankTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub DefinesABankAccountWithPosRatesAndABankName()
+        NewSite()
+        _ui = New UiForm(Function() Global.Site.NET.My.MyProject.Forms.frmBankaTanitimi)
+        Dim tanitim As Global.Site.NET.frmBankaTanitimi = CType(_ui.Form, Global.Site.NET.frmBankaTanitimi)
+        Try
+            ' A third account, a POS one, and with it chosen, the rate of two instalments, as the
+            ' grids would add them (Mono's grid fails on a row typed into its new row).
+            _ui.Run(Sub()
+                        Dim banka As DataTable = CType(tanitim.dgBanka.DataSource, DataTable)
+                        Dim dr As DataRow = banka.NewRow
+                        dr("Adi") = "Halkbank"
+                        dr("HesapNo") = "333"
+                        dr("Pos") = True
+                        banka.Rows.Add(dr)
+                    End Sub)
+            _ui.Run(Sub() tanitim.dgBanka.CurrentCell = tanitim.dgBanka.Rows(2).Cells("Adi"))
+            _ui.Run(Sub()
+                        Dim faiz As DataTable = CType(tanitim.dgPosFaiz.DataSource, DataView).Table
+                        Dim dr As DataRow = faiz.NewRow
+                        dr("Taksit") = 2
+                        dr("Vadeli") = 3
+                        faiz.Rows.Add(dr)
+                        Assert.Equal(1, faiz.Select("BankaID = 3").Length)
+                    End Sub)
+            Press(tanitim.dgBanka, "Banka Hesabı Tanıtımı", "F5")
+            Assert.True(Click("OK"))
+            Assert.Equal(1, Scalar(Db, "SELECT COUNT(*) FROM tblBanka WHERE BankaID = 3 AND Adi = 'Halkbank' AND HesapNo = '333' AND Pos = 1 AND Silindi = 0"))
+            Assert.Equal(1, Scalar(Db, "SELECT COUNT(*) FROM tblPosFaiz WHERE BankaID = 3 AND Taksit = 2 AND Vadeli = 3"))
+            Assert.Equal(2, Scalar(Db, "SELECT COUNT(*) FROM tblPosFaiz"))
+            ' The first account's rates stay its own.
+            _ui.Run(Sub()
+                        tanitim.dgBanka.CurrentCell = tanitim.dgBanka.Rows(0).Cells("Adi")
+                        Assert.Equal("BankaID=1", CType(tanitim.dgPosFaiz.DataSource, DataView).RowFilter)
+                    End Sub)
+            Press(tanitim.dgBanka, "Banka Hesabı Tanıtımı", "Escape")
+            Assert.True(_ui.Ended(20))
+
+            _ui = New UiForm(Function() Global.Site.NET.My.MyProject.Forms.frmBankalar)
+            Dim bankalar As Global.Site.NET.frmBankalar = CType(_ui.Form, Global.Site.NET.frmBankalar)
+            _ui.Run(Sub()
+                        Dim dr As DataRow = CType(bankalar.dgBankalar.DataSource, DataTable).NewRow
+                        dr("Adi") = "Akbank"
+                        CType(bankalar.dgBankalar.DataSource, DataTable).Rows.Add(dr)
+                    End Sub)
+            Press(bankalar.dgBankalar, "Bankalar Listesi", "F5")
+            Assert.True(Click("OK"))
+            Assert.Equal(1, Scalar(Db, "SELECT COUNT(*) FROM tblBankalar WHERE Adi = 'Akbank'"))
+        Finally
+            CloseForms()
+        End Try
+    End Sub
+
 End Class

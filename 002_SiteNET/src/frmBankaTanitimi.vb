@@ -14,6 +14,8 @@ Public Class frmBankaTanitimi
         taBanka.Fill(dsBanka, "tblBanka")
         taPosFaiz.Fill(dsBanka, "tblPosFaiz")
         dvPosFaiz = New DataView(dsBanka.Tables("tblPosFaiz"))
+        AddHandler dsBanka.Tables("tblBanka").TableNewRow, AddressOf tblBanka_TableNewRow
+        AddHandler dsBanka.Tables("tblPosFaiz").TableNewRow, AddressOf tblPosFaiz_TableNewRow
         dgBanka.DataSource = dsBanka.Tables("tblBanka")
         dgPosFaiz.DataSource = dvPosFaiz
         dgBanka.Columns("BankaID").Visible = False
@@ -38,17 +40,18 @@ Public Class frmBankaTanitimi
     End Sub
 
     ''' <summary>BankaID is no identity: a new account takes the next number.</summary>
-    Private Sub dgBanka_DefaultValuesNeeded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dgBanka.DefaultValuesNeeded
+    Private Sub tblBanka_TableNewRow(ByVal sender As Object, ByVal e As System.Data.DataTableNewRowEventArgs)
         Dim max As Object = dsBanka.Tables("tblBanka").Compute("Max(BankaID)", "")
-        e.Row.Cells("BankaID").Value = IIf(IsDBNull(max), 0, max) + 1
-        e.Row.Cells("Tipi").Value = 0
-        e.Row.Cells("Pos").Value = False
-        e.Row.Cells("DefaultPos").Value = False
-        e.Row.Cells("Silindi").Value = False
+        e.Row("BankaID") = IIf(IsDBNull(max), 0, max) + 1
+        e.Row("Tipi") = 0
+        e.Row("Pos") = False
+        e.Row("DefaultPos") = False
+        e.Row("Silindi") = False
     End Sub
 
-    Private Sub dgPosFaiz_DefaultValuesNeeded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dgPosFaiz.DefaultValuesNeeded
-        e.Row.Cells("BankaID").Value = CurrentBankaID()
+    ''' <summary>A new rate belongs to the chosen account.</summary>
+    Private Sub tblPosFaiz_TableNewRow(ByVal sender As Object, ByVal e As System.Data.DataTableNewRowEventArgs)
+        e.Row("BankaID") = CurrentBankaID()
     End Sub
 
     Private Sub frmBankaTanitimi_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
