@@ -175,4 +175,72 @@ Public Class CashBankTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub SavesDepositsWithdrawalsAndTransfersAfterTheirChecks()
+        NewSite()
+        _ui = New UiForm(Function() Global.Site.NET.My.MyProject.Forms.frmBankaHareket)
+        Dim hareket As Global.Site.NET.frmBankaHareket = CType(_ui.Form, Global.Site.NET.frmBankaHareket)
+        Try
+            ' No bank, then no amount: refused with the code's messages.
+            _ui.Run(Sub()
+                        hareket.cbBanka.SelectedIndex = -1
+                        hareket.cbBanka.SelectedIndex = -1
+                    End Sub)
+            Press(hareket.txtAciklama, "Banka Hareketi", "F5")
+            Answer("Site.NET3 Banka Hareketi", "Return")
+            _ui.Run(Sub() hareket.cbBanka.SelectedValue = 1)
+            Press(hareket.txtAciklama, "Banka Hareketi", "F5")
+            Answer("Site.NET3 Banka Hareketi", "Return")
+            Assert.Equal(0, Scalar(Db, "SELECT COUNT(*) FROM tblBankaHareket"))
+
+            ' A deposit, then a withdrawal with a charge, on the first account.
+            _ui.Run(Sub()
+                        hareket.cbBanka.SelectedValue = 1
+                        hareket.txtYatan.Text = Format(1000, "N2")
+                    End Sub)
+            Press(hareket.txtAciklama, "Banka Hareketi", "F5")
+            Answer("Kayıt Onay", "Return")
+            Assert.True(Click("OK"))
+            _ui.Run(Sub()
+                        hareket.cbBanka.SelectedValue = 1
+                        hareket.txtCekilen.Text = Format(200, "N2")
+                        hareket.txtKesinti.Text = Format(5, "N2")
+                    End Sub)
+            Press(hareket.txtAciklama, "Banka Hareketi", "F5")
+            Answer("Kayıt Onay", "Return")
+            Assert.True(Click("OK"))
+            Assert.Equal(2, WaitForCount(Db, "SELECT COUNT(*) FROM tblBankaHareket WHERE Tipi = 0 AND BankaID = 1", 2))
+            Assert.Equal(1, Scalar(Db, "SELECT COUNT(*) FROM tblBankaHareket WHERE Yatan = 1000 AND Cekilen = 0"))
+            Assert.Equal(1, Scalar(Db, "SELECT COUNT(*) FROM tblBankaHareket WHERE Cekilen = 200 AND Masraf = 5"))
+
+            ' Cash taken to the second account.
+            _ui.Run(Sub()
+                        hareket.cbIslem.SelectedValue = 2
+                        hareket.cbBanka.SelectedValue = 2
+                        hareket.txtYatan.Text = Format(300, "N2")
+                    End Sub)
+            Press(hareket.txtAciklama, "Banka Hareketi", "F5")
+            Answer("Kayıt Onay", "Return")
+            Assert.True(Click("OK"))
+            Assert.Equal(1, WaitForCount(Db, "SELECT COUNT(*) FROM tblBankaHareket WHERE Tipi = 2 AND BankaID = 2 AND Yatan = 300 AND CariID IS NULL", 1))
+
+            ' Bank to bank: the same bank twice is refused, then from the first into the second.
+            _ui.Run(Sub()
+                        hareket.cbIslem.SelectedIndex = 2
+                        hareket.cbBanka.SelectedValue = 2
+                        hareket.txtYatan.Text = Format(400, "N2")
+                    End Sub)
+            Press(hareket.txtAciklama, "Banka Hareketi", "F5")
+            Answer("Mükerrer Banka", "Return")
+            _ui.Run(Sub() hareket.cbBanka2.SelectedValue = 1)
+            Press(hareket.txtAciklama, "Banka Hareketi", "F5")
+            Answer("Kayıt Onay", "Return")
+            Assert.True(Click("OK"))
+            Assert.Equal(1, WaitForCount(Db, "SELECT COUNT(*) FROM tblBankaHareket WHERE Tipi = 3 AND BankaID = 2 AND CariID = 1 AND Yatan = 400", 1))
+            Assert.Equal(4, Scalar(Db, "SELECT COUNT(*) FROM tblBankaHareket"))
+        Finally
+            CloseForms()
+        End Try
+    End Sub
+
 End Class
