@@ -243,4 +243,68 @@ Public Class CashBankTests
         End Try
     End Sub
 
+    ''' <summary>The first grid row whose column holds value.</summary>
+    Private Function RowOf(ByVal grid As DataGridView, ByVal column As String, ByVal value As Object) As Integer
+        Return grid.Rows.Cast(Of DataGridViewRow).First(Function(r) Not r.IsNewRow AndAlso value.Equals(r.Cells(column).Value)).Index
+    End Function
+
+    <Fact>
+    Public Sub TheBankLedgerListsFiltersTotalsAndDeletes()
+        NewSite()
+        Execute(Db, "INSERT INTO tblBankaHareket (Tarih, BankaID, Yatan, Cekilen, Masraf, Tipi) VALUES ('2026-12-01 00:00:00.000', 1, 1000, 0, 0, 0)")
+        Execute(Db, "INSERT INTO tblBankaHareket (Tarih, BankaID, Yatan, Cekilen, Masraf, Tipi) VALUES ('2026-12-02 00:00:00.000', 1, 0, 200, 5, 0)")
+        Execute(Db, "INSERT INTO tblBankaHareket (Tarih, BankaID, Yatan, Cekilen, Masraf, Tipi) VALUES ('2026-12-03 00:00:00.000', 2, 300, 0, 0, 2)")
+        ' 400 from the first account into the second.
+        Execute(Db, "INSERT INTO tblBankaHareket (Tarih, BankaID, CariID, Yatan, Cekilen, Masraf, Tipi) VALUES ('2026-12-04 00:00:00.000', 2, 1, 400, 0, 0, 3)")
+        ' A card collection of 200 in two instalments, commission 4.
+        Execute(Db, "INSERT INTO tblPosUst (PosID, Tarih, CariID, BankaID, KesintiMiktari, TaksitAdedi, Tutar) VALUES (1, '2026-12-01 00:00:00.000', 1, 1, 4, 2, 200)")
+        Execute(Db, "INSERT INTO tblPosAlt (PosID, Tarih, Miktar) VALUES (1, '2026-12-05 00:00:00.000', 100)")
+        Execute(Db, "INSERT INTO tblPosAlt (PosID, Tarih, Miktar) VALUES (1, '2026-12-06 00:00:00.000', 100)")
+        _ui = New UiForm(Function() Global.Site.NET.My.MyProject.Forms.frmBankaHesapDefteri)
+        Dim defter As Global.Site.NET.frmBankaHesapDefteri = CType(_ui.Form, Global.Site.NET.frmBankaHesapDefteri)
+        Try
+            ' Every bank: both sides of the transfer and each instalment with its commission.
+            _ui.Run(Sub()
+                        Assert.Equal(7, defter.dvBanka.Count)
+                        Assert.Equal(Format(1900, "N2"), defter.tssYatan.Text)
+                        Assert.Equal(Format(600, "N2"), defter.tssCekilen.Text)
+                        Assert.Equal(Format(9, "N2"), defter.tssMasraf.Text)
+                        Assert.Equal(Format(1291, "N2"), defter.tssNet.Text)
+                        defter.cbBanka.SelectedValue = 1
+                    End Sub)
+            _ui.Run(Sub()
+                        Assert.Equal(5, defter.dvBanka.Count)
+                        Assert.Equal(Format(591, "N2"), defter.tssNet.Text)
+                    End Sub)
+            Assert.True(Click("&Çekilenler"))
+            _ui.Run(Sub()
+                        Assert.Equal(2, defter.dvBanka.Count)
+                        Assert.Equal(Format(0, "N2"), defter.tssYatan.Text)
+                    End Sub)
+            Assert.True(Click("&Hepsi"))
+
+            ' A POS instalment is refused here; a movement of the account is deleted.
+            _ui.Run(Sub() defter.dgBanka.CurrentCell = defter.dgBanka.Rows(RowOf(defter.dgBanka, "cTipi", CByte(1))).Cells("cAciklama"))
+            Press(defter.dgBanka, "Banka Hesap Defteri", "F4")
+            Answer("Silme Onay", "Return")
+            Assert.True(Click("OK"))
+            _ui.Run(Sub() defter.dgBanka.CurrentCell = defter.dgBanka.Rows(RowOf(defter.dgBanka, "cCekilen", 200D)).Cells("cAciklama"))
+            Press(defter.dgBanka, "Banka Hesap Defteri", "F4")
+            Answer("Silme Onay", "Return")
+            Assert.Equal(3, WaitForCount(Db, "SELECT COUNT(*) FROM tblBankaHareket WHERE Cekilen = 0", 3))
+            Assert.Equal(3, Scalar(Db, "SELECT COUNT(*) FROM tblBankaHareket"))
+            Assert.Equal(2, Scalar(Db, "SELECT COUNT(*) FROM tblPosAlt"))
+
+            ' F9: the listed rows and the account's name in the report.
+            Press(defter.dgBanka, "Banka Hesap Defteri", "F9")
+            Dim report As String = ViewerText(_ui)
+            Assert.Contains("rptBankaHesapDefteri", report)
+            Assert.Contains("Banka: ""Ziraat 111""", report)
+            Assert.Contains("Pos Cihazı | 100.0000 | 0.0000", report)
+            Assert.DoesNotContain("| 200.0000 |", report)
+        Finally
+            CloseForms()
+        End Try
+    End Sub
+
 End Class
