@@ -307,4 +307,80 @@ Public Class CashBankTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub TheDayEndShowsBothListsWithFiltersBalancesAndADeletion()
+        NewSite()
+        Dim dayOf As String = "'" & Today.ToString("yyyy-MM-dd") & " 09:00:00.000'"
+        Dim earlier As String = "'" & Today.AddDays(-10).ToString("yyyy-MM-dd") & " 00:00:00.000'"
+        ' Carried over: cash income of 1000 and a member's cash collection of 100, a deposit of 500.
+        Execute(Db, "INSERT INTO tblPara (CariID, IslemID, IslemTipi, Islem, Tarih, TahsilatTarihi, Miktar, OdemeTipi, Cikis, Durumu) VALUES (0, 0, 3, 'Kira Geliri', " & earlier & ", " & earlier & ", 1000, 1, 0, 0)")
+        Execute(Db, "INSERT INTO tblPara (CariID, IslemID, IslemTipi, Tarih, TahsilatTarihi, Miktar, OdemeTipi, Cikis, Durumu) VALUES (1, 1000011, 0, " & earlier & ", " & earlier & ", 100, 1, 0, 0)")
+        Execute(Db, "INSERT INTO tblBankaHareket (Tarih, BankaID, Yatan, Cekilen, Masraf, Tipi) VALUES (" & earlier & ", 1, 500, 0, 0, 0)")
+        ' Today: a cash expense of 200, a member's cheque of 50 due today, 300 of the cash taken to the bank.
+        Execute(Db, "INSERT INTO tblPara (CariID, IslemID, IslemTipi, Islem, Tarih, TahsilatTarihi, Miktar, OdemeTipi, Cikis, Durumu) VALUES (0, 0, 3, 'Temizlik', " & dayOf & ", " & dayOf & ", 200, 1, 1, 0)")
+        Execute(Db, "INSERT INTO tblPara (CariID, IslemID, IslemTipi, Tarih, Vade, Miktar, OdemeTipi, Cikis, Durumu, BelgeNo) VALUES (1, 1000011, 0, " & dayOf & ", " & dayOf & ", 50, 2, 0, 1, 'CK-5')")
+        Execute(Db, "INSERT INTO tblBankaHareket (Tarih, BankaID, Yatan, Cekilen, Masraf, Tipi) VALUES (" & dayOf & ", 1, 300, 0, 0, 2)")
+        _ui = New UiForm(Function() Global.Site.NET.My.MyProject.Forms.frmGunSonu)
+        Dim gun As Global.Site.NET.frmGunSonu = CType(_ui.Form, Global.Site.NET.frmGunSonu)
+        Dim detayli As DataGridView = CType(gun.Controls.Find("dgDetayli", True)(0), DataGridView)
+        Try
+            ' Today, every movement: the cheque comes in, the expense and the transfer go out.
+            _ui.Run(Sub()
+                        Assert.Equal(3, detayli.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+                        Assert.Equal(Format(50, "N2"), gun.lblGelir.Text)
+                        Assert.Equal(Format(500, "N2"), gun.lblGider.Text)
+                        Assert.Equal(Format(1100, "N2"), gun.lblDevredenKasa.Text)
+                        Assert.Equal(Format(-500, "N2"), gun.lblGunlukKasa.Text)
+                        Assert.Equal(Format(600, "N2"), gun.lblToplamKasa.Text)
+                        Assert.Equal(Format(500, "N2"), gun.lblDevredenBanka.Text)
+                        Assert.Equal(Format(300, "N2"), gun.lblGunlukBanka.Text)
+                        Assert.Equal(Format(800, "N2"), gun.lblToplamBanka.Text)
+                        Assert.Equal(Format(50, "N2"), gun.lblVadedekiGelir.Text)
+                        detayli.CurrentCell = detayli.Rows(RowOf(detayli, "cTableID", CByte(2))).Cells(0)
+                    End Sub)
+
+            ' F4 deletes the transfer from the bank movements.
+            Press(detayli, "Gün Sonu Raporu", "F4")
+            Answer("Silme Onay", "Return")
+            Assert.Equal(1, WaitForCount(Db, "SELECT 2 - COUNT(*) FROM tblBankaHareket", 1))
+            Assert.Equal(0, Scalar(Db, "SELECT COUNT(*) FROM tblBankaHareket WHERE Tipi = 2"))
+            _ui.Run(Sub()
+                        Assert.Equal(Format(200, "N2"), gun.lblGider.Text)
+                        Assert.Equal(Format(900, "N2"), gun.lblToplamKasa.Text)
+                        ' The cash list: the cheque did not pass through the cash.
+                        gun.tcKasa.SelectedTab = gun.tcKasa.TabPages("tpKasaIslemleri")
+                    End Sub)
+            _ui.Run(Sub()
+                        Assert.Equal(Format(0, "N2"), gun.lblGelir.Text)
+                        Assert.Equal(Format(200, "N2"), gun.lblGider.Text)
+                        ' Site incomes only, then cash expenses, then one operation.
+                        CType(gun.Controls.Find("cbIslemler", True)(0), ComboBox).SelectedIndex = 0
+                        Assert.Equal(Format(0, "N2"), gun.lblGider.Text)
+                        CType(gun.Controls.Find("cbIslemler", True)(0), ComboBox).SelectedIndex = 1
+                        Assert.Equal(Format(200, "N2"), gun.lblGider.Text)
+                        gun.cbIslemTipi.SelectedIndex = CType(gun.cbIslemTipi.DataSource, DataTable).Rows.IndexOf(CType(gun.cbIslemTipi.DataSource, DataTable).Select("KasaIslem = 'Kira Geliri'")(0))
+                        Assert.Equal(Format(0, "N2"), gun.lblGider.Text)
+                        gun.cbIslemTipi.SelectedIndex = -1
+                        gun.cbIslemTipi.SelectedIndex = -1
+                        Assert.Equal(Format(200, "N2"), gun.lblGider.Text)
+                    End Sub)
+            ' What came in: nothing.
+            Assert.True(Click("&Girenler"))
+            _ui.Run(Sub()
+                        Assert.Equal(Format(0, "N2"), gun.lblGider.Text)
+                        CType(gun.Controls.Find("rbHepsi", True)(0), RadioButton).Checked = True
+                    End Sub)
+
+            ' F9: the listed rows with the balances as its formulas.
+            Press(detayli, "Gün Sonu Raporu", "F9")
+            Dim report As String = ViewerText(_ui)
+            Assert.Contains("rptGunSonuDetayli", report)
+            Assert.Contains("fBaslik: ""Gün Sonu Kasa Raporu""", report)
+            Assert.Contains("fToplamKasa: """ & Format(900, "N2") & """", report)
+            Assert.Contains("Temizlik | Kasa İşlemi", report)
+        Finally
+            CloseForms()
+        End Try
+    End Sub
+
 End Class
