@@ -383,4 +383,54 @@ Public Class CashBankTests
         End Try
     End Sub
 
+    ''' <summary>Opens the options of a listed cheque (Enter), chooses one by its button and saves it (F5, Yes).</summary>
+    Private Sub SetCheque(ByVal grid As DataGridView, ByVal paraID As Integer, ByVal status As String, Optional ByVal kasa As String = "")
+        _ui.Run(Sub() grid.CurrentCell = grid.Rows(RowOf(grid, "cParaID", paraID)).Cells("cAdi"))
+        Press(grid, "Vadedekiler Raporu", "Return")
+        Assert.NotEqual("", WaitForWindow("Çek / Senet Durumu", 20))
+        Assert.True(Click(status))
+        If kasa <> "" Then _ui.Run(Sub() Application.OpenForms.OfType(Of Global.Site.NET.frmCekSenetSecenek).First().cbKasa.Text = kasa)
+        Answer("Çek / Senet Durumu", "F5")
+        Answer("Kayıt Onay", "Return")
+    End Sub
+
+    <Fact>
+    Public Sub CollectsBanksEndorsesAndBouncesMaturingCheques()
+        NewSite()
+        Execute(Db, "INSERT INTO tblPara (CariID, IslemID, IslemTipi, Islem, Tarih, TahsilatTarihi, Miktar, OdemeTipi, Cikis, Durumu) VALUES (0, 0, 3, 'Tamirci', '2026-12-01 00:00:00.000', '2026-12-01 00:00:00.000', 80, 1, 1, 0)")
+        ' Four cheques of the member, as frmCariHareket takes them.
+        For i As Integer = 1 To 4
+            Execute(Db, "INSERT INTO tblPara (CariID, IslemID, IslemTipi, Tarih, Vade, Miktar, Iskonto, OdemeTipi, Cikis, Durumu, BelgeNo, BankaID, Kasasiz, PrintID) VALUES (1, 1000011, 0, '2026-12-01 00:00:00.000', '2027-01-0" & i & " 00:00:00.000', " & (10 * i) & ", 0, 2, 0, 1, 'CK-" & i & "', 1, 0, 1)")
+        Next
+        _ui = New UiForm(Function() Global.Site.NET.My.MyProject.Forms.frmVadedekiler)
+        Dim grid As DataGridView = CType(_ui.Form, Global.Site.NET.frmVadedekiler).dgVadedekiler
+        Try
+            _ui.Run(Sub()
+                        Assert.Equal(4, grid.Rows.Count)
+                        Assert.Equal("Ali Veli", grid.Rows(0).Cells("cAdi").Value)
+                    End Sub)
+            SetCheque(grid, 2, "Tahsil Edildi")
+            Assert.Equal(1, WaitForCount(Db, "SELECT COUNT(*) FROM tblPara WHERE ParaID = 2 AND Durumu = 0 AND TahsilatTarihi IS NOT NULL", 1))
+            SetCheque(grid, 3, "Bankada")
+            Assert.Equal(1, WaitForCount(Db, "SELECT COUNT(*) FROM tblPara WHERE ParaID = 3 AND Durumu = 2", 1))
+            SetCheque(grid, 5, "Karşılıksız")
+            Assert.Equal(1, WaitForCount(Db, "SELECT COUNT(*) FROM tblPara WHERE ParaID = 5 AND Durumu = 4", 1))
+
+            ' Endorsed to a cash expense: a new outgoing row of the same cheque, on a new receipt.
+            SetCheque(grid, 4, "Ciro Edildi", "Tamirci")
+            Answer("Yazdırma Tercihi", "Tab Return")
+            Assert.Equal(1, WaitForCount(Db, "SELECT COUNT(*) FROM tblPara WHERE ParaID = 4 AND Durumu = 3 AND Aciklama = 'Tamirci Hesabına ciro edildi'", 1))
+            Assert.Equal(1, Scalar(Db, "SELECT COUNT(*) FROM tblPara WHERE IslemTipi = 3 AND Cikis = 1 AND Durumu = 1 AND OdemeTipi = 2 AND Miktar = 30 AND BelgeNo = 'CK-3' AND BankaID = 1 AND Islem = 'Tamirci' AND Aciklama = 'Ali Veli Hesabından ciro edilen evrak' AND PrintID = 2"))
+
+            ' Left to follow: the cheque at the bank and the endorsed one to pay.
+            _ui.Run(Sub()
+                        Assert.Equal(2, grid.Rows.Count)
+                        Assert.Equal(20D, CDec(grid.Rows(RowOf(grid, "cParaID", 3)).Cells("cTahsilat").Value))
+                        Assert.Equal(30D, CDec(grid.Rows(RowOf(grid, "cParaID", 6)).Cells("cOdeme").Value))
+                    End Sub)
+        Finally
+            CloseForms()
+        End Try
+    End Sub
+
 End Class

@@ -6,9 +6,10 @@ Public Class frmVadedekiler
     Private tblVadedekiler As New DataTable
 
     Private Sub frmVadedekiler_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Filled before it is bound, so that the grid's columns find theirs.
+        SuckDatas()
         dgVadedekiler.AutoGenerateColumns = False
         dgVadedekiler.DataSource = tblVadedekiler
-        SuckDatas()
     End Sub
 
     Public Sub SuckDatas()
