@@ -35,14 +35,16 @@ Public Class SeasonTests
                 Threading.Thread.Sleep(300)
             End While
             Assert.Contains("name=""Version""", IO.File.ReadAllText(versionFile))
-            ' The member panel beside the site tree opens its screens inside the main window.
-            Assert.True(Click("Üye Borç Ödeme Raporu"))
-            Dim opened As Date = Now.AddSeconds(20)
-            While Now < opened AndAlso WindowNames().Where(Function(n) n = "Üye Borç Ödeme Raporu").Count() < 2
-                Threading.Thread.Sleep(300)
-            End While
-            Assert.Equal(2, WindowNames().Where(Function(n) n = "Üye Borç Ödeme Raporu").Count())
-            Keys("Escape")
+            ' The member and cash panels beside the site tree open their screens inside the main window.
+            For Each link As String In {"Üye Borç Ödeme Raporu", "Vadedekiler Raporu"}
+                Assert.True(Click(link))
+                Dim opened As Date = Now.AddSeconds(20)
+                While Now < opened AndAlso WindowNames().Where(Function(n) n = link).Count() < 2
+                    Threading.Thread.Sleep(300)
+                End While
+                Assert.Equal(2, WindowNames().Where(Function(n) n = link).Count())
+                Keys("Escape")
+            Next
             Assert.True(MenuItem(5))
             Assert.True(ProgramEnded(p, "Site.NET3"))
         Finally
