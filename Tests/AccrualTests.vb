@@ -31,6 +31,8 @@ Public Class AccrualTests
         ' Last month's accrual of the first flat ended at 1200.
         Execute(Db, "INSERT INTO tblDaireTahakkuk (DaireID, TahakkukID, Tarih, IlkEndex, SonEndex, BirimFiyat, OdemeTarihi, Yazdir) VALUES (1, 1, '2026-11-01 00:00:00.000', 1000, 1200, 2, '2026-11-11 00:00:00.000', 0)")
         UseSeason("3601")
+        ' The season's setting, as the login reads it: amounts are not rounded up.
+        Global.Site.NET.ProgramParametreleri.TahakkukYuvarla = False
         Dim ui As New UiForm(Function() Global.Site.NET.My.MyProject.Forms.frmTahakkukOlustur)
         Dim output As IO.TextWriter = Console.Out
         Dim f = Function() CType(ui.Form, Global.Site.NET.frmTahakkukOlustur)

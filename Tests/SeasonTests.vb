@@ -227,6 +227,8 @@ Public Class SeasonTests
             Assert.True(IO.File.Exists(Path.Combine(setup, "Data", "master.db")))
         Finally
             Close(p)
+            ' The installed server would share the test server's port with it from here on.
+            Process.Start("pkill", "-f " & Path.Combine(setup, "SqlServer.exe")).WaitForExit()
         End Try
     End Sub
 
