@@ -39,13 +39,14 @@ Public Module Desktop
 
     ''' <summary>
     ''' Waits for a visible window named exactly name and returns its id, or "". Of several, the
-    ''' newest (Mono can leave a closed message box's buttons mapped).
+    ''' last found, which is in the window stacked on top (Mono can leave a closed message box's
+    ''' buttons mapped below).
     ''' </summary>
     Public Function WaitForWindow(ByVal name As String, Optional ByVal seconds As Integer = 60) As String
         Dim until As Date = Now.AddSeconds(seconds)
         Do
-            Dim ids As List(Of Long) = VisibleWindows().Where(Function(w) w.Value = name).Select(Function(w) CLng(w.Key)).ToList()
-            If ids.Count > 0 Then Return ids.Max().ToString()
+            Dim ids As List(Of String) = VisibleWindows().Where(Function(w) w.Value = name).Select(Function(w) w.Key).ToList()
+            If ids.Count > 0 Then Return ids.Last()
             Threading.Thread.Sleep(300)
         Loop While Now < until
         Return ""
