@@ -83,7 +83,7 @@ Public Module Season
 
     ''' <summary>A folder with the main program and what it needs beside it.</summary>
     Public Function MainProgramFolder() As String
-        Return NewProgramFolder("Site.NET.exe", "Database.sql", "System.Resources.Extensions.dll", "System.Memory.dll", "System.Buffers.dll", "System.Numerics.Vectors.dll", "System.Runtime.CompilerServices.Unsafe.dll")
+        Return NewProgramFolder("Site.NET.exe", "Database.sql", "KFTP.dll", "System.Resources.Extensions.dll", "System.Memory.dll", "System.Buffers.dll", "System.Numerics.Vectors.dll", "System.Runtime.CompilerServices.Unsafe.dll")
     End Function
 
     ''' <summary>

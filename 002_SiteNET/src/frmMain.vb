@@ -66,6 +66,19 @@ Public Class frmMain
         frmChangePassword.ShowDialog()
     End Sub
 
+    ''' <summary>
+    ''' frmUpdate enables the timer when its download ends: downloaded updates are installed by the
+    ''' updater beside the program, now if the user agrees, otherwise at a later start.
+    ''' </summary>
+    Private Sub tmrUpdate_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles tmrUpdate.Tick
+        tmrUpdate.Enabled = False
+        If Not blnNewUpdates Then Exit Sub
+        If MsgBox("Yeni güncellemeler indirildi. Şimdi yüklemek ister misiniz?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Güncelleme") = MsgBoxResult.Yes Then
+            Process.Start(IO.Path.Combine(My.Application.Info.DirectoryPath, "Update.exe"))
+            End
+        End If
+    End Sub
+
     Private Sub tsmCikis_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmCikis.Click
         Me.Close()
     End Sub

@@ -79,6 +79,8 @@ Public Class frmUpdate
     Private Sub bwWorker_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles bwWorker.DoWork
         Dim i = 0
         For i = 0 To myList.Items.Count - 1
+            ' İptal cancels the worker: the file being fetched is the last, and none is offered.
+            If bwWorker.CancellationPending Then blnNewUpdates = False : Exit For
             myObject = myList.Items.Item(i)
             If UCase(myObject.ToString) = "UPDATE.EXE" Or UCase(myObject.ToString) = "SITEAKTARIM.EXE" Then  'Update Dosyasını Root'a İndirir
                 myFTP.GetFile(My.Application.Info.DirectoryPath, myObject.ToString)

@@ -6,6 +6,8 @@ Imports System.Data.SqlClient
 Module mdlMain
     Public sConBag As New SqlConnection
     Public myConnectionString As String = ""
+    ''' <summary>True when frmUpdate has downloaded updates for the updater to install.</summary>
+    Public blnNewUpdates As Boolean = False
 
     ''' <summary>
     ''' Opens sConBag with the connection string frmLogin built. Not the program's entry point.
@@ -33,6 +35,8 @@ Module mdlMain
         cmd.CommandText = "Select Count(*) from tblSite"
         If cmd.ExecuteScalar() = 0 Then frmStartupWizard.ShowDialog()
         PrepareSiteTree()
+        ' The update notice checks the update server on its own timer.
+        frmUpdate.Show()
     End Sub
 
     ''' <summary>
