@@ -219,5 +219,10 @@ Public Class UiForm
         ' Any finalizer left to run does so now, inside this test.
         GC.Collect()
         GC.WaitForPendingFinalizers()
+        ' Mono can leave a closed message box's window mapped: hidden, so that the next test
+        ' finds only the windows it opens.
+        For Each id As String In Xdo("search --onlyvisible --pid " & Process.GetCurrentProcess().Id).Split({ControlChars.Lf}, StringSplitOptions.RemoveEmptyEntries)
+            Xdo("windowunmap " & id)
+        Next
     End Sub
 End Class

@@ -84,12 +84,13 @@ Public Class FTP
                         End Using
                     End If
                 End Using
-                RaiseEvent LastResponse(response.StatusDescription)
+                RaiseEvent LastResponse(If(response.StatusDescription, ""))
                 Return text
             End Using
         Catch ex As WebException
+            ' With no reply (the server can't be reached), the reason; never Nothing.
             Dim reply As FtpWebResponse = TryCast(ex.Response, FtpWebResponse)
-            RaiseEvent LastResponse(If(reply IsNot Nothing, reply.StatusDescription, ex.Message))
+            RaiseEvent LastResponse(If(If(reply IsNot Nothing, reply.StatusDescription, Nothing), If(ex.Message, "")))
             Return Nothing
         End Try
     End Function
