@@ -81,7 +81,13 @@ Public Class UpdateTests
             ' The notice over the main window downloads what is new and records when; then the
             ' program asks whether to install.
             Assert.NotEqual("", WaitForWindow("Güncelleme", 90))
-            Assert.Contains("name=""LastUpdate""", File.ReadAllText(Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Personal), ".mono/registry/CurrentUser/software/site.net3/values.xml")))
+            ' Mono writes its registry file a few seconds after a change.
+            Dim values As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Personal), ".mono/registry/CurrentUser/software/site.net3/values.xml")
+            Dim recorded As Date = Now.AddSeconds(20)
+            While Now < recorded AndAlso Not File.ReadAllText(values).Contains("name=""LastUpdate""")
+                Threading.Thread.Sleep(300)
+            End While
+            Assert.Contains("name=""LastUpdate""", File.ReadAllText(values))
             Dim updates As String = Path.Combine(folder, "Updates")
             Assert.True(File.Exists(Path.Combine(updates, "014Site.NET.exe")))
             Assert.True(File.Exists(Path.Combine(updates, "005Ekle.sql")))
