@@ -68,10 +68,8 @@ Public Class AccrualTests
             Keys("F5")
             Assert.True(Click("Yes"))
             ' The printer dialog, with the code's two copies.
-            Assert.True(Focus("Print"))
-            Keys("Return")
-            Assert.True(Focus("Tahakkuk Fişleri"))
-            Keys("Return")
+            Answer("Print", "Return")
+            Answer("Tahakkuk Fişleri", "Return")
 
             ' Saved, printed, and the print marks cleared afterwards.
             Assert.Equal(3, WaitForCount(Db, "SELECT COUNT(*) FROM tblDaireTahakkuk WHERE Yazdir = 0", 3))

@@ -29,12 +29,6 @@ Public Class CashBankTests
         DropSeason("3701")
     End Sub
 
-    ''' <summary>Answers a message box or dialog by its title with the keys, such as Return for its default button.</summary>
-    Private Sub Answer(ByVal title As String, ByVal keyNames As String)
-        Assert.True(Focus(title))
-        Keys(keyNames)
-    End Sub
-
     ''' <summary>Keys on a form's control (a closed message box leaves the keyboard nowhere).</summary>
     Private Sub Press(ByVal control As Control, ByVal title As String, ByVal keyNames As String)
         _ui.Run(Sub() control.Focus())

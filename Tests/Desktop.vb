@@ -78,6 +78,12 @@ Public Module Desktop
         Return True
     End Function
 
+    ''' <summary>Answers a message box or dialog by its title with the keys, such as Return for its default button.</summary>
+    Public Sub Answer(ByVal title As String, ByVal keyNames As String)
+        Assert.True(Focus(title))
+        Keys(keyNames)
+    End Sub
+
     ''' <summary>Presses keys, such as "Tab Tab" or "ctrl+a", in the focused window.</summary>
     Public Sub Keys(ByVal names As String)
         Xdo("key --delay 100 " & names)

@@ -137,7 +137,7 @@ Public Class UpdateTests
         Try
             ' İptal asks, and Yes stops after the file being fetched; nothing is offered.
             Assert.True(Click("İ&ptal"))
-            Answer("İptal Onay")
+            Answer("İptal Onay", "Return")
             Threading.Thread.Sleep(15000)
             Assert.True(Directory.GetFiles(Path.Combine(folder, "Updates")).Length < 3)
             Assert.DoesNotContain("Güncelleme", WindowNames())
@@ -150,12 +150,6 @@ Public Class UpdateTests
             If Not ftp.HasExited Then ftp.Kill()
             DropSeason("3802")
         End Try
-    End Sub
-
-    ''' <summary>Presses Return, the default Yes, in the message box of that title.</summary>
-    Private Shared Sub Answer(ByVal title As String)
-        Assert.True(Focus(title))
-        Keys("Return")
     End Sub
 
 End Class
