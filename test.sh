@@ -10,6 +10,9 @@ mono stubs/SqlServer/bin/Debug/SqlServer.exe --data "$data" --sa-password SA_PAS
 server=$!
 trap 'kill $server 2>/dev/null' EXIT
 export PATH="$PWD/stubs/osql:$PATH"
+# The Windows user the programs sign in as with Windows authentication (read by gss-ntlmssp).
+echo "SITE:yonetici:Parola1" > "$data/ntlm-user"
+export NTLM_USER_FILE="$data/ntlm-user"
 sleep 2
 runner="${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe"
 mono "$runner" Tests/bin/Debug/Tests.dll -parallel none -noshadow "$@" | tee /tmp/sitenet-tests.log

@@ -78,9 +78,12 @@ Public Class MasterCatalog
         Return If(IsDBNull(v), "master", CStr(v))
     End Function
 
-    ''' <summary>Whether a login may open a database: sa everywhere, others where they are users.</summary>
+    ''' <summary>
+    ''' Whether a login may open a database: sa and Windows logins (DOMAIN\user, administrators of
+    ''' this machine) everywhere, others where they are users.
+    ''' </summary>
     Public Function MayOpen(ByVal user As String, ByVal database As String) As Boolean
-        If String.Equals(user, "sa", StringComparison.OrdinalIgnoreCase) OrElse String.Equals(database, "master", StringComparison.OrdinalIgnoreCase) Then Return True
+        If String.Equals(user, "sa", StringComparison.OrdinalIgnoreCase) OrElse user.Contains("\"c) OrElse String.Equals(database, "master", StringComparison.OrdinalIgnoreCase) Then Return True
         Return Scalar("SELECT count(*) FROM sysusers WHERE dbname=@d AND name=@n", "@d", database, "@n", user).ToString() <> "0"
     End Function
 

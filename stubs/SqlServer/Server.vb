@@ -160,8 +160,12 @@ Module Server
         Dim database As String = Field(msg, 68)
         Dim response As New TdsResponse
         Try
-            If integrated Then Throw New SqlError(18452, "Login failed. The login is from an untrusted domain and cannot be used with Windows authentication.", 14)
-            If Not Catalog.CheckLogin(user, password) Then Throw New SqlError(18456, "Login failed for user '" & user & "'.", 14)
+            If integrated Then
+                user = Sspi.WindowsLogin(msg, tds)
+                If user Is Nothing Then Throw New SqlError(18452, "Login failed. The login is from an untrusted domain and cannot be used with Windows authentication.", 14)
+            ElseIf Not Catalog.CheckLogin(user, password) Then
+                Throw New SqlError(18456, "Login failed for user '" & user & "'.", 14)
+            End If
             If database = "" Then database = Catalog.DefaultDatabase(user)
             Dim s As New Session(user, database)
             If packetSize >= 512 AndAlso packetSize <= 32767 Then tds.PacketSize = packetSize
