@@ -54,6 +54,31 @@ Public Class SeasonTests
     End Sub
 
     <Fact>
+    Public Sub LogsInWithWindowsAuthentication()
+        NewSeason("3106")
+        Dim folder As String = MainProgramFolder()
+        Dim p As Process = StartProgram("Site.NET.exe", folder)
+        Try
+            Assert.True(Click("No"))
+            Assert.NotEqual("", WaitForWindow("Oturum Aç"))
+            Assert.True(Click("2007"))
+            Keys("ctrl+a")
+            TypeText("3106")
+            ' The second choice, where the server takes the Windows user and no password; Return
+            ' in its list also connects.
+            Assert.True(ClickBeside("Güvenlik Yetkilendirmesi:", 200))
+            Keys("Down Return")
+            Assert.True(LoggedIn(folder))
+            Assert.Equal(1, Scalar("cSite33106", "SELECT COUNT(*) FROM tblSystem"))
+            Assert.True(MenuItem(5))
+            Assert.True(ProgramEnded(p, "Site.NET3"))
+        Finally
+            Close(p)
+            DropSeason("3106")
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub FirstUseCreatesASeasonFromTheScript()
         DropSeason("3102")
         Dim folder As String = MainProgramFolder()

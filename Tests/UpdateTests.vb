@@ -1,6 +1,7 @@
 ''' <summary>
-''' The updater (001_Update) as it runs on start: with no database it can reach, it warns and
-''' installs the files of its Updates folder.
+''' The updater (001_Update) as it runs on start: it upgrades the season databases it reaches with
+''' Windows authentication (or warns when it reaches none) and installs the files of its Updates
+''' folder.
 ''' </summary>
 Public Class UpdateTests
 
@@ -19,7 +20,11 @@ Public Class UpdateTests
         File.WriteAllText(Path.Combine(updates, "Oku.txt"), "plain")
         Microsoft.Win32.Registry.SetValue("HKEY_CURRENT_USER\Software\Site.Net3", "Version", 13)
 
+        ' Without the Windows user's credentials, the server refuses the updater.
+        Dim credentials As String = Environment.GetEnvironmentVariable("NTLM_USER_FILE")
+        Environment.SetEnvironmentVariable("NTLM_USER_FILE", Nothing)
         Dim p As Process = StartProgram("Update.exe", folder)
+        Environment.SetEnvironmentVariable("NTLM_USER_FILE", credentials)
         Try
             ' The warning that no SQL Server was found, then the closing message.
             Assert.NotEqual("", WaitForWindow("Site.Net3 Güncelleme", 90))
@@ -39,6 +44,60 @@ Public Class UpdateTests
         Assert.False(File.Exists(Path.Combine(folder, "014Ekle.sql")))
         Assert.False(File.Exists(Path.Combine(folder, "UPDATE.EXE")))
         Assert.False(File.Exists(Path.Combine(folder, "014Site.NET.exe")))
+    End Sub
+
+    ''' <summary>
+    ''' With the server reached through Windows authentication, each cSite3 season runs the numbered
+    ''' scripts above its DatabaseVersion in the order of their numbers, then the files install.
+    ''' </summary>
+    <Fact>
+    Public Sub UpgradesEachSeasonWithTheScriptsAboveItsVersion()
+        Dim folder As String = NewProgramFolder("Update.exe")
+        Dim updates As String = Path.Combine(folder, "Updates")
+        Directory.CreateDirectory(updates)
+        Dim turkish As Text.Encoding = Text.Encoding.GetEncoding(1254)
+        File.WriteAllText(Path.Combine(updates, "004Faiz.sql"), "UPDATE tblSystem SET AylikFaiz = AylikFaiz + 1", turkish)
+        File.WriteAllText(Path.Combine(updates, "003Yonetici.sql"), "UPDATE tblBlok SET Yonetici = 'Ayşe Çağlar'", turkish)
+        File.WriteAllText(Path.Combine(updates, "002Yonetici.sql"), "ALTER TABLE tblBlok ADD Yonetici varchar(50) NULL", turkish)
+        File.WriteAllText(Path.Combine(updates, "Oku.txt"), "plain")
+        ' 3901 at version 1, 3902 at 3 (002 already added its column), 3903 with none.
+        For Each season As String() In {New String() {"3901", "1"}, New String() {"3902", "3"}, New String() {"3903", "NULL"}}
+            NewSeason(season(0))
+            Execute("cSite3" & season(0), "INSERT INTO tblSystem (SystemID, DatabaseVersion, AylikFaiz) VALUES (1, " & season(1) & ", 0)")
+            Execute("cSite3" & season(0), "INSERT INTO tblBlok (BlokAdi) VALUES ('A Blok')")
+        Next
+        Execute("cSite33902", "ALTER TABLE tblBlok ADD Yonetici varchar(50) NULL")
+        Execute("cSite33902", "UPDATE tblBlok SET Yonetici = 'Eski'")
+        Execute("master", "IF DB_ID('Arsiv3904') IS NOT NULL DROP DATABASE Arsiv3904")
+        Execute("master", "CREATE DATABASE Arsiv3904")
+        Execute("Arsiv3904", "CREATE TABLE tblSystem (DatabaseVersion int NULL)")
+        Execute("Arsiv3904", "INSERT INTO tblSystem (DatabaseVersion) VALUES (1)")
+
+        Dim p As Process = StartProgram("Update.exe", folder)
+        Try
+            ' The season with no version is skipped with the code's message, then the closing one.
+            Assert.NotEqual("", WaitForWindow("Hata", 90))
+            Assert.True(Click("OK"))
+            Assert.NotEqual("", WaitForWindow("Güncelleme", 60))
+            Assert.True(Click("OK"))
+            Assert.True(p.WaitForExit(30000))
+            Assert.Equal(4, Scalar("cSite33901", "SELECT DatabaseVersion FROM tblSystem"))
+            Assert.Equal("Ayşe Çağlar", Scalar("cSite33901", "SELECT Yonetici FROM tblBlok"))
+            Assert.Equal(1.0, CDbl(Scalar("cSite33901", "SELECT AylikFaiz FROM tblSystem")))
+            Assert.Equal(4, Scalar("cSite33902", "SELECT DatabaseVersion FROM tblSystem"))
+            Assert.Equal("Eski", Scalar("cSite33902", "SELECT Yonetici FROM tblBlok"))
+            Assert.Equal(1.0, CDbl(Scalar("cSite33902", "SELECT AylikFaiz FROM tblSystem")))
+            Assert.Equal(0.0, CDbl(Scalar("cSite33903", "SELECT AylikFaiz FROM tblSystem")))
+            Assert.Equal(1, Scalar("Arsiv3904", "SELECT DatabaseVersion FROM tblSystem"))
+            Assert.Equal("plain", File.ReadAllText(Path.Combine(folder, "Oku.txt")))
+            Assert.False(File.Exists(Path.Combine(folder, "002Yonetici.sql")))
+        Finally
+            If Not p.HasExited Then p.Kill()
+            For Each season As String In {"3901", "3902", "3903"}
+                DropSeason(season)
+            Next
+            Execute("master", "DROP DATABASE Arsiv3904")
+        End Try
     End Sub
 
     ''' <summary>

@@ -154,8 +154,8 @@ Public Class frmMain
             Exit Sub
         End If
         dVersion = myCommand.ExecuteScalar
-        myFile = Dir(UpdateDirector & "\*.sql")
-        Do While myFile <> ""
+        ' The scripts are taken in the order of their names (Dir gives the file system's order).
+        For Each myFile In Directory.GetFiles(UpdateDirector, "*.sql").Select(AddressOf Path.GetFileName).OrderBy(Function(name) name)
             ' Only scripts whose name starts with three digits and whose number is above the
             ' stored version run. DatabaseVersion is set after each script, so an exception keeps
             ' the last script that succeeded. With version 12, "013x.sql" runs and the version
@@ -170,8 +170,7 @@ Public Class frmMain
                 myCommand.CommandText = "Update tblSystem Set DatabaseVersion=" & CInt(myFile.Substring(0, 3))
                 myCommand.ExecuteNonQuery()
             End If
-            myFile = Dir()
-        Loop
+        Next
     End Sub
 
     Sub Processes_KillByExE(ByVal kProcessID As String)
