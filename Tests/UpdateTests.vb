@@ -113,10 +113,22 @@ Public Class UpdateTests
             "FTPHandler.authorizer = a; FTPHandler.dtp_handler = ThrottledDTPHandler; FTPServer(('127.0.0.1', 21), FTPHandler).serve_forever()"""
         p.StartInfo.UseShellExecute = False
         p.StartInfo.RedirectStandardError = True
+        Dim errors As New Text.StringBuilder
+        AddHandler p.ErrorDataReceived, Sub(sender, e) errors.AppendLine(e.Data)
         p.Start()
         p.BeginErrorReadLine()
-        Threading.Thread.Sleep(1500)
-        Return p
+        ' Ready when the update server's name reaches it.
+        Dim until As Date = Now.AddSeconds(30)
+        Do
+            Threading.Thread.Sleep(300)
+            Try
+                Using probe As New Net.Sockets.TcpClient("ftp.updates.example", 21)
+                    Return p
+                End Using
+            Catch ex As Net.Sockets.SocketException
+                Assert.False(p.HasExited OrElse Now > until, "The FTP server can't be reached as ftp.updates.example: " & ex.Message & " " & errors.ToString())
+            End Try
+        Loop
     End Function
 
     <Fact>
@@ -137,6 +149,7 @@ Public Class UpdateTests
         Dim ftp As Process = StartFtpServer(root)
         Dim p As Process = LogIn(folder, "3801")
         Try
+            Assert.True(LoggedIn(folder))
             ' The notice over the main window downloads what is new and records when; then the
             ' program asks whether to install.
             Assert.NotEqual("", WaitForWindow("Güncelleme", 90))
@@ -194,6 +207,7 @@ Public Class UpdateTests
         Dim ftp As Process = StartFtpServer(root, 20000)
         Dim p As Process = LogIn(folder, "3802")
         Try
+            Assert.True(LoggedIn(folder))
             ' İptal asks, and Yes stops after the file being fetched; nothing is offered.
             Assert.True(Click("İ&ptal"))
             Answer("İptal Onay", "Return")
