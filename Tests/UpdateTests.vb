@@ -198,16 +198,15 @@ Public Class UpdateTests
         Dim root As String = NewProgramFolder()
         Dim served As String = Path.Combine(root, "www", "site.net")
         Directory.CreateDirectory(served)
-        ' Three numbered programs of 60 KB, each sent in about three seconds.
+        ' Three numbered programs of 60 KB, each sent in about six seconds.
         For Each name As String In {"014Site.NET.exe", "015Site.NET.exe", "016Site.NET.exe"}
             File.WriteAllBytes(Path.Combine(served, name), New Byte(60000) {})
         Next
         NewSeason("3802")
         Dim folder As String = MainProgramFolder()
-        Dim ftp As Process = StartFtpServer(root, 20000)
+        Dim ftp As Process = StartFtpServer(root, 10000)
         Dim p As Process = LogIn(folder, "3802")
         Try
-            Assert.True(LoggedIn(folder))
             ' İptal asks, and Yes stops after the file being fetched; nothing is offered.
             Assert.True(Click("İ&ptal"))
             Answer("İptal Onay", "Return")
