@@ -244,12 +244,16 @@ Public Class SeasonTests
             Assert.True(ClickAt("Oturum Aç", 40, 300))
             Assert.True(Click("OK"))
             Assert.True(ProgramEnded(p, "Oturum Aç", "Site.NET3"))
-            ' The installer started the server beside it, which made its master catalog there.
+            ' The installer recorded the Express install in the same registry: the next start
+            ' offers to create the first season.
+            Dim recorded As String = Path.Combine(folder, "registry", "LocalMachine", "software", "microsoft", "microsoft sql server", "MSSQL.1")
             Dim until As Date = Now.AddSeconds(30)
-            While Now < until AndAlso Not IO.File.Exists(Path.Combine(setup, "Data", "master.db"))
+            While Now < until AndAlso Not Directory.Exists(recorded)
                 Threading.Thread.Sleep(300)
             End While
-            Assert.True(IO.File.Exists(Path.Combine(setup, "Data", "master.db")))
+            p = StartProgram("Site.NET.exe", folder, Path.Combine(folder, "registry"))
+            Assert.True(Click("No"))
+            Assert.NotEqual("", WaitForWindow("Oturum Aç"))
         Finally
             Close(p)
             ' The installed server would share the test server's port with it from here on.

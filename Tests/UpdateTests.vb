@@ -156,7 +156,7 @@ Public Class UpdateTests
             ' Mono writes its registry file a few seconds after a change.
             Dim values As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Personal), ".mono/registry/CurrentUser/software/site.net3/values.xml")
             Dim recorded As Date = Now.AddSeconds(20)
-            While Now < recorded AndAlso Not File.ReadAllText(values).Contains("name=""LastUpdate""")
+            While Now < recorded AndAlso Not (File.Exists(values) AndAlso File.ReadAllText(values).Contains("name=""LastUpdate"""))
                 Threading.Thread.Sleep(300)
             End While
             Assert.Contains("name=""LastUpdate""", File.ReadAllText(values))

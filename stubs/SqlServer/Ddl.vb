@@ -170,26 +170,15 @@ Public Module Ddl
             i += 1
             If t(i).Is_("CONSTRAINT") OrElse t(i).Is_("PRIMARY") OrElse t(i).Is_("FOREIGN") OrElse t(i).Is_("UNIQUE") OrElse t(i).Is_("CHECK") OrElse t(i).Is_("DEFAULT") Then Return
             If t(i).Is_("COLUMN") Then i += 1
-            Dim ordinal As Long = Convert.ToInt64(New SqliteCommand("SELECT count(*) FROM __columns WHERE tbl='" & name.Replace("'", "''") & "'", s.Conn).ExecuteScalar())
+            Dim count As New SqliteCommand("SELECT count(*) FROM __columns WHERE tbl=@t", s.Conn)
+            count.Parameters.AddWithValue("@t", name)
+            Dim ordinal As Long = Convert.ToInt64(count.ExecuteScalar())
             For Each d As List(Of Token) In Translator.SplitCommas(t.GetRange(i, t.Count - i))
                 Dim c As ColumnDef = ReadColumn(s, d)
                 Run(s, "ALTER TABLE " & Q(name) & " ADD COLUMN " & SqliteColumn(c, c.DefaultSql IsNot Nothing))
                 ordinal += 1
                 Record(s, name, c, CInt(ordinal))
             Next
-        ElseIf t(i).Is_("DROP") Then
-            i += 1
-            If t(i).Is_("CONSTRAINT") Then Return
-            If t(i).Is_("COLUMN") Then i += 1
-            For Each d As List(Of Token) In Translator.SplitCommas(t.GetRange(i, t.Count - i))
-                Run(s, "ALTER TABLE " & Q(name) & " DROP COLUMN " & Q(d(0).Text))
-                Run(s, "DELETE FROM __columns WHERE tbl=@t AND col=@c", "@t", name, "@c", d(0).Text)
-            Next
-        ElseIf t(i).Is_("ALTER") Then
-            i += 2
-            Dim col As String = t(i).Text
-            i += 1
-            Run(s, "UPDATE __columns SET type=@y WHERE tbl=@t AND col=@c", "@y", ReadType(t, i), "@t", name, "@c", col)
         End If
     End Sub
 
@@ -202,17 +191,6 @@ Public Module Ddl
             body.RemoveAt(body.Count - 1)
         End While
         Run(s, "CREATE VIEW " & Q(name) & " AS " & New Translator(s).Translate(body))
-    End Sub
-
-    Public Sub CreateIndex(ByVal s As Session, ByVal t As List(Of Token))
-        Dim unique As Boolean = t(1).Is_("UNIQUE")
-        Dim indexAt As Integer = t.FindIndex(Function(x) x.Is_("INDEX"))
-        Dim onAt As Integer = t.FindIndex(indexAt, Function(x) x.Is_("ON"))
-        Dim i As Integer = onAt + 1
-        Dim table As String = ReadName(t, i)
-        Dim e As Integer = Translator.Closing(t, i)
-        Dim cols As String = String.Join(", ", Translator.SplitCommas(t.GetRange(i + 1, e - i - 1)).Select(Function(x) Q(x(0).Text) & If(x.Count > 1 AndAlso x(1).Is_("DESC"), " DESC", "")))
-        Run(s, "CREATE " & If(unique, "UNIQUE ", "") & "INDEX IF NOT EXISTS " & Q(table & "_" & t(indexAt + 1).Text) & " ON " & Q(table) & " (" & cols & ")")
     End Sub
 
     Public Sub Drop(ByVal s As Session, ByVal t As List(Of Token), ByVal quiet As Boolean)
@@ -236,9 +214,6 @@ Public Module Ddl
                     Run(s, "DROP " & kind & " " & Q(name))
                     If kind = "TABLE" Then Run(s, "DELETE FROM __columns WHERE tbl=@t", "@t", name)
                 Case "PROCEDURE", "PROC", "FUNCTION", "TRIGGER" : Routines.Remove(s, name, ifExists)
-                Case "INDEX"
-                Case "USER" : Server.Catalog.Run("DELETE FROM sysusers WHERE dbname=@d AND name=@n", "@d", s.Database, "@n", name)
-                Case "LOGIN" : Server.Catalog.Run("DELETE FROM syslogins WHERE name=@n", "@n", name)
                 Case Else : Throw New SqlError(156, "Incorrect syntax near the keyword 'DROP'.")
             End Select
         Next
@@ -323,10 +298,6 @@ Public Module Ddl
         Server.Catalog.Run("INSERT INTO sysusers VALUES (@d, @n, '')", "@d", database, "@n", user)
     End Sub
 
-    Public Sub CreateLogin(ByVal t As List(Of Token))
-        AddLogin(t(2).Text, If(StringAfter(t, "PASSWORD"), ""), If(StringAfter(t, "DEFAULT_DATABASE"), "master"))
-    End Sub
-
     Public Sub AddLogin(ByVal name As String, ByVal password As String, ByVal database As String)
         If Not IsDBNull(Server.Catalog.Scalar("SELECT name FROM syslogins WHERE name=@n", "@n", name)) Then
             Throw New SqlError(15025, "The server principal '" & name & "' already exists.")
@@ -391,16 +362,12 @@ Public Module SystemProcedures
                 s.SendRows(New List(Of TdsColumn) From {Col("LoginName"), Col("DefDBName"), Col("DefLangName"), Col("AUser", "char(5)"), Col("ARemote", "char(7)")}, rows)
             Case "sp_addlogin"
                 Ddl.AddLogin(CStr(Arg(args, 0, "@loginame")), Convert.ToString(Arg(args, 1, "@passwd")), If(IsDBNull(Arg(args, 2, "@defdb")), "master", CStr(Arg(args, 2, "@defdb"))))
-            Case "sp_adduser", "sp_grantdbaccess"
-                Ddl.AddUser(s.Database, CStr(Arg(args, 0, If(name.ToLowerInvariant() = "sp_adduser", "@loginame", "@loginame"))))
             Case "sp_addrolemember"
                 Dim member As String = CStr(Arg(args, 1, "@membername"))
                 If Server.Catalog.Scalar("SELECT count(*) FROM sysusers WHERE dbname=@d AND name=@n", "@d", s.Database, "@n", member).ToString() = "0" Then
                     Throw New SqlError(15410, "User or role '" & member & "' does not exist in this database.")
                 End If
                 Server.Catalog.Run("UPDATE sysusers SET role=@r WHERE dbname=@d AND name=@n", "@r", Arg(args, 0, "@rolename"), "@d", s.Database, "@n", member)
-            Case "sp_password"
-                Server.Catalog.Run("UPDATE syslogins SET password=@p WHERE name=@n", "@p", Arg(args, 1, "@new"), "@n", Arg(args, 2, "@loginame"))
             Case Else
                 Return False
         End Select

@@ -31,20 +31,6 @@ Public Module Functions
         Return d.Value
     End Function
 
-    Private Function Part(ByVal p As Object) As String
-        Select Case CStr(p).ToLowerInvariant()
-            Case "year", "yy", "yyyy" : Return "y"
-            Case "month", "mm", "m" : Return "m"
-            Case "day", "dd", "d", "dayofyear", "dy", "y" : Return "d"
-            Case "week", "wk", "ww" : Return "w"
-            Case "hour", "hh" : Return "h"
-            Case "minute", "mi", "n" : Return "n"
-            Case "second", "ss", "s" : Return "s"
-            Case "weekday", "dw" : Return "dw"
-            Case Else : Return "ms"
-        End Select
-    End Function
-
     Private Function Integral(ByVal d As Double) As Object
         Return CLng(Math.Truncate(d))
     End Function
@@ -54,13 +40,9 @@ Public Module Functions
     Public Function Invoke(ByVal name As String, ByVal a As Object()) As Object
         Select Case name
             Case "getdate" : Return FormatDate(Now)
-            Case "newid" : Return Guid.NewGuid().ToString().ToUpperInvariant()
             Case "db_id"
                 Dim n As String = If(a.Length = 0 OrElse IsDBNull(a(0)), Session.Current.Database, CStr(a(0)))
                 Return Server.Catalog.IdOf(n)
-            Case "db_name"
-                If a.Length = 0 OrElse IsDBNull(a(0)) Then Return Session.Current.Database
-                Return Server.Catalog.NameOf_(CLng(Num(a(0))))
             Case "udf" : Return Session.Current.CallFunction(CStr(a(0)), a.Skip(1).ToArray())
         End Select
         For Each v As Object In a
@@ -84,7 +66,6 @@ Public Module Functions
                 If TypeOf y Is String AndAlso Double.TryParse(CStr(y), Globalization.NumberStyles.Float, Inv, d) Then Return Num(x) + d
                 Return Str(x) & Str(y)
             Case "len" : Return CLng(Str(a(0)).TrimEnd(" "c).Length)
-            Case "datalength" : Return CLng(Str(a(0)).Length)
             Case "substring"
                 Dim s As String = Str(a(0))
                 Dim start As Integer = CInt(Num(a(1))), length As Integer = CInt(Num(a(2)))
@@ -94,30 +75,8 @@ Public Module Functions
                 End If
                 If length <= 0 OrElse start > s.Length Then Return ""
                 Return s.Substring(start - 1, Math.Min(length, s.Length - start + 1))
-            Case "left"
-                Dim s As String = Str(a(0))
-                Return s.Substring(0, Math.Max(0, Math.Min(CInt(Num(a(1))), s.Length)))
-            Case "right"
-                Dim s As String = Str(a(0))
-                Dim n As Integer = Math.Max(0, Math.Min(CInt(Num(a(1))), s.Length))
-                Return s.Substring(s.Length - n)
-            Case "charindex"
-                Dim start As Integer = If(a.Length > 2, Math.Max(1, CInt(Num(a(2)))), 1)
-                Dim s As String = Str(a(1))
-                If start > s.Length Then Return 0L
-                Return CLng(Turkish.CompareInfo.IndexOf(s, Str(a(0)), start - 1, Globalization.CompareOptions.IgnoreCase) + 1)
             Case "quotename" : Return "[" & Str(a(0)).Replace("]", "]]") & "]"
-            Case "upper" : Return Str(a(0)).ToUpper(Turkish)
-            Case "lower" : Return Str(a(0)).ToLower(Turkish)
-            Case "space" : Return New String(" "c, Math.Max(0, CInt(Num(a(0)))))
-            Case "replicate"
-                Dim sb As New StringBuilder
-                For i As Integer = 1 To CInt(Num(a(1)))
-                    sb.Append(Str(a(0)))
-                Next
-                Return sb.ToString()
             Case "ceiling" : Return Integral(Math.Ceiling(Num(a(0))))
-            Case "floor" : Return Integral(Math.Floor(Num(a(0))))
             Case "power" : Return Math.Pow(Num(a(0)), Num(a(1)))
             Case "round"
                 Dim digits As Integer = CInt(Num(a(1)))
@@ -126,61 +85,16 @@ Public Module Functions
                 Dim r As Double = If(a.Length > 2 AndAlso Num(a(2)) <> 0, Math.Truncate(v * f) / f, Math.Round(v * f, MidpointRounding.AwayFromZero) / f)
                 If TypeOf a(0) Is Long Then Return CLng(r)
                 Return r
-            Case "isnumeric"
-                Dim d As Double
-                Return If(IsNumber(a(0)) OrElse Double.TryParse(Str(a(0)), Globalization.NumberStyles.Float, Inv, d), 1L, 0L)
-            Case "str"
-                Dim decimals As Integer = If(a.Length > 2, CInt(Num(a(2))), 0)
-                Dim width As Integer = If(a.Length > 1, CInt(Num(a(1))), 10)
-                Return Math.Round(Num(a(0)), decimals, MidpointRounding.AwayFromZero).ToString("F" & decimals, Inv).PadLeft(width)
-            Case "year" : Return CLng(ToDate(a(0)).Year)
-            Case "month" : Return CLng(ToDate(a(0)).Month)
             Case "day" : Return CLng(ToDate(a(0)).Day)
-            Case "datepart"
-                Dim d As Date = ToDate(a(1))
-                Select Case Part(a(0))
-                    Case "y" : Return CLng(d.Year)
-                    Case "m" : Return CLng(d.Month)
-                    Case "d" : Return CLng(d.Day)
-                    Case "h" : Return CLng(d.Hour)
-                    Case "n" : Return CLng(d.Minute)
-                    Case "s" : Return CLng(d.Second)
-                    Case "dw" : Return CLng(d.DayOfWeek) + 1
-                    Case "w" : Return CLng(Turkish.Calendar.GetWeekOfYear(d, Globalization.CalendarWeekRule.FirstDay, DayOfWeek.Sunday))
-                    Case Else : Return CLng(d.Millisecond)
-                End Select
-            Case "dateadd"
-                Dim n As Double = Num(a(1)), d As Date = ToDate(a(2))
-                Select Case Part(a(0))
-                    Case "y" : d = d.AddYears(CInt(n))
-                    Case "m" : d = d.AddMonths(CInt(n))
-                    Case "d" : d = d.AddDays(Math.Truncate(n))
-                    Case "w" : d = d.AddDays(7 * Math.Truncate(n))
-                    Case "h" : d = d.AddHours(Math.Truncate(n))
-                    Case "n" : d = d.AddMinutes(Math.Truncate(n))
-                    Case "s" : d = d.AddSeconds(Math.Truncate(n))
-                    Case Else : d = d.AddMilliseconds(n)
-                End Select
-                Return FormatDate(d)
-            Case "datediff"
-                Dim d1 As Date = ToDate(a(1)), d2 As Date = ToDate(a(2))
-                Select Case Part(a(0))
-                    Case "y" : Return CLng(d2.Year - d1.Year)
-                    Case "m" : Return CLng((d2.Year - d1.Year) * 12 + d2.Month - d1.Month)
-                    Case "d" : Return CLng((d2.Date - d1.Date).TotalDays)
-                    Case "w" : Return CLng(Math.Floor((d2.Date - d1.Date).TotalDays / 7))
-                    Case "h" : Return CLng(Math.Floor((d2 - d1).TotalHours))
-                    Case "n" : Return CLng(Math.Floor((d2 - d1).TotalMinutes))
-                    Case "s" : Return CLng(Math.Floor((d2 - d1).TotalSeconds))
-                    Case Else : Return CLng((d2 - d1).TotalMilliseconds)
-                End Select
-            Case "convert" : Return ConvertTo(CStr(a(0)), a(1), If(a.Length > 2 AndAlso Not IsDBNull(a(2)), CInt(Num(a(2))), 0))
+            Case "dateadd" : Return FormatDate(ToDate(a(2)).AddDays(Math.Truncate(Num(a(1)))))
+            Case "datediff" : Return CLng((ToDate(a(2)).Date - ToDate(a(1)).Date).TotalDays)
+            Case "convert" : Return ConvertTo(CStr(a(0)), a(1))
         End Select
         Throw New SqlError(195, "'" & name & "' is not a recognized built-in function name.")
     End Function
 
     ''' <summary>CONVERT and CAST to a T-SQL type (the type as written, e.g. varchar(50)).</summary>
-    Public Function ConvertTo(ByVal type As String, ByVal v As Object, Optional ByVal style As Integer = 0) As Object
+    Public Function ConvertTo(ByVal type As String, ByVal v As Object) As Object
         If v Is Nothing OrElse IsDBNull(v) Then Return DBNull.Value
         Dim t As TdsColumn = Types.FromDeclared(type)
         Select Case t.SqlType
@@ -200,15 +114,7 @@ Public Module Functions
                 Dim s As String
                 If TypeOf v Is String AndAlso LooksLikeDate(CStr(v)) Then
                     Dim d As Date = ToDate(v)
-                    Select Case style
-                        Case 103 : s = d.ToString("dd/MM/yyyy", Inv)
-                        Case 104 : s = d.ToString("dd.MM.yyyy", Inv)
-                        Case 112 : s = d.ToString("yyyyMMdd", Inv)
-                        Case 108 : s = d.ToString("HH:mm:ss", Inv)
-                        Case 120 : s = d.ToString("yyyy-MM-dd HH:mm:ss", Inv)
-                        Case 121 : s = FormatDate(d)
-                        Case Else : s = d.ToString("MMM d yyyy h:mmtt", Inv)
-                    End Select
+                    s = d.ToString("MMM d yyyy h:mmtt", Inv)
                 ElseIf TypeOf v Is Double Then
                     s = CDbl(v).ToString("0.00##", Inv)
                 Else

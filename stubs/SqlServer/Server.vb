@@ -11,15 +11,13 @@ Module Server
     ''' <summary>SQLSERVER_TRACE=1 prints every request.</summary>
     Public ReadOnly Trace As Boolean = Environment.GetEnvironmentVariable("SQLSERVER_TRACE") = "1"
 
-    ''' <summary>SqlServer.exe [--data folder] [--sa-password password] [--port n]</summary>
+    ''' <summary>SqlServer.exe [--data folder] [--sa-password password]</summary>
     Sub Main(ByVal args As String())
         DataFolder = Path.Combine(Environment.CurrentDirectory, "sqldata")
-        Dim port As Integer = 1433
         For i As Integer = 0 To args.Length - 2
             Select Case args(i).ToLowerInvariant()
                 Case "--data" : DataFolder = Path.GetFullPath(args(i + 1))
                 Case "--sa-password" : SaPassword = args(i + 1)
-                Case "--port" : port = CInt(args(i + 1))
             End Select
         Next
         Directory.CreateDirectory(DataFolder)
@@ -29,7 +27,7 @@ Module Server
         Microsoft.Win32.Registry.SetValue("HKEY_LOCAL_MACHINE\Software\Microsoft\Microsoft SQL Server\MSSQL.1\Setup", "Edition", "Express Edition")
         ' Mono keeps key names in lower case; the program looks for a sub-key name starting
         ' with "MSSQL.", so that spelling is listed beside it.
-        For Each store As String In {"/etc/mono/registry", "/usr/share/.mono/registry", Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Personal), ".mono/registry")}
+        For Each store As String In {If(Environment.GetEnvironmentVariable("MONO_REGISTRY_PATH"), "/etc/mono/registry"), "/usr/share/.mono/registry", Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Personal), ".mono/registry")}
             Dim keys As String = Path.Combine(store, "LocalMachine/software/microsoft/microsoft sql server")
             If Directory.Exists(Path.Combine(keys, "mssql.1")) Then Directory.CreateDirectory(Path.Combine(keys, "MSSQL.1"))
         Next
@@ -46,10 +44,10 @@ Module Server
         Dim listening As Integer = 0
         For Each a As IPAddress In addresses
             Try
-                Dim listener As New TcpListener(a, port)
+                Dim listener As New TcpListener(a, 1433)
                 listener.Start()
                 listening += 1
-                Console.WriteLine("SQL Server stand-in listening on " & a.ToString() & ":" & port & ", data in " & DataFolder)
+                Console.WriteLine("SQL Server stand-in listening on " & a.ToString() & ":1433, data in " & DataFolder)
                 Dim t As New Thread(Sub() AcceptLoop(listener))
                 t.Start()
             Catch ex As SocketException

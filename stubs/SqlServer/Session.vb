@@ -2,7 +2,7 @@
 ' into statements, runs them against the SQLite file of the current database and writes the
 ' results as TDS tokens.
 
-''' <summary>A parsed statement: a simple one (Tokens), a BEGIN…END block, an IF or a WHILE.</summary>
+''' <summary>A parsed statement: a simple one (Tokens), a BEGIN…END block or an IF.</summary>
 Public Class Stmt
     Public Kind As String = "simple"
     Public Tokens As New List(Of Token)
@@ -13,7 +13,7 @@ End Class
 Public Module Parser
     Private ReadOnly Starters As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase) From {
         "SELECT", "INSERT", "UPDATE", "DELETE", "CREATE", "ALTER", "DROP", "IF", "ELSE", "BEGIN", "END", "DECLARE", "SET",
-        "EXEC", "EXECUTE", "USE", "RETURN", "PRINT", "WHILE", "BACKUP", "RESTORE", "TRUNCATE", "GRANT", "COMMIT", "ROLLBACK"}
+        "EXEC", "EXECUTE", "USE", "RETURN", "BACKUP", "RESTORE", "GRANT", "COMMIT", "ROLLBACK"}
 
     Public Function IsStarter(ByVal word As String) As Boolean
         Return Starters.Contains(word)
@@ -52,15 +52,15 @@ Public Module Parser
             i += 1
             Return s
         End If
-        If first.Is_("IF") OrElse first.Is_("WHILE") Then
-            s.Kind = first.Upper.ToLowerInvariant()
+        If first.Is_("IF") Then
+            s.Kind = "if"
             i += 1
             s.Tokens = Collect(t, i, False)
             s.Body.Add(ParseOne(t, i))
             While i < t.Count AndAlso t(i).IsSym(";")
                 i += 1
             End While
-            If s.Kind = "if" AndAlso i < t.Count AndAlso t(i).Is_("ELSE") Then
+            If i < t.Count AndAlso t(i).Is_("ELSE") Then
                 i += 1
                 s.ElseBody = ParseOne(t, i)
             End If
@@ -108,7 +108,7 @@ Public Module Parser
                     Dim prev As Token = If(list.Count > 0, list(list.Count - 1), first)
                     If x.Is_("SET") AndAlso allowSet Then
                         allowSet = False
-                    ElseIf (x.Is_("SELECT") OrElse x.Is_("EXEC") OrElse x.Is_("EXECUTE")) AndAlso allowSelect Then
+                    ElseIf x.Is_("SELECT") AndAlso allowSelect Then
                         allowSelect = False
                     ElseIf x.Is_("SELECT") AndAlso prev IsNot Nothing AndAlso (prev.Is_("UNION") OrElse prev.Is_("ALL") OrElse prev.Is_("EXCEPT") OrElse prev.Is_("INTERSECT")) Then
                     Else
@@ -299,12 +299,6 @@ Public Class Session
                 ElseIf s.ElseBody IsNot Nothing Then
                     Execute(s.ElseBody)
                 End If
-            Case "while"
-                Dim guard As Integer = 0
-                While Not _returning AndAlso Truth(s.Tokens) AndAlso guard < 1000000
-                    Execute(s.Body(0))
-                    guard += 1
-                End While
             Case Else
                 If s.Tokens.Count > 0 Then ExecuteSimple(s.Tokens)
         End Select
@@ -326,16 +320,13 @@ Public Class Session
                     Query(t)
                 End If
             Case "INSERT", "UPDATE", "DELETE" : Dml(t)
-            Case "TRUNCATE" : RunNonQuery("DELETE FROM " & New Translator(Me).Translate(t, 2), Nothing)
             Case "CREATE"
                 Select Case second
                     Case "TABLE" : Ddl.CreateTable(Me, t)
                     Case "DATABASE" : Ddl.CreateDatabase(Me, t)
                     Case "VIEW" : Ddl.CreateView(Me, t)
-                    Case "INDEX", "UNIQUE", "CLUSTERED", "NONCLUSTERED" : Ddl.CreateIndex(Me, t)
                     Case "PROCEDURE", "PROC", "FUNCTION", "TRIGGER" : Ddl.CreateRoutine(Me, t, False)
                     Case "USER" : Ddl.CreateUser(Me, t)
-                    Case "LOGIN" : Ddl.CreateLogin(t)
                     Case Else : Throw New SqlError(156, "Incorrect syntax near the keyword 'CREATE'.")
                 End Select
             Case "ALTER"
@@ -359,8 +350,6 @@ Public Class Session
                     _returnValue = CInt(Evaluate(t.GetRange(1, t.Count - 1)))
                 End If
                 _returning = True
-            Case "PRINT"
-                _response.Message(False, 0, 0, Convert.ToString(Evaluate(t.GetRange(1, t.Count - 1))))
             Case "BEGIN", "COMMIT", "ROLLBACK", "GRANT", "DENY", "REVOKE", "CHECKPOINT"
             Case "BACKUP" : Ddl.Backup(Me, t)
             Case "RESTORE" : Ddl.Restore(Me, t)
@@ -509,43 +498,10 @@ Public Class Session
         Dim q As New List(Of Token)(t)
         If q(0).Is_("INSERT") AndAlso Not q(1).Is_("INTO") Then q.Insert(1, New Token(TokenKind.Word, "INTO"))
         If q(0).Is_("DELETE") AndAlso Not q(1).Is_("FROM") Then q.Insert(1, New Token(TokenKind.Word, "FROM"))
-        If q(0).Is_("INSERT") Then
-            Dim execAt As Integer = q.FindIndex(Function(x) x.Is_("EXEC") OrElse x.Is_("EXECUTE"))
-            If execAt > 0 Then
-                InsertExec(q, execAt)
-                Return
-            End If
-        End If
         If FmtOnly Then Return
         Dim tr As New Translator(Me)
         RunNonQuery(tr.Translate(q), tr, If(t(0).Is_("INSERT"), &HC3, If(t(0).Is_("DELETE"), &HC4, &HC5)))
     End Sub
-
-    Private Sub InsertExec(ByVal q As List(Of Token), ByVal execAt As Integer)
-        ' INSERT INTO t [(cols)] EXEC proc …: the procedure's rows go into the table.
-        Dim saved As TdsResponse = _response
-        Dim capture As New List(Of Object())
-        _capture = capture
-        _response = New TdsResponse
-        Try
-            ExecStatement(q.GetRange(execAt, q.Count - execAt))
-        Finally
-            _capture = Nothing
-            _response = saved
-        End Try
-        Dim target As String = New Translator(Me).Translate(q, 0, execAt)
-        For Each row As Object() In capture
-            Dim cmd As New SqliteCommand(target & " VALUES (" & String.Join(",", row.Select(Function(x, k) "@p" & k)) & ")", Conn)
-            For k As Integer = 0 To row.Length - 1
-                cmd.Parameters.AddWithValue("@p" & k, ToStored(row(k)))
-            Next
-            cmd.ExecuteNonQuery()
-        Next
-        RowCount = capture.Count
-        If Not NoCount Then _response.Done(DoneToken, &H10, &HC3, capture.Count)
-    End Sub
-
-    Private _capture As List(Of Object())
 
     Public Sub RunNonQuery(ByVal sql As String, ByVal tr As Translator, Optional ByVal curCmd As Integer = &HC5)
         Using cmd As SqliteCommand = Command(sql, tr)
@@ -584,10 +540,6 @@ Public Class Session
 
     Public Sub SendRows(ByVal cols As List(Of TdsColumn), ByVal rows As List(Of Object()))
         RowCount = rows.Count
-        If _capture IsNot Nothing Then
-            _capture.AddRange(rows)
-            Return
-        End If
         _response.Columns(cols, Browse)
         If Not FmtOnly Then
             For Each row As Object() In rows

@@ -194,13 +194,10 @@ Public Class Translator
         "WITH", "ESCAPE", "RETURN", "IF", "EXCEPT", "INTERSECT"}
 
     Private Shared ReadOnly Renamed As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase) From {
-        {"ISNULL", "ifnull"}, {"LEN", "len"}, {"DATALENGTH", "datalength"}, {"GETDATE", "getdate"}, {"SUBSTRING", "substring"},
-        {"CHARINDEX", "charindex"}, {"LEFT", "left"}, {"RIGHT", "right"}, {"YEAR", "year"}, {"MONTH", "month"},
-        {"DAY", "day"}, {"DB_ID", "db_id"}, {"DB_NAME", "db_name"}, {"QUOTENAME", "quotename"}, {"CEILING", "ceiling"},
-        {"FLOOR", "floor"}, {"STR", "str"}, {"SPACE", "space"}, {"REPLICATE", "replicate"}, {"POWER", "power"},
-        {"UPPER", "upper"}, {"LOWER", "lower"}, {"ISNUMERIC", "isnumeric"}, {"NEWID", "newid"}, {"ROUND", "round"},
-        {"DATEADD", "dateadd"}, {"DATEDIFF", "datediff"}, {"DATEPART", "datepart"}, {"CONVERT", "convert"}, {"CAST", "convert"},
-        {"GETUTCDATE", "getdate"}}
+        {"ISNULL", "ifnull"}, {"LEN", "len"}, {"GETDATE", "getdate"}, {"SUBSTRING", "substring"},
+        {"DAY", "day"}, {"DB_ID", "db_id"}, {"QUOTENAME", "quotename"}, {"CEILING", "ceiling"},
+        {"POWER", "power"}, {"ROUND", "round"},
+        {"DATEADD", "dateadd"}, {"DATEDIFF", "datediff"}, {"CONVERT", "convert"}, {"CAST", "convert"}}
 
     Public Sub New(ByVal session As Session)
         _session = session
@@ -262,11 +259,6 @@ Public Class Translator
                     limit = t(i + 1).Text
                     i += 2
                 End If
-                If i < t.Count AndAlso t(i).Is_("PERCENT") Then i += 1
-                Continue While
-            End If
-            If x.Is_("WITH") AndAlso i + 1 < t.Count AndAlso t(i + 1).IsSym("(") AndAlso i + 2 < t.Count AndAlso t(i + 2).Is_("NOLOCK") Then
-                i = Closing(t, i + 1) + 1
                 Continue While
             End If
             If x.IsSym("(") Then
@@ -290,7 +282,7 @@ Public Class Translator
                     parts.Add(t(j + 1))
                     j += 2
                 End While
-                If j < t.Count AndAlso t(j).IsSym("(") AndAlso x.Kind = TokenKind.Word AndAlso (parts.Count > 1 OrElse Not Boundaries.Contains(x.Text) OrElse x.Is_("LEFT") OrElse x.Is_("RIGHT")) Then
+                If j < t.Count AndAlso t(j).IsSym("(") AndAlso x.Kind = TokenKind.Word AndAlso (parts.Count > 1 OrElse Not Boundaries.Contains(x.Text)) Then
                     Dim e As Integer = Closing(t, j)
                     items.Add([Call](parts, t.GetRange(j + 1, e - j - 1)))
                     kinds.Add(0)
@@ -300,9 +292,6 @@ Public Class Translator
                 If parts.Count = 1 AndAlso x.Kind = TokenKind.Word AndAlso Boundaries.Contains(x.Text) Then
                     items.Add(x.Text)
                     kinds.Add(1)
-                ElseIf parts.Count = 1 AndAlso x.Is_("CURRENT_TIMESTAMP") Then
-                    items.Add("tf('getdate')")
-                    kinds.Add(0)
                 ElseIf parts.Count = 1 AndAlso x.Kind = TokenKind.Word AndAlso (x.Is_("NULL") OrElse x.Is_("COLLATE")) Then
                     If x.Is_("COLLATE") Then
                         j += 1
@@ -387,10 +376,6 @@ Public Class Translator
         Select Case v.ToUpperInvariant()
             Case "@@IDENTITY" : Return "last_insert_rowid()"
             Case "@@ROWCOUNT" : Return CStr(_session.RowCount)
-            Case "@@ERROR", "@@TRANCOUNT" : Return "0"
-            Case "@@SPID" : Return "51"
-            Case "@@VERSION" : Return "'Microsoft SQL Server 2005 - 9.00 (stand-in)'"
-            Case "@@SERVERNAME", "@@SERVICENAME" : Return "'(local)'"
         End Select
         If Not Variables.Contains(v, StringComparer.OrdinalIgnoreCase) Then Variables.Add(v)
         Return v
@@ -408,7 +393,6 @@ Public Class Translator
             End If
             Return a.Append(")").ToString()
         End If
-        If fname.Equals("SCOPE_IDENTITY", StringComparison.OrdinalIgnoreCase) OrElse fname.Equals("IDENT_CURRENT", StringComparison.OrdinalIgnoreCase) Then Return "last_insert_rowid()"
         If Not Renamed.TryGetValue(fname, fn) Then Return fname & "(" & Level(args) & ")"
         If fn = "ifnull" Then Return "ifnull(" & Level(args) & ")"
         Dim pieces As New List(Of String)

@@ -1,15 +1,13 @@
 ' Stand-in for SQL Server's osql command-line tool: runs a script file of GO-separated
 ' batches against the local server with SQL authentication, printing errors as osql does.
 Module Program
-    ''' <summary>osql -U user -P password [-S server] [-d database] -i file</summary>
+    ''' <summary>osql -U user -P password -i file</summary>
     Function Main(ByVal args As String()) As Integer
-        Dim user As String = "sa", password As String = "", server As String = "(local)", database As String = "master", file As String = Nothing
+        Dim user As String = "sa", password As String = "", file As String = Nothing
         For i As Integer = 0 To args.Length - 2
             Select Case args(i)
                 Case "-U" : user = args(i + 1)
                 Case "-P" : password = args(i + 1)
-                Case "-S" : server = args(i + 1)
-                Case "-d" : database = args(i + 1)
                 Case "-i" : file = args(i + 1).Replace("\"c, "/"c)
             End Select
         Next
@@ -20,7 +18,7 @@ Module Program
         ' The program writes its scripts in the OEM Turkish code page.
         Dim text As String = IO.File.ReadAllText(file, Encoding.GetEncoding(857))
         Dim failed As Boolean = False
-        Using con As New SqlConnection("Data Source=" & server & ";Initial Catalog=" & database & ";User ID=" & user & ";Password=" & password & ";Pooling=false;")
+        Using con As New SqlConnection("Data Source=(local);Initial Catalog=master;User ID=" & user & ";Password=" & password & ";Pooling=false;")
             Try
                 con.Open()
             Catch ex As SqlException
@@ -28,9 +26,7 @@ Module Program
                 Return 1
             End Try
             Dim batch As New StringBuilder
-            Dim lineNo As Integer = 0
             For Each line As String In (text & vbLf & "GO").Split({vbLf}, StringSplitOptions.None)
-                lineNo += 1
                 If line.Trim().Equals("GO", StringComparison.OrdinalIgnoreCase) Then
                     If batch.ToString().Trim() <> "" Then
                         Try
