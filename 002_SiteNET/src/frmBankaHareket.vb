@@ -213,6 +213,6 @@ Public Class frmBankaHareket
     Private Sub tsBar_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles tsBar.ItemClicked
         ' Toolbar buttons replay their Tag as keystrokes, so Save ({F5}) and Close ({ESC}) both
         ' run through the KeyDown handler below. Help has no Tag.
-        SendKeys.Send(e.ClickedItem.Tag)
+        OnKeyDown(New KeyEventArgs(TagKey(e.ClickedItem.Tag)))
     End Sub
 End Class

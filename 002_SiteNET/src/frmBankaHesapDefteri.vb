@@ -189,7 +189,7 @@ Public Class frmBankaHesapDefteri
     Private Sub tsBar_ItemClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles tsBar.ItemClicked
         ' Toolbar buttons replay their Tag as keystrokes, so clicks and keys share the KeyDown
         ' handler. KeyPreview lets the form see them.
-        SendKeys.Send(e.ClickedItem.Tag)
+        OnKeyDown(New KeyEventArgs(TagKey(e.ClickedItem.Tag)))
     End Sub
 
     Private Sub rbGiren_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbCekilenler.CheckedChanged, rbYatanlar.CheckedChanged, rbHepsi.CheckedChanged

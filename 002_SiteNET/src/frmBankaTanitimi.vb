@@ -73,6 +73,6 @@ Public Class frmBankaTanitimi
     End Sub
 
     Private Sub tsBar_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles tsBar.ItemClicked
-        SendKeys.Send(e.ClickedItem.Tag)
+        OnKeyDown(New KeyEventArgs(TagKey(e.ClickedItem.Tag)))
     End Sub
 End Class

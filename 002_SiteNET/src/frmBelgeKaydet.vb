@@ -76,6 +76,6 @@ Public Class frmBelgeKaydet
     Private Sub tsBar_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles tsBar.ItemClicked
         ' Each toolbar button replays its Tag as keystrokes, so clicking Kaydet sends F5 and Kapat
         ' sends ESC through the KeyDown handler.
-        System.Windows.Forms.SendKeys.Send(e.ClickedItem.Tag)
+        OnKeyDown(New KeyEventArgs(TagKey(e.ClickedItem.Tag)))
     End Sub
 End Class

@@ -413,7 +413,7 @@ Public Class frmCariHareket
     Private Sub tsBar_ItemClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles tsBar.ItemClicked
         ' Toolbar buttons replay their Tag as a keystroke, so clicks and shortcuts share the
         ' KeyDown handler.
-        SendKeys.Send(CStr(e.ClickedItem.Tag))
+        OnKeyDown(New KeyEventArgs(TagKey(e.ClickedItem.Tag)))
     End Sub
 
     Public Sub txtCariKodu_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtDaireKodu.KeyDown

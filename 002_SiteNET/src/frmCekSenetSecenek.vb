@@ -140,6 +140,6 @@ Public Class frmCekSenetSecenek
     Private Sub tsBar_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles tsBar.ItemClicked
         ' Each toolbar button sends its Tag ({F5}, {ESC}) as a keystroke, and KeyPreview routes it
         ' to KeyDown, so saving and closing live only there.
-        SendKeys.Send(e.ClickedItem.Tag)
+        OnKeyDown(New KeyEventArgs(TagKey(e.ClickedItem.Tag)))
     End Sub
 End Class

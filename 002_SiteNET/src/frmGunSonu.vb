@@ -40,7 +40,7 @@ Public Class frmGunSonu
     ''' </summary>
     Private Sub tsBar_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles tsBar.ItemClicked
         Me.Focus()
-        SendKeys.Send(e.ClickedItem.Tag)
+        OnKeyDown(New KeyEventArgs(TagKey(e.ClickedItem.Tag)))
     End Sub
     Public Sub SuckDatas()
         If blnLoadMode Then

@@ -376,7 +376,7 @@ Public Class frmKasaGelirGider
     Private Sub ToolStrip_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles ToolStrip.ItemClicked
         ' Toolbar buttons replay their Tag as a keystroke, so Save and Close go through the
         ' KeyDown handler.
-        SendKeys.Send(CStr(e.ClickedItem.Tag))
+        OnKeyDown(New KeyEventArgs(TagKey(e.ClickedItem.Tag)))
     End Sub
 
     Private Sub txtOdenen_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtOdenen.LostFocus, txtTahsilat.LostFocus

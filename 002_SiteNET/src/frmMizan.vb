@@ -143,7 +143,7 @@ Public Class frmMizan
     Private Sub ToolStrip1_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles tssMain.ItemClicked
         ' Buttons replay their Tag as a keystroke. KeyPreview sends it to the form's KeyDown, so
         ' F9 and ESC do the work.
-        SendKeys.Send(CStr(e.ClickedItem.Tag))
+        OnKeyDown(New KeyEventArgs(TagKey(e.ClickedItem.Tag)))
     End Sub
     Private Sub dgMizan_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgMizan.CellEnter
         tssStatus.Text = CStr(e.RowIndex + 1) & " / " & tblMizan.Rows.Count

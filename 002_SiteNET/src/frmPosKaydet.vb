@@ -68,7 +68,7 @@ Public Class frmPosKaydet
     Private Sub tsBar_ItemClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles tsBar.ItemClicked
         ' Each toolbar button sends its Tag as a keystroke, so a click runs through the KeyDown
         ' handler.
-        SendKeys.Send(e.ClickedItem.Tag)
+        OnKeyDown(New KeyEventArgs(TagKey(e.ClickedItem.Tag)))
     End Sub
 
     Dim blnLoadMode As Boolean = True

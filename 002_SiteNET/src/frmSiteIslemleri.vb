@@ -56,7 +56,7 @@ Public Class frmSiteIslemleri
 
     Private Sub tsBar_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles tsBar.ItemClicked
         ' Buttons replay their Tag as a keystroke, which KeyPreview sends to KeyDown.
-        SendKeys.Send(CStr(e.ClickedItem.Tag))
+        OnKeyDown(New KeyEventArgs(TagKey(e.ClickedItem.Tag)))
     End Sub
 
     Private Sub frmSiteIslemleri_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown

@@ -265,7 +265,7 @@ Public Class frmTahakkukOlustur
     Private Sub ToolStrip1_ItemClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles tssMain.ItemClicked
         ' Each button replays its Tag key, so a click runs the same branch of
         ' frmYeniTahakkuk_KeyDown. KeyPreview lets the form receive it.
-        SendKeys.Send(e.ClickedItem.Tag)
+        OnKeyDown(New KeyEventArgs(TagKey(e.ClickedItem.Tag)))
     End Sub
 
     Private Sub mtTarih_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles mtTarih.LostFocus

@@ -200,7 +200,7 @@ Public Class frmTahsilatOdeme
     Private Sub ToolStrip1_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles tssMain.ItemClicked
         ' Toolbar buttons send their Tag as keystrokes. KeyPreview lets the form's KeyDown handle
         ' them.
-        SendKeys.Send(e.ClickedItem.Tag)
+        OnKeyDown(New KeyEventArgs(TagKey(e.ClickedItem.Tag)))
     End Sub
 
     Private Sub myTarihValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dtTarih2.ValueChanged, dtTarih1.ValueChanged

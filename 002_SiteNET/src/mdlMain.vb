@@ -40,6 +40,16 @@ Module mdlMain
     End Sub
 
     ''' <summary>
+    ''' The key a toolbar button's Tag names, such as "{F5}" or "{ESC}"; none without a Tag. The
+    ''' buttons raise their form's KeyDown with it (Mono's SendKeys delivers no F-key or Escape).
+    ''' </summary>
+    Public Function TagKey(ByVal tag As Object) As Keys
+        If String.IsNullOrEmpty(CStr(tag)) Then Return Keys.None
+        If CStr(tag) = "{ESC}" Then Return Keys.Escape
+        Return [Enum].Parse(GetType(Keys), CStr(tag).Trim("{"c, "}"c))
+    End Function
+
+    ''' <summary>
     ''' The flat's address from its block, floor and door, e.g. "A Blok Kat: 2 No: 4".
     ''' </summary>
     Public Function DaireAdresi(ByVal DaireID As Long) As String
