@@ -157,20 +157,19 @@ Public Module Desktop
         p.StartInfo.UseShellExecute = False
         p.StartInfo.EnvironmentVariables("MONO_IOMAP") = "all"
         If registry IsNot Nothing Then p.StartInfo.EnvironmentVariables("MONO_REGISTRY_PATH") = registry
-        ' Mono finalizes forms still open at End after GDI+ is gone; the exception that throws on
-        ' the finalizer thread can hang the exit, so it is only printed.
-        File.WriteAllText(Path.Combine(folder, exe & ".config"), "<configuration><runtime><legacyUnhandledExceptionPolicy enabled=""1""/></runtime></configuration>")
         p.Start()
         Return p
     End Function
 
-    ''' <summary>A new empty folder holding copies of the named files of the test's output.</summary>
+    ''' <summary>A new empty folder holding copies of the named files of the test's output, with their configs.</summary>
     Public Function NewProgramFolder(ByVal ParamArray files() As String) As String
         Dim folder As String = Path.Combine(Path.GetTempPath(), "sitenet-" & Guid.NewGuid.ToString("N"))
         Directory.CreateDirectory(folder)
         Dim source As String = Path.GetDirectoryName(GetType(Desktop).Assembly.Location)
         For Each f As String In files
             File.Copy(Path.Combine(source, f), Path.Combine(folder, f))
+            ' A program's config ships beside it.
+            If File.Exists(Path.Combine(source, f & ".config")) Then File.Copy(Path.Combine(source, f & ".config"), Path.Combine(folder, f & ".config"))
         Next
         Return folder
     End Function

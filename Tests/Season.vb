@@ -83,7 +83,7 @@ Public Module Season
 
     ''' <summary>A folder with the main program and what it needs beside it.</summary>
     Public Function MainProgramFolder() As String
-        Return NewProgramFolder("Site.NET.exe", "Database.sql", "KFTP.dll", "System.Resources.Extensions.dll", "System.Memory.dll", "System.Buffers.dll", "System.Numerics.Vectors.dll", "System.Runtime.CompilerServices.Unsafe.dll")
+        Return NewProgramFolder("Site.Net.exe", "Database.sql", "KFTP.dll", "System.Resources.Extensions.dll", "System.Memory.dll", "System.Buffers.dll", "System.Numerics.Vectors.dll", "System.Runtime.CompilerServices.Unsafe.dll")
     End Function
 
     ''' <summary>
@@ -92,7 +92,7 @@ Public Module Season
     ''' </summary>
     Public Function LogIn(ByVal folder As String, ByVal name As String, Optional ByVal password As String = SaPassword) As Process
         Dim firstUse As Boolean = Not File.Exists(Path.Combine(folder, "Firma.xml"))
-        Dim p As Process = StartProgram("Site.NET.exe", folder)
+        Dim p As Process = StartProgram("Site.Net.exe", folder)
         If firstUse Then Click("No")
         WaitForWindow("Oturum Aç")
         ' The season box shows the remembered season, or 2007 the first time; focus goes on

@@ -57,7 +57,7 @@ Public Class SeasonTests
     Public Sub LogsInWithWindowsAuthentication()
         NewSeason("3106")
         Dim folder As String = MainProgramFolder()
-        Dim p As Process = StartProgram("Site.NET.exe", folder)
+        Dim p As Process = StartProgram("Site.Net.exe", folder)
         Try
             Assert.True(Click("No"))
             Assert.NotEqual("", WaitForWindow("Oturum Aç"))
@@ -82,7 +82,7 @@ Public Class SeasonTests
     Public Sub FirstUseCreatesASeasonFromTheScript()
         DropSeason("3102")
         Dim folder As String = MainProgramFolder()
-        Dim p As Process = StartProgram("Site.NET.exe", folder)
+        Dim p As Process = StartProgram("Site.Net.exe", folder)
         Try
             Assert.True(Click("Yes"))
             Assert.NotEqual("", WaitForWindow("Sezon İşlemleri"))
@@ -236,7 +236,7 @@ Public Class SeasonTests
         IO.File.Copy(Path.Combine(stubs, "SqlExpress", "bin", "Debug", "sqlexpr32.exe"), Path.Combine(setup, "sqlexpr32.exe"))
         IO.File.Copy(Path.Combine(stubs, "SqlServer", "bin", "Debug", "SqlServer.exe"), Path.Combine(setup, "SqlServer.exe"))
         ' An empty machine registry: no SQL Server Express recorded.
-        Dim p As Process = StartProgram("Site.NET.exe", folder, Path.Combine(folder, "registry"))
+        Dim p As Process = StartProgram("Site.Net.exe", folder, Path.Combine(folder, "registry"))
         Try
             Assert.NotEqual("", WaitForWindow("Oturum Aç"))
             ' The login's tip covers the picture from the 2nd to the 6th second.
@@ -251,7 +251,7 @@ Public Class SeasonTests
             While Now < until AndAlso Not Directory.Exists(recorded)
                 Threading.Thread.Sleep(300)
             End While
-            p = StartProgram("Site.NET.exe", folder, Path.Combine(folder, "registry"))
+            p = StartProgram("Site.Net.exe", folder, Path.Combine(folder, "registry"))
             Assert.True(Click("No"))
             Assert.NotEqual("", WaitForWindow("Oturum Aç"))
         Finally

@@ -5,8 +5,8 @@ Public Class StartTests
 
     <Fact>
     Public Sub ShowsTheLoginOverTheMainWindow()
-        Dim folder As String = NewProgramFolder("Site.NET.exe", "System.Resources.Extensions.dll", "System.Memory.dll", "System.Buffers.dll", "System.Numerics.Vectors.dll", "System.Runtime.CompilerServices.Unsafe.dll")
-        Dim p As Process = StartProgram("Site.NET.exe", folder)
+        Dim folder As String = NewProgramFolder("Site.Net.exe", "System.Resources.Extensions.dll", "System.Memory.dll", "System.Buffers.dll", "System.Numerics.Vectors.dll", "System.Runtime.CompilerServices.Unsafe.dll")
+        Dim p As Process = StartProgram("Site.Net.exe", folder)
         Try
             ' With SQL Server installed and no saved choices, the login first offers a new season.
             Assert.True(Click("No"))

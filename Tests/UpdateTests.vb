@@ -183,6 +183,7 @@ Public Class UpdateTests
             While Now < until AndAlso Not File.Exists(Path.Combine(folder, "Graphics", "logo.gif"))
                 Threading.Thread.Sleep(300)
             End While
+            ' The program the README starts is the new one.
             Assert.Equal("new program", File.ReadAllText(Path.Combine(folder, "Site.Net.exe")))
             Assert.Equal("image", File.ReadAllText(Path.Combine(folder, "Graphics", "logo.gif")))
         Finally

@@ -11,6 +11,7 @@ Public Class frmBankaTanitimi
     Private dvPosFaiz As DataView
 
     Private Sub frmBankaTanitimi_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        TypedRows(Me)
         taBanka.Fill(dsBanka, "tblBanka")
         taPosFaiz.Fill(dsBanka, "tblPosFaiz")
         dvPosFaiz = New DataView(dsBanka.Tables("tblPosFaiz"))
@@ -59,6 +60,7 @@ Public Class frmBankaTanitimi
             Case Keys.F5
                 Try
                     Me.Validate()
+                    EndGridEdits(Me)
                     dgBanka.EndEdit()
                     dgPosFaiz.EndEdit()
                     taBanka.Update(dsBanka, "tblBanka")

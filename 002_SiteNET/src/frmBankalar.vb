@@ -8,6 +8,7 @@ Public Class frmBankalar
     Private cbdBankalar As New SqlClient.SqlCommandBuilder(taBankalar)
 
     Private Sub frmBankalar_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        TypedRows(Me)
         taBankalar.Fill(tblBankalar)
         dgBankalar.DataSource = tblBankalar
         dgBankalar.Columns("BankalarID").Visible = False
@@ -18,6 +19,7 @@ Public Class frmBankalar
             Case Keys.F5
                 Try
                     Me.Validate()
+                    EndGridEdits(Me)
                     dgBankalar.EndEdit()
                     taBankalar.Update(tblBankalar)
                     MsgBox("Bilgiler başarıyla kaydedildi", MsgBoxStyle.Information)

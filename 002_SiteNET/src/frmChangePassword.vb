@@ -19,6 +19,7 @@ Public Class frmChangePassword
             SqlComm.CommandText = "Update tblSystem Set Sifre=@Sifre"
             SqlComm.Parameters.AddWithValue("@Sifre", txtYeni1.Text)
             SqlComm.ExecuteNonQuery()
+            ProgramParametreleri.AdminPassword = txtYeni1.Text
 
             MsgBox("Şifreniz başarıyla değiştirildi.", MsgBoxStyle.Information)
 

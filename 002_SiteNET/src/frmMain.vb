@@ -34,15 +34,6 @@ Public Class frmMain
         frmSiteIslemleri.Show()
     End Sub
 
-    ''' <summary>A double click on a flat in the site tree opens its member collection form.</summary>
-    Private Sub tvSite_NodeMouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeNodeMouseClickEventArgs) Handles tvSite.NodeMouseDoubleClick
-        If IsNothing(e.Node.Parent) Then Exit Sub
-        frmCariHareket.MdiParent = Me
-        frmCariHareket.Show()
-        frmCariHareket.txtDaireKodu.Text = e.Node.Tag.ToString
-        frmCariHareket.txtCariKodu_KeyDown(Me, New KeyEventArgs(Keys.Enter))
-    End Sub
-
     Private Sub tsmGeriYukle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmGeriYukle.Click
         Dim ofdYedek As New OpenFileDialog
         ofdYedek.Title = "Yedekten Geri Yükle"

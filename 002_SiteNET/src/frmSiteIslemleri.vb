@@ -7,12 +7,19 @@ Public Class frmSiteIslemleri
 
     Public Sub New()
         InitializeComponent()
-        ' Mono's BindingSource does not find a DataMember table in a DataSet: bind the table itself.
-        For Each bs As BindingSource In New BindingSource() {bsSite, bsSystem, bsUyeBorc, bsUyeDefteri, bsKisi, bsPara, bsDaireTahakkuk}
-            Dim tbl As DataTable = dsSite.Tables(bs.DataMember)
-            bs.DataMember = ""
-            bs.DataSource = tbl
+        ' Mono's BindingSource does not find a DataMember table in a DataSet (and forgets the
+        ' DataMember when the designer then sets the DataSet): bind the table itself.
+        Dim tables() As DataTable = {tblSite, tblSystem, tblUyeBorc, tblUyeDefteri, tblKisi, tblPara, tblDaireTahakkuk}
+        Dim sources() As BindingSource = {bsSite, bsSystem, bsUyeBorc, bsUyeDefteri, bsKisi, bsPara, bsDaireTahakkuk}
+        For i As Integer = 0 To sources.Length - 1
+            sources(i).DataMember = ""
+            sources(i).DataSource = tables(i)
         Next
+        dgTahakkuk.DataMember = ""
+        dgTahakkuk.DataSource = tblTahakkuk
+        TypedRows(Me)
+        cAGelirID.DataSource = tblGelir.DefaultView : cAGelirID.DisplayMember = "Gelir" : cAGelirID.ValueMember = "GelirID"
+        cGelirID.DataSource = tblGelir.DefaultView : cGelirID.DisplayMember = "Gelir" : cGelirID.ValueMember = "GelirID"
         ' The three groups share the window: blocks and the site's tabs on top, the flats on the
         ' left, the chosen flat's member operations beside them.
         gbBlok.Dock = DockStyle.Top
@@ -112,6 +119,7 @@ Public Class frmSiteIslemleri
     Private Sub SaveDatas()
         Try
             Me.Validate()
+            EndGridEdits(Me)
             bsSite.EndEdit()
             bsSystem.EndEdit()
             bsUyeBorc.EndEdit()

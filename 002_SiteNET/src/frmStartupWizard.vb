@@ -216,6 +216,7 @@ Public Class frmStartupWizard
             ' Validate and EndEdit commit the cell being edited, so the count and the summary
             ' include it.
             UcBlok.Validate()
+            EndGridEdits(UcBlok)
             UcBlok.dgBlok.EndEdit()
             ' One row is always the blank new-row, so fewer than 2 means no block was entered.
             If UcBlok.dgBlok.Rows.Count < 2 Then
@@ -225,6 +226,7 @@ Public Class frmStartupWizard
             _currentStep = UcAidat
         ElseIf _currentStep.Name = UcAidat.Name Then
             UcAidat.Validate()
+            EndGridEdits(UcAidat)
             UcAidat.dgUyeBorc.EndEdit()
             If UcAidat.dgUyeBorc.Rows.Count < 2 Then
                 MessageBox.Show(Me, "Lütfen devam etmeden önce en az 1 Aidat veya Üye Borcu tanımlayınız.", "Aidat Tanımlama.", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -233,6 +235,7 @@ Public Class frmStartupWizard
             _currentStep = UcElektrik
         ElseIf _currentStep.Name = UcElektrik.Name Then
             UcElektrik.Validate()
+            EndGridEdits(UcElektrik)
             UcElektrik.dgTahakkuk.EndEdit()
             If UcElektrik.dgTahakkuk.Rows.Count < 2 Then
                 MessageBox.Show(Me, "Lütfen devam etmeden önce Elektrik Tahakkuk bilgilerini tanımlayınız.", "Elektrik Tahakkuk Tanımlama.", MessageBoxButtons.OK, MessageBoxIcon.Information)

@@ -50,6 +50,105 @@ Module mdlMain
     End Function
 
     ''' <summary>
+    ''' Ends the cell and the row being edited in every grid below parent, as Validate does (Mono's
+    ''' does nothing). A new row that nothing was typed into stays out of its table.
+    ''' </summary>
+    Public Sub EndGridEdits(ByVal parent As Control)
+        For Each c As Control In parent.Controls
+            If TypeOf c Is DataGridView AndAlso Not IsNothing(CType(c, DataGridView).DataSource) Then
+                Dim dg As DataGridView = CType(c, DataGridView)
+                dg.EndEdit()
+                Dim cm As CurrencyManager = dg.BindingContext(dg.DataSource, dg.DataMember)
+                If cm.Position >= 0 AndAlso Not (TypeOf cm.Current Is DataRowView AndAlso CType(cm.Current, DataRowView).IsNew) Then cm.EndCurrentEdit()
+            End If
+            EndGridEdits(c)
+        Next
+    End Sub
+
+    Private ReadOnly NewRowEditing As Reflection.FieldInfo = GetType(DataGridView).GetField("new_row_editing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+
+    ''' <summary>
+    ''' Lets every bound grid below parent keep the rows typed into its new row. Mono's grid
+    ''' loses them: its new row adds, cancels and adds again table rows as the cell moves. So the
+    ''' row is added here: entering the new row starts a table row with the grid's default values
+    ''' above the grid's own new row, the first edited cell keeps it, and leaving it untouched drops it.
+    ''' </summary>
+    Public Sub TypedRows(ByVal parent As Control)
+        For Each c As Control In parent.Controls
+            If TypeOf c Is DataGridView AndAlso Not IsNothing(NewRowEditing) Then TypedRowsOf(CType(c, DataGridView))
+            TypedRows(c)
+        Next
+    End Sub
+
+    Private Sub TypedRowsOf(ByVal dg As DataGridView)
+        Dim pending As DataRowView = Nothing, busy As Boolean = False
+        Dim manager As Func(Of CurrencyManager) = Function() CType(dg.BindingContext(dg.DataSource, dg.DataMember), CurrencyManager)
+        AddHandler dg.RowEnter, Sub(s, e)
+                                    If busy OrElse IsNothing(dg.DataSource) Then Exit Sub
+                                    If Not IsNothing(pending) AndAlso dg.Rows(e.RowIndex).DataBoundItem IsNot pending Then
+                                        ' Left with nothing typed: dropped, and the grid's new row is back.
+                                        pending.Delete()
+                                        pending = Nothing
+                                        dg.AllowUserToAddRows = True
+                                    End If
+                                    If Not IsNothing(pending) OrElse e.RowIndex <> dg.NewRowIndex Then Exit Sub
+                                    busy = True
+                                    manager().AddNew()
+                                    pending = manager().Current
+                                    ' The grid adds no row of its own for this one.
+                                    NewRowEditing.SetValue(dg, True)
+                                    dg.BeginInvoke(Sub()
+                                                       NewRowEditing.SetValue(dg, False)
+                                                       ' Until it is kept, the row stands for the grid's new row.
+                                                       dg.AllowUserToAddRows = False
+                                                       GetType(DataGridView).GetMethod("OnDefaultValuesNeeded", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dg, New Object() {New DataGridViewRowEventArgs(dg.CurrentRow)})
+                                                       busy = False
+                                                   End Sub)
+                                End Sub
+        AddHandler dg.CellEndEdit, Sub(s, e)
+                                       If busy OrElse IsNothing(pending) Then Exit Sub
+                                       manager().EndCurrentEdit()
+                                       pending = Nothing
+                                       ' Mono lists the kept row twice: the rows are shown again, on the same cell.
+                                       dg.BeginInvoke(Sub()
+                                                          Dim col As Integer = dg.CurrentCellAddress.X, focused As Boolean = dg.ContainsFocus
+                                                          busy = True
+                                                          dg.AllowUserToAddRows = True
+                                                          manager().Refresh()
+                                                          If col >= 0 AndAlso manager().Position >= 0 Then dg.CurrentCell = dg.Rows(manager().Position).Cells(col)
+                                                          If focused Then dg.Focus()
+                                                          busy = False
+                                                      End Sub)
+                                   End Sub
+        ' Mono's combo cells neither show nor take the names of their list's items: both are looked up here.
+        AddHandler dg.CellFormatting, Sub(s, e)
+                                          Dim item As DataRowView = ComboItem(dg, e.ColumnIndex, e.Value, False)
+                                          If IsNothing(item) Then Exit Sub
+                                          e.Value = item(CType(dg.Columns(e.ColumnIndex), DataGridViewComboBoxColumn).DisplayMember)
+                                          e.FormattingApplied = True
+                                      End Sub
+        AddHandler dg.DataError, Sub(s, e)
+                                     If Not dg.IsCurrentCellInEditMode OrElse e.ColumnIndex <> dg.CurrentCellAddress.X OrElse e.RowIndex <> dg.CurrentCellAddress.Y Then Exit Sub
+                                     Dim item As DataRowView = ComboItem(dg, e.ColumnIndex, dg.EditingControl.Text, True)
+                                     If IsNothing(item) Then Exit Sub
+                                     e.ThrowException = False
+                                     dg.CurrentCell.Value = item(CType(dg.Columns(e.ColumnIndex), DataGridViewComboBoxColumn).ValueMember)
+                                     dg.BeginInvoke(Sub() dg.CancelEdit())
+                                 End Sub
+    End Sub
+
+    ''' <summary>The item of a combo column's list (a DataView) whose value, or name, is key.</summary>
+    Private Function ComboItem(ByVal dg As DataGridView, ByVal column As Integer, ByVal key As Object, ByVal byName As Boolean) As DataRowView
+        If column < 0 OrElse IsNothing(key) OrElse Not TypeOf dg.Columns(column) Is DataGridViewComboBoxColumn Then Return Nothing
+        Dim combo As DataGridViewComboBoxColumn = CType(dg.Columns(column), DataGridViewComboBoxColumn)
+        If Not TypeOf combo.DataSource Is DataView Then Return Nothing
+        For Each item As DataRowView In CType(combo.DataSource, DataView)
+            If item(If(byName, combo.DisplayMember, combo.ValueMember)).ToString = key.ToString Then Return item
+        Next
+        Return Nothing
+    End Function
+
+    ''' <summary>
     ''' The flat's address from its block, floor and door, e.g. "A Blok Kat: 2 No: 4".
     ''' </summary>
     Public Function DaireAdresi(ByVal DaireID As Long) As String

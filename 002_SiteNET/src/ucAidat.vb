@@ -64,12 +64,15 @@ Public Class ucAidat
     Public Sub New()
         InitializeComponent()
         taGelir.Fill(tblGelir)
+        ' Mono's combo column does not follow "table.column" on a DataSet: it lists the table itself.
+        cGelirID.DataSource = tblGelir.DefaultView : cGelirID.DisplayMember = "Gelir" : cGelirID.ValueMember = "GelirID"
         taUyeBorc.Fill(tblUyeBorc)
         ' Clearing leaves the grid empty while keeping any columns Fill added from the database.
         tblUyeBorc.Clear()
         taUyeBorc.DeleteCommand = cbUyeBorc.GetDeleteCommand
         taUyeBorc.InsertCommand = cbUyeBorc.GetInsertCommand
         taUyeBorc.UpdateCommand = cbUyeBorc.GetUpdateCommand
+        TypedRows(Me)
     End Sub
     Private Sub btnSil_Click(ByVal sender As System.Object, _
                              ByVal e As System.EventArgs) _

@@ -15,6 +15,7 @@ Public Class ucBlok
         taBlok.DeleteCommand = cbBlok.GetDeleteCommand
         taBlok.InsertCommand = cbBlok.GetInsertCommand
         taBlok.UpdateCommand = cbBlok.GetUpdateCommand
+        TypedRows(Me)
     End Sub
     Private Sub dgBlok_DefaultValuesNeeded(ByVal sender As Object, ByVal e As DataGridViewRowEventArgs) _
         Handles dgBlok.DefaultValuesNeeded

@@ -83,6 +83,7 @@ Public Class ucElektrik
         taTahakkuk.DeleteCommand = cbTahakkuk.GetDeleteCommand
         taTahakkuk.InsertCommand = cbTahakkuk.GetInsertCommand
         taTahakkuk.UpdateCommand = cbTahakkuk.GetUpdateCommand
+        TypedRows(Me)
 
     End Sub
 

@@ -8,6 +8,7 @@ Public Class ucSecenekler
         My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Site.Net3", "MainBackground", ofdDosya.FileName)
 
         llZemin.Text = ofdDosya.FileName
+        frmMain.PrepareBackGround()
     End Sub
 
     Private Sub llPassword_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles llPassword.LinkClicked
@@ -32,7 +33,7 @@ Public Class ucSecenekler
         taSystem.Fill(tblSystem)
         ' The update is built from the select text, so it writes back only these columns.
         taSystem.UpdateCommand = cbSystem.GetUpdateCommand
-        llZemin.Text = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Site.Net3", "MainBackground", "")
+        llZemin.Text = If(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Site.Net3", "MainBackground", Nothing), llZemin.Text)
     End Sub
 
 End Class

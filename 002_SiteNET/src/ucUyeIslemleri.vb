@@ -9,6 +9,7 @@ Public Class ucUyeIslemleri
         ' MdiParent is assigned before Show so the form appears as an MDI child of frmMain. The
         ' other handlers repeat this order.
         frmCariHareket.MdiParent = frmMain
+        frmCariHareket.blnTahsilat = True
         frmCariHareket.Show()
     End Sub
 
