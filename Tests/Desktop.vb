@@ -176,6 +176,24 @@ Public Module Desktop
 
 End Module
 
+''' <summary>Grid cells of a form run in this process, clicked on the display as a user clicks them.</summary>
+Public Module Grids
+    ''' <summary>Clicks the cell of the grid in the column named column and row (the grid's new row when -1).</summary>
+    Public Sub ClickCell(ByVal ui As UiForm, ByVal grid As Func(Of DataGridView), ByVal column As String, Optional ByVal row As Integer = -1)
+        Dim p As Drawing.Point, window As String = ""
+        ui.Run(Sub()
+                   Dim g As DataGridView = grid()
+                   window = g.FindForm().Text
+                   Dim r As Drawing.Rectangle = g.GetCellDisplayRectangle(g.Columns(column).Index, If(row < 0, g.Rows.Count - 1, row), False)
+                   p = g.PointToScreen(New Drawing.Point(r.X + r.Width \ 2, r.Y + r.Height \ 2))
+               End Sub)
+        ' The keys typed next go to the window.
+        Assert.True(Focus(window))
+        Xdo("mousemove " & p.X & " " & p.Y & " click 1")
+        Threading.Thread.Sleep(800)
+    End Sub
+End Module
+
 ''' <summary>
 ''' A form of the main program run in this process on its own UI thread, so that a test can
 ''' click it on the display and look into it.

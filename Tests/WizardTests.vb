@@ -1,7 +1,6 @@
 ''' <summary>
 ''' The startup wizard on a fresh season, run in this process on its own UI thread and stepped
-''' through with its own buttons. Mono's grid does not take typed rows, so the grids' rows go
-''' into the tables they are bound to, as the grid would put them.
+''' through with its own buttons; the grids' rows are typed into them as a user types.
 ''' </summary>
 Public Class WizardTests
 
@@ -42,40 +41,41 @@ Public Class WizardTests
                  End Sub)
             Assert.True(Click("İleri >"))
             NextRefused("Site Blok Tanımlama.")
-            OnUi(Sub()
-                     _wizard.UcBlok.tblBlok.Rows.Add(Nothing, "A Blok", 3, 1, 2, 1, False, False)
-                     _wizard.UcBlok.tblBlok.Rows.Add(Nothing, "B Blok", 1, 1, 2, 1, True, True)
-                 End Sub)
+            ' A block of three floors; one floor of shops (Tek Kat, Dükkan ticked with the space bar).
+            ClickCell(_ui, Function() _wizard.UcBlok.dgBlok, "cBlokAdi")
+            TypeText("A Blok")
+            Keys("Tab 3 Tab Tab Tab Tab Tab Tab")
+            TypeText("B Blok")
+            Keys("Tab 1 Tab Tab Tab Tab space Tab space")
             Assert.True(Click("İleri >"))
             NextRefused("Aidat Tanımlama.")
+            ' Three months' dues of 100 (each new row starts as the next month's), the first of type
+            ' Devir, chosen in its list.
+            ClickCell(_ui, Function() _wizard.UcAidat.dgUyeBorc, "cMiktar")
+            For month As Integer = 1 To 3
+                Keys("1 0 0 Return")
+            Next
+            ClickCell(_ui, Function() _wizard.UcAidat.dgUyeBorc, "cGelirID", 0)
+            ClickCell(_ui, Function() _wizard.UcAidat.dgUyeBorc, "cGelirID", 0)
+            ' Devir is the third item of the list that opens below the cell.
+            Dim item As Drawing.Point
             OnUi(Sub()
-                     For month As Integer = 1 To 3
-                         Dim dr As DataRow = _wizard.UcAidat.tblUyeBorc.NewRow
-                         dr("Tarih") = New Date(2026, month, 1)
-                         dr("BorcTipi") = MonthName(month) & " Aidatı"
-                         dr("Aciklama") = "Aidat"
-                         dr("Miktar") = 100
-                         dr("Faiz") = 0
-                         dr("Vade") = New Date(2026, month, 28)
-                         dr("GelirID") = 1
-                         _wizard.UcAidat.tblUyeBorc.Rows.Add(dr)
-                     Next
+                     Dim combo As ComboBox = CType(_wizard.UcAidat.dgUyeBorc.EditingControl, ComboBox)
+                     item = combo.PointToScreen(New Drawing.Point(combo.Width \ 2, combo.Height + combo.ItemHeight * 5 \ 2))
                  End Sub)
+            Xdo("mousemove " & item.X & " " & item.Y & " click 1")
+            Threading.Thread.Sleep(700)
+            Assert.True(Focus("NORVIDEX Site.NET3 Site Tanımlama Sihirbazı"))
+            ClickCell(_ui, Function() _wizard.UcAidat.dgUyeBorc, "cMiktar", 0)
             Assert.True(Click("İleri >"))
             NextRefused("Elektrik Tahakkuk Tanımlama.")
-            OnUi(Sub()
-                     ' Two types: Mono's grid counts a single added row as its empty new row.
-                     For Each name As String In {"ELEKTRİK", "SU"}
-                         Dim dr As DataRow = _wizard.UcElektrik.tblTahakkuk.NewRow
-                         dr("Tahakkuk") = name
-                         dr("BirimFiyat") = 0.25D
-                         dr("Gun") = 10
-                         dr("Faiz") = 0
-                         _wizard.UcElektrik.tblTahakkuk.Rows.Add(dr)
-                     Next
-                     _wizard.UcElektrik.chkYuvarla.Checked = True
-                     _wizard.UcElektrik.chkYuvarla.DataBindings(0).WriteValue()
-                 End Sub)
+            ' Two charge types with the grid's defaults but the name.
+            ClickCell(_ui, Function() _wizard.UcElektrik.dgTahakkuk, "cTahakkukAdi")
+            TypeText("ELEKTRIK")
+            Keys("Return")
+            TypeText("SU")
+            Keys("Return")
+            Assert.True(Click("Tahakkuk Hesaplarken Tutarı Yuvarla"))
             Assert.True(Click("İleri >"))
             NextRefused("Sihirbaz onay.")
             OnUi(Sub()
@@ -114,7 +114,10 @@ Public Class WizardTests
         ' Every flat owes every due.
         Assert.Equal(3, Scalar("cSite33202", "SELECT COUNT(*) FROM tblUyeBorc"))
         Assert.Equal(24, Scalar("cSite33202", "SELECT COUNT(*) FROM tblUyeDefteri WHERE Kalan = 100"))
-        Assert.Equal("ELEKTRİK", Scalar("cSite33202", "SELECT Tahakkuk FROM tblTahakkuk WHERE Tahakkuk <> 'SU'"))
+        Assert.Equal(3, Scalar("cSite33202", "SELECT GelirID FROM tblUyeBorc WHERE BorcTipi = 'January Aidatı'"))
+        Assert.Equal(2, Scalar("cSite33202", "SELECT COUNT(*) FROM tblUyeBorc WHERE GelirID = 1 AND Miktar = 100"))
+        Assert.Equal("ELEKTRIK", Scalar("cSite33202", "SELECT Tahakkuk FROM tblTahakkuk WHERE Tahakkuk <> 'SU'"))
+        Assert.Equal(0.25D, CDec(Scalar("cSite33202", "SELECT BirimFiyat FROM tblTahakkuk WHERE Tahakkuk = 'SU'")))
         Assert.Equal(True, Scalar("cSite33202", "SELECT TahakkukYuvarla FROM tblSystem"))
         Assert.Equal(True, Scalar("cSite33202", "SELECT BilesikFaiz FROM tblSystem"))
         Assert.True(Global.Site.NET.ProgramParametreleri.TahakkukYuvarla)

@@ -81,15 +81,29 @@ Module mdlMain
     End Sub
 
     Private Sub TypedRowsOf(ByVal dg As DataGridView)
-        Dim pending As DataRowView = Nothing, busy As Boolean = False
+        Dim pending As DataRowView = Nothing, busy As Boolean = False, stale As Boolean = False
         Dim manager As Func(Of CurrencyManager) = Function() CType(dg.BindingContext(dg.DataSource, dg.DataMember), CurrencyManager)
+        ' Mono lists a kept row twice: the rows are shown again, on the same cell.
+        Dim reshow As Action = Sub()
+                                   Dim col As Integer = dg.CurrentCellAddress.X, focused As Boolean = dg.ContainsFocus
+                                   busy = True
+                                   stale = False
+                                   Try
+                                       ' No cell of a row that goes stays current.
+                                       dg.CurrentCell = Nothing
+                                       manager().Refresh()
+                                       If col >= 0 AndAlso manager().Position >= 0 Then dg.CurrentCell = dg.Rows(manager().Position).Cells(col)
+                                       If focused Then dg.Focus()
+                                   Finally
+                                       busy = False
+                                   End Try
+                               End Sub
         AddHandler dg.RowEnter, Sub(s, e)
                                     If busy OrElse IsNothing(dg.DataSource) Then Exit Sub
                                     If Not IsNothing(pending) AndAlso dg.Rows(e.RowIndex).DataBoundItem IsNot pending Then
-                                        ' Left with nothing typed: dropped, and the grid's new row is back.
+                                        ' Left with nothing typed: dropped.
                                         pending.Delete()
                                         pending = Nothing
-                                        dg.AllowUserToAddRows = True
                                     End If
                                     If Not IsNothing(pending) OrElse e.RowIndex <> dg.NewRowIndex Then Exit Sub
                                     busy = True
@@ -98,26 +112,29 @@ Module mdlMain
                                     ' The grid adds no row of its own for this one.
                                     NewRowEditing.SetValue(dg, True)
                                     dg.BeginInvoke(Sub()
-                                                       NewRowEditing.SetValue(dg, False)
-                                                       ' Until it is kept, the row stands for the grid's new row.
-                                                       dg.AllowUserToAddRows = False
-                                                       GetType(DataGridView).GetMethod("OnDefaultValuesNeeded", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dg, New Object() {New DataGridViewRowEventArgs(dg.CurrentRow)})
-                                                       busy = False
+                                                       Try
+                                                           NewRowEditing.SetValue(dg, False)
+                                                           If stale Then reshow()
+                                                           busy = True
+                                                           ' The defaults see the rows the grid's new row would (it is the row).
+                                                           dg.AllowUserToAddRows = False
+                                                           GetType(DataGridView).GetMethod("OnDefaultValuesNeeded", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dg, New Object() {New DataGridViewRowEventArgs(dg.CurrentRow)})
+                                                           dg.AllowUserToAddRows = True
+                                                       Finally
+                                                           busy = False
+                                                       End Try
                                                    End Sub)
                                 End Sub
+        ' Mono leaves the keyboard on the button last pressed when a grid's cell is clicked.
+        AddHandler dg.CellMouseDown, Sub(s, e) If Not dg.ContainsFocus Then dg.Focus()
         AddHandler dg.CellEndEdit, Sub(s, e)
                                        If busy OrElse IsNothing(pending) Then Exit Sub
                                        manager().EndCurrentEdit()
                                        pending = Nothing
-                                       ' Mono lists the kept row twice: the rows are shown again, on the same cell.
+                                       stale = True
+                                       ' Unless the next new row is being started, which shows them when it is.
                                        dg.BeginInvoke(Sub()
-                                                          Dim col As Integer = dg.CurrentCellAddress.X, focused As Boolean = dg.ContainsFocus
-                                                          busy = True
-                                                          dg.AllowUserToAddRows = True
-                                                          manager().Refresh()
-                                                          If col >= 0 AndAlso manager().Position >= 0 Then dg.CurrentCell = dg.Rows(manager().Position).Cells(col)
-                                                          If focused Then dg.Focus()
-                                                          busy = False
+                                                          If stale AndAlso Not busy Then reshow()
                                                       End Sub)
                                    End Sub
         ' Mono's combo cells neither show nor take the names of their list's items: both are looked up here.
