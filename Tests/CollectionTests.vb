@@ -121,15 +121,24 @@ Public Class CollectionTests
             Assert.Equal(3, WaitForCount(Db, "SELECT COUNT(*) FROM tblPara", 3))
             Assert.Equal(1, Scalar(Db, "SELECT COUNT(*) FROM tblPara WHERE OdemeTipi = 2 AND BelgeNo = 'CK-1' AND BankaID = 1 AND Durumu = 1 AND TahsilatTarihi IS NULL AND Vade = '2027-03-01 00:00:00.000' AND IslemID = 2000011"))
 
-            ' All three went under one receipt number; its drawing lists them with their total,
-            ' the owner and the address.
+            ' All three went under one receipt number; its printed page lists them with their
+            ' total, the owner and the address.
             Assert.Equal(1, Scalar(Db, "SELECT COUNT(DISTINCT PrintID) FROM tblPara"))
             Dim printID As Long = CLng(Scalar(Db, "SELECT MAX(PrintID) FROM tblPara"))
             _ui.Run(Sub()
                         Dim makbuz As New Global.Site.NET.Test
                         makbuz.HareketID = printID
-                        Using bmp As New Bitmap(800, 600), g As Graphics = Graphics.FromImage(bmp)
-                            makbuz.PrintTahsilatTediye(New PaintEventArgs(g, New Rectangle(0, 0, 800, 600)))
+                        Dim preview As New Printing.PreviewPrintController
+                        makbuz.pdDocument.PrintController = preview
+                        makbuz.pdDocument.Print()
+                        Using page As New Bitmap(preview.GetPreviewPageInfo()(0).Image)
+                            Dim ink As Integer = 0
+                            For x As Integer = 0 To page.Width - 1 Step 2
+                                For y As Integer = 0 To page.Height - 1 Step 2
+                                    If page.GetPixel(x, y).GetBrightness() < 0.5 Then ink += 1
+                                Next
+                            Next
+                            Assert.True(ink > 500, "the page has " & ink & " dark points")
                         End Using
                         Dim ds As DataSet = CType(GetType(Global.Site.NET.Test).GetField("myDataset", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(makbuz), DataSet)
                         Assert.Equal(3, ds.Tables("tblPara").Rows.Count)

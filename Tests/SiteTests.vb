@@ -42,6 +42,21 @@ Public Class SiteTests
                         Assert.Equal(Format(100, "N2"), Site.lblGecikenBorc.Text)
                     End Sub)
 
+            ' The site's boxes show its row; one typed into, the toolbar's Kaydet-F5 saves it.
+            _ui.Run(Sub() Site.tcSite.SelectedTab = Site.tpSite)
+            Assert.True(Click("Deneme Sitesi"))
+            Keys("ctrl+a")
+            TypeText("Gul Sitesi")
+            Dim button As Drawing.Point
+            _ui.Run(Sub()
+                        Dim item As ToolStripItem = Site.tsBar.Items.Cast(Of ToolStripItem).First(Function(i) CStr(i.Tag) = "{F5}")
+                        button = Site.tsBar.PointToScreen(New Drawing.Point(item.Bounds.X + item.Bounds.Width \ 2, item.Bounds.Y + item.Bounds.Height \ 2))
+                    End Sub)
+            Xdo("mousemove " & button.X & " " & button.Y & " click 1")
+            Assert.True(Click("OK"))
+            Assert.Equal("Gul Sitesi", Scalar("cSite33401", "SELECT SiteAdi FROM tblSite"))
+            _ui.Run(Sub() Site.tcSite.SelectedTab = Site.tpBlok)
+
             ' F3 on the blocks adds a block through its dialog, F3 on the flats a flat of the
             ' chosen block; F5 saves both.
             KeysIn(Function() Site.dgBlok, "F3")
@@ -63,16 +78,15 @@ Public Class SiteTests
             Saved()
             Assert.Equal(240, CInt(Scalar("cSite33401", "SELECT SUM(Miktar) FROM tblUyeDefteri")))
 
-            ' A resident of the chosen flat, as the grid would add it.
+            ' Residents of the chosen flat, typed into its grid.
             _ui.Run(Sub()
                         Site.dgDaire.CurrentCell = Site.dgDaire.Rows(0).Cells(1)
-                        For Each sAdi As String In New String() {"Zeynep", "Can"}
-                            Dim dr As DataRow = Site.tblKisi.NewRow
-                            dr("DaireID") = 1
-                            dr("Adi") = sAdi
-                            Site.tblKisi.Rows.Add(dr)
-                        Next
+                        Site.tcUyeDefteri.SelectedTab = Site.tpDairedekiler
                     End Sub)
+            ClickCell(_ui, Function() Site.dgKisi, "AdiDataGridViewTextBoxColumn")
+            TypeText("Zeynep")
+            Keys("Return")
+            TypeText("Can")
             Saved()
             Assert.Equal(2, Scalar("cSite33401", "SELECT COUNT(*) FROM tblKisi WHERE DaireID = 1"))
 

@@ -428,13 +428,14 @@ AS
 GO
 -- The slips marked for printing (Yazdir 1) for rptTahakkukFisiKes, with the amount the ledger owes.
 CREATE PROCEDURE spTahakkukYazdir
+	@KayitID int = NULL
 AS
 	SELECT k.KayitID, b.BlokAdi, d.Kat, d.KapiNo, d.DaireSahibi, u.BorcTipi AS Tahakkuk, k.Tarih,
 		k.IlkEndex, k.SonEndex, k.SonEndex - k.IlkEndex AS Fark, k.BirimFiyat, u.Miktar AS Tutar, k.OdemeTarihi
 	FROM tblDaireTahakkuk k INNER JOIN tblDaire d ON k.DaireID = d.DaireID
 		INNER JOIN tblBlok b ON d.BlokID = b.BlokID
 		INNER JOIN tblUyeDefteri u ON u.IslemID = CAST(k.KayitID AS bigint) * 10 + 2
-	WHERE k.Yazdir = 1
+	WHERE (@KayitID IS NULL AND k.Yazdir = 1) OR k.KayitID = @KayitID
 	ORDER BY b.BlokAdi, d.Kat, d.DaireID
 GO
 -- Day-end (frmGunSonu): the money movements, tblPara rows (TableID 1, the flat's owner for a

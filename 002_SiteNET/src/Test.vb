@@ -183,7 +183,13 @@ Public Class Test
     End Sub
 
     Private Sub pdDocument_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles pdDocument.PrintPage
-        PrintTahsilatTediye(New PaintEventArgs(e.Graphics, e.MarginBounds))
+        ' Mono's printing leaves out text drawn into a layout rectangle: the page is drawn on a
+        ' bitmap, as on the screen, and the bitmap is printed.
+        Using page As New Bitmap(e.PageBounds.Width, e.PageBounds.Height), g As Graphics = Graphics.FromImage(page)
+            g.Clear(Color.White)
+            PrintTahsilatTediye(New PaintEventArgs(g, e.MarginBounds))
+            e.Graphics.DrawImage(page, New Rectangle(0, 0, e.PageBounds.Width, e.PageBounds.Height))
+        End Using
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click

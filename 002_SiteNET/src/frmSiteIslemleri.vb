@@ -15,8 +15,6 @@ Public Class frmSiteIslemleri
             sources(i).DataMember = ""
             sources(i).DataSource = tables(i)
         Next
-        dgTahakkuk.DataMember = ""
-        dgTahakkuk.DataSource = tblTahakkuk
         TypedRows(Me)
         cAGelirID.DataSource = tblGelir.DefaultView : cAGelirID.DisplayMember = "Gelir" : cAGelirID.ValueMember = "GelirID"
         cGelirID.DataSource = tblGelir.DefaultView : cGelirID.DisplayMember = "Gelir" : cGelirID.ValueMember = "GelirID"
@@ -240,15 +238,37 @@ Public Class frmSiteIslemleri
         e.Row.Cells("cDaireSahibi").Value = False
     End Sub
 
+    ''' <summary>The grid the reprint menu was opened on.</summary>
+    Private dgMenu As DataGridView
+
     ''' <summary>A right click on a collection or an accrual opens the reprint menu.</summary>
     Private Sub dgPara_CellMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles dgPara.CellMouseClick, dgDaireTahakkuk.CellMouseClick
         If e.Button <> Windows.Forms.MouseButtons.Right OrElse e.RowIndex < 0 Then Exit Sub
         Dim dg As DataGridView = CType(sender, DataGridView)
         dg.CurrentCell = dg.Rows(e.RowIndex).Cells(e.ColumnIndex)
+        dgMenu = dg
         cmsMenu.Show(Cursor.Position)
     End Sub
 
     Private Sub tsmMakbuzKes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmMakbuzKes.Click
+        If dgMenu Is dgDaireTahakkuk Then
+            ' The accrual's slip, as frmTahakkukOlustur prints the marked ones.
+            If IsNothing(dgDaireTahakkuk.CurrentRow) Then Exit Sub
+            Dim dsFis As New DataSet
+            Dim taFis As New SqlClient.SqlDataAdapter("spTahakkukYazdir", sConBag)
+            taFis.SelectCommand.CommandType = CommandType.StoredProcedure
+            taFis.SelectCommand.Parameters.AddWithValue("@KayitID", CType(dgDaireTahakkuk.CurrentRow.DataBoundItem, DataRowView).Item("KayitID"))
+            taFis.Fill(dsFis, "spTahakkukYazdir")
+            Dim crTahakkuk As New rptTahakkukFisiKes
+            crTahakkuk.Database.Tables("spTahakkukFisi").SetDataSource(dsFis.Tables("spTahakkukYazdir"))
+            crTahakkuk.Database.Tables("tblSite").SetDataSource(tblSite)
+            Dim pdDialog As New PrintDialog
+            If pdDialog.ShowDialog <> Windows.Forms.DialogResult.Cancel Then
+                crTahakkuk.PrintOptions.PrinterName = pdDialog.PrinterSettings.PrinterName
+                crTahakkuk.PrintToPrinter(pdDialog.PrinterSettings.Copies, True, 0, 0)
+            End If
+            Exit Sub
+        End If
         If IsNothing(dgPara.CurrentRow) Then Exit Sub
         PrintTahsilatTediye(FindPrintID(CType(dgPara.CurrentRow.DataBoundItem, DataRowView).Item("ParaID")))
     End Sub

@@ -50,11 +50,15 @@ Module mdlMain
     End Function
 
     ''' <summary>
-    ''' Ends the cell and the row being edited in every grid below parent, as Validate does (Mono's
-    ''' does nothing). A new row that nothing was typed into stays out of its table.
+    ''' Ends the cell and the row being edited in every grid below parent and writes every bound
+    ''' box, as Validate does (Mono's does nothing). A new row that nothing was typed into stays out
+    ''' of its table.
     ''' </summary>
     Public Sub EndGridEdits(ByVal parent As Control)
         For Each c As Control In parent.Controls
+            For Each b As Binding In c.DataBindings
+                b.WriteValue()
+            Next
             If TypeOf c Is DataGridView AndAlso Not IsNothing(CType(c, DataGridView).DataSource) Then
                 Dim dg As DataGridView = CType(c, DataGridView)
                 dg.EndEdit()
