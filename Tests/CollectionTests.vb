@@ -128,10 +128,11 @@ Public Class CollectionTests
             _ui.Run(Sub()
                         Dim makbuz As New Global.Site.NET.Test
                         makbuz.HareketID = printID
-                        Dim preview As New Printing.PreviewPrintController
-                        makbuz.pdDocument.PrintController = preview
-                        makbuz.pdDocument.Print()
-                        Using page As New Bitmap(preview.GetPreviewPageInfo()(0).Image)
+                        ' The document's PrintPage, raised on a page (no printer is installed here).
+                        Using page As New Bitmap(850, 1100), g As Graphics = Graphics.FromImage(page)
+                            g.Clear(Color.White)
+                            Dim args As New Printing.PrintPageEventArgs(g, New Rectangle(100, 100, 650, 900), New Rectangle(0, 0, 850, 1100), New Printing.PageSettings)
+                            GetType(Printing.PrintDocument).GetMethod("OnPrintPage", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(makbuz.pdDocument, New Object() {args})
                             Dim ink As Integer = 0
                             For x As Integer = 0 To page.Width - 1 Step 2
                                 For y As Integer = 0 To page.Height - 1 Step 2
