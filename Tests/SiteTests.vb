@@ -97,7 +97,17 @@ Public Class SiteTests
             Assert.True(Click("Yes"))
             Saved()
             Assert.Equal(0, Scalar("cSite33401", "SELECT COUNT(*) FROM tblDaire WHERE KapiNo = '2'"))
-            Global.Site.NET.ProgramParametreleri.AdminPassword = "1234"
+            ' An admin password set in its dialog (the parameters' link and the Sezon menu open it)
+            ' is asked at the next deletion.
+            _ui.Run(Sub() Global.Site.NET.My.MyProject.Forms.frmChangePassword.Show())
+            Assert.NotEqual("", WaitForWindow("Yönetici Şifresi", 20))
+            Assert.True(ClickBeside("Yeni Şifre:", 140))
+            TypeText("1234")
+            Assert.True(ClickBeside("Yeni Şifre Tekrar:", 140))
+            TypeText("1234")
+            Assert.True(Click("&Kaydet"))
+            Assert.True(Click("OK"))
+            Assert.True(Click("&Kapat"))
             _ui.Run(Sub() Site.dgBlok.CurrentCell = Site.dgBlok.Rows(1).Cells(0))
             KeysIn(Function() Site.dgBlok, "F4")
             Assert.True(Click("Yes"))
