@@ -122,25 +122,15 @@ Public Class CashBankTests
         _ui = New UiForm(Function() Global.Site.NET.My.MyProject.Forms.frmBankaTanitimi)
         Dim tanitim As Global.Site.NET.frmBankaTanitimi = CType(_ui.Form, Global.Site.NET.frmBankaTanitimi)
         Try
-            ' A third account, a POS one, and with it chosen, the rate of two instalments, as the
-            ' grids would add them (Mono's grid fails on a row typed into its new row).
-            _ui.Run(Sub()
-                        Dim banka As DataTable = CType(tanitim.dgBanka.DataSource, DataTable)
-                        Dim dr As DataRow = banka.NewRow
-                        dr("Adi") = "Halkbank"
-                        dr("HesapNo") = "333"
-                        dr("Pos") = True
-                        banka.Rows.Add(dr)
-                    End Sub)
-            _ui.Run(Sub() tanitim.dgBanka.CurrentCell = tanitim.dgBanka.Rows(2).Cells("Adi"))
-            _ui.Run(Sub()
-                        Dim faiz As DataTable = CType(tanitim.dgPosFaiz.DataSource, DataView).Table
-                        Dim dr As DataRow = faiz.NewRow
-                        dr("Taksit") = 2
-                        dr("Vadeli") = 3
-                        faiz.Rows.Add(dr)
-                        Assert.Equal(1, faiz.Select("BankaID = 3").Length)
-                    End Sub)
+            ' A third account, a POS one, and with it chosen, the rate of two instalments, typed
+            ' into the grids.
+            ClickCell(_ui, Function() tanitim.dgBanka, "Adi")
+            TypeText("Halkbank")
+            Keys("Tab Tab")
+            TypeText("333")
+            Keys("Tab Tab space")
+            ClickCell(_ui, Function() tanitim.dgPosFaiz, "Taksit")
+            Keys("2 Tab 3 Tab")
             Press(tanitim.dgBanka, "Banka Hesabı Tanıtımı", "F5")
             Assert.True(Click("OK"))
             Assert.Equal(1, Scalar(Db, "SELECT COUNT(*) FROM tblBanka WHERE BankaID = 3 AND Adi = 'Halkbank' AND HesapNo = '333' AND Pos = 1 AND Silindi = 0"))
@@ -156,11 +146,8 @@ Public Class CashBankTests
 
             _ui = New UiForm(Function() Global.Site.NET.My.MyProject.Forms.frmBankalar)
             Dim bankalar As Global.Site.NET.frmBankalar = CType(_ui.Form, Global.Site.NET.frmBankalar)
-            _ui.Run(Sub()
-                        Dim dr As DataRow = CType(bankalar.dgBankalar.DataSource, DataTable).NewRow
-                        dr("Adi") = "Akbank"
-                        CType(bankalar.dgBankalar.DataSource, DataTable).Rows.Add(dr)
-                    End Sub)
+            ClickCell(_ui, Function() bankalar.dgBankalar, "Adi")
+            TypeText("Akbank")
             Press(bankalar.dgBankalar, "Bankalar Listesi", "F5")
             Assert.True(Click("OK"))
             Assert.Equal(1, Scalar(Db, "SELECT COUNT(*) FROM tblBankalar WHERE Adi = 'Akbank'"))
