@@ -30,6 +30,7 @@ Public Class SiteTests
         Execute("cSite33401", "INSERT INTO tblBlok (BlokAdi, KatSayisi, IlkKat, KatBasiDaire, BaslangicKapiNo) VALUES ('A Blok', 1, 1, 2, 1)")
         Execute("cSite33401", "INSERT INTO tblDaire (BlokID, Kat, KapiNo, IlkBakiye, DaireSahibi) VALUES (1, 1, '1', 0, 'Ali Veli')")
         Execute("cSite33401", "INSERT INTO tblUyeBorc (Tarih, BorcTipi, Miktar, Faiz, Vade, GelirID) VALUES ('2026-01-01 00:00:00.000', 'Ocak Aidatı', 100, 0, '2026-01-28 00:00:00.000', 1)")
+        Execute("cSite33401", "INSERT INTO tblTahakkuk (Tahakkuk, BirimFiyat, Gun, Faiz) VALUES ('SU', 0.25, 10, 0)")
         UseSeason("3401")
         _ui = New UiForm(Function() Global.Site.NET.My.MyProject.Forms.frmSiteIslemleri)
         Try
@@ -55,6 +56,11 @@ Public Class SiteTests
             Xdo("mousemove " & button.X & " " & button.Y & " click 1")
             Assert.True(Click("OK"))
             Assert.Equal("Gul Sitesi", Scalar("cSite33401", "SELECT SiteAdi FROM tblSite"))
+            ' The parameters tab opens with its charge types; the compound interest box is saved.
+            _ui.Run(Sub() Site.tcSite.SelectedTab = Site.tpParametreler)
+            Assert.True(Click("Faiz Hesaplarken Bileşik Faiz Kullan"))
+            Saved()
+            Assert.Equal(True, Scalar("cSite33401", "SELECT BilesikFaiz FROM tblSystem"))
             _ui.Run(Sub() Site.tcSite.SelectedTab = Site.tpBlok)
 
             ' F3 on the blocks adds a block through its dialog, F3 on the flats a flat of the

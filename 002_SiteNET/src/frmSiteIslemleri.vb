@@ -15,6 +15,8 @@ Public Class frmSiteIslemleri
             sources(i).DataMember = ""
             sources(i).DataSource = tables(i)
         Next
+        ' A season with no start date yet: Mono's binding cannot show a NULL in the date box.
+        DateTimePicker1.DataBindings(0).NullValue = Today
         TypedRows(Me)
         cAGelirID.DataSource = tblGelir.DefaultView : cAGelirID.DisplayMember = "Gelir" : cAGelirID.ValueMember = "GelirID"
         cGelirID.DataSource = tblGelir.DefaultView : cGelirID.DisplayMember = "Gelir" : cGelirID.ValueMember = "GelirID"
