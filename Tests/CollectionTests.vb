@@ -155,6 +155,31 @@ Public Class CollectionTests
     End Sub
 
     <Fact>
+    Public Sub TheMemberPanelTakesACollectionThatLowersTheDebt()
+        NewSite()
+        Dim folder As String = MainProgramFolder()
+        Dim p As Process = LogIn(folder, "3501")
+        Try
+            Assert.True(LoggedIn(folder))
+            Assert.True(Click("Üye Tahsilat Kaydı"))
+            Assert.NotEqual("", WaitForWindow("Ödeme / Tahsilat Kaydet", 20))
+            Assert.True(ClickBeside("Daire Kodu:", 130))
+            TypeText("1")
+            Keys("Return")
+            Assert.True(ClickBeside("İşlem Miktarı:", 140))
+            Keys("ctrl+a")
+            TypeText("100")
+            Keys("F5")
+            Assert.Equal(1, WaitForCount(Db, "SELECT COUNT(*) FROM tblPara", 1))
+            Assert.Equal(1, Scalar(Db, "SELECT COUNT(*) FROM tblPara WHERE Cikis = 0 AND Miktar = 100 AND CariID = 1"))
+            Assert.Equal(100D, CDec(Scalar(Db, "SELECT SUM(Kalan) FROM tblUyeDefteri WHERE DaireID = 1")))
+        Finally
+            Close(p)
+            DropSeason("3501")
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub RefusesAMissingFlatAndAZeroAmountAndRecordsAPayment()
         NewSite()
         Open(False)

@@ -50,22 +50,14 @@ Public Class WizardTests
             Assert.True(Click("İleri >"))
             NextRefused("Aidat Tanımlama.")
             ' Three months' dues of 100 (each new row starts as the next month's), the first of type
-            ' Devir, chosen in its list.
+            ' Devir, chosen in its list by keyboard.
             ClickCell(_ui, Function() _wizard.UcAidat.dgUyeBorc, "cMiktar")
             For month As Integer = 1 To 3
                 Keys("1 0 0 Return")
             Next
+            ' Its D chooses Devir, the first item of that letter.
             ClickCell(_ui, Function() _wizard.UcAidat.dgUyeBorc, "cGelirID", 0)
-            ClickCell(_ui, Function() _wizard.UcAidat.dgUyeBorc, "cGelirID", 0)
-            ' Devir is the third item of the list that opens below the cell.
-            Dim item As Drawing.Point
-            OnUi(Sub()
-                     Dim combo As ComboBox = CType(_wizard.UcAidat.dgUyeBorc.EditingControl, ComboBox)
-                     item = combo.PointToScreen(New Drawing.Point(combo.Width \ 2, combo.Height + combo.ItemHeight * 5 \ 2))
-                 End Sub)
-            Xdo("mousemove " & item.X & " " & item.Y & " click 1")
-            Threading.Thread.Sleep(700)
-            Assert.True(Focus("NORVIDEX Site.NET3 Site Tanımlama Sihirbazı"))
+            Keys("d")
             ClickCell(_ui, Function() _wizard.UcAidat.dgUyeBorc, "cMiktar", 0)
             Assert.True(Click("İleri >"))
             NextRefused("Elektrik Tahakkuk Tanımlama.")
