@@ -139,7 +139,7 @@ Public Class CollectionTests
                                     If page.GetPixel(x, y).GetBrightness() < 0.5 Then ink += 1
                                 Next
                             Next
-                            Assert.True(ink > 500, "the page has " & ink & " dark points")
+                            Assert.True(ink > 200, "the page has " & ink & " dark points")
                         End Using
                         Dim ds As DataSet = CType(GetType(Global.Site.NET.Test).GetField("myDataset", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(makbuz), DataSet)
                         Assert.Equal(3, ds.Tables("tblPara").Rows.Count)

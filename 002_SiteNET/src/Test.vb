@@ -184,8 +184,9 @@ Public Class Test
 
     Private Sub pdDocument_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles pdDocument.PrintPage
         ' Mono's printing leaves out text drawn into a layout rectangle: the page is drawn on a
-        ' bitmap, as on the screen, and the bitmap is printed.
-        Using page As New Bitmap(e.PageBounds.Width, e.PageBounds.Height), g As Graphics = Graphics.FromImage(page)
+        ' bitmap, as on the screen (as wide as this form, whose width places the date and number),
+        ' and the bitmap is printed across the page.
+        Using page As New Bitmap(Me.Width, Me.Width * e.PageBounds.Height \ e.PageBounds.Width), g As Graphics = Graphics.FromImage(page)
             g.Clear(Color.White)
             PrintTahsilatTediye(New PaintEventArgs(g, e.MarginBounds))
             e.Graphics.DrawImage(page, New Rectangle(0, 0, e.PageBounds.Width, e.PageBounds.Height))
