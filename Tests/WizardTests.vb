@@ -54,6 +54,8 @@ Public Class WizardTests
             ClickCell(_ui, Function() _wizard.UcAidat.dgUyeBorc, "cMiktar")
             For month As Integer = 1 To 3
                 Keys("1 0 0 Return")
+                ' The next new row takes its defaults after the Return.
+                Threading.Thread.Sleep(1000)
             Next
             ' Its D chooses Devir, the first item of that letter.
             ClickCell(_ui, Function() _wizard.UcAidat.dgUyeBorc, "cGelirID", 0)
