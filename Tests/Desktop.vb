@@ -178,8 +178,8 @@ End Module
 
 ''' <summary>Grid cells of a form run in this process, clicked on the display as a user clicks them.</summary>
 Public Module Grids
-    ''' <summary>Clicks the cell of the grid in the column named column and row (the grid's new row when -1).</summary>
-    Public Sub ClickCell(ByVal ui As UiForm, ByVal grid As Func(Of DataGridView), ByVal column As String, Optional ByVal row As Integer = -1)
+    ''' <summary>Clicks the cell of the grid in the column named column and row (the grid's new row when -1) with the mouse button.</summary>
+    Public Sub ClickCell(ByVal ui As UiForm, ByVal grid As Func(Of DataGridView), ByVal column As String, Optional ByVal row As Integer = -1, Optional ByVal button As Integer = 1)
         Dim p As Drawing.Point, window As String = ""
         ui.Run(Sub()
                    Dim g As DataGridView = grid()
@@ -189,7 +189,7 @@ Public Module Grids
                End Sub)
         ' The keys typed next go to the window.
         Assert.True(Focus(window))
-        Xdo("mousemove " & p.X & " " & p.Y & " click 1")
+        Xdo("mousemove " & p.X & " " & p.Y & " click " & button)
         Threading.Thread.Sleep(800)
     End Sub
 End Module
@@ -201,6 +201,8 @@ End Module
 Public Class UiForm
     Public Form As Form
     Private ReadOnly _thread As Threading.Thread
+    ''' <summary>The windows on the display before the form showed.</summary>
+    Private ReadOnly _windows As String() = Xdo("search --onlyvisible --name .*").Split({ControlChars.Lf}, StringSplitOptions.RemoveEmptyEntries)
 
     Public Sub New(ByVal make As Func(Of Form))
         Dim shown As New Threading.ManualResetEvent(False)
@@ -242,9 +244,10 @@ Public Class UiForm
         ' Any finalizer left to run does so now, inside this test.
         GC.Collect()
         GC.WaitForPendingFinalizers()
-        ' Mono can leave a closed message box's window mapped: hidden, so that the next test
-        ' finds only the windows it opens.
-        For Each id As String In Xdo("search --onlyvisible --pid " & Process.GetCurrentProcess().Id).Split({ControlChars.Lf}, StringSplitOptions.RemoveEmptyEntries)
+        ' Mono can leave the windows of closed forms and message boxes mapped, without marking
+        ' them as this process's: every window shown since the form's start is hidden, so that
+        ' the next test finds only the windows it opens.
+        For Each id As String In Xdo("search --onlyvisible --name .*").Split({ControlChars.Lf}, StringSplitOptions.RemoveEmptyEntries).Except(_windows)
             Xdo("windowunmap " & id)
         Next
     End Sub

@@ -94,7 +94,8 @@ Public Module Season
         Dim firstUse As Boolean = Not File.Exists(Path.Combine(folder, "Firma.xml"))
         Dim p As Process = StartProgram("Site.Net.exe", folder)
         If firstUse Then Click("No")
-        WaitForWindow("Oturum Aç")
+        ' The keyboard goes to the login (nothing gives it back after the offer closes).
+        Focus("Oturum Aç")
         ' The season box shows the remembered season, or 2007 the first time; focus goes on
         ' through the user name to the password.
         Click(If(firstUse, "2007", WindowNames().First(Function(n) IsNumeric(n))))

@@ -146,6 +146,22 @@ Public Class SiteTests
             Assert.NotEqual("", WaitForWindow("Yazdırma Tercihi", 20))
             Assert.True(Click("No"))
             _ui.Run(Sub() Assert.Equal(Format(120, "N2"), Site.lblTahsilatToplami.Text))
+
+            ' A right click on one of the flat's accruals reprints that accrual's slip.
+            Execute("cSite33401", "INSERT INTO tblDaireTahakkuk (DaireID, TahakkukID, Tarih, IlkEndex, SonEndex, BirimFiyat, OdemeTarihi, Yazdir) VALUES (1, 1, '2026-11-01 00:00:00.000', 10, 30, 0.25, '2026-11-11 00:00:00.000', 0)")
+            _ui.Run(Sub() Site.tcUyeDefteri.SelectedTab = Site.tpTahakkuklar)
+            Dim output As IO.TextWriter = Console.Out, printed As New IO.StringWriter
+            Console.SetOut(printed)
+            Try
+                ClickCell(_ui, Function() Site.dgDaireTahakkuk, "TarihDataGridViewTextBoxColumn1", 0, 3)
+                Xdo("mousemove_relative 40 10 click 1")
+                Answer("Print", "Return")
+                Assert.True(Threading.SpinWait.SpinUntil(Function() printed.ToString().Contains("Printer: "), 20000))
+            Finally
+                Console.SetOut(output)
+            End Try
+            Assert.Contains("[spTahakkukFisi]", printed.ToString())
+            Assert.Contains("A Blok | 1 | 1 | Ali Veli | SU", printed.ToString())
         Finally
             _ui.Close(Sub() Global.Site.NET.My.MyProject.Forms.frmMain.Dispose())
             DropSeason("3401")

@@ -22,6 +22,8 @@ Public Class frmBankaHesapDefteri
         cbBanka.DisplayMember = "BankaAdi"
         cbBanka.ValueMember = "BankaID"
         cbBanka.SelectedIndex = -1
+        ' With no account Mono keeps the text of the DataSet it was bound to first.
+        cbBanka.Text = ""
 
         dtTarih1.Value = Now
         dtTarih1.Checked = False
