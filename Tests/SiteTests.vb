@@ -84,7 +84,7 @@ Public Class SiteTests
             Saved()
             Assert.Equal(240, CInt(Scalar("cSite33401", "SELECT SUM(Miktar) FROM tblUyeDefteri")))
 
-            ' Residents of the chosen flat, typed into its grid.
+            ' Residents of the chosen flat, typed into its grid (the new row left after them is no resident).
             _ui.Run(Sub()
                         Site.dgDaire.CurrentCell = Site.dgDaire.Rows(0).Cells(1)
                         Site.tcUyeDefteri.SelectedTab = Site.tpDairedekiler
@@ -93,6 +93,7 @@ Public Class SiteTests
             TypeText("Zeynep")
             Keys("Return")
             TypeText("Can")
+            Keys("Return")
             Saved()
             Assert.Equal(2, Scalar("cSite33401", "SELECT COUNT(*) FROM tblKisi WHERE DaireID = 1"))
 

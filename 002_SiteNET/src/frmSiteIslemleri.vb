@@ -123,7 +123,6 @@ Public Class frmSiteIslemleri
             bsSite.EndEdit()
             bsSystem.EndEdit()
             bsUyeBorc.EndEdit()
-            bsKisi.EndEdit()
             Dim chgRecords As DataTable = tblUyeBorc.GetChanges(DataRowState.Modified)
             taBlok.Update(tblBlok)
             taDaire.Update(tblDaire)
