@@ -105,7 +105,7 @@ Public Module Desktop
     ''' Clicks the screen at x, y. Mono sends a click to the control the pointer last moved over,
     ''' so the pointer moves inside first.
     ''' </summary>
-    Private Sub ClickScreen(ByVal x As Integer, ByVal y As Integer)
+    Public Sub ClickScreen(ByVal x As Integer, ByVal y As Integer)
         Xdo("mousemove " & (x + 4) & " " & (y - 12))
         Threading.Thread.Sleep(500)
         Xdo("mousemove " & x & " " & y)
@@ -191,6 +191,16 @@ Public Module Grids
         Assert.True(Focus(window))
         Xdo("mousemove " & p.X & " " & p.Y & " click " & button)
         Threading.Thread.Sleep(800)
+    End Sub
+
+    ''' <summary>Clicks the button of a form's toolbar whose Tag names the key, such as "{F5}".</summary>
+    Public Sub ClickTool(ByVal ui As UiForm, ByVal toolbar As Func(Of ToolStrip), ByVal key As String)
+        Dim p As Drawing.Point
+        ui.Run(Sub()
+                   Dim item As ToolStripItem = toolbar().Items.Cast(Of ToolStripItem).First(Function(i) CStr(i.Tag) = key)
+                   p = toolbar().PointToScreen(New Drawing.Point(item.Bounds.X + item.Bounds.Width \ 2, item.Bounds.Y + item.Bounds.Height \ 2))
+               End Sub)
+        ClickScreen(p.X, p.Y)
     End Sub
 End Module
 

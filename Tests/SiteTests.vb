@@ -48,12 +48,7 @@ Public Class SiteTests
             Assert.True(Click("Deneme Sitesi"))
             Keys("ctrl+a")
             TypeText("Gul Sitesi")
-            Dim button As Drawing.Point
-            _ui.Run(Sub()
-                        Dim item As ToolStripItem = Site.tsBar.Items.Cast(Of ToolStripItem).First(Function(i) CStr(i.Tag) = "{F5}")
-                        button = Site.tsBar.PointToScreen(New Drawing.Point(item.Bounds.X + item.Bounds.Width \ 2, item.Bounds.Y + item.Bounds.Height \ 2))
-                    End Sub)
-            Xdo("mousemove " & button.X & " " & button.Y & " click 1")
+            ClickTool(_ui, Function() Site.tsBar, "{F5}")
             Assert.True(Click("OK"))
             Assert.Equal("Gul Sitesi", Scalar("cSite33401", "SELECT SiteAdi FROM tblSite"))
             ' The parameters tab opens with its charge types; the compound interest box is saved.
@@ -72,10 +67,14 @@ Public Class SiteTests
             KeysIn(Function() Site.dgDaire, "F3")
             Assert.NotEqual("", WaitForWindow("Yeni Daire Tanıtımı", 20))
             _ui.Run(Sub() Global.Site.NET.My.MyProject.Forms.frmDaireTanitimi.txtKapiNo.Text = "2")
+            ' The floor typed, not spun (Tab from the door number).
+            Answer("Yeni Daire Tanıtımı", "Tab")
+            TypeText("3")
             Assert.True(Click("&Kaydet"))
             Saved()
             Assert.Equal("B Blok", Scalar("cSite33401", "SELECT BlokAdi FROM tblBlok WHERE BlokID = 2"))
             Assert.Equal(1, Scalar("cSite33401", "SELECT BlokID FROM tblDaire WHERE KapiNo = '2'"))
+            Assert.Equal(3, Scalar("cSite33401", "SELECT Kat FROM tblDaire WHERE KapiNo = '2'"))
             ' The new flat owes the due too.
             Assert.Equal(2, Scalar("cSite33401", "SELECT COUNT(*) FROM tblUyeDefteri"))
 
@@ -96,6 +95,12 @@ Public Class SiteTests
             Keys("Return")
             Saved()
             Assert.Equal(2, Scalar("cSite33401", "SELECT COUNT(*) FROM tblKisi WHERE DaireID = 1"))
+            ' Another flat chosen and this one again: it lists exactly its residents, and F5 adds none.
+            ClickCell(_ui, Function() Site.dgDaire, "KapiNoDataGridViewTextBoxColumn", 1)
+            ClickCell(_ui, Function() Site.dgDaire, "KapiNoDataGridViewTextBoxColumn", 0)
+            Saved()
+            Assert.Equal(2, Scalar("cSite33401", "SELECT COUNT(*) FROM tblKisi"))
+            _ui.Run(Sub() Assert.Equal({"Zeynep", "Can"}, Site.dgKisi.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells("AdiDataGridViewTextBoxColumn").Value.ToString())))
 
             ' F4 deletes the current row of the focused grid: a flat with no admin password, a
             ' block with one only after the right password.
@@ -166,6 +171,39 @@ Public Class SiteTests
         Finally
             _ui.Close(Sub() Global.Site.NET.My.MyProject.Forms.frmMain.Dispose())
             DropSeason("3401")
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Opened a second time in the main window's MDI area (Sezon, Site İşlemleri), the screen
+    ''' shows the site's row in its boxes and saves what is typed into them.
+    ''' </summary>
+    <Fact>
+    Public Sub ASecondOpeningShowsAndSavesTheSiteBoxes()
+        NewSeason("3402")
+        Execute("cSite33402", "EXEC spInsertSystemItems")
+        UseSeason("3402")
+        _ui = New UiForm(Function() New Form With {.IsMdiContainer = True, .Size = New Drawing.Size(1000, 800)})
+        Try
+            For i As Integer = 1 To 2
+                _ui.Run(Sub()
+                            With Global.Site.NET.My.MyProject.Forms.frmSiteIslemleri
+                                .MdiParent = _ui.Form
+                                .Show()
+                                .tcSite.SelectedTab = .tpSite
+                            End With
+                        End Sub)
+                Assert.True(Click("Deneme Sitesi", 20))
+                If i = 1 Then Keys("Escape")
+            Next
+            Keys("ctrl+a")
+            TypeText("Gul Sitesi")
+            Keys("F5")
+            Assert.True(Click("OK"))
+            Assert.Equal("Gul Sitesi", Scalar("cSite33402", "SELECT SiteAdi FROM tblSite"))
+        Finally
+            _ui.Close(Sub() Global.Site.NET.My.MyProject.Forms.frmMain.Dispose())
+            DropSeason("3402")
         End Try
     End Sub
 

@@ -15,15 +15,23 @@ Public Class frmSiteIslemleri
             sources(i).DataMember = ""
             sources(i).DataSource = tables(i)
         Next
+        ' Its own binding context: as an MDI child it would share the main window's, which Mono
+        ' does not hand to the boxes of a second child (they stayed empty and saved nothing).
+        Me.BindingContext = New BindingContext
         ' A season with no start date yet: Mono's binding cannot show a NULL in the date box.
         DateTimePicker1.DataBindings(0).NullValue = Today
         TypedRows(Me)
         cAGelirID.DataSource = tblGelir.DefaultView : cAGelirID.DisplayMember = "Gelir" : cAGelirID.ValueMember = "GelirID"
         cGelirID.DataSource = tblGelir.DefaultView : cGelirID.DisplayMember = "Gelir" : cGelirID.ValueMember = "GelirID"
         ' The three groups share the window: blocks and the site's tabs on top, the flats on the
-        ' left, the chosen flat's member operations beside them.
+        ' left, the chosen flat's member operations beside them. The site's boxes and the charge
+        ' types grid scroll into view where the top is lower than they need.
         gbBlok.Dock = DockStyle.Top
         gbBlok.Height = 230
+        For Each tp As TabPage In New TabPage() {tpSite, tpParametreler}
+            tp.AutoScroll = True
+            tp.AutoScrollMinSize = New Size(0, 300)
+        Next
         gbDaire.Dock = DockStyle.Left
         gbDaire.Width = 400
         gbUyeDefteri.Dock = DockStyle.Fill
@@ -180,8 +188,12 @@ Public Class frmSiteIslemleri
         tblDaireTahakkuk.Clear()
         daUye.Fill(tblDaireTahakkuk)
         taKisi.SelectCommand.Parameters("@DaireID").Value = iDaireID
+        ' Refilled unbound: the emptied grid would start a typed row (TypedRows) that the rows
+        ' filled in after it commit or hide.
+        dgKisi.DataSource = Nothing
         tblKisi.Clear()
         taKisi.Fill(tblKisi)
+        dgKisi.DataSource = bsKisi
 
         lblAdiSoyadi.Text = "" : lblAdres.Text = "" : lblEvTelefonu.Text = "" : lblIsTelefonu.Text = "" : lblCepTelefonu.Text = "" : lblKimlikNo.Text = ""
         If iDaireID > 0 Then

@@ -85,6 +85,9 @@ Module mdlBindControlsToAdress
     Private Sub nuLostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim mynu As NumericUpDown = CType(sender, NumericUpDown)
         mynu.BackColor = Drawing.Color.White
+        ' The typed text becomes the Value, as reading Value does on Windows: Mono's spinner misses
+        ' the first change typed after it has set its own text (a floor typed as 3 stayed 0).
+        GetType(UpDownBase).GetMethod("ValidateEditText", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(mynu, Nothing)
     End Sub
 
 End Module
