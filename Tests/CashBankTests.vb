@@ -364,14 +364,14 @@ Public Class CashBankTests
         End Try
     End Sub
 
-    ''' <summary>Opens the options of a listed cheque (Enter), chooses one by its button and saves it (F5, Yes).</summary>
+    ''' <summary>Opens the options of a listed cheque (Enter), chooses one by its button and saves it (the toolbar's Kaydet, Yes).</summary>
     Private Sub SetCheque(ByVal grid As DataGridView, ByVal paraID As Integer, ByVal status As String, Optional ByVal kasa As String = "")
         _ui.Run(Sub() grid.CurrentCell = grid.Rows(RowOf(grid, "cParaID", paraID)).Cells("cAdi"))
         Press(grid, "Vadedekiler Raporu", "Return")
         Assert.NotEqual("", WaitForWindow("Çek / Senet Durumu", 20))
         Assert.True(Click(status))
         If kasa <> "" Then _ui.Run(Sub() Application.OpenForms.OfType(Of Global.Site.NET.frmCekSenetSecenek).First().cbKasa.Text = kasa)
-        Answer("Çek / Senet Durumu", "F5")
+        ClickTool(_ui, Function() Application.OpenForms.OfType(Of Global.Site.NET.frmCekSenetSecenek).First().tsBar, "{F5}")
         Answer("Kayıt Onay", "Return")
     End Sub
 

@@ -189,10 +189,10 @@ Public Class CollectionTests
             _ui.Run(Sub() Assert.Equal("", Cari.lblDaireSahibi.Text))
             PressF5()
             Assert.True(Click("OK"))
-            ' An amount of zero with no discount is refused.
+            ' An amount emptied with no discount is refused, as zero (F5 while still in the box).
             LoadFlat("2")
-            _ui.Run(Sub() Cari.txtIslemMiktari.Text = Format(0, "N2"))
-            PressF5()
+            Assert.True(ClickBeside("İşlem Miktarı:", 140))
+            Keys("ctrl+a BackSpace F5")
             Assert.NotEqual("", WaitForWindow("Uyarı", 20))
             Assert.True(Click("OK"))
             Assert.Equal(0, Scalar(Db, "SELECT COUNT(*) FROM tblPara"))
@@ -219,6 +219,35 @@ Public Class CollectionTests
                         Assert.Equal("1", Cari.txtDaireKodu.Text)
                         Assert.Equal("Ali Veli", Cari.lblDaireSahibi.Text)
                     End Sub)
+        Finally
+            CloseForms()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' A due 30 days past its date with 1% a month: taking the total offered (principal and
+    ''' interest) leaves the line at 0; taking more leaves the excess as credit.
+    ''' </summary>
+    <Fact>
+    Public Sub ALinePaidAtItsOfferedTotalStandsAtZero()
+        NewSite()
+        Execute(Db, "DELETE FROM tblUyeBorc")
+        Execute(Db, "INSERT INTO tblUyeBorc (Tarih, BorcTipi, Aciklama, Miktar, Faiz, Vade, GelirID) VALUES ('2026-01-01 00:00:00.000', 'Kasım Aidatı', 'Aidat', 150, 1, '" & Today.AddDays(-30).ToString("yyyy-MM-dd") & " 00:00:00.000', 1)")
+        Open(True)
+        Try
+            LoadFlat("1")
+            _ui.Run(Sub() Assert.Equal(Format(151.5, "N2"), Cari.txtIslemMiktari.Text))
+            PressF5()
+            Assert.Equal(1, WaitForCount(Db, "SELECT COUNT(*) FROM tblPara", 1))
+            Assert.Equal(0D, CDec(Scalar(Db, "SELECT SUM(Kalan) FROM tblUyeDefteri WHERE DaireID = 1")))
+            Assert.Equal(1.5D, CDec(Scalar(Db, "SELECT Faiz FROM tblUyeDefteri WHERE DaireID = 1")))
+
+            LoadFlat("2")
+            _ui.Run(Sub() Cari.txtIslemMiktari.Text = Format(160, "N2"))
+            PressF5()
+            Answer("Tahsilat Onay", "Return")
+            Assert.Equal(2, WaitForCount(Db, "SELECT COUNT(*) FROM tblPara", 2))
+            Assert.Equal(-8.5D, CDec(Scalar(Db, "SELECT SUM(Kalan) FROM tblUyeDefteri WHERE DaireID = 2")))
         Finally
             CloseForms()
         End Try

@@ -11,14 +11,20 @@ Public Class UpdateTests
         Dim updates As String = Path.Combine(folder, "Updates")
         Directory.CreateDirectory(updates)
         Directory.CreateDirectory(Path.Combine(folder, "Graphics"))
-        File.WriteAllText(Path.Combine(updates, "014Site.NET.exe"), "new program")
-        File.WriteAllText(Path.Combine(updates, "012Site.NET.exe"), "old program")
+        ' Of several numbered programs above the version, the highest is the one installed.
+        File.WriteAllText(Path.Combine(updates, "007Site.NET.exe"), "new program")
+        File.WriteAllText(Path.Combine(updates, "006Site.NET.exe"), "older program")
+        File.WriteAllText(Path.Combine(updates, "005Site.NET.exe"), "oldest program")
         File.WriteAllText(Path.Combine(updates, "logo.gif"), "image")
         File.WriteAllText(Path.Combine(updates, "DATABASE.SQL"), "script")
-        File.WriteAllText(Path.Combine(updates, "014Ekle.sql"), "numbered script")
+        File.WriteAllText(Path.Combine(updates, "007Ekle.sql"), "numbered script")
         File.WriteAllText(Path.Combine(updates, "UPDATE.EXE"), "updater")
         File.WriteAllText(Path.Combine(updates, "Oku.txt"), "plain")
-        Microsoft.Win32.Registry.SetValue("HKEY_CURRENT_USER\Software\Site.Net3", "Version", 13)
+        Microsoft.Win32.Registry.SetValue("HKEY_CURRENT_USER\Software\Site.Net3", "Version", 4)
+        ' Short-lived processes come and go while the updater looks for a running program.
+        Dim churn As New Process
+        churn.StartInfo = New ProcessStartInfo("/bin/bash", "-c ""while :; do /bin/true; done""") With {.UseShellExecute = False}
+        churn.Start()
 
         ' Without the Windows user's credentials, the server refuses the updater.
         Dim credentials As String = Environment.GetEnvironmentVariable("NTLM_USER_FILE")
@@ -34,6 +40,7 @@ Public Class UpdateTests
             Assert.True(Click("OK"))
             Assert.True(p.WaitForExit(30000))
         Finally
+            churn.Kill()
             If Not p.HasExited Then p.Kill()
         End Try
 
@@ -41,9 +48,9 @@ Public Class UpdateTests
         Assert.Equal("image", File.ReadAllText(Path.Combine(folder, "Graphics", "logo.gif")))
         Assert.Equal("script", File.ReadAllText(Path.Combine(folder, "DATABASE.SQL")))
         Assert.Equal("plain", File.ReadAllText(Path.Combine(folder, "Oku.txt")))
-        Assert.False(File.Exists(Path.Combine(folder, "014Ekle.sql")))
+        Assert.False(File.Exists(Path.Combine(folder, "007Ekle.sql")))
         Assert.False(File.Exists(Path.Combine(folder, "UPDATE.EXE")))
-        Assert.False(File.Exists(Path.Combine(folder, "014Site.NET.exe")))
+        Assert.False(File.Exists(Path.Combine(folder, "007Site.NET.exe")))
     End Sub
 
     ''' <summary>

@@ -95,8 +95,9 @@ Public Class frmMain
             ' The default is 0 when the value is missing, so any numbered NET.EXE is copied.
             dVersion = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Site.Net3", "Version", 0)
 
-            myFile = Dir(UpdateDirector & "\*.*")
-            Do While myFile <> ""
+            ' The files are taken in the order of their names (Dir gives the file system's
+            ' order), so of several numbered programs the highest is copied last.
+            For Each myFile In Directory.GetFiles(UpdateDirector).Select(AddressOf Path.GetFileName).OrderBy(Function(name) name)
                 Select Case UCase(myFile.Substring(myFile.Length - 3))
                     Case "EXE"
                         If myFile.Length > 7 Then
@@ -126,9 +127,8 @@ Public Class frmMain
                     Case Else
                         File.Copy(UpdateDirector & "\" & myFile, AppDirectory & "\" & myFile, True)
                 End Select
-                myFile = Dir()
                 My.Application.DoEvents()
-            Loop
+            Next
 
             lblStatus.Text = "Güncelleştime işlemi tamamlandı."
             MsgBox("Güncelleştirmeler başarıyla yüklenmiştir. ", MsgBoxStyle.Information, "Güncelleme")
@@ -181,10 +181,14 @@ Public Class frmMain
 
         For Each FoundProcessesIteration In FoundProcesses
 
-            ' ProcessName has no ".exe", so it is added before a case-insensitive compare.
-            If UCase(FoundProcessesIteration.ProcessName) & ".EXE" = UCase(kProcessID) Then
-                FoundProcessesIteration.Kill()
-            End If
+            ' ProcessName has no ".exe", so it is added before a case-insensitive compare. A
+            ' process that has ended since it was listed has no name and is passed over.
+            Try
+                If UCase(FoundProcessesIteration.ProcessName) & ".EXE" = UCase(kProcessID) Then
+                    FoundProcessesIteration.Kill()
+                End If
+            Catch ex As InvalidOperationException
+            End Try
 
         Next
     End Sub

@@ -318,18 +318,19 @@ BEGIN
 		WHEN 4 THEN 'Kredi Kartý' WHEN 5 THEN 'Banka Havalesi' END
 END
 GO
--- Interest on the unpaid part of a debt past its due date: the debt's own monthly rate, or the
--- season's (tblSystem.AylikFaiz) when it has none, for each 30 days overdue; compounded when
--- tblSystem.BilesikFaiz is set.
-CREATE FUNCTION dbo.fnFaiz (@Anapara money, @Vade datetime, @Oran real)
+-- Interest on the unpaid part of a debt past its due date, up to @Tarih (today when NULL): the
+-- debt's own monthly rate, or the season's (tblSystem.AylikFaiz) when it has none, for each 30
+-- days overdue; compounded when tblSystem.BilesikFaiz is set.
+CREATE FUNCTION dbo.fnFaiz (@Anapara money, @Vade datetime, @Oran real, @Tarih datetime)
 RETURNS money
 AS
 BEGIN
 	DECLARE @Ay float, @Bilesik bit
-	IF @Anapara IS NULL OR @Anapara <= 0 OR @Vade IS NULL OR @Vade >= GETDATE() RETURN 0
+	SET @Tarih = ISNULL(@Tarih, GETDATE())
+	IF @Anapara IS NULL OR @Anapara <= 0 OR @Vade IS NULL OR @Vade >= @Tarih RETURN 0
 	IF ISNULL(@Oran, 0) = 0 SELECT @Oran = ISNULL(AylikFaiz, 0) FROM tblSystem
 	SELECT @Bilesik = ISNULL(BilesikFaiz, 0) FROM tblSystem
-	SET @Ay = DATEDIFF(day, @Vade, GETDATE()) / 30.0
+	SET @Ay = DATEDIFF(day, @Vade, @Tarih) / 30.0
 	IF @Bilesik = 1 RETURN ROUND(@Anapara * (POWER(1 + @Oran / 100.0, @Ay) - 1), 2)
 	RETURN ROUND(@Anapara * @Oran / 100.0 * @Ay, 2)
 END
@@ -337,15 +338,21 @@ GO
 -- Each flat's ledger: one row per flat per debt -- every due of tblUyeBorc, every accrual of
 -- tblDaireTahakkuk and the opening balance tblDaire.IlkBakiye -- with what tblPara paid
 -- against it. IslemID is unique across flats: the last digit says where the debt comes from
--- (1 a due, 2 an accrual, 3 an opening balance), the digits before it its keys.
+-- (1 a due, 2 an accrual, 3 an opening balance), the digits before it its keys. What is paid
+-- covers the principal first: interest runs on the principal left unpaid; once the principal is
+-- covered, what was paid beyond it is the interest, up to the interest on the whole principal by
+-- the last payment (more is credit).
 CREATE VIEW dbo.tblUyeDefteri
 AS
 SELECT IslemID, DaireID, Tarih, BorcTipi, Aciklama, Miktar, FaizOrani, Faiz,
 	Miktar + Faiz AS Toplam, Odenen, Miktar + Faiz - Odenen AS Kalan, TahakkukID, Vade, GelirID
 FROM (SELECT IslemID, DaireID, Tarih, BorcTipi, Aciklama, Miktar, FaizOrani, Odenen, TahakkukID, Vade, GelirID,
-		dbo.fnFaiz(Miktar - Odenen, Vade, FaizOrani) AS Faiz
+		CASE WHEN Odenen < Miktar THEN dbo.fnFaiz(Miktar - Odenen, Vade, FaizOrani, NULL)
+			WHEN Odenen - Miktar < dbo.fnFaiz(Miktar, Vade, FaizOrani, OdemeTarihi) THEN Odenen - Miktar
+			ELSE dbo.fnFaiz(Miktar, Vade, FaizOrani, OdemeTarihi) END AS Faiz
 	FROM (SELECT b.*, ISNULL((SELECT SUM(CASE p.Cikis WHEN 1 THEN -1 ELSE 1 END * (ISNULL(p.Miktar, 0) + ISNULL(p.Iskonto, 0)))
-			FROM tblPara p WHERE p.IslemTipi = 0 AND p.IslemID = b.IslemID), 0) AS Odenen
+			FROM tblPara p WHERE p.IslemTipi = 0 AND p.IslemID = b.IslemID), 0) AS Odenen,
+			(SELECT MAX(p.Tarih) FROM tblPara p WHERE p.IslemTipi = 0 AND p.IslemID = b.IslemID) AS OdemeTarihi
 		FROM (SELECT (CAST(u.BorcID AS bigint) * 100000 + d.DaireID) * 10 + 1 AS IslemID, d.DaireID, u.Tarih,
 				u.BorcTipi, u.Aciklama, ISNULL(u.Miktar, 0) AS Miktar, u.Faiz AS FaizOrani, NULL AS TahakkukID,
 				u.Vade, u.GelirID

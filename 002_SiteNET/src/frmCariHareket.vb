@@ -67,8 +67,10 @@ Public Class frmCariHareket
             Case Keys.F5
                 ' The checks run in this order: a debt must be chosen, then amount or discount
                 ' must be non-zero. Exceeding the remaining debt asks for confirmation only on
-                ' collections. CDec throws on non-numeric text, and the LostFocus handler normally
-                ' prevents that.
+                ' collections. The box being typed into has not lost the focus yet: both are
+                ' turned into numbers (empty or non-numeric text is 0) as its LostFocus does.
+                myTxtLostFocus(txtIslemMiktari, Nothing)
+                myTxtLostFocus(txtIskonto, Nothing)
                 If cbBorc.Text = "" Then
                     MsgBox("Borç tipini seçmelisiniz veya üyenin ödemesi gereken borç bulunmamaktadır. Tahsilat yapamazsınız.", MsgBoxStyle.Information)
                     Exit Sub

@@ -129,9 +129,12 @@ Public Class frmCekSenetSecenek
     End Sub
 
     ''' <summary>
-    ''' All three panels share one location, so whichever is visible takes the same spot.
+    ''' All three panels share one location, so whichever is visible takes the same spot. Mono
+    ''' raises VisibleChanged as the designer adds the panels, before Load has stored the location:
+    ''' they stay where the designer put them until then.
     ''' </summary>
     Private Sub myGroup_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles gbTahsilat.VisibleChanged, gbCiro.VisibleChanged, gbBanka.VisibleChanged
+        If myLocation.IsEmpty Then Exit Sub
         Dim GrupBox As GroupBox
         GrupBox = sender
         GrupBox.Location = myLocation
