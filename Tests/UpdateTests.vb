@@ -23,7 +23,7 @@ Public Class UpdateTests
         Microsoft.Win32.Registry.SetValue("HKEY_CURRENT_USER\Software\Site.Net3", "Version", 4)
         ' Short-lived processes come and go while the updater looks for a running program.
         Dim churn As New Process
-        churn.StartInfo = New ProcessStartInfo("/bin/bash", "-c ""while :; do /bin/true; done""") With {.UseShellExecute = False}
+        churn.StartInfo = New ProcessStartInfo("/bin/bash", "-c ""for i in {1..20}; do timeout 20 bash -c 'while :; do sleep 0.005; done' & done; wait""") With {.UseShellExecute = False}
         churn.Start()
 
         ' Without the Windows user's credentials, the server refuses the updater.
