@@ -101,6 +101,15 @@ Public Class SiteTests
             Saved()
             Assert.Equal(2, Scalar("cSite33401", "SELECT COUNT(*) FROM tblKisi"))
             _ui.Run(Sub() Assert.Equal({"Zeynep", "Can"}, Site.dgKisi.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells("AdiDataGridViewTextBoxColumn").Value.ToString())))
+            ' F4 on the last resident and F5: another flat and back go on and list the one left.
+            ClickCell(_ui, Function() Site.dgKisi, "AdiDataGridViewTextBoxColumn", 1)
+            Keys("F4")
+            Assert.True(Click("Yes"))
+            Saved()
+            ClickCell(_ui, Function() Site.dgDaire, "KapiNoDataGridViewTextBoxColumn", 1)
+            ClickCell(_ui, Function() Site.dgDaire, "KapiNoDataGridViewTextBoxColumn", 0)
+            Assert.Equal(1, Scalar("cSite33401", "SELECT COUNT(*) FROM tblKisi"))
+            _ui.Run(Sub() Assert.Equal({"Zeynep"}, Site.dgKisi.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells("AdiDataGridViewTextBoxColumn").Value.ToString())))
 
             ' F4 deletes the current row of the focused grid: a flat with no admin password, a
             ' block with one only after the right password.

@@ -117,7 +117,11 @@ Public Class frmSiteIslemleri
             frmConfirmPassword.ShowDialog()
             If Not ProgramParametreleri.PasswordConfirmed Then Exit Sub
         End If
-        CType(dgCurrent.CurrentRow.DataBoundItem, DataRowView).Delete()
+        Dim drvCurrent As DataRowView = CType(dgCurrent.CurrentRow.DataBoundItem, DataRowView)
+        ' Left first: Mono's grid would stay on the index of a deleted last row, its new row, and
+        ' start a row there that the next refill can't leave.
+        dgCurrent.CurrentCell = Nothing
+        drvCurrent.Delete()
     End Sub
 
     ''' <summary>
@@ -288,6 +292,14 @@ Public Class frmSiteIslemleri
 
     Private Sub tcSite_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles tcSite.SelectedIndexChanged
         lblBaslik.Text = tcSite.SelectedTab.Text
+    End Sub
+
+    ''' <summary>
+    ''' A page is scrolled back to its top as it is left: Mono loses a hidden page's scroll offset
+    ''' but not its boxes', and lays the site group out again from there.
+    ''' </summary>
+    Private Sub tcSite_Deselecting(ByVal sender As Object, ByVal e As System.Windows.Forms.TabControlCancelEventArgs) Handles tcSite.Deselecting
+        e.TabPage.AutoScrollPosition = Point.Empty
     End Sub
 
     Private Sub tcUyeDefteri_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles tcUyeDefteri.SelectedIndexChanged

@@ -109,7 +109,8 @@ Module mdlMain
                                         pending.Delete()
                                         pending = Nothing
                                     End If
-                                    If Not IsNothing(pending) OrElse e.RowIndex <> dg.NewRowIndex Then Exit Sub
+                                    ' Mono's grid enters its new row before the rows of a list it binds are in.
+                                    If Not IsNothing(pending) OrElse e.RowIndex <> dg.NewRowIndex OrElse dg.RowCount <= manager().Count Then Exit Sub
                                     busy = True
                                     manager().AddNew()
                                     pending = manager().Current
