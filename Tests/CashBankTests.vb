@@ -17,6 +17,7 @@ Public Class CashBankTests
         Execute(Db, "INSERT INTO tblBanka (BankaID, Adi, HesapNo, Pos, DefaultPos, Silindi) VALUES (1, 'Ziraat', '111', 1, 1, 0)")
         Execute(Db, "INSERT INTO tblBanka (BankaID, Adi, HesapNo, Pos, DefaultPos, Silindi) VALUES (2, 'Garanti', '222', 0, 0, 0)")
         Execute(Db, "INSERT INTO tblPosFaiz (BankaID, Taksit, Vadeli, VadeliGun, Vadesiz, VadesizGun) VALUES (1, 1, 0, 0, 2, 1)")
+        Execute(Db, "INSERT INTO tblPosFaiz (BankaID, Taksit, Vadeli, VadeliGun, Vadesiz, VadesizGun) VALUES (1, 3, 4, 90, 6, 1)")
         Execute(Db, "INSERT INTO tblBankalar (Adi) VALUES ('Ziraat')")
         UseSeason("3701")
     End Sub
@@ -84,18 +85,22 @@ Public Class CashBankTests
             Answer("İşlem Onay", "Tab Return")
             Assert.Equal(1, WaitForCount(Db, "SELECT COUNT(*) FROM tblPara WHERE OdemeTipi = 2 AND Cikis = 1 AND Miktar = 300 AND BelgeNo = 'CK-9' AND BankaID = 2 AND Durumu = 1 AND TahsilatTarihi IS NULL", 1))
 
-            ' A card income on the POS account.
+            ' A card income on the POS account in 3 instalments, Komisyonlu left unticked: three
+            ' equal rows and the 3-instalment Vadeli deduction.
             _ui.Run(Sub()
                         kasa.cbIslem.Text = "Kira Geliri"
-                        kasa.txtTahsilat.Text = Format(200, "N2")
+                        kasa.txtTahsilat.Text = Format(300, "N2")
                         kasa.cbOdemeTipi.SelectedValue = 4
                     End Sub)
             Press(kasa.txtAciklama, "Kasa Gelir Giderleri", "F5")
-            Assert.True(Focus("Pos Kayıt Bilgileri"))
-            Keys("F5")
+            ' From the card number: the bank, then the instalments.
+            Answer("Pos Kayıt Bilgileri", "Tab Tab ctrl+a")
+            TypeText("3")
+            Keys("Tab F5")
             Answer("İşlem Onay", "Tab Return")
-            Assert.Equal(1, WaitForCount(Db, "SELECT COUNT(*) FROM tblPara WHERE OdemeTipi = 4 AND Cikis = 0 AND Miktar = 200 AND BankaID = 1 AND PosID IS NOT NULL", 1))
-            Assert.Equal(1, Scalar(Db, "SELECT COUNT(*) FROM tblPosUst WHERE Tutar = 200 AND BankaID = 1 AND CariID = 0"))
+            Assert.Equal(1, WaitForCount(Db, "SELECT COUNT(*) FROM tblPara WHERE OdemeTipi = 4 AND Cikis = 0 AND Miktar = 300 AND BankaID = 1 AND PosID IS NOT NULL", 1))
+            Assert.Equal(1, Scalar(Db, "SELECT COUNT(*) FROM tblPosUst WHERE Tutar = 300 AND BankaID = 1 AND CariID = 0 AND TaksitAdedi = 3 AND KesintiMiktari = 12"))
+            Assert.Equal(3, Scalar(Db, "SELECT COUNT(*) FROM tblPosAlt WHERE Miktar = 100"))
 
             ' A transfer paid out of a bank account.
             _ui.Run(Sub()
@@ -365,12 +370,13 @@ Public Class CashBankTests
     End Sub
 
     ''' <summary>Opens the options of a listed cheque (Enter), chooses one by its button and saves it (the toolbar's Kaydet, Yes).</summary>
-    Private Sub SetCheque(ByVal grid As DataGridView, ByVal paraID As Integer, ByVal status As String, Optional ByVal kasa As String = "")
+    Private Sub SetCheque(ByVal grid As DataGridView, ByVal paraID As Integer, ByVal status As String, Optional ByVal kasa As String = "", Optional ByVal choose As Action = Nothing)
         _ui.Run(Sub() grid.CurrentCell = grid.Rows(RowOf(grid, "cParaID", paraID)).Cells("cAdi"))
         Press(grid, "Vadedekiler Raporu", "Return")
         Assert.NotEqual("", WaitForWindow("Çek / Senet Durumu", 20))
         Assert.True(Click(status))
         If kasa <> "" Then _ui.Run(Sub() Application.OpenForms.OfType(Of Global.Site.NET.frmCekSenetSecenek).First().cbKasa.Text = kasa)
+        If choose IsNot Nothing Then choose()
         ClickTool(_ui, Function() Application.OpenForms.OfType(Of Global.Site.NET.frmCekSenetSecenek).First().tsBar, "{F5}")
         Answer("Kayıt Onay", "Return")
     End Sub
@@ -392,8 +398,14 @@ Public Class CashBankTests
                     End Sub)
             SetCheque(grid, 2, "Tahsil Edildi")
             Assert.Equal(1, WaitForCount(Db, "SELECT COUNT(*) FROM tblPara WHERE ParaID = 2 AND Durumu = 0 AND TahsilatTarihi IS NOT NULL", 1))
-            SetCheque(grid, 3, "Bankada")
+            ' At the bank on the account chosen in its list (Ziraat, below Garanti): a deposit of its amount there.
+            SetCheque(grid, 3, "Bankada", choose:=Sub()
+                                                      Assert.True(ClickBeside("Banka Hesabı:", 60, 27))
+                                                      Keys("Down Return")
+                                                  End Sub)
             Assert.Equal(1, WaitForCount(Db, "SELECT COUNT(*) FROM tblPara WHERE ParaID = 3 AND Durumu = 2", 1))
+            Assert.Equal(1, Scalar(Db, "SELECT COUNT(*) FROM tblBankaHareket WHERE BankaID = 1 AND Yatan = 20 AND Cekilen = 0 AND Tipi = 0 AND Aciklama = 'Ali Veli CK-2 nolu evrak bankaya verildi'"))
+            Assert.Equal(1, Scalar(Db, "SELECT COUNT(*) FROM tblBankaHareket"))
             SetCheque(grid, 5, "Karşılıksız")
             Assert.Equal(1, WaitForCount(Db, "SELECT COUNT(*) FROM tblPara WHERE ParaID = 5 AND Durumu = 4", 1))
 

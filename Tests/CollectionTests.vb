@@ -296,8 +296,10 @@ Public Class CollectionTests
         NewSite()
         Execute(Db, "INSERT INTO tblPara (CariID, IslemID, IslemTipi, Tarih, TahsilatTarihi, Miktar, Iskonto, OdemeTipi, Cikis) VALUES (1, 1000011, 0, '2026-03-10 00:00:00.000', '2026-03-10 00:00:00.000', 60, 0, 1, 0)")
         Execute(Db, "INSERT INTO tblPara (CariID, IslemID, IslemTipi, Tarih, TahsilatTarihi, Miktar, Iskonto, OdemeTipi, Cikis) VALUES (1, 1000011, 0, '2026-03-12 00:00:00.000', '2026-03-12 00:00:00.000', 40, 0, 2, 0)")
-        ' More than the debt: the part above it is paid interest.
-        Execute(Db, "INSERT INTO tblPara (CariID, IslemID, IslemTipi, Tarih, TahsilatTarihi, Miktar, Iskonto, OdemeTipi, Cikis) VALUES (2, 2000021, 0, '2026-05-01 00:00:00.000', '2026-05-01 00:00:00.000', 110, 0, 1, 0)")
+        ' February's due of 200 at 1.5%, paid 250 by flat 2 91 days after its due date: the ledger's
+        ' 9.10 interest is paid interest, the 40.90 above it credit.
+        Execute(Db, "UPDATE tblUyeBorc SET Miktar = 200, Faiz = 1.5, Vade = '2026-02-28 00:00:00.000' WHERE BorcTipi = 'Şubat Aidatı'")
+        Execute(Db, "INSERT INTO tblPara (CariID, IslemID, IslemTipi, Tarih, TahsilatTarihi, Miktar, Iskonto, OdemeTipi, Cikis) VALUES (2, 2000021, 0, '2026-05-30 00:00:00.000', '2026-05-30 00:00:00.000', 250, 0, 1, 0)")
         _ui = New UiForm(Function() Global.Site.NET.My.MyProject.Forms.frmUyeBorcOdeme)
         Try
             _ui.Run(Sub()
@@ -307,9 +309,9 @@ Public Class CollectionTests
                                      Format(r.Cells("Odenen").Value, "0.##") & " | " & Format(r.Cells("OdenenFaiz").Value, "0.##") & " | " & r.Cells("IslemID").Value)
                         Next
                         Assert.Equal({"Ali Veli | Ocak Aidatı | 100 | 100 | 0 | 1000011",
-                                      "Ali Veli | Şubat Aidatı | 100 | 0 | 0 | 2000011",
+                                      "Ali Veli | Şubat Aidatı | 200 | 0 | 0 | 2000011",
                                       "Ayşe Kara | Ocak Aidatı | 100 | 0 | 0 | 1000021",
-                                      "Ayşe Kara | Şubat Aidatı | 100 | 110 | 10 | 2000021"}, rows)
+                                      "Ayşe Kara | Şubat Aidatı | 200 | 250 | 9.1 | 2000021"}, rows)
                     End Sub)
             Assert.True(Focus("Üye Borç Ödeme Raporu"))
             Keys("Escape")

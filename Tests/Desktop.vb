@@ -115,16 +115,16 @@ Public Module Desktop
     End Sub
 
     ''' <summary>
-    ''' Clicks dx pixels right of the label named name, on the box beside it (xwininfo gives the
-    ''' label's true place; xdotool's is off for controls inside a dialog).
+    ''' Clicks dx pixels right of the label named name (and dy below its top), on the box beside it
+    ''' (xwininfo gives the label's true place; xdotool's is off for controls inside a dialog).
     ''' </summary>
-    Public Function ClickBeside(ByVal name As String, ByVal dx As Integer) As Boolean
+    Public Function ClickBeside(ByVal name As String, ByVal dx As Integer, Optional ByVal dy As Integer = 7) As Boolean
         Dim id As String = WaitForWindow(name)
         If id = "" Then Return False
         Dim info() As String = RunTool("xwininfo", "-id " & id).Split({ControlChars.Lf}, StringSplitOptions.RemoveEmptyEntries)
         Dim left As Integer = CInt(info.First(Function(l) l.Contains("Absolute upper-left X:")).Split(":"c)(1).Trim())
         Dim top As Integer = CInt(info.First(Function(l) l.Contains("Absolute upper-left Y:")).Split(":"c)(1).Trim())
-        ClickScreen(left + dx, top + 7)
+        ClickScreen(left + dx, top + dy)
         Return True
     End Function
 

@@ -38,6 +38,21 @@ Public Class frmCekSenetSecenek
                 mycmd.ExecuteNonQuery()
                 ' Cleared so @TahsilatTarihi is not passed to the stored procedures below.
                 mycmd.Parameters.Clear()
+                If rbBankada.Checked Then
+                    ' The document's amount goes into the chosen account as a plain deposit.
+                    Dim drHareket As DataRow = myDataset.Tables("tblHareket").NewRow
+                    With frmVadedekiler.dgVadedekiler.CurrentRow
+                        drHareket("Tarih") = dtTarih.Value.Date
+                        drHareket("BankaID") = cbBanka.SelectedValue
+                        drHareket("Yatan") = .Cells("cTahsilat").Value + .Cells("cOdeme").Value
+                        drHareket("Cekilen") = 0
+                        drHareket("Masraf") = 0
+                        drHareket("Aciklama") = .Cells("cAdi").Value & " " & .Cells("cBelgeNo").Value & " nolu evrak bankaya verildi"
+                        drHareket("Tipi") = 0
+                    End With
+                    myDataset.Tables("tblHareket").Rows.Add(drHareket)
+                    taHareket.Update(myDataset, "tblHareket")
+                End If
                 If rbCiroEdildi.Checked Then
                     mycmd.CommandText = "spFindMaxPrintID"
                     mycmd.CommandType = CommandType.StoredProcedure

@@ -218,7 +218,7 @@ Public Class frmKasaGelirGider
                 .Item("KartNo") = frmPosKaydet.txtEvrakNo.Text
                 .Item("BankaID") = frmPosKaydet.cbBanka.SelectedValue
                 .Item("KesintiMiktari") = CDec(frmPosKaydet.txtKesinti.Text)
-                .Item("TaksitAdedi") = IIf(frmPosKaydet.chkKomisyonlu.Checked, frmPosKaydet.nuTaksit.Value, 1)
+                .Item("TaksitAdedi") = IIf(frmPosKaydet.chkKomisyonlu.Checked, 1, frmPosKaydet.nuTaksit.Value)
                 .Item("Tutar") = lngMiktar
                 .Item("Aciklama") = frmPosKaydet.txtAciklama.Text
             End With
@@ -231,7 +231,7 @@ Public Class frmKasaGelirGider
             sDAAltPos.Fill(dsSite, "tblPosAlt")
 
 
-            If frmPosKaydet.chkKomisyonlu.Checked Then
+            If Not frmPosKaydet.chkKomisyonlu.Checked Then
                 ' Each instalment gets the unrounded Decimal quotient, e.g. 1000 over 3
                 ' instalments is 333.3333… per row.
                 lngMiktar = lngMiktar / frmPosKaydet.nuTaksit.Value
@@ -240,7 +240,7 @@ Public Class frmKasaGelirGider
 
             ' The counter is a Byte, so the instalment count must stay within 1 to 255 or the loop
             ' conversion overflows.
-            For bytSayac = 1 To IIf(frmPosKaydet.chkKomisyonlu.Checked, frmPosKaydet.nuTaksit.Value, 1)
+            For bytSayac = 1 To IIf(frmPosKaydet.chkKomisyonlu.Checked, 1, frmPosKaydet.nuTaksit.Value)
                 drAltPos = dsSite.Tables("tblPosAlt").NewRow
                 With drAltPos
                     .Item("PosID") = intPosID
