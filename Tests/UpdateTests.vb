@@ -25,6 +25,8 @@ Public Class UpdateTests
         Dim churn As New Process
         churn.StartInfo = New ProcessStartInfo("/bin/bash", "-c ""for i in {1..20}; do timeout 20 bash -c 'while :; do sleep 0.005; done' & done; wait""") With {.UseShellExecute = False}
         churn.Start()
+        ' The program runs, started as the README does (under Mono).
+        Dim running As Process = StartProgram("Site.Net.exe", MainProgramFolder())
 
         ' Without the Windows user's credentials, the server refuses the updater.
         Dim credentials As String = Environment.GetEnvironmentVariable("NTLM_USER_FILE")
@@ -34,14 +36,19 @@ Public Class UpdateTests
         Try
             ' The warning that no SQL Server was found, then the closing message.
             Assert.NotEqual("", WaitForWindow("Site.Net3 Güncelleme", 90))
+            ' The program is up (its first-use question) when the warning is answered.
+            Assert.NotEqual("", WaitForWindow("No", 60))
             Assert.True(Click("OK"))
+            ' The updater ends the running program before it touches the files.
+            Assert.True(running.WaitForExit(30000))
             Assert.NotEqual("", WaitForWindow("Güncelleme", 60))
             Assert.Contains("Güncelleştime işlemi tamamlandı.", WindowNames())
             Assert.True(Click("OK"))
             Assert.True(p.WaitForExit(30000))
         Finally
-            churn.Kill()
+            Close(running)
             If Not p.HasExited Then p.Kill()
+            If Not churn.HasExited Then churn.Kill()
         End Try
 
         Assert.Equal("new program", File.ReadAllText(Path.Combine(folder, "Site.Net.exe")))
@@ -198,6 +205,26 @@ Public Class UpdateTests
             If Not ftp.HasExited Then ftp.Kill()
             Process.Start("pkill", "-f " & Path.Combine(folder, "Update.exe")).WaitForExit()
             DropSeason("3801")
+        End Try
+    End Sub
+
+    ''' <summary>With no update server, the notice closes by itself after the login.</summary>
+    <Fact>
+    Public Sub WithNoServerTheNoticeClosesByItself()
+        NewSeason("3803")
+        Dim folder As String = MainProgramFolder()
+        Dim p As Process = LogIn(folder, "3803")
+        Try
+            Assert.True(LoggedIn(folder))
+            Dim until As Date = Now.AddSeconds(20)
+            While Now < until AndAlso WindowNames().Contains("Site.Net3 Güncelleme..")
+                Threading.Thread.Sleep(300)
+            End While
+            Assert.DoesNotContain("Site.Net3 Güncelleme..", WindowNames())
+            Assert.False(p.HasExited)
+        Finally
+            Close(p)
+            DropSeason("3803")
         End Try
     End Sub
 

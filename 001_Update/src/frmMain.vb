@@ -184,7 +184,7 @@ Public Class frmMain
             ' ProcessName has no ".exe", so it is added before a case-insensitive compare. A
             ' process that has ended since it was listed has no name and is passed over.
             Try
-                If UCase(FoundProcessesIteration.ProcessName) & ".EXE" = UCase(kProcessID) Then
+                If UCase(FoundProcessesIteration.ProcessName) & ".EXE" = UCase(kProcessID) OrElse RunsProgram(FoundProcessesIteration.Id, kProcessID) Then
                     FoundProcessesIteration.Kill()
                 End If
             Catch ex As InvalidOperationException
@@ -192,5 +192,17 @@ Public Class frmMain
 
         Next
     End Sub
+
+    ''' <summary>
+    ''' Whether the process runs the program file through Mono, whose process name is its own
+    ''' (mono-sgen): the program's file is on its command line.
+    ''' </summary>
+    Function RunsProgram(ByVal id As Integer, ByVal kProcessID As String) As Boolean
+        Try
+            Return File.ReadAllText("/proc/" & id & "/cmdline").Split(ChrW(0)).Any(Function(arg) UCase(Path.GetFileName(arg)) = UCase(kProcessID))
+        Catch ex As IOException
+            Return False
+        End Try
+    End Function
 
 End Class

@@ -52,7 +52,7 @@ Public Class frmUpdate
                 End If
                 My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Site.Net3", "LastUpdate", Now)
             End If
-            Me.Close()
+            CloseNotice()
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
@@ -69,8 +69,19 @@ Public Class frmUpdate
         lblAciklama.Refresh()
         My.Application.DoEvents()
     End Sub
+    ''' <summary>
+    ''' Closes the notice after its work. Mono drops a Close while another form is the active modal
+    ''' one (the login, in whose work this runs, or the install offer): the timer tries again.
+    ''' </summary>
+    Private Sub CloseNotice()
+        blnDone = True
+        Me.Close()
+        If Visible Then tmrUpdate.Enabled = True
+    End Sub
+    Private blnDone As Boolean = False
     Private Sub tmrUpdate_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrUpdate.Tick
         tmrUpdate.Enabled = False
+        If blnDone Then CloseNotice() : Exit Sub
         lblAciklama.Text = "Sunucuya Bağlanılıyor..."
         lblAciklama.Refresh()
         My.Application.DoEvents()
