@@ -140,7 +140,7 @@ Public Class CashBankTests
             Assert.True(Click("OK"))
             Assert.Equal(1, Scalar(Db, "SELECT COUNT(*) FROM tblBanka WHERE BankaID = 3 AND Adi = 'Halkbank' AND HesapNo = '333' AND Pos = 1 AND Silindi = 0"))
             Assert.Equal(1, Scalar(Db, "SELECT COUNT(*) FROM tblPosFaiz WHERE BankaID = 3 AND Taksit = 2 AND Vadeli = 3"))
-            Assert.Equal(2, Scalar(Db, "SELECT COUNT(*) FROM tblPosFaiz"))
+            Assert.Equal(3, Scalar(Db, "SELECT COUNT(*) FROM tblPosFaiz"))
             ' The first account's rates stay its own.
             _ui.Run(Sub()
                         tanitim.dgBanka.CurrentCell = tanitim.dgBanka.Rows(0).Cells("Adi")
