@@ -17,6 +17,11 @@ Public Class SiteTests
         Keys(names)
     End Sub
 
+    ''' <summary>The names in the residents grid, its new row left out.</summary>
+    Private Function Residents() As IEnumerable(Of String)
+        Return Site.dgKisi.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells("AdiDataGridViewTextBoxColumn").Value.ToString())
+    End Function
+
     ''' <summary>F5, and the OK of the message that says saved (or why not).</summary>
     Private Sub Saved()
         KeysIn(Function() Site.dgDaire, "F5")
@@ -100,7 +105,7 @@ Public Class SiteTests
             ClickCell(_ui, Function() Site.dgDaire, "KapiNoDataGridViewTextBoxColumn", 0)
             Saved()
             Assert.Equal(2, Scalar("cSite33401", "SELECT COUNT(*) FROM tblKisi"))
-            _ui.Run(Sub() Assert.Equal({"Zeynep", "Can"}, Site.dgKisi.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells("AdiDataGridViewTextBoxColumn").Value.ToString())))
+            _ui.Run(Sub() Assert.Equal({"Zeynep", "Can"}, Residents()))
             ' F4 on the last resident and F5: another flat and back go on and list the one left.
             ClickCell(_ui, Function() Site.dgKisi, "AdiDataGridViewTextBoxColumn", 1)
             Keys("F4")
@@ -109,7 +114,7 @@ Public Class SiteTests
             ClickCell(_ui, Function() Site.dgDaire, "KapiNoDataGridViewTextBoxColumn", 1)
             ClickCell(_ui, Function() Site.dgDaire, "KapiNoDataGridViewTextBoxColumn", 0)
             Assert.Equal(1, Scalar("cSite33401", "SELECT COUNT(*) FROM tblKisi"))
-            _ui.Run(Sub() Assert.Equal({"Zeynep"}, Site.dgKisi.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells("AdiDataGridViewTextBoxColumn").Value.ToString())))
+            _ui.Run(Sub() Assert.Equal({"Zeynep"}, Residents()))
 
             ' F4 deletes the current row of the focused grid: a flat with no admin password, a
             ' block with one only after the right password.

@@ -15,6 +15,8 @@ Public Class frmUpdate
     Private myList As New ListBox
     Private myVersion As Version
     Private DatabaseVersion As Integer = 0
+    ''' <summary>True once the work is done and the notice only has to close.</summary>
+    Private blnDone As Boolean = False
     Private Sub DownloadFile(Optional ByVal FileURL As String = "http://www.updates.example/downloads/site.net/updates/adverts/advert.txt")
         Try
             If myFTP.ConnectToServer(ServerName, 21, Active, UserName, PassWord) = True Then
@@ -78,7 +80,6 @@ Public Class frmUpdate
         Me.Close()
         If Visible Then tmrUpdate.Enabled = True
     End Sub
-    Private blnDone As Boolean = False
     Private Sub tmrUpdate_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrUpdate.Tick
         tmrUpdate.Enabled = False
         If blnDone Then CloseNotice() : Exit Sub
