@@ -43,8 +43,9 @@ Public Class CashBankTests
         Dim kasa As Global.Site.NET.frmKasaGelirGider = CType(_ui.Form, Global.Site.NET.frmKasaGelirGider)
         Dim output As IO.TextWriter = Console.Out
         Try
-            ' No amount, then no operation: the code's messages, nothing saved.
-            Press(kasa.txtAciklama, "Kasa Gelir Giderleri", "F5")
+            ' No amount (the Tahsilat box emptied, F5 while still in it), then no operation: the
+            ' code's messages, nothing saved.
+            Press(kasa.txtTahsilat, "Kasa Gelir Giderleri", "ctrl+a BackSpace F5")
             Answer("Uyarı", "Return")
             _ui.Run(Sub() kasa.txtTahsilat.Text = Format(500, "N2"))
             Press(kasa.txtAciklama, "Kasa Gelir Giderleri", "F5")

@@ -29,8 +29,10 @@ Public Class frmKasaGelirGider
             Case Keys.Escape
                 Me.Close()
             Case Keys.F5
-                ' Both amount boxes are kept numeric by the LostFocus handler, so CDec here sees
-                ' formatted numbers.
+                ' The box being typed into has not lost the focus yet: both are turned into
+                ' numbers (empty or non-numeric text is 0) as its LostFocus does.
+                txtOdenen_LostFocus(txtOdenen, Nothing)
+                txtOdenen_LostFocus(txtTahsilat, Nothing)
                 If CDec(txtOdenen.Text) = 0 And CDec(txtTahsilat.Text) = 0 Then
                     MsgBox("Ödenen veya Tahsilat miktarı girilmesi zorunludur.", MsgBoxStyle.Critical, "Uyarı")
                     Exit Sub
