@@ -178,13 +178,13 @@ End Module
 
 ''' <summary>Grid cells of a form run in this process, clicked on the display as a user clicks them.</summary>
 Public Module Grids
-    ''' <summary>Clicks the cell of the grid in the column named column and row (the grid's new row when -1) with the mouse button.</summary>
+    ''' <summary>Clicks the cell of the grid in the column named column (the row header when "") and row (the grid's new row when -1) with the mouse button.</summary>
     Public Sub ClickCell(ByVal ui As UiForm, ByVal grid As Func(Of DataGridView), ByVal column As String, Optional ByVal row As Integer = -1, Optional ByVal button As Integer = 1)
         Dim p As Drawing.Point, window As String = ""
         ui.Run(Sub()
                    Dim g As DataGridView = grid()
                    window = g.FindForm().Text
-                   Dim r As Drawing.Rectangle = g.GetCellDisplayRectangle(g.Columns(column).Index, If(row < 0, g.Rows.Count - 1, row), False)
+                   Dim r As Drawing.Rectangle = g.GetCellDisplayRectangle(If(column = "", -1, g.Columns(column).Index), If(row < 0, g.Rows.Count - 1, row), False)
                    p = g.PointToScreen(New Drawing.Point(r.X + r.Width \ 2, r.Y + r.Height \ 2))
                End Sub)
         ' The keys typed next go to the window.

@@ -98,14 +98,23 @@ Public Class SiteTests
             Keys("Return")
             TypeText("Can")
             Keys("Return")
+            TypeText("Ece")
+            Keys("Return")
             Saved()
-            Assert.Equal(2, Scalar("cSite33401", "SELECT COUNT(*) FROM tblKisi WHERE DaireID = 1"))
+            Assert.Equal(3, Scalar("cSite33401", "SELECT COUNT(*) FROM tblKisi WHERE DaireID = 1"))
             ' Another flat chosen and this one again: it lists exactly its residents, and F5 adds none.
             ClickCell(_ui, Function() Site.dgDaire, "KapiNoDataGridViewTextBoxColumn", 1)
             ClickCell(_ui, Function() Site.dgDaire, "KapiNoDataGridViewTextBoxColumn", 0)
             Saved()
-            Assert.Equal(2, Scalar("cSite33401", "SELECT COUNT(*) FROM tblKisi"))
-            _ui.Run(Sub() Assert.Equal({"Zeynep", "Can"}, Residents()))
+            Assert.Equal(3, Scalar("cSite33401", "SELECT COUNT(*) FROM tblKisi"))
+            _ui.Run(Sub() Assert.Equal({"Zeynep", "Can", "Ece"}, Residents()))
+            ' On Can, the first resident's row header clicked: F4 deletes the row chosen.
+            ClickCell(_ui, Function() Site.dgKisi, "AdiDataGridViewTextBoxColumn", 1)
+            ClickCell(_ui, Function() Site.dgKisi, "", 0)
+            Keys("F4")
+            Assert.True(Click("Yes"))
+            Saved()
+            Assert.Equal(0, Scalar("cSite33401", "SELECT COUNT(*) FROM tblKisi WHERE Adi = 'Zeynep'"))
             ' F4 on the last resident and F5: another flat and back go on and list the one left.
             ClickCell(_ui, Function() Site.dgKisi, "AdiDataGridViewTextBoxColumn", 1)
             Keys("F4")
@@ -114,7 +123,7 @@ Public Class SiteTests
             ClickCell(_ui, Function() Site.dgDaire, "KapiNoDataGridViewTextBoxColumn", 1)
             ClickCell(_ui, Function() Site.dgDaire, "KapiNoDataGridViewTextBoxColumn", 0)
             Assert.Equal(1, Scalar("cSite33401", "SELECT COUNT(*) FROM tblKisi"))
-            _ui.Run(Sub() Assert.Equal({"Zeynep"}, Residents()))
+            _ui.Run(Sub() Assert.Equal({"Can"}, Residents()))
 
             ' F4 deletes the current row of the focused grid: a flat with no admin password, a
             ' block with one only after the right password.

@@ -132,6 +132,15 @@ Module mdlMain
                                 End Sub
         ' Mono leaves the keyboard on the button last pressed when a grid's cell is clicked.
         AddHandler dg.CellMouseDown, Sub(s, e) If Not dg.ContainsFocus Then dg.Focus()
+        ' Mono's row-header click selects the row but leaves the current row where it was and the
+        ' keyboard where it was (and raises no cell event): the grid takes both, as on Windows, so
+        ' that F4 and Sil take the row chosen.
+        AddHandler dg.MouseDown, Sub(s, e)
+                                     Dim hit As DataGridView.HitTestInfo = dg.HitTest(e.X, e.Y)
+                                     If hit.Type <> DataGridViewHitTestType.RowHeader Then Exit Sub
+                                     If Not dg.ContainsFocus Then dg.Focus()
+                                     If hit.RowIndex <> dg.CurrentCellAddress.Y Then dg.CurrentCell = dg.Rows(hit.RowIndex).Cells(If(dg.CurrentCellAddress.X >= 0, dg.CurrentCellAddress.X, dg.Columns.GetFirstColumn(DataGridViewElementStates.Visible).Index))
+                                 End Sub
         AddHandler dg.CellEndEdit, Sub(s, e)
                                        If busy OrElse IsNothing(pending) Then Exit Sub
                                        manager().EndCurrentEdit()
