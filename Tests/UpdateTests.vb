@@ -242,10 +242,21 @@ Public Class UpdateTests
         Dim ftp As Process = StartFtpServer(root, 10000)
         Dim p As Process = LogIn(folder, "3802")
         Try
-            ' İptal asks, and Yes stops after the file being fetched; nothing is offered.
+            ' Once the first file is under way (the notice works inside the login's Bağlan), İptal
+            ' asks, and Yes stops after the file being fetched; nothing is offered.
+            Dim until As Date = Now.AddSeconds(60)
+            While Now < until AndAlso Not (Directory.Exists(Path.Combine(folder, "Updates")) AndAlso Directory.GetFiles(Path.Combine(folder, "Updates")).Length > 0)
+                Threading.Thread.Sleep(300)
+            End While
+            Assert.Contains("Oturum Aç", WindowNames())
             Assert.True(Click("İ&ptal"))
-            Answer("İptal Onay", "Return")
-            Threading.Thread.Sleep(15000)
+            Assert.True(Click("Yes"))
+            ' The notice closes after that file; an offer would come right after.
+            until = Now.AddSeconds(40)
+            While Now < until AndAlso WindowNames().Contains("Site.Net3 Güncelleme..")
+                Threading.Thread.Sleep(300)
+            End While
+            Threading.Thread.Sleep(3000)
             Assert.True(Directory.GetFiles(Path.Combine(folder, "Updates")).Length < 3)
             Assert.DoesNotContain("Güncelleme", WindowNames())
             Assert.DoesNotContain("Site.Net3 Güncelleme..", WindowNames())

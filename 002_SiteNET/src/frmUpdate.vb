@@ -134,7 +134,10 @@ Public Class frmUpdate
     Private Sub btnIptal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnIptal.Click
         If MsgBox("Güncelleme işlemini durdurmak istediğinize emin misiniz?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "İptal Onay") = MsgBoxResult.Yes Then
             blnNewUpdates = False
-            Me.Close()
+            ' Stopped here: Mono drops the Close (and so FormClosing) while the login is the active
+            ' modal form, and the notice then closes after the file under way.
+            If bwWorker.IsBusy Then bwWorker.CancelAsync()
+            CloseNotice()
         End If
     End Sub
 
