@@ -208,6 +208,14 @@ Public Class UpdateTests
         End Try
     End Sub
 
+    ''' <summary>Waits up to seconds while the update notice is shown.</summary>
+    Private Shared Sub WaitWhileNoticeShown(ByVal seconds As Integer)
+        Dim until As Date = Now.AddSeconds(seconds)
+        While Now < until AndAlso WindowNames().Contains("Site.Net3 Güncelleme..")
+            Threading.Thread.Sleep(300)
+        End While
+    End Sub
+
     ''' <summary>With no update server, the notice closes by itself after the login.</summary>
     <Fact>
     Public Sub WithNoServerTheNoticeClosesByItself()
@@ -216,10 +224,7 @@ Public Class UpdateTests
         Dim p As Process = LogIn(folder, "3803")
         Try
             Assert.True(LoggedIn(folder))
-            Dim until As Date = Now.AddSeconds(20)
-            While Now < until AndAlso WindowNames().Contains("Site.Net3 Güncelleme..")
-                Threading.Thread.Sleep(300)
-            End While
+            WaitWhileNoticeShown(20)
             Assert.DoesNotContain("Site.Net3 Güncelleme..", WindowNames())
             Assert.False(p.HasExited)
         Finally
@@ -252,10 +257,7 @@ Public Class UpdateTests
             Assert.True(Click("İ&ptal"))
             Assert.True(Click("Yes"))
             ' The notice closes after that file; an offer would come right after.
-            until = Now.AddSeconds(40)
-            While Now < until AndAlso WindowNames().Contains("Site.Net3 Güncelleme..")
-                Threading.Thread.Sleep(300)
-            End While
+            WaitWhileNoticeShown(40)
             Threading.Thread.Sleep(3000)
             Assert.True(Directory.GetFiles(Path.Combine(folder, "Updates")).Length < 3)
             Assert.DoesNotContain("Güncelleme", WindowNames())
