@@ -41,12 +41,21 @@ Public Class WizardTests
                  End Sub)
             Assert.True(Click("İleri >"))
             NextRefused("Site Blok Tanımlama.")
-            ' A block of three floors; one floor of shops (Tek Kat, Dükkan ticked with the space bar).
+            ' Three blocks typed with Return; the second, chosen by its cell, goes with Sil.
             ClickCell(_ui, Function() _wizard.UcBlok.dgBlok, "cBlokAdi")
-            TypeText("A Blok")
-            Keys("Tab 3 Tab Tab Tab Tab Tab Tab")
-            TypeText("B Blok")
-            Keys("Tab 1 Tab Tab Tab Tab space Tab space")
+            For Each name As String In {"A Blok", "X Blok", "B Blok"}
+                TypeText(name)
+                Keys("Return")
+                Threading.Thread.Sleep(1000)
+            Next
+            ClickCell(_ui, Function() _wizard.UcBlok.dgBlok, "cBlokAdi", 1)
+            Assert.True(Click("Sil"))
+            Assert.True(Click("Yes"))
+            ' A block of three floors; one floor of shops (Tek Kat, Dükkan ticked with the space bar).
+            ClickCell(_ui, Function() _wizard.UcBlok.dgBlok, "cKatSayisi", 0)
+            Keys("3 Return")
+            ClickCell(_ui, Function() _wizard.UcBlok.dgBlok, "cKatSayisi", 1)
+            Keys("1 Tab Tab Tab Tab space Tab space")
             Assert.True(Click("İleri >"))
             NextRefused("Aidat Tanımlama.")
             ' Three months' dues of 100 (each new row starts as the next month's), the first of type

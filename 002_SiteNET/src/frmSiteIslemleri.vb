@@ -117,11 +117,7 @@ Public Class frmSiteIslemleri
             frmConfirmPassword.ShowDialog()
             If Not ProgramParametreleri.PasswordConfirmed Then Exit Sub
         End If
-        Dim drvCurrent As DataRowView = CType(dgCurrent.CurrentRow.DataBoundItem, DataRowView)
-        ' Left first: Mono's grid would stay on the index of a deleted last row, its new row, and
-        ' start a row there that the next refill can't leave.
-        dgCurrent.CurrentCell = Nothing
-        drvCurrent.Delete()
+        DeleteBoundRow(dgCurrent)
     End Sub
 
     ''' <summary>

@@ -71,6 +71,15 @@ Module mdlMain
 
     Private ReadOnly NewRowEditing As Reflection.FieldInfo = GetType(DataGridView).GetField("new_row_editing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
 
+    ''' <summary>Deletes the grid's current row from its table (Mono's Rows.Remove only takes it off the grid).</summary>
+    Public Sub DeleteBoundRow(ByVal dg As DataGridView)
+        Dim drvCurrent As DataRowView = CType(dg.CurrentRow.DataBoundItem, DataRowView)
+        ' Left first: Mono's grid would stay on the index of a deleted last row, its new row, and
+        ' start a row there that the next refill can't leave.
+        dg.CurrentCell = Nothing
+        drvCurrent.Delete()
+    End Sub
+
     ''' <summary>
     ''' Lets every bound grid below parent keep the rows typed into its new row. Mono's grid
     ''' loses them: its new row adds, cancels and adds again table rows as the cell moves. So the
@@ -105,9 +114,13 @@ Module mdlMain
         AddHandler dg.RowEnter, Sub(s, e)
                                     If busy OrElse IsNothing(dg.DataSource) Then Exit Sub
                                     If Not IsNothing(pending) AndAlso dg.Rows(e.RowIndex).DataBoundItem IsNot pending Then
-                                        ' Left with nothing typed: dropped.
+                                        ' Left with nothing typed: dropped, and the rows shown again (Mono listed it twice as the cell left it).
                                         pending.Delete()
                                         pending = Nothing
+                                        stale = True
+                                        dg.BeginInvoke(Sub()
+                                                           If stale AndAlso Not busy Then reshow()
+                                                       End Sub)
                                     End If
                                     ' Mono's grid enters its new row before the rows of a list it binds are in.
                                     If Not IsNothing(pending) OrElse e.RowIndex <> dg.NewRowIndex OrElse dg.RowCount <= manager().Count Then Exit Sub

@@ -88,7 +88,7 @@ Public Class ucAidat
 
             ' Removing a bound row deletes its DataRow, so a later taUyeBorc.Update sends the
             ' delete.
-            .Rows.Remove(.CurrentRow)
+            DeleteBoundRow(dgUyeBorc)
         End With
     End Sub
 End Class

@@ -66,7 +66,7 @@ Public Class ucBlok
             If MsgBox("Bu satırı silmek istediğinize emin misiniz?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, _
                        "Silme Onay") = MsgBoxResult.No Then Exit Sub
             ' Removing a bound row also removes it from tblBlok.
-            .Rows.Remove(.CurrentRow)
+            DeleteBoundRow(dgBlok)
         End With
     End Sub
 End Class

@@ -59,7 +59,7 @@ Public Class ucElektrik
             If MsgBox("Bu satırı silmek istediğinize emin misiniz?", vbQuestion + vbYesNo, "Silme Onay") = vbNo Then : Exit Sub : End If
             ' This only removes the bound row; nothing in this class writes the deletion to the
             ' database.
-            .Rows.Remove(.CurrentRow)
+            DeleteBoundRow(dgTahakkuk)
         End With
     End Sub
 
