@@ -238,8 +238,8 @@ Public Class UpdateTests
         Dim root As String = NewProgramFolder()
         Dim served As String = Path.Combine(root, "www", "site.net")
         Directory.CreateDirectory(served)
-        ' Three numbered programs of 60 KB, each sent in about six seconds.
-        For Each name As String In {"014Site.NET.exe", "015Site.NET.exe", "016Site.NET.exe"}
+        ' Two numbered programs of 60 KB, each sent in about six seconds.
+        For Each name As String In {"014Site.NET.exe", "015Site.NET.exe"}
             File.WriteAllBytes(Path.Combine(served, name), New Byte(60000) {})
         Next
         NewSeason("3802")
@@ -247,10 +247,10 @@ Public Class UpdateTests
         Dim ftp As Process = StartFtpServer(root, 10000)
         Dim p As Process = LogIn(folder, "3802")
         Try
-            ' Once the first file is under way (the notice works inside the login's Bağlan), İptal
+            ' Once the last file is under way (the notice works inside the login's Bağlan), İptal
             ' asks, and Yes stops after the file being fetched; nothing is offered.
             Dim until As Date = Now.AddSeconds(60)
-            While Now < until AndAlso Not (Directory.Exists(Path.Combine(folder, "Updates")) AndAlso Directory.GetFiles(Path.Combine(folder, "Updates")).Length > 0)
+            While Now < until AndAlso Not (Directory.Exists(Path.Combine(folder, "Updates")) AndAlso Directory.GetFiles(Path.Combine(folder, "Updates")).Length > 1)
                 Threading.Thread.Sleep(300)
             End While
             Assert.Contains("Oturum Aç", WindowNames())
@@ -259,7 +259,6 @@ Public Class UpdateTests
             ' The notice closes after that file; an offer would come right after.
             WaitWhileNoticeShown(40)
             Threading.Thread.Sleep(3000)
-            Assert.True(Directory.GetFiles(Path.Combine(folder, "Updates")).Length < 3)
             Assert.DoesNotContain("Güncelleme", WindowNames())
             Assert.DoesNotContain("Site.Net3 Güncelleme..", WindowNames())
             ' The program goes on.

@@ -91,7 +91,8 @@ Public Class frmUpdate
     Private Sub bwWorker_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles bwWorker.DoWork
         Dim i = 0
         For i = 0 To myList.Items.Count - 1
-            ' İptal cancels the worker: the file being fetched is the last, and none is offered.
+            ' İptal cancels the worker: the file being fetched is the last, and none is offered
+            ' (the check after the loop covers a cancel during the last file).
             If bwWorker.CancellationPending Then blnNewUpdates = False : Exit For
             myObject = myList.Items.Item(i)
             If UCase(myObject.ToString) = "UPDATE.EXE" Or UCase(myObject.ToString) = "SITEAKTARIM.EXE" Then  'Update Dosyasını Root'a İndirir
@@ -130,6 +131,7 @@ Public Class frmUpdate
             End If
             My.Application.DoEvents()
         Next
+        If bwWorker.CancellationPending Then blnNewUpdates = False
     End Sub
     Private Sub btnIptal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnIptal.Click
         If MsgBox("Güncelleme işlemini durdurmak istediğinize emin misiniz?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "İptal Onay") = MsgBoxResult.Yes Then
