@@ -111,16 +111,21 @@ Module mdlMain
                                        busy = False
                                    End Try
                                End Sub
+        ' The rows are shown again once the event is over, unless the next new row is being
+        ' started, which shows them when it is.
+        Dim reshowLater As Action = Sub()
+                                        stale = True
+                                        dg.BeginInvoke(Sub()
+                                                           If stale AndAlso Not busy Then reshow()
+                                                       End Sub)
+                                    End Sub
         AddHandler dg.RowEnter, Sub(s, e)
                                     If busy OrElse IsNothing(dg.DataSource) Then Exit Sub
                                     If Not IsNothing(pending) AndAlso dg.Rows(e.RowIndex).DataBoundItem IsNot pending Then
                                         ' Left with nothing typed: dropped, and the rows shown again (Mono listed it twice as the cell left it).
                                         pending.Delete()
                                         pending = Nothing
-                                        stale = True
-                                        dg.BeginInvoke(Sub()
-                                                           If stale AndAlso Not busy Then reshow()
-                                                       End Sub)
+                                        reshowLater()
                                     End If
                                     ' Mono's grid enters its new row before the rows of a list it binds are in.
                                     If Not IsNothing(pending) OrElse e.RowIndex <> dg.NewRowIndex OrElse dg.RowCount <= manager().Count Then Exit Sub
@@ -158,11 +163,7 @@ Module mdlMain
                                        If busy OrElse IsNothing(pending) Then Exit Sub
                                        manager().EndCurrentEdit()
                                        pending = Nothing
-                                       stale = True
-                                       ' Unless the next new row is being started, which shows them when it is.
-                                       dg.BeginInvoke(Sub()
-                                                          If stale AndAlso Not busy Then reshow()
-                                                      End Sub)
+                                       reshowLater()
                                    End Sub
         ' Mono's combo cells neither show nor take the names of their list's items: both are looked up here.
         AddHandler dg.CellFormatting, Sub(s, e)
