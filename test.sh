@@ -13,7 +13,11 @@ export PATH="$PWD/stubs/osql:$PATH"
 # The Windows user the programs sign in as with Windows authentication (read by gss-ntlmssp).
 echo "SITE:yonetici:Parola1" > "$data/ntlm-user"
 export NTLM_USER_FILE="$data/ntlm-user"
-sleep 2
+# On once it listens: before that it writes the Express setup key the login looks for.
+until grep -q "listening on" "$data/server.log"; do
+    kill -0 $server 2>/dev/null || { cat "$data/server.log"; exit 1; }
+    sleep 0.5
+done
 runner="${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe"
 mono "$runner" Tests/bin/Debug/Tests.dll -parallel none -noshadow "$@" | tee /tmp/sitenet-tests.log
 status=${PIPESTATUS[0]}

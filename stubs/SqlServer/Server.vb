@@ -24,7 +24,11 @@ Module Server
         Functions.RegisterAll()
         Catalog = New MasterCatalog(DataFolder, SaPassword)
         ' What an Express install leaves behind; the program looks for it before it logs in.
-        Microsoft.Win32.Registry.SetValue("HKEY_LOCAL_MACHINE\Software\Microsoft\Microsoft SQL Server\MSSQL.1\Setup", "Edition", "Express Edition")
+        ' Flushed, so that it is on disk before the stand-in listens (Mono writes it seconds later).
+        Using setup As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.LocalMachine.CreateSubKey("Software\Microsoft\Microsoft SQL Server\MSSQL.1\Setup")
+            setup.SetValue("Edition", "Express Edition")
+            setup.Flush()
+        End Using
         ' Mono keeps key names in lower case; the program looks for a sub-key name starting
         ' with "MSSQL.", so that spelling is listed beside it.
         For Each store As String In {If(Environment.GetEnvironmentVariable("MONO_REGISTRY_PATH"), "/etc/mono/registry"), "/usr/share/.mono/registry", Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Personal), ".mono/registry")}
