@@ -41,13 +41,15 @@ Public Class WizardTests
                  End Sub)
             Assert.True(Click("İleri >"))
             NextRefused("Site Blok Tanımlama.")
-            ' Three blocks typed with Return; the second, chosen by its cell, goes with Sil.
+            ' Three blocks typed with Return, then Down from the row started after them (it stays
+            ' there, untouched); the second, chosen by its cell, goes with Sil.
             ClickCell(_ui, Function() _wizard.UcBlok.dgBlok, "cBlokAdi")
             For Each name As String In {"A Blok", "X Blok", "B Blok"}
                 TypeText(name)
                 Keys("Return")
                 Threading.Thread.Sleep(1000)
             Next
+            Keys("Down")
             ClickCell(_ui, Function() _wizard.UcBlok.dgBlok, "cBlokAdi", 1)
             Assert.True(Click("Sil"))
             Assert.True(Click("Yes"))

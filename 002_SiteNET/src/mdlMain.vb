@@ -121,6 +121,15 @@ Module mdlMain
                                     End Sub
         AddHandler dg.RowEnter, Sub(s, e)
                                     If busy OrElse IsNothing(dg.DataSource) Then Exit Sub
+                                    If Not IsNothing(pending) AndAlso e.RowIndex = dg.NewRowIndex Then
+                                        ' The started row is the grid's new row, as on Windows: the cell goes back to it, and the grid adds no row of its own.
+                                        NewRowEditing.SetValue(dg, True)
+                                        dg.BeginInvoke(Sub()
+                                                           NewRowEditing.SetValue(dg, False)
+                                                           dg.CurrentCell = dg.Rows(manager().List.IndexOf(pending)).Cells(e.ColumnIndex)
+                                                       End Sub)
+                                        Exit Sub
+                                    End If
                                     If Not IsNothing(pending) AndAlso dg.Rows(e.RowIndex).DataBoundItem IsNot pending Then
                                         ' Left with nothing typed: dropped, and the rows shown again (Mono listed it twice as the cell left it).
                                         pending.Delete()
