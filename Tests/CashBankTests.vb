@@ -152,6 +152,12 @@ Public Class CashBankTests
 
             _ui = New UiForm(Function() Global.Site.NET.My.MyProject.Forms.frmBankalar)
             Dim bankalar As Global.Site.NET.frmBankalar = CType(_ui.Form, Global.Site.NET.frmBankalar)
+            ' The new row clicked twice (its editor opened) but nothing typed: Kaydet saves no bank.
+            ClickCell(_ui, Function() bankalar.dgBankalar, "Adi")
+            ClickCell(_ui, Function() bankalar.dgBankalar, "Adi", 1)
+            ClickTool(_ui, Function() bankalar.tsBar, "{F5}")
+            Assert.True(Click("OK"))
+            Assert.Equal(1, Scalar(Db, "SELECT COUNT(*) FROM tblBankalar"))
             ClickCell(_ui, Function() bankalar.dgBankalar, "Adi")
             TypeText("Akbank")
             Press(bankalar.dgBankalar, "Bankalar Listesi", "F5")

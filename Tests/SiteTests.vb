@@ -56,11 +56,26 @@ Public Class SiteTests
             ClickTool(_ui, Function() Site.tsBar, "{F5}")
             Assert.True(Click("OK"))
             Assert.Equal("Gul Sitesi", Scalar("cSite33401", "SELECT SiteAdi FROM tblSite"))
-            ' The parameters tab opens with its charge types; the compound interest box is saved.
+            ' The parameters tab opens with its charge types; the compound interest box and two
+            ' charge types typed below them (each ended with Return) are saved, and no blank one.
             _ui.Run(Sub() Site.tcSite.SelectedTab = Site.tpParametreler)
             Assert.True(Click("Faiz Hesaplarken Bileşik Faiz Kullan"))
+            ClickCell(_ui, Function() Site.dgTahakkuk, "BirimFiyatDataGridViewTextBoxColumn", 0)
+            Keys("Down Left")
+            TypeText("DOGALGAZ")
+            Keys("Tab")
+            TypeText("2.5")
+            Keys("Return")
+            Threading.Thread.Sleep(1000)
+            Keys("Left")
+            TypeText("ISINMA")
+            Keys("Tab")
+            TypeText("3.75")
+            Keys("Return")
             Saved()
             Assert.Equal(True, Scalar("cSite33401", "SELECT BilesikFaiz FROM tblSystem"))
+            Assert.Equal(3, Scalar("cSite33401", "SELECT COUNT(*) FROM tblTahakkuk"))
+            Assert.Equal(3.75D, CDec(Scalar("cSite33401", "SELECT BirimFiyat FROM tblTahakkuk WHERE Tahakkuk = 'ISINMA'")))
             _ui.Run(Sub() Site.tcSite.SelectedTab = Site.tpBlok)
 
             ' F3 on the blocks adds a block through its dialog, F3 on the flats a flat of the

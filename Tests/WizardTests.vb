@@ -40,6 +40,8 @@ Public Class WizardTests
                      End With
                  End Sub)
             Assert.True(Click("İleri >"))
+            ' A click in the empty blocks grid starts a row but enters no block.
+            ClickCell(_ui, Function() _wizard.UcBlok.dgBlok, "cBlokAdi")
             NextRefused("Site Blok Tanımlama.")
             ' Three blocks typed with Return, then Down from the row started after them (it stays
             ' there, untouched); the second, chosen by its cell, goes with Sil.

@@ -84,7 +84,8 @@ Module mdlMain
     ''' Lets every bound grid below parent keep the rows typed into its new row. Mono's grid
     ''' loses them: its new row adds, cancels and adds again table rows as the cell moves. So the
     ''' row is added here: entering the new row starts a table row with the grid's default values
-    ''' above the grid's own new row, the first edited cell keeps it, and leaving it untouched drops it.
+    ''' that stands in for the grid's own new row (as on Windows, it is the last row) until one of
+    ''' its cells' values is changed, which keeps it; leaving it untouched drops it.
     ''' </summary>
     Public Sub TypedRows(ByVal parent As Control)
         For Each c As Control In parent.Controls
@@ -94,7 +95,7 @@ Module mdlMain
     End Sub
 
     Private Sub TypedRowsOf(ByVal dg As DataGridView)
-        Dim pending As DataRowView = Nothing, busy As Boolean = False, stale As Boolean = False
+        Dim pending As DataRowView = Nothing, typed As Boolean = False, busy As Boolean = False, stale As Boolean = False
         Dim manager As Func(Of CurrencyManager) = Function() CType(dg.BindingContext(dg.DataSource, dg.DataMember), CurrencyManager)
         ' Mono lists a kept row twice: the rows are shown again, on the same cell.
         Dim reshow As Action = Sub()
@@ -119,28 +120,57 @@ Module mdlMain
                                                            If stale AndAlso Not busy Then reshow()
                                                        End Sub)
                                     End Sub
+        Dim keep As Action = Sub()
+                                 manager().EndCurrentEdit()
+                                 pending = Nothing
+                                 reshowLater()
+                             End Sub
+        ' The first change of a value in the started row (typed, chosen or ticked) brings the
+        ' grid's own new row back below it.
+        Dim changed As EventHandler = Sub(s, e)
+                                          If busy OrElse typed OrElse IsNothing(pending) OrElse IsNothing(dg.CurrentRow) OrElse dg.CurrentRow.DataBoundItem IsNot pending Then Exit Sub
+                                          If TypeOf s Is Control AndAlso CType(s, Control).Text = CStr(dg.CurrentCell.FormattedValue) Then Exit Sub
+                                          typed = True
+                                          dg.AllowUserToAddRows = True
+                                      End Sub
+        AddHandler dg.EditingControlShowing, Sub(s, e)
+                                                 RemoveHandler e.Control.TextChanged, changed
+                                                 AddHandler e.Control.TextChanged, changed
+                                             End Sub
+        AddHandler dg.CellContentClick, Sub(s, e)
+                                              If e.ColumnIndex >= 0 AndAlso TypeOf dg.Columns(e.ColumnIndex) Is DataGridViewCheckBoxColumn Then changed(Nothing, e)
+                                          End Sub
+        ' A started row that goes otherwise (deleted, its list reset or unbound) gives the grid
+        ' its new row back.
+        Dim gone As Action = Sub()
+                                 If IsNothing(pending) OrElse (Not IsNothing(dg.DataSource) AndAlso manager().List.IndexOf(pending) >= 0) Then Exit Sub
+                                 pending = Nothing
+                                 dg.AllowUserToAddRows = True
+                             End Sub
+        AddHandler dg.RowsRemoved, Sub(s, e) gone()
+        AddHandler dg.DataSourceChanged, Sub(s, e) gone()
         AddHandler dg.RowEnter, Sub(s, e)
                                     If busy OrElse IsNothing(dg.DataSource) Then Exit Sub
-                                    If Not IsNothing(pending) AndAlso e.RowIndex = dg.NewRowIndex Then
-                                        ' The started row is the grid's new row, as on Windows: the cell goes back to it, and the grid adds no row of its own.
+                                    If Not IsNothing(pending) AndAlso dg.Rows(e.RowIndex).DataBoundItem IsNot pending Then
+                                        If typed Then
+                                            keep()
+                                        Else
+                                            ' Left with nothing changed: dropped, and the rows shown again (Mono listed it twice as the cell left it).
+                                            pending.Delete()
+                                            reshowLater()
+                                        End If
+                                    End If
+                                    If Not IsNothing(pending) OrElse e.RowIndex <> dg.NewRowIndex Then Exit Sub
+                                    ' Mono's grid enters its new row before the rows of a list it binds are in: it adds no
+                                    ' row of its own then either (the reset of its rows that follows ends that).
+                                    If dg.RowCount <= manager().Count Then
                                         NewRowEditing.SetValue(dg, True)
-                                        dg.BeginInvoke(Sub()
-                                                           NewRowEditing.SetValue(dg, False)
-                                                           dg.CurrentCell = dg.Rows(manager().List.IndexOf(pending)).Cells(e.ColumnIndex)
-                                                       End Sub)
                                         Exit Sub
                                     End If
-                                    If Not IsNothing(pending) AndAlso dg.Rows(e.RowIndex).DataBoundItem IsNot pending Then
-                                        ' Left with nothing typed: dropped, and the rows shown again (Mono listed it twice as the cell left it).
-                                        pending.Delete()
-                                        pending = Nothing
-                                        reshowLater()
-                                    End If
-                                    ' Mono's grid enters its new row before the rows of a list it binds are in.
-                                    If Not IsNothing(pending) OrElse e.RowIndex <> dg.NewRowIndex OrElse dg.RowCount <= manager().Count Then Exit Sub
                                     busy = True
                                     manager().AddNew()
                                     pending = manager().Current
+                                    typed = False
                                     ' The grid adds no row of its own for this one.
                                     NewRowEditing.SetValue(dg, True)
                                     dg.BeginInvoke(Sub()
@@ -148,10 +178,10 @@ Module mdlMain
                                                            NewRowEditing.SetValue(dg, False)
                                                            If stale Then reshow()
                                                            busy = True
-                                                           ' The defaults see the rows the grid's new row would (it is the row).
+                                                           ' The started row is the grid's new row: the grid's own goes until a value
+                                                           ' is changed. The defaults see the rows the grid's new row would.
                                                            dg.AllowUserToAddRows = False
                                                            GetType(DataGridView).GetMethod("OnDefaultValuesNeeded", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dg, New Object() {New DataGridViewRowEventArgs(dg.CurrentRow)})
-                                                           dg.AllowUserToAddRows = True
                                                        Finally
                                                            busy = False
                                                        End Try
@@ -169,10 +199,7 @@ Module mdlMain
                                      If hit.RowIndex <> dg.CurrentCellAddress.Y Then dg.CurrentCell = dg.Rows(hit.RowIndex).Cells(If(dg.CurrentCellAddress.X >= 0, dg.CurrentCellAddress.X, dg.Columns.GetFirstColumn(DataGridViewElementStates.Visible).Index))
                                  End Sub
         AddHandler dg.CellEndEdit, Sub(s, e)
-                                       If busy OrElse IsNothing(pending) Then Exit Sub
-                                       manager().EndCurrentEdit()
-                                       pending = Nothing
-                                       reshowLater()
+                                       If Not busy AndAlso typed AndAlso Not IsNothing(pending) Then keep()
                                    End Sub
         ' Mono's combo cells neither show nor take the names of their list's items: both are looked up here.
         AddHandler dg.CellFormatting, Sub(s, e)
@@ -182,7 +209,7 @@ Module mdlMain
                                           e.FormattingApplied = True
                                       End Sub
         AddHandler dg.DataError, Sub(s, e)
-                                     If Not dg.IsCurrentCellInEditMode OrElse e.ColumnIndex <> dg.CurrentCellAddress.X OrElse e.RowIndex <> dg.CurrentCellAddress.Y Then Exit Sub
+                                     If Not dg.IsCurrentCellInEditMode OrElse IsNothing(dg.EditingControl) OrElse e.ColumnIndex <> dg.CurrentCellAddress.X OrElse e.RowIndex <> dg.CurrentCellAddress.Y Then Exit Sub
                                      Dim item As DataRowView = ComboItem(dg, e.ColumnIndex, dg.EditingControl.Text, True)
                                      If IsNothing(item) Then Exit Sub
                                      e.ThrowException = False
