@@ -62,17 +62,18 @@ Public Class WizardTests
             Keys("1 Tab Tab Tab Tab space Tab space")
             Assert.True(Click("İleri >"))
             NextRefused("Aidat Tanımlama.")
-            ' Three months' dues of 100 (each new row starts as the next month's), the first of type
-            ' Devir, chosen in its list by keyboard.
+            ' Three months' dues of 100 (each new row starts as the next month's, of 100): two typed,
+            ' the third kept by its type, Devir, chosen in its opened list.
             ClickCell(_ui, Function() _wizard.UcAidat.dgUyeBorc, "cMiktar")
-            For month As Integer = 1 To 3
+            For month As Integer = 1 To 2
                 Keys("1 0 0 Return")
                 ' The next new row takes its defaults after the Return.
                 Threading.Thread.Sleep(1000)
             Next
-            ' Its D chooses Devir, the first item of that letter.
-            ClickCell(_ui, Function() _wizard.UcAidat.dgUyeBorc, "cGelirID", 0)
-            Keys("d")
+            ' The second click opens the list; Devir is two below Aidat.
+            ClickCell(_ui, Function() _wizard.UcAidat.dgUyeBorc, "cGelirID", 2)
+            ClickCell(_ui, Function() _wizard.UcAidat.dgUyeBorc, "cGelirID", 2)
+            Keys("Down Down Return")
             ClickCell(_ui, Function() _wizard.UcAidat.dgUyeBorc, "cMiktar", 0)
             Assert.True(Click("İleri >"))
             NextRefused("Elektrik Tahakkuk Tanımlama.")
@@ -121,7 +122,7 @@ Public Class WizardTests
         ' Every flat owes every due.
         Assert.Equal(3, Scalar("cSite33202", "SELECT COUNT(*) FROM tblUyeBorc"))
         Assert.Equal(24, Scalar("cSite33202", "SELECT COUNT(*) FROM tblUyeDefteri WHERE Kalan = 100"))
-        Assert.Equal(3, Scalar("cSite33202", "SELECT GelirID FROM tblUyeBorc WHERE BorcTipi = 'January Aidatı'"))
+        Assert.Equal(3, Scalar("cSite33202", "SELECT GelirID FROM tblUyeBorc WHERE BorcTipi = 'March Aidatı'"))
         Assert.Equal(2, Scalar("cSite33202", "SELECT COUNT(*) FROM tblUyeBorc WHERE GelirID = 1 AND Miktar = 100"))
         Assert.Equal("ELEKTRIK", Scalar("cSite33202", "SELECT Tahakkuk FROM tblTahakkuk WHERE Tahakkuk <> 'SU'"))
         Assert.Equal(0.25D, CDec(Scalar("cSite33202", "SELECT BirimFiyat FROM tblTahakkuk WHERE Tahakkuk = 'SU'")))

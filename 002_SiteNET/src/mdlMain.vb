@@ -214,6 +214,7 @@ Module mdlMain
                                      If IsNothing(item) Then Exit Sub
                                      e.ThrowException = False
                                      dg.CurrentCell.Value = item(CType(dg.Columns(e.ColumnIndex), DataGridViewComboBoxColumn).ValueMember)
+                                     changed(Nothing, e)
                                      dg.BeginInvoke(Sub() dg.CancelEdit())
                                  End Sub
     End Sub
