@@ -43,7 +43,8 @@ Public Class UpdateTests
             Assert.True(running.WaitForExit(30000))
             Assert.NotEqual("", WaitForWindow("Güncelleme", 60))
             Assert.Contains("Güncelleştime işlemi tamamlandı.", WindowNames())
-            Assert.True(Click("OK"))
+            ' Answered by its title: the closed warning's OK can stay mapped where it was.
+            Answer("Güncelleme", "Return")
             Assert.True(p.WaitForExit(30000))
         Finally
             Close(running)
