@@ -43,8 +43,7 @@ Public Class UpdateTests
             Assert.True(running.WaitForExit(30000))
             Assert.NotEqual("", WaitForWindow("Güncelleme", 60))
             Assert.Contains("Güncelleştime işlemi tamamlandı.", WindowNames())
-            ' Answered by its title: the closed warning's OK can stay mapped where it was.
-            Answer("Güncelleme", "Return")
+            Assert.True(Click("OK"))
             Assert.True(p.WaitForExit(30000))
         Finally
             Close(running)
