@@ -36,9 +36,10 @@ Public Class UpdateTests
         Try
             ' The warning that no SQL Server was found, then the closing message.
             Assert.NotEqual("", WaitForWindow("Site.Net3 Güncelleme", 90))
-            ' The program is up (its first-use question) when the warning is answered.
+            ' The program is up (its first-use question) when the warning is answered, by its title:
+            ' the question's box can stand over the warning's OK button.
             Assert.NotEqual("", WaitForWindow("No", 60))
-            Assert.True(Click("OK"))
+            Answer("Site.Net3 Güncelleme", "Return")
             ' The updater ends the running program before it touches the files.
             Assert.True(running.WaitForExit(30000))
             Assert.NotEqual("", WaitForWindow("Güncelleme", 60))
