@@ -155,7 +155,7 @@ Module mdlMain
                                         If typed Then
                                             keep()
                                         Else
-                                            ' Left with nothing changed: dropped, and the rows shown again (Mono listed it twice as the cell left it).
+                                            ' Left with nothing changed: dropped (its RowsRemoved gives the new row back), and the rows shown again (Mono listed it twice as the cell left it).
                                             pending.Delete()
                                             reshowLater()
                                         End If
