@@ -158,6 +158,15 @@ Public Class CashBankTests
             ClickTool(_ui, Function() bankalar.tsBar, "{F5}")
             Assert.True(Click("OK"))
             Assert.Equal(1, Scalar(Db, "SELECT COUNT(*) FROM tblBankalar"))
+            ' A name typed into the new row and taken back with Escape, then a click on the grid's
+            ' last row: no bank either.
+            ClickCell(_ui, Function() bankalar.dgBankalar, "Adi")
+            TypeText("x")
+            Keys("Escape")
+            ClickCell(_ui, Function() bankalar.dgBankalar, "Adi")
+            ClickTool(_ui, Function() bankalar.tsBar, "{F5}")
+            Assert.True(Click("OK"))
+            Assert.Equal(1, Scalar(Db, "SELECT COUNT(*) FROM tblBankalar"))
             ClickCell(_ui, Function() bankalar.dgBankalar, "Adi")
             TypeText("Akbank")
             Press(bankalar.dgBankalar, "Bankalar Listesi", "F5")

@@ -70,11 +70,20 @@ Public Class WizardTests
                 ' The next new row takes its defaults after the Return.
                 Threading.Thread.Sleep(1000)
             Next
-            ' The second click opens the list; Devir is two below Aidat.
-            ClickCell(_ui, Function() _wizard.UcAidat.dgUyeBorc, "cGelirID", 2)
-            ClickCell(_ui, Function() _wizard.UcAidat.dgUyeBorc, "cGelirID", 2)
-            Keys("Down Down Return")
-            ClickCell(_ui, Function() _wizard.UcAidat.dgUyeBorc, "cMiktar", 0)
+            ' A second click opens a type list; Devir is two below Aidat. January's type is set to
+            ' Devir; February's list is opened and left with clicks beside it (under Mono the first
+            ' closes the list, the second ends the edit); March's row is started in the new row,
+            ' its type set to Devir, and İleri pressed at once.
+            For Each row As Integer In {0, 1, 2}
+                ClickCell(_ui, Function() _wizard.UcAidat.dgUyeBorc, "cGelirID", row)
+                ClickCell(_ui, Function() _wizard.UcAidat.dgUyeBorc, "cGelirID", row)
+                If row <> 1 Then
+                    Keys("Down Down Return")
+                Else
+                    ClickCell(_ui, Function() _wizard.UcAidat.dgUyeBorc, "cMiktar", 1)
+                    ClickCell(_ui, Function() _wizard.UcAidat.dgUyeBorc, "cMiktar", 1)
+                End If
+            Next
             Assert.True(Click("İleri >"))
             NextRefused("Elektrik Tahakkuk Tanımlama.")
             ' Two charge types with the grid's defaults but the name.
@@ -96,6 +105,7 @@ Public Class WizardTests
             OnUi(Sub() summary = _wizard.UcOzet.txtOzet.Text)
             Assert.Contains("Gül Sitesi", summary)
             Assert.Contains("A Blok 3 katlı.", summary)
+            Assert.DoesNotContain(" Tarihli  TL'lik aidat.", summary)
             Assert.True(Click("Bitir"))
             Assert.NotEqual("", WaitForWindow("Kayıtlar başarıyla uygulandı!", 60))
             ' The main window's tree (a default instance of this UI thread): blocks with flats.
@@ -123,7 +133,8 @@ Public Class WizardTests
         Assert.Equal(3, Scalar("cSite33202", "SELECT COUNT(*) FROM tblUyeBorc"))
         Assert.Equal(24, Scalar("cSite33202", "SELECT COUNT(*) FROM tblUyeDefteri WHERE Kalan = 100"))
         Assert.Equal(3, Scalar("cSite33202", "SELECT GelirID FROM tblUyeBorc WHERE BorcTipi = 'March Aidatı'"))
-        Assert.Equal(2, Scalar("cSite33202", "SELECT COUNT(*) FROM tblUyeBorc WHERE GelirID = 1 AND Miktar = 100"))
+        Assert.Equal(1, Scalar("cSite33202", "SELECT GelirID FROM tblUyeBorc WHERE BorcTipi = 'February Aidatı'"))
+        Assert.Equal(2, Scalar("cSite33202", "SELECT COUNT(*) FROM tblUyeBorc WHERE GelirID = 3 AND Miktar = 100"))
         Assert.Equal("ELEKTRIK", Scalar("cSite33202", "SELECT Tahakkuk FROM tblTahakkuk WHERE Tahakkuk <> 'SU'"))
         Assert.Equal(0.25D, CDec(Scalar("cSite33202", "SELECT BirimFiyat FROM tblTahakkuk WHERE Tahakkuk = 'SU'")))
         Assert.Equal(True, Scalar("cSite33202", "SELECT TahakkukYuvarla FROM tblSystem"))

@@ -133,9 +133,25 @@ Module mdlMain
                                           typed = True
                                           dg.AllowUserToAddRows = True
                                       End Sub
+        ' An edit of the started row taken back with Escape leaves it unchanged (Mono's CancelEdit
+        ' raises no CellEndEdit), and the grid's new row goes again.
+        Dim cancelled As PreviewKeyDownEventHandler = Sub(s, e)
+                                                          If e.KeyCode <> Keys.Escape OrElse Not typed OrElse IsNothing(pending) Then Exit Sub
+                                                          typed = False
+                                                          dg.BeginInvoke(Sub() dg.AllowUserToAddRows = False)
+                                                      End Sub
         AddHandler dg.EditingControlShowing, Sub(s, e)
                                                  RemoveHandler e.Control.TextChanged, changed
+                                                 RemoveHandler e.Control.PreviewKeyDown, cancelled
+                                                 ' Mono's combo editor opens on the item last chosen in the grid, and leaves the keys to
+                                                 ' the grid (a Down both moves its list and leaves the cell): it is put on the cell's own
+                                                 ' item and takes the keyboard.
+                                                 If TypeOf e.Control Is ComboBox Then
+                                                     CType(e.Control, ComboBox).SelectedValue = dg.CurrentCell.Value
+                                                     dg.BeginInvoke(Sub() e.Control.Focus())
+                                                 End If
                                                  AddHandler e.Control.TextChanged, changed
+                                                 AddHandler e.Control.PreviewKeyDown, cancelled
                                              End Sub
         AddHandler dg.CellContentClick, Sub(s, e)
                                               If e.ColumnIndex >= 0 AndAlso TypeOf dg.Columns(e.ColumnIndex) Is DataGridViewCheckBoxColumn Then changed(Nothing, e)
@@ -151,6 +167,8 @@ Module mdlMain
         AddHandler dg.DataSourceChanged, Sub(s, e) gone()
         AddHandler dg.RowEnter, Sub(s, e)
                                     If busy OrElse IsNothing(dg.DataSource) Then Exit Sub
+                                    ' Keeping a row moves the grid's new row down.
+                                    Dim entersNewRow As Boolean = e.RowIndex = dg.NewRowIndex
                                     If Not IsNothing(pending) AndAlso dg.Rows(e.RowIndex).DataBoundItem IsNot pending Then
                                         If typed Then
                                             keep()
@@ -160,7 +178,7 @@ Module mdlMain
                                             reshowLater()
                                         End If
                                     End If
-                                    If Not IsNothing(pending) OrElse e.RowIndex <> dg.NewRowIndex Then Exit Sub
+                                    If Not IsNothing(pending) OrElse Not entersNewRow Then Exit Sub
                                     ' Mono's grid enters its new row before the rows of a list it binds are in: it adds no
                                     ' row of its own then either (the reset of its rows that follows ends that).
                                     If dg.RowCount <= manager().Count Then
@@ -213,9 +231,16 @@ Module mdlMain
                                      Dim item As DataRowView = ComboItem(dg, e.ColumnIndex, dg.EditingControl.Text, True)
                                      If IsNothing(item) Then Exit Sub
                                      e.ThrowException = False
-                                     dg.CurrentCell.Value = item(CType(dg.Columns(e.ColumnIndex), DataGridViewComboBoxColumn).ValueMember)
-                                     changed(Nothing, e)
-                                     dg.BeginInvoke(Sub() dg.CancelEdit())
+                                     Dim value As Object = item(CType(dg.Columns(e.ColumnIndex), DataGridViewComboBoxColumn).ValueMember)
+                                     If dg.CurrentCell.Value.ToString <> value.ToString Then
+                                         dg.CurrentCell.Value = value
+                                         changed(Nothing, e)
+                                     End If
+                                     ' A type chosen in the started row keeps it, as a typed value does when its edit ends.
+                                     dg.BeginInvoke(Sub()
+                                                        dg.CancelEdit()
+                                                        If typed AndAlso Not IsNothing(pending) Then keep()
+                                                    End Sub)
                                  End Sub
     End Sub
 
