@@ -167,11 +167,21 @@ Public Class CashBankTests
             ClickTool(_ui, Function() bankalar.tsBar, "{F5}")
             Assert.True(Click("OK"))
             Assert.Equal(1, Scalar(Db, "SELECT COUNT(*) FROM tblBankalar"))
+            ' A name typed, the new row below it clicked at once, a second name: two banks; the
+            ' first then renamed in the same window.
             ClickCell(_ui, Function() bankalar.dgBankalar, "Adi")
             TypeText("Akbank")
+            ClickCell(_ui, Function() bankalar.dgBankalar, "Adi")
+            TypeText("Halkbank")
             Press(bankalar.dgBankalar, "Bankalar Listesi", "F5")
             Assert.True(Click("OK"))
-            Assert.Equal(1, Scalar(Db, "SELECT COUNT(*) FROM tblBankalar WHERE Adi = 'Akbank'"))
+            Assert.Equal(2, Scalar(Db, "SELECT COUNT(*) FROM tblBankalar WHERE Adi IN ('Akbank', 'Halkbank')"))
+            ClickCell(_ui, Function() bankalar.dgBankalar, "Adi", 1)
+            TypeText("Vakif")
+            Press(bankalar.dgBankalar, "Bankalar Listesi", "F5")
+            Assert.True(Click("OK"))
+            Assert.Equal(3, Scalar(Db, "SELECT COUNT(*) FROM tblBankalar"))
+            Assert.Equal(1, Scalar(Db, "SELECT COUNT(*) FROM tblBankalar WHERE Adi = 'Vakif'"))
         Finally
             CloseForms()
         End Try

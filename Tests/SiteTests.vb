@@ -76,6 +76,12 @@ Public Class SiteTests
             Assert.Equal(True, Scalar("cSite33401", "SELECT BilesikFaiz FROM tblSystem"))
             Assert.Equal(3, Scalar("cSite33401", "SELECT COUNT(*) FROM tblTahakkuk"))
             Assert.Equal(3.75D, CDec(Scalar("cSite33401", "SELECT BirimFiyat FROM tblTahakkuk WHERE Tahakkuk = 'ISINMA'")))
+            ' A charge type just saved is deleted in the same window.
+            ClickCell(_ui, Function() Site.dgTahakkuk, "BirimFiyatDataGridViewTextBoxColumn", 0)
+            Keys("Down F4")
+            Assert.True(Click("Yes"))
+            Saved()
+            Assert.Equal(0, Scalar("cSite33401", "SELECT COUNT(*) FROM tblTahakkuk WHERE Tahakkuk = 'DOGALGAZ'"))
             _ui.Run(Sub() Site.tcSite.SelectedTab = Site.tpBlok)
 
             ' F3 on the blocks adds a block through its dialog, F3 on the flats a flat of the
@@ -102,6 +108,14 @@ Public Class SiteTests
             _ui.Run(Sub() Site.tblUyeBorc.Rows(0).Item("Miktar") = 120)
             Saved()
             Assert.Equal(240, CInt(Scalar("cSite33401", "SELECT SUM(Miktar) FROM tblUyeDefteri")))
+            ' A due's type chosen from its list (Devir, two below Aidat), and the F5 key saves it.
+            _ui.Run(Sub() Site.tcSite.SelectedTab = Site.tpGelirler)
+            ClickCell(_ui, Function() Site.dgUyeBorc, "cAGelirID", 0)
+            ClickCell(_ui, Function() Site.dgUyeBorc, "cAGelirID", 0)
+            Keys("Down Down Return F5")
+            Assert.True(Click("OK"))
+            Assert.Equal(3, Scalar("cSite33401", "SELECT GelirID FROM tblUyeBorc"))
+            _ui.Run(Sub() Site.tcSite.SelectedTab = Site.tpBlok)
 
             ' Residents of the chosen flat, typed into its grid (the new row left after them is no resident).
             _ui.Run(Sub()

@@ -61,6 +61,10 @@ Public Class WizardTests
             ClickCell(_ui, Function() _wizard.UcBlok.dgBlok, "cKatSayisi", 1)
             Keys("1 Tab Tab Tab Tab space Tab space")
             Assert.True(Click("İleri >"))
+            ' The started due's type list opened and left (clicks beside it) changes nothing: no due.
+            For i As Integer = 1 To 4
+                ClickCell(_ui, Function() _wizard.UcAidat.dgUyeBorc, If(i < 3, "cGelirID", "cMiktar"))
+            Next
             NextRefused("Aidat Tanımlama.")
             ' Three months' dues of 100 (each new row starts as the next month's, of 100): two typed,
             ' the third kept by its type, Devir, chosen in its opened list.

@@ -65,6 +65,9 @@ Public Class frmBankaTanitimi
                     dgPosFaiz.EndEdit()
                     taBanka.Update(dsBanka, "tblBanka")
                     taPosFaiz.Update(dsBanka, "tblPosFaiz")
+                    ' New rates get their ids from the database.
+                    dsBanka.Tables("tblPosFaiz").Clear()
+                    taPosFaiz.Fill(dsBanka, "tblPosFaiz")
                     MsgBox("Bilgiler başarıyla kaydedildi", MsgBoxStyle.Information)
                 Catch ex As Exception
                     MsgBox(ex.Message)

@@ -22,6 +22,9 @@ Public Class frmBankalar
                     EndGridEdits(Me)
                     dgBankalar.EndEdit()
                     taBankalar.Update(tblBankalar)
+                    ' New names get their ids from the database.
+                    tblBankalar.Clear()
+                    taBankalar.Fill(tblBankalar)
                     MsgBox("Bilgiler başarıyla kaydedildi", MsgBoxStyle.Information)
                 Catch ex As Exception
                     MsgBox(ex.Message)

@@ -150,11 +150,13 @@ Public Class frmSiteIslemleri
                 cmdSp.ExecuteNonQuery()
             End If
             ProgramParametreleri.TahakkukYuvarla = chkYuvarla.Checked
-            ' New blocks and flats get their ids from the database.
+            ' New rows get their ids from the database (the residents' with the flat's, below).
             tblBlok.Clear()
             taBlok.Fill(tblBlok)
             tblDaire.Clear()
             taDaire.Fill(tblDaire)
+            tblTahakkuk.Clear()
+            taTahakkuk.Fill(tblTahakkuk)
             PrepareSiteTree()
             ProcessDatas()
             MsgBox("Bilgiler kaydedildi.", MsgBoxStyle.Information)

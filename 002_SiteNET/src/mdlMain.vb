@@ -133,10 +133,15 @@ Module mdlMain
                                           typed = True
                                           dg.AllowUserToAddRows = True
                                       End Sub
+        ' Mono's grid gives the keyboard to nothing when its editor closes without a click (Escape,
+        ' or a type chosen from a list): the grid keeps it.
+        Dim refocus As Action = Sub() If Not dg.IsCurrentCellInEditMode AndAlso Not dg.ContainsFocus Then dg.Focus()
         ' An edit of the started row taken back with Escape leaves it unchanged (Mono's CancelEdit
         ' raises no CellEndEdit), and the grid's new row goes again.
         Dim cancelled As PreviewKeyDownEventHandler = Sub(s, e)
-                                                          If e.KeyCode <> Keys.Escape OrElse Not typed OrElse IsNothing(pending) Then Exit Sub
+                                                          If e.KeyCode <> Keys.Escape Then Exit Sub
+                                                          dg.BeginInvoke(refocus)
+                                                          If Not typed OrElse IsNothing(pending) Then Exit Sub
                                                           typed = False
                                                           dg.BeginInvoke(Sub() dg.AllowUserToAddRows = False)
                                                       End Sub
@@ -167,8 +172,9 @@ Module mdlMain
         AddHandler dg.DataSourceChanged, Sub(s, e) gone()
         AddHandler dg.RowEnter, Sub(s, e)
                                     If busy OrElse IsNothing(dg.DataSource) Then Exit Sub
-                                    ' Keeping a row moves the grid's new row down.
-                                    Dim entersNewRow As Boolean = e.RowIndex = dg.NewRowIndex
+                                    ' Keeping a row moves the grid's new row down, and until the rows are shown
+                                    ' again the rows below the list's stand where the new row was.
+                                    Dim entersNewRow As Boolean = e.RowIndex = dg.NewRowIndex OrElse (stale AndAlso e.RowIndex >= manager().Count)
                                     If Not IsNothing(pending) AndAlso dg.Rows(e.RowIndex).DataBoundItem IsNot pending Then
                                         If typed Then
                                             keep()
@@ -238,8 +244,20 @@ Module mdlMain
                                      End If
                                      ' A type chosen in the started row keeps it, as a typed value does when its edit ends.
                                      dg.BeginInvoke(Sub()
+                                                        Dim focused As Boolean = dg.ContainsFocus
                                                         dg.CancelEdit()
-                                                        If typed AndAlso Not IsNothing(pending) Then keep()
+                                                        If focused Then refocus()
+                                                        If IsNothing(pending) Then Exit Sub
+                                                        If typed Then
+                                                            keep()
+                                                        ElseIf Not pending.IsNew Then
+                                                            ' Mono's failed EndEdit added the untouched started row to the table: it goes,
+                                                            ' and the grid's new row is started again in its place.
+                                                            Dim col As Integer = dg.CurrentCellAddress.X
+                                                            pending.Delete()
+                                                            reshow()
+                                                            dg.CurrentCell = dg.Rows(dg.NewRowIndex).Cells(col)
+                                                        End If
                                                     End Sub)
                                  End Sub
     End Sub
