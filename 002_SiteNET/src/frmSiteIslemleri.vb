@@ -150,7 +150,7 @@ Public Class frmSiteIslemleri
                 cmdSp.ExecuteNonQuery()
             End If
             ProgramParametreleri.TahakkukYuvarla = chkYuvarla.Checked
-            ' New rows get their ids from the database (the residents' with the flat's, below).
+            ' New rows get their ids from the database (the residents' when ProcessDatas refills them).
             tblBlok.Clear()
             taBlok.Fill(tblBlok)
             tblDaire.Clear()
