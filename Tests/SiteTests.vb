@@ -76,12 +76,15 @@ Public Class SiteTests
             Assert.Equal(True, Scalar("cSite33401", "SELECT BilesikFaiz FROM tblSystem"))
             Assert.Equal(3, Scalar("cSite33401", "SELECT COUNT(*) FROM tblTahakkuk"))
             Assert.Equal(3.75D, CDec(Scalar("cSite33401", "SELECT BirimFiyat FROM tblTahakkuk WHERE Tahakkuk = 'ISINMA'")))
-            ' A charge type just saved is deleted in the same window.
-            ClickCell(_ui, Function() Site.dgTahakkuk, "BirimFiyatDataGridViewTextBoxColumn", 0)
-            Keys("Down F4")
-            Assert.True(Click("Yes"))
+            ' The first two charge types are deleted in the same window as the save, each chosen by
+            ' its row header (the second when the grid has no current cell) and F4.
+            For i As Integer = 1 To 2
+                ClickCell(_ui, Function() Site.dgTahakkuk, "", 0)
+                Keys("F4")
+                Assert.True(Click("Yes"))
+            Next
             Saved()
-            Assert.Equal(0, Scalar("cSite33401", "SELECT COUNT(*) FROM tblTahakkuk WHERE Tahakkuk = 'DOGALGAZ'"))
+            Assert.Equal("ISINMA", Scalar("cSite33401", "SELECT Tahakkuk FROM tblTahakkuk"))
             _ui.Run(Sub() Site.tcSite.SelectedTab = Site.tpBlok)
 
             ' F3 on the blocks adds a block through its dialog, F3 on the flats a flat of the
@@ -153,6 +156,22 @@ Public Class SiteTests
             ClickCell(_ui, Function() Site.dgDaire, "KapiNoDataGridViewTextBoxColumn", 0)
             Assert.Equal(1, Scalar("cSite33401", "SELECT COUNT(*) FROM tblKisi"))
             _ui.Run(Sub() Assert.Equal({"Can"}, Residents()))
+            ' On the residents of the other flat (none), chosen before the tab, this flat chosen lists
+            ' its resident, the new row below; F5 then saves no resident and changes none.
+            Execute("cSite33401", "UPDATE tblKisi SET AileReisi = 1, DaireSahibi = 1")
+            _ui.Run(Sub()
+                        Site.tcUyeDefteri.SelectedTab = Site.tpTahakkuklar
+                        Site.dgDaire.CurrentCell = Site.dgDaire.Rows(1).Cells(1)
+                        Site.tcUyeDefteri.SelectedTab = Site.tpDairedekiler
+                    End Sub)
+            ClickCell(_ui, Function() Site.dgDaire, "KapiNoDataGridViewTextBoxColumn", 0)
+            _ui.Run(Sub()
+                        Assert.Equal({"Can"}, Residents())
+                        Assert.True(Site.dgKisi.Rows(1).IsNewRow)
+                    End Sub)
+            Saved()
+            Assert.Equal(1, Scalar("cSite33401", "SELECT COUNT(*) FROM tblKisi WHERE AileReisi = 1 AND DaireSahibi = 1 AND DaireID = 1"))
+            Assert.Equal(1, Scalar("cSite33401", "SELECT COUNT(*) FROM tblKisi"))
 
             ' F4 deletes the current row of the focused grid: a flat with no admin password, a
             ' block with one only after the right password.
@@ -206,7 +225,7 @@ Public Class SiteTests
             _ui.Run(Sub() Assert.Equal(Format(120, "N2"), Site.lblTahsilatToplami.Text))
 
             ' A right click on one of the flat's accruals reprints that accrual's slip.
-            Execute("cSite33401", "INSERT INTO tblDaireTahakkuk (DaireID, TahakkukID, Tarih, IlkEndex, SonEndex, BirimFiyat, OdemeTarihi, Yazdir) VALUES (1, 1, '2026-11-01 00:00:00.000', 10, 30, 0.25, '2026-11-11 00:00:00.000', 0)")
+            Execute("cSite33401", "INSERT INTO tblDaireTahakkuk (DaireID, TahakkukID, Tarih, IlkEndex, SonEndex, BirimFiyat, OdemeTarihi, Yazdir) VALUES (1, 3, '2026-11-01 00:00:00.000', 10, 30, 0.25, '2026-11-11 00:00:00.000', 0)")
             _ui.Run(Sub() Site.tcUyeDefteri.SelectedTab = Site.tpTahakkuklar)
             Dim output As IO.TextWriter = Console.Out, printed As New IO.StringWriter
             Console.SetOut(printed)
@@ -219,7 +238,7 @@ Public Class SiteTests
                 Console.SetOut(output)
             End Try
             Assert.Contains("[spTahakkukFisi]", printed.ToString())
-            Assert.Contains("A Blok | 1 | 1 | Ali Veli | SU", printed.ToString())
+            Assert.Contains("A Blok | 1 | 1 | Ali Veli | ISINMA", printed.ToString())
         Finally
             _ui.Close(Sub() Global.Site.NET.My.MyProject.Forms.frmMain.Dispose())
             DropSeason("3401")

@@ -18,6 +18,17 @@ Public Class WizardTests
         Assert.True(Click("OK"))
     End Sub
 
+    ''' <summary>Clicks the index-th item of the dues grid's open type list.</summary>
+    Private Sub ClickListItem(ByVal index As Integer)
+        Dim p As Drawing.Point
+        OnUi(Sub()
+                 Dim combo As ComboBox = CType(_wizard.UcAidat.dgUyeBorc.EditingControl, ComboBox)
+                 p = combo.PointToScreen(New Drawing.Point(combo.Width \ 2, combo.Height + combo.ItemHeight * index + combo.ItemHeight \ 2))
+             End Sub)
+        Xdo("mousemove " & p.X & " " & p.Y & " click 1")
+        Threading.Thread.Sleep(800)
+    End Sub
+
     <Fact>
     Public Sub SetsUpANewSeason()
         NewSeason("3202", False)
@@ -75,19 +86,31 @@ Public Class WizardTests
                 Threading.Thread.Sleep(1000)
             Next
             ' A second click opens a type list; Devir is two below Aidat. January's type is set to
-            ' Devir; February's list is opened and left with clicks beside it (under Mono the first
-            ' closes the list, the second ends the edit); March's row is started in the new row,
-            ' its type set to Devir, and İleri pressed at once.
+            ' Devir, and in its list opened again by one click, to Tahakkuk above it; February's
+            ' list is opened and left with clicks beside it (under Mono the first closes the list,
+            ' the second ends the edit); March's row is started in the new row, its type, Devir,
+            ' clicked in the list, Tab, its name typed, and İleri pressed at once.
+            ' Mono reports a pointer grab left to a disposed list as an X error, which can end the program.
+            Dim output As IO.TextWriter = Console.Out, xErrors As New IO.StringWriter
             For Each row As Integer In {0, 1, 2}
                 ClickCell(_ui, Function() _wizard.UcAidat.dgUyeBorc, "cGelirID", row)
                 ClickCell(_ui, Function() _wizard.UcAidat.dgUyeBorc, "cGelirID", row)
-                If row <> 1 Then
+                If row = 0 Then
                     Keys("Down Down Return")
+                    Console.SetOut(xErrors)
+                    ClickCell(_ui, Function() _wizard.UcAidat.dgUyeBorc, "cGelirID", row)
+                    Keys("Up Return")
+                ElseIf row = 1 Then
+                    ClickCell(_ui, Function() _wizard.UcAidat.dgUyeBorc, "cMiktar", 1)
+                    ClickCell(_ui, Function() _wizard.UcAidat.dgUyeBorc, "cMiktar", 1)
                 Else
-                    ClickCell(_ui, Function() _wizard.UcAidat.dgUyeBorc, "cMiktar", 1)
-                    ClickCell(_ui, Function() _wizard.UcAidat.dgUyeBorc, "cMiktar", 1)
+                    ClickListItem(2)
+                    Keys("Tab")
+                    TypeText("Mart")
                 End If
             Next
+            Console.SetOut(output)
+            Assert.DoesNotContain("X11 Error", xErrors.ToString())
             Assert.True(Click("İleri >"))
             NextRefused("Elektrik Tahakkuk Tanımlama.")
             ' Two charge types with the grid's defaults but the name.
@@ -136,9 +159,9 @@ Public Class WizardTests
         ' Every flat owes every due.
         Assert.Equal(3, Scalar("cSite33202", "SELECT COUNT(*) FROM tblUyeBorc"))
         Assert.Equal(24, Scalar("cSite33202", "SELECT COUNT(*) FROM tblUyeDefteri WHERE Kalan = 100"))
-        Assert.Equal(3, Scalar("cSite33202", "SELECT GelirID FROM tblUyeBorc WHERE BorcTipi = 'March Aidatı'"))
+        Assert.Equal(2, Scalar("cSite33202", "SELECT GelirID FROM tblUyeBorc WHERE BorcTipi = 'January Aidatı'"))
         Assert.Equal(1, Scalar("cSite33202", "SELECT GelirID FROM tblUyeBorc WHERE BorcTipi = 'February Aidatı'"))
-        Assert.Equal(2, Scalar("cSite33202", "SELECT COUNT(*) FROM tblUyeBorc WHERE GelirID = 3 AND Miktar = 100"))
+        Assert.Equal(3, Scalar("cSite33202", "SELECT GelirID FROM tblUyeBorc WHERE BorcTipi = 'Mart' AND Miktar = 100"))
         Assert.Equal("ELEKTRIK", Scalar("cSite33202", "SELECT Tahakkuk FROM tblTahakkuk WHERE Tahakkuk <> 'SU'"))
         Assert.Equal(0.25D, CDec(Scalar("cSite33202", "SELECT BirimFiyat FROM tblTahakkuk WHERE Tahakkuk = 'SU'")))
         Assert.Equal(True, Scalar("cSite33202", "SELECT TahakkukYuvarla FROM tblSystem"))

@@ -70,6 +70,7 @@ Module mdlMain
     End Sub
 
     Private ReadOnly NewRowEditing As Reflection.FieldInfo = GetType(DataGridView).GetField("new_row_editing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+    Private ReadOnly IsBinding As Reflection.FieldInfo = GetType(DataGridView).GetField("is_binding", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
 
     ''' <summary>Deletes the grid's current row from its table (Mono's Rows.Remove only takes it off the grid).</summary>
     Public Sub DeleteBoundRow(ByVal dg As DataGridView)
@@ -136,6 +137,9 @@ Module mdlMain
         ' Mono's grid gives the keyboard to nothing when its editor closes without a click (Escape,
         ' or a type chosen from a list): the grid keeps it.
         Dim refocus As Action = Sub() If Not dg.IsCurrentCellInEditMode AndAlso Not dg.ContainsFocus Then dg.Focus()
+        ' A type clicked in a list ends the edit at once, as Return after one chosen by keys does:
+        ' Mono's failed commit would otherwise hold back the Tab or click that leaves the cell.
+        Dim chosen As EventHandler = Sub(s, e) dg.EndEdit()
         ' An edit of the started row taken back with Escape leaves it unchanged (Mono's CancelEdit
         ' raises no CellEndEdit), and the grid's new row goes again.
         Dim cancelled As PreviewKeyDownEventHandler = Sub(s, e)
@@ -153,6 +157,8 @@ Module mdlMain
                                                  ' item and takes the keyboard.
                                                  If TypeOf e.Control Is ComboBox Then
                                                      CType(e.Control, ComboBox).SelectedValue = dg.CurrentCell.Value
+                                                     RemoveHandler CType(e.Control, ComboBox).SelectionChangeCommitted, chosen
+                                                     AddHandler CType(e.Control, ComboBox).SelectionChangeCommitted, chosen
                                                      dg.BeginInvoke(Sub() e.Control.Focus())
                                                  End If
                                                  AddHandler e.Control.TextChanged, changed
@@ -185,10 +191,11 @@ Module mdlMain
                                         End If
                                     End If
                                     If Not IsNothing(pending) OrElse Not entersNewRow Then Exit Sub
-                                    ' Mono's grid enters its new row before the rows of a list it binds are in: it adds no
-                                    ' row of its own then either (the reset of its rows that follows ends that).
+                                    ' Mono's grid can enter a list's last row before its own new row is added (NewRowIndex
+                                    ' then names that row): none is started there. Binding a list, it adds no row of its own
+                                    ' then; otherwise it is kept from adding one (the reset of its rows that follows ends that).
                                     If dg.RowCount <= manager().Count Then
-                                        NewRowEditing.SetValue(dg, True)
+                                        If Not CBool(IsBinding.GetValue(dg)) Then NewRowEditing.SetValue(dg, True)
                                         Exit Sub
                                     End If
                                     busy = True
@@ -200,6 +207,8 @@ Module mdlMain
                                     dg.BeginInvoke(Sub()
                                                        Try
                                                            NewRowEditing.SetValue(dg, False)
+                                                           ' A list bound again meanwhile took the started row away.
+                                                           If IsNothing(pending) Then Exit Sub
                                                            If stale Then reshow()
                                                            busy = True
                                                            ' The started row is the grid's new row: the grid's own goes until a value
@@ -215,12 +224,13 @@ Module mdlMain
         AddHandler dg.CellMouseDown, Sub(s, e) If Not dg.ContainsFocus Then dg.Focus()
         ' Mono's row-header click selects the row but leaves the current row where it was and the
         ' keyboard where it was (and raises no cell event): the grid takes both, as on Windows, so
-        ' that F4 and Sil take the row chosen.
+        ' that F4 and Sil take the row chosen (with no current cell, on its first shown cell: Mono's
+        ' GetFirstColumn finds none).
         AddHandler dg.MouseDown, Sub(s, e)
                                      Dim hit As DataGridView.HitTestInfo = dg.HitTest(e.X, e.Y)
                                      If hit.Type <> DataGridViewHitTestType.RowHeader Then Exit Sub
                                      If Not dg.ContainsFocus Then dg.Focus()
-                                     If hit.RowIndex <> dg.CurrentCellAddress.Y Then dg.CurrentCell = dg.Rows(hit.RowIndex).Cells(If(dg.CurrentCellAddress.X >= 0, dg.CurrentCellAddress.X, dg.Columns.GetFirstColumn(DataGridViewElementStates.Visible).Index))
+                                     If hit.RowIndex <> dg.CurrentCellAddress.Y Then dg.CurrentCell = dg.Rows(hit.RowIndex).Cells(If(dg.CurrentCellAddress.X >= 0, dg.CurrentCellAddress.X, dg.Columns.Cast(Of DataGridViewColumn).OrderBy(Function(c) c.DisplayIndex).First(Function(c) c.Visible).Index))
                                  End Sub
         AddHandler dg.CellEndEdit, Sub(s, e)
                                        If Not busy AndAlso typed AndAlso Not IsNothing(pending) Then keep()
@@ -245,6 +255,9 @@ Module mdlMain
                                      ' A type chosen in the started row keeps it, as a typed value does when its edit ends.
                                      dg.BeginInvoke(Sub()
                                                         Dim focused As Boolean = dg.ContainsFocus
+                                                        ' Mono's open list leaves the pointer grabbed for the editor that
+                                                        ' CancelEdit disposes: the grab is let go first.
+                                                        If Not IsNothing(dg.EditingControl) Then dg.EditingControl.Capture = True : dg.EditingControl.Capture = False
                                                         dg.CancelEdit()
                                                         If focused Then refocus()
                                                         If IsNothing(pending) Then Exit Sub
