@@ -207,8 +207,6 @@ Module mdlMain
                                     dg.BeginInvoke(Sub()
                                                        Try
                                                            NewRowEditing.SetValue(dg, False)
-                                                           ' A list bound again meanwhile took the started row away.
-                                                           If IsNothing(pending) Then Exit Sub
                                                            If stale Then reshow()
                                                            busy = True
                                                            ' The started row is the grid's new row: the grid's own goes until a value
