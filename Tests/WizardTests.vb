@@ -92,24 +92,27 @@ Public Class WizardTests
             ' clicked in the list, Tab, its name typed, and İleri pressed at once.
             ' Mono reports a pointer grab left to a disposed list as an X error, which can end the program.
             Dim output As IO.TextWriter = Console.Out, xErrors As New IO.StringWriter
-            For Each row As Integer In {0, 1, 2}
-                ClickCell(_ui, Function() _wizard.UcAidat.dgUyeBorc, "cGelirID", row)
-                ClickCell(_ui, Function() _wizard.UcAidat.dgUyeBorc, "cGelirID", row)
-                If row = 0 Then
-                    Keys("Down Down Return")
-                    Console.SetOut(xErrors)
+            Try
+                For Each row As Integer In {0, 1, 2}
                     ClickCell(_ui, Function() _wizard.UcAidat.dgUyeBorc, "cGelirID", row)
-                    Keys("Up Return")
-                ElseIf row = 1 Then
-                    ClickCell(_ui, Function() _wizard.UcAidat.dgUyeBorc, "cMiktar", 1)
-                    ClickCell(_ui, Function() _wizard.UcAidat.dgUyeBorc, "cMiktar", 1)
-                Else
-                    ClickListItem(2)
-                    Keys("Tab")
-                    TypeText("Mart")
-                End If
-            Next
-            Console.SetOut(output)
+                    ClickCell(_ui, Function() _wizard.UcAidat.dgUyeBorc, "cGelirID", row)
+                    If row = 0 Then
+                        Keys("Down Down Return")
+                        Console.SetOut(xErrors)
+                        ClickCell(_ui, Function() _wizard.UcAidat.dgUyeBorc, "cGelirID", row)
+                        Keys("Up Return")
+                    ElseIf row = 1 Then
+                        ClickCell(_ui, Function() _wizard.UcAidat.dgUyeBorc, "cMiktar", 1)
+                        ClickCell(_ui, Function() _wizard.UcAidat.dgUyeBorc, "cMiktar", 1)
+                    Else
+                        ClickListItem(2)
+                        Keys("Tab")
+                        TypeText("Mart")
+                    End If
+                Next
+            Finally
+                Console.SetOut(output)
+            End Try
             Assert.DoesNotContain("X11 Error", xErrors.ToString())
             Assert.True(Click("İleri >"))
             NextRefused("Elektrik Tahakkuk Tanımlama.")
