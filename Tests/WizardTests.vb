@@ -90,7 +90,7 @@ Public Class WizardTests
             ' list is opened and left with clicks beside it (under Mono the first closes the list,
             ' the second ends the edit); March's row is started in the new row, its type, Devir,
             ' clicked in the list, Tab, its name typed, and İleri pressed at once.
-            ' Mono reports a pointer grab left to a disposed list as an X error, which can end the program.
+            ' Mono reports a pointer grab left to a disposed type editor as an X error, which can end the program.
             Dim output As IO.TextWriter = Console.Out, xErrors As New IO.StringWriter
             Try
                 For Each row As Integer In {0, 1, 2}
