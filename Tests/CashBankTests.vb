@@ -182,6 +182,15 @@ Public Class CashBankTests
             Assert.True(Click("OK"))
             Assert.Equal(3, Scalar(Db, "SELECT COUNT(*) FROM tblBankalar"))
             Assert.Equal(1, Scalar(Db, "SELECT COUNT(*) FROM tblBankalar WHERE Adi = 'Vakif'"))
+            ' The last of the three chosen by its row header and deleted with the grid's own Delete,
+            ' then a click on the first: two banks, Halkbank gone.
+            ClickCell(_ui, Function() bankalar.dgBankalar, "", 2)
+            Keys("Delete")
+            ClickCell(_ui, Function() bankalar.dgBankalar, "Adi", 0)
+            Press(bankalar.dgBankalar, "Bankalar Listesi", "F5")
+            Assert.True(Click("OK"))
+            Assert.Equal(2, Scalar(Db, "SELECT COUNT(*) FROM tblBankalar"))
+            Assert.Equal(0, Scalar(Db, "SELECT COUNT(*) FROM tblBankalar WHERE Adi = 'Halkbank'"))
         Finally
             CloseForms()
         End Try

@@ -86,10 +86,11 @@ Public Class WizardTests
                 Threading.Thread.Sleep(1000)
             Next
             ' A second click opens a type list; Devir is two below Aidat. January's type is set to
-            ' Devir, and in its list opened again by one click, to Tahakkuk above it; February's
-            ' list is opened and left with clicks beside it (under Mono the first closes the list,
-            ' the second ends the edit); March's row is started in the new row, its type, Devir,
-            ' clicked in the list, Tab, its name typed, and İleri pressed at once.
+            ' Devir, its list opened again by one click and closed with Escape (Devir stays), and in
+            ' its list opened again, to Tahakkuk above it; February's list is opened and left with
+            ' clicks beside it (under Mono the first closes the list, the second ends the edit);
+            ' March's row is started in the new row, its type, Devir, clicked in the list, Tab, its
+            ' name typed, and İleri pressed at once.
             ' Mono reports a pointer grab left to a disposed type editor as an X error, which can end the program.
             Dim output As IO.TextWriter = Console.Out, xErrors As New IO.StringWriter
             Try
@@ -99,6 +100,8 @@ Public Class WizardTests
                     If row = 0 Then
                         Keys("Down Down Return")
                         Console.SetOut(xErrors)
+                        ClickCell(_ui, Function() _wizard.UcAidat.dgUyeBorc, "cGelirID", row)
+                        Keys("Escape")
                         ClickCell(_ui, Function() _wizard.UcAidat.dgUyeBorc, "cGelirID", row)
                         Keys("Up Return")
                     ElseIf row = 1 Then

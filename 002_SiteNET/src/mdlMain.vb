@@ -144,6 +144,8 @@ Module mdlMain
         ' raises no CellEndEdit), and the grid's new row goes again.
         Dim cancelled As PreviewKeyDownEventHandler = Sub(s, e)
                                                           If e.KeyCode <> Keys.Escape Then Exit Sub
+                                                          ' The grab a list opened again leaves on the editor is let go before the grid disposes it.
+                                                          CType(s, Control).Capture = True : CType(s, Control).Capture = False
                                                           dg.BeginInvoke(refocus)
                                                           If Not typed OrElse IsNothing(pending) Then Exit Sub
                                                           typed = False
@@ -230,6 +232,16 @@ Module mdlMain
                                      If Not dg.ContainsFocus Then dg.Focus()
                                      If hit.RowIndex <> dg.CurrentCellAddress.Y Then dg.CurrentCell = dg.Rows(hit.RowIndex).Cells(If(dg.CurrentCellAddress.X >= 0, dg.CurrentCellAddress.X, dg.Columns.Cast(Of DataGridViewColumn).OrderBy(Function(c) c.DisplayIndex).First(Function(c) c.Visible).Index))
                                  End Sub
+        ' Mono's own Delete takes a last row off the list before its row off the grid, and enters
+        ' its new row between: the chosen rows are deleted as F4 does, the current cell left first,
+        ' which leaves Mono none chosen to delete.
+        AddHandler dg.KeyDown, Sub(s, e)
+                                   If e.KeyCode <> Keys.Delete OrElse Not dg.AllowUserToDeleteRows Then Exit Sub
+                                   Dim doomed As List(Of DataRowView) = dg.SelectedRows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) CType(r.DataBoundItem, DataRowView)).ToList
+                                   If doomed.Count = 0 Then Exit Sub
+                                   dg.CurrentCell = Nothing
+                                   doomed.ForEach(Sub(r) r.Delete())
+                               End Sub
         AddHandler dg.CellEndEdit, Sub(s, e)
                                        If Not busy AndAlso typed AndAlso Not IsNothing(pending) Then keep()
                                    End Sub
