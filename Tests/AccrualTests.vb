@@ -63,9 +63,15 @@ Public Class AccrualTests
                        Assert.False(CBool(f().tblEndex.Rows(1)("Yazdir")))
                        f().dgTahakkuk.Item("Yazdir", 0).Value = True
                    End Sub)
+            ' Kapat, Yes to saving, then Cancel at the print question: nothing saved, the form stays.
+            ClickTool(ui, Function() f().tssMain, "{ESC}")
+            Assert.True(Click("Yes"))
+            Answer("Yazıcı Onay", "Escape")
+            Assert.False(ui.Ended(2))
+            Assert.Equal(1, Scalar(Db, "SELECT COUNT(*) FROM tblDaireTahakkuk"))
             Dim printed As New IO.StringWriter
             Console.SetOut(printed)
-            Keys("F5")
+            ClickTool(ui, Function() f().tssMain, "{F5}")
             Assert.True(Click("Yes"))
             ' The printer dialog, with the code's two copies.
             Answer("Print", "Return")

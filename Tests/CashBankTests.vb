@@ -51,14 +51,23 @@ Public Class CashBankTests
             Press(kasa.txtAciklama, "Kasa Gelir Giderleri", "F5")
             Assert.True(Click("OK"))
 
-            ' Cash income, its slip printed.
+            ' Cash income: Cancel at the slip question saves nothing and keeps what was typed.
             _ui.Run(Sub() kasa.cbIslem.Text = "Kira Geliri")
+            Press(kasa.txtAciklama, "Kasa Gelir Giderleri", "F5")
+            Answer("İşlem Onay", "Escape")
+            _ui.Run(Sub()
+                        Assert.Equal(Format(500, "N2"), kasa.txtTahsilat.Text)
+                        Assert.Equal("Kira Geliri", kasa.cbIslem.Text)
+                    End Sub)
+            Assert.Equal(0, Scalar(Db, "SELECT COUNT(*) FROM tblPara"))
+
+            ' Then saved, its slip printed.
             Dim printed As New IO.StringWriter
             Console.SetOut(printed)
             Press(kasa.txtAciklama, "Kasa Gelir Giderleri", "F5")
             Answer("İşlem Onay", "Return")
             Answer("Print", "Return")
-            Assert.Equal(1, WaitForCount(Db, "SELECT COUNT(*) FROM tblPara WHERE IslemTipi = 3 AND Cikis = 0 AND OdemeTipi = 1 AND Miktar = 500 AND Islem = 'Kira Geliri' AND TahsilatTarihi IS NOT NULL", 1))
+            Assert.Equal(1, WaitForCount(Db, "SELECT COUNT(*) FROM tblPara WHERE IslemTipi = 3 AND Cikis = 0 AND OdemeTipi = 1 AND Durumu = 0 AND Miktar = 500 AND Islem = 'Kira Geliri' AND TahsilatTarihi IS NOT NULL", 1))
             Dim until As Date = Now.AddSeconds(20)
             While Not printed.ToString().Contains("[tblSite]") AndAlso Now < until
                 Threading.Thread.Sleep(300)
@@ -380,11 +389,18 @@ Public Class CashBankTests
                         CType(gun.Controls.Find("cbIslemler", True)(0), ComboBox).SelectedIndex = 1
                         Assert.Equal(Format(200, "N2"), gun.lblGider.Text)
                         gun.cbIslemTipi.SelectedIndex = CType(gun.cbIslemTipi.DataSource, DataTable).Rows.IndexOf(CType(gun.cbIslemTipi.DataSource, DataTable).Select("KasaIslem = 'Kira Geliri'")(0))
-                        Assert.Equal(Format(0, "N2"), gun.lblGider.Text)
+                        Assert.Equal(0D, CDec(gun.lblGider.Text))
+                        ' The dates changed while the operation is chosen, then the operation cleared.
+                        gun.dtTarih2.Value = Today.AddDays(1)
                         gun.cbIslemTipi.SelectedIndex = -1
                         gun.cbIslemTipi.SelectedIndex = -1
                         Assert.Equal(Format(200, "N2"), gun.lblGider.Text)
                     End Sub)
+            ' F4 on the day-end tab deletes nothing, and the screen goes on.
+            _ui.Run(Sub() gun.tcKasa.SelectedTab = gun.tcKasa.TabPages("tpGunSonu"))
+            Press(gun.tcKasa, "Gün Sonu Raporu", "F4")
+            _ui.Run(Sub() gun.tcKasa.SelectedTab = gun.tcKasa.TabPages("tpKasaIslemleri"))
+            Assert.Equal(4, Scalar(Db, "SELECT COUNT(*) FROM tblPara"))
             ' What came in: nothing.
             Assert.True(Click("&Girenler"))
             _ui.Run(Sub()

@@ -78,7 +78,7 @@ Public Class CollectionTests
             ' Cash: collected today against January's due.
             PressF5()
             Assert.Equal(1, WaitForCount(Db, "SELECT COUNT(*) FROM tblPara", 1))
-            Assert.Equal(1, Scalar(Db, "SELECT COUNT(*) FROM tblPara WHERE OdemeTipi = 1 AND Miktar = 100 AND TahsilatTarihi IS NOT NULL AND Cikis = 0 AND IslemID = 1000011"))
+            Assert.Equal(1, Scalar(Db, "SELECT COUNT(*) FROM tblPara WHERE OdemeTipi = 1 AND Durumu = 0 AND Miktar = 100 AND TahsilatTarihi IS NOT NULL AND Cikis = 0 AND IslemID = 1000011"))
             _ui.Run(Sub() Assert.Equal(Format(100, "N2"), Cari.lblBakiye.Text))
 
             ' A card in three instalments: one POS header and a monthly instalment from its due date.

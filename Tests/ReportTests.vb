@@ -22,6 +22,10 @@ Public Class ReportTests
         Dim db As String = "cSite33301"
         Execute(db, "EXEC spInsertSystemItems")
         Execute(db, "UPDATE tblSystem SET AylikFaiz = 3")
+        ' More income types than the form's eight boxes.
+        For i As Integer = 5 To 9
+            Execute(db, "INSERT INTO tblGelir (GelirID, Gelir, Silindi) VALUES (" & i & ", 'Gelir " & i & "', 0)")
+        Next
         Execute(db, "INSERT INTO tblBlok (BlokAdi, KatSayisi, IlkKat, KatBasiDaire, BaslangicKapiNo) VALUES ('A Blok', 1, 1, 2, 1)")
         Execute(db, "INSERT INTO tblBlok (BlokAdi, KatSayisi, IlkKat, KatBasiDaire, BaslangicKapiNo) VALUES ('B Blok', 1, 1, 1, 1)")
         Execute(db, "INSERT INTO tblDaire (BlokID, Kat, KapiNo, DaireSahibi) VALUES (1, 1, '1', 'Ali Veli')")

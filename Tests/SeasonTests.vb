@@ -20,8 +20,11 @@ Public Class SeasonTests
             Assert.True(Click("OK"))
             Keys("ctrl+a")
             TypeText(SaPassword)
-            Keys("Return")
+            ' The password remembered: kept for the user, not as plain text.
+            Keys("Tab space shift+Tab Return")
             Assert.True(LoggedIn(folder))
+            Assert.Matches("<Password>[^<]+</Password>", ReadText(folder, "Users.xml"))
+            Assert.DoesNotContain(SaPassword, ReadText(folder, "Users.xml"))
             Assert.Contains("<FirmaID>3101</FirmaID>", ReadText(folder, "Firma.xml"))
             Assert.Contains("<ServerName>(local)</ServerName>", ReadText(folder, "Servers.xml"))
             Assert.Contains("<UserID>sa</UserID>", ReadText(folder, "Users.xml"))
@@ -143,6 +146,19 @@ Public Class SeasonTests
             Assert.Equal("Ziraat", Scalar("cSite33104", "SELECT Adi FROM tblBanka WHERE BankaID = 7"))
             Assert.Equal("Halkbank", Scalar("cSite33104", "SELECT Adi FROM tblBankalar WHERE BankalarID = 1"))
             Assert.Equal(3, Convert.ToInt32(Scalar("cSite33104", "SELECT Taksit FROM tblPosFaiz WHERE BankaID = 7")))
+            ' Made again: No at the warning that it exists, then the button again and Yes to all.
+            Assert.True(ClickAt("Sezon İşlemleri", 250, 80))
+            Keys("ctrl+a")
+            TypeText("3104")
+            Assert.True(Click("&Oluştur"))
+            Assert.True(Click("Yes"))
+            Assert.True(Click("No"))
+            Assert.True(Click("&Oluştur"))
+            Assert.True(Click("Yes"))
+            Assert.True(Click("Yes"))
+            Assert.True(Click("Yes"))
+            Assert.NotEqual("", WaitForWindow("Yeni sezon başarıyla oluşturuldu."))
+            Assert.True(Click("OK"))
 
             ' Deleting: the list holds 3103 and then 3104; two confirmations.
             Assert.True(ClickAt("Sezon İşlemleri", 250, 80))
@@ -193,6 +209,16 @@ Public Class SeasonTests
             Using c As New SqlClient.SqlConnection("Data Source=(local);Initial Catalog=cSite33105;User ID=kat1;Password=Parola1;Pooling=false")
                 c.Open()
             End Using
+
+            ' A restore from a file that is no backup fails, and the season stays open.
+            File.WriteAllText(Path.Combine(folder, "bozuk.bak"), "no backup")
+            Assert.True(MenuItem(2))
+            Assert.NotEqual("", WaitForWindow("Yedekten Geri Yükle"))
+            TypeText(Path.Combine(folder, "bozuk.bak"))
+            Keys("Return")
+            Assert.True(Click("Yes"))
+            Assert.True(Click("Yes"))
+            Assert.True(Click("OK"))
 
             ' The password: new ones that differ, then a wrong old one, then the right one.
             Execute("cSite33105", "UPDATE tblSystem SET Sifre = 'eski'")

@@ -157,6 +157,8 @@ Public Class UpdateTests
         File.Copy(Path.Combine(TestFolder(), "Database.sql"), Path.Combine(served, "DATABASE.SQL"))
         File.Copy(Path.Combine(TestFolder(), "Update.exe"), Path.Combine(served, "UPDATE.EXE"))
         File.WriteAllText(Path.Combine(served, "logo.gif"), "image")
+        ' A name shorter than the program's "NET.EXE" ending.
+        File.WriteAllText(Path.Combine(served, "a.gif"), "image")
         NewSeason("3801")
         Dim folder As String = MainProgramFolder()
         File.Copy(Path.Combine(TestFolder(), "Update.exe"), Path.Combine(folder, "Update.exe"))
@@ -180,6 +182,7 @@ Public Class UpdateTests
             Assert.True(File.Exists(Path.Combine(updates, "005Ekle.sql")))
             Assert.True(File.Exists(Path.Combine(updates, "DATABASE.SQL")))
             Assert.True(File.Exists(Path.Combine(updates, "logo.gif")))
+            Assert.True(File.Exists(Path.Combine(updates, "a.gif")))
             Assert.False(File.Exists(Path.Combine(updates, "001Eski.sql")))
             Assert.True(File.Exists(Path.Combine(folder, "UPDATE.EXE")))
             ' Yes: the program ends and the updater installs them.

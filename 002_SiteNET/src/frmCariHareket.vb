@@ -121,7 +121,7 @@ Public Class frmCariHareket
                 End If
 
                 Cursor.Current = Cursors.WaitCursor
-                HareketKaydet()
+                If Not HareketKaydet() Then Exit Sub
 
                 txtIslemMiktari.Text = "0,00"
                 mskTarih.Text = Now
@@ -147,7 +147,7 @@ Public Class frmCariHareket
     End Sub
 
     Private Sub LoadDatas()
-        myAdapter.SelectCommand.CommandText = "Select * from tblPara Where HareketID=" & lngHareketID
+        myAdapter.SelectCommand.CommandText = "Select * from tblPara Where ParaID=" & lngHareketID
         myAdapter.SelectCommand.CommandType = CommandType.Text
         myAdapter.Fill(myDataset, "tblLoad")
         With myDataset.Tables("tblLoad")
@@ -169,7 +169,7 @@ Public Class frmCariHareket
 
                     txtIslemMiktari.Text = Format(IIf(IsDBNull(.Item("Miktar")), 0, .Item("Miktar")), "N2")
                     txtIskonto.Text = Format(IIf(IsDBNull(.Item("Iskonto")), 0, .Item("Iskonto")), "N2")
-                    Dim OdemeTipi As Integer = IIf(IsDBNull(.Item("Tipi")), 1, .Item("Tipi"))
+                    Dim OdemeTipi As Integer = IIf(IsDBNull(.Item("OdemeTipi")), 1, .Item("OdemeTipi"))
 
                     ' A stored type of 0 is shown as cash.
                     If OdemeTipi = 0 Then OdemeTipi = 1
@@ -177,7 +177,7 @@ Public Class frmCariHareket
                     Me.cbOdemeTipi.SelectedValue = OdemeTipi
                     Me.txtAciklama.Text = CStr(IIf(IsDBNull(.Item("Aciklama")), "", .Item("Aciklama")))
 
-                    Me.cbBorc.SelectedValue = CInt(IIf(IsDBNull(.Item("KasaID")), 1, .Item("KasaID")))
+                    Me.cbBorc.SelectedValue = CInt(IIf(IsDBNull(.Item("IslemID")), 1, .Item("IslemID")))
                     Me.chkKasasiz.Checked = CBool(IIf(IsDBNull(.Item("Kasasiz")), False, .Item("Kasasiz")))
 
                     txtIslemMiktari.Focus()
@@ -189,7 +189,7 @@ Public Class frmCariHareket
         End With
     End Sub
 
-    Private Sub HareketKaydet(Optional ByVal TaksitAltId As Integer = 0, Optional ByVal Miktar As Decimal = 0, Optional ByVal Iskonto As Decimal = 0)
+    Private Function HareketKaydet(Optional ByVal TaksitAltId As Integer = 0, Optional ByVal Miktar As Decimal = 0, Optional ByVal Iskonto As Decimal = 0) As Boolean
         Dim PosUstId As Integer
         Try
             Application.DoEvents()
@@ -229,9 +229,9 @@ Public Class frmCariHareket
                 .Item("Cikis") = Not blnTahsilat
                 .Item("Aciklama") = txtAciklama.Text
                 .Item("Kasasiz") = IIf(chkKasasiz.Checked, 1, 0)
-                ' Status is 0 for type 0 and card, and later also for transfer. It is 1 for cheque
+                ' Status is 0 for cash and card, and later also for transfer. It is 1 for cheque
                 ' and note.
-                .Item("Durumu") = IIf(cbOdemeTipi.SelectedValue = 0 Or cbOdemeTipi.SelectedValue = 4, 0, 1)
+                .Item("Durumu") = IIf(cbOdemeTipi.SelectedValue = 1 Or cbOdemeTipi.SelectedValue = 4, 0, 1)
                 .Item("OdemeTipi") = IIf(cbOdemeTipi.SelectedValue = 0, 1, cbOdemeTipi.SelectedValue)
                 .Item("Vade") = mskTarih.Text
                 .Item("Miktar") = txtIslemMiktari.Text
@@ -354,16 +354,19 @@ Public Class frmCariHareket
             txtAciklama.Text = ""
             txtIskonto.Text = "0,00"
             chkKasasiz.Checked = False
-
+            Return True
 
         Catch ex As Exception
             Cursor.Current = Cursors.Default
             tssLabel.Text = "Bilgiler kaydedilemedi"
             tssBar.Value = 0
+            ' The rows not written are dropped, so the next save does not send them again.
+            myDataset.RejectChanges()
 
             MsgBox("Ödeme Tahsilat bilgileri kaydedilemedi. " & vbNewLine & ex.Message, MsgBoxStyle.Critical, "Beklenmeyen Durum")
+            Return False
         End Try
-    End Sub
+    End Function
 
     Private Sub frmCariHareket_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MyBase.KeyPress
         If e.KeyChar = Chr(Keys.Enter) Then e.Handled = True

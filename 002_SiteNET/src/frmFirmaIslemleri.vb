@@ -37,6 +37,8 @@ Public Class frmFirmaIslemleri
             If Not CreateDatabase(cbFirma.Text) Then
                 Cursor = Cursors.Default
                 pbCalisma.Value = 0
+                btnOlustur.Enabled = True
+                chkAktar.Enabled = True
                 Exit Sub
             End If
 

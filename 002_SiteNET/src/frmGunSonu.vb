@@ -24,7 +24,8 @@ Public Class frmGunSonu
     End Sub
 
     Private Sub mySelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbIslemTipi.SelectedIndexChanged, cbIslemler.SelectedIndexChanged
-        ApplyFilter()
+        ' The type is sent with the query, so a new type loads its rows again.
+        If sender Is cbIslemTipi Then SuckDatas() Else ApplyFilter()
     End Sub
 
     Private Sub frmGunSonu_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MyBase.KeyPress
@@ -58,8 +59,7 @@ Public Class frmGunSonu
             ' range.
             taKasa.SelectCommand.Parameters("@Tarih1").Value = dtTarih1.Value.AddDays(-1)
             taKasa.SelectCommand.Parameters("@Tarih2").Value = dtTarih2.Value
-            ' @Islem is sent only when a type is chosen. Changing the type alone re-filters the
-            ' loaded rows and does not query again.
+            ' @Islem is sent only when a type is chosen. Changing the type queries again.
             If cbIslemTipi.Text <> "" Then
                 taKasa.SelectCommand.Parameters.Add("@Islem", SqlDbType.VarChar)
                 taKasa.SelectCommand.Parameters("@Islem").Value = cbIslemTipi.Text
@@ -310,6 +310,8 @@ Public Class frmGunSonu
                         dgKasa.Item("cIslemID2", dgKasa.CurrentRow.Index).Value)
                 End If
         End Select
+        ' Nothing to delete on the day-end tab or for a row of another table.
+        If sqlDelete.CommandText = "" Then Exit Sub
         sqlDelete.ExecuteNonQuery()
         ' The grids hold disconnected copies, so the data is reloaded to drop the deleted row and
         ' recompute totals.
@@ -399,8 +401,8 @@ Public Class frmGunSonu
     End Sub
 
     Private Sub llIslemTipi_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles llIslemTipi.LinkClicked
-        ' Clearing the selection raises SelectedIndexChanged, which re-applies the filter without
-        ' the type clause.
+        ' Clearing the selection raises SelectedIndexChanged, which loads the rows again without
+        ' the type.
         Me.cbIslemTipi.SelectedIndex = -1
     End Sub
 

@@ -81,7 +81,7 @@ Public Class frmKasaGelirGider
 
                 Cursor.Current = Cursors.WaitCursor
 
-                HareketKaydet()
+                If Not HareketKaydet() Then Cursor.Current = Cursors.Default : Exit Sub
 
                 ' After a save the form resets to today's date and the Nakit payment type for the
                 ' next entry.
@@ -99,7 +99,7 @@ Public Class frmKasaGelirGider
         End Select
     End Sub
 
-    Private Sub HareketKaydet()
+    Private Function HareketKaydet() As Boolean
         Dim intSayac As Integer = 0
         Dim bytSayac As Byte
         Dim intPosID As Integer
@@ -114,7 +114,7 @@ Public Class frmKasaGelirGider
         ' abandons the save, No saves without a receipt, and Yes saves and then prints.
         qu = MsgBox("Bu işlemin makbuzunu yazıcıdan çıkarmak istermisiniz?", MsgBoxStyle.OkCancel Or MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.Question, "İşlem Onay")
 
-        If qu = MsgBoxResult.Cancel Then Exit Sub
+        If qu = MsgBoxResult.Cancel Then Return False
 
 
         My.Application.DoEvents()
@@ -159,9 +159,9 @@ Public Class frmKasaGelirGider
             .Item("Cikis") = Not IIf(CDec(txtTahsilat.Text) > 0, True, False)
             .Item("Aciklama") = txtAciklama.Text
             .Item("Kasasiz") = 0
-            ' Cash-equivalent and POS entries are stored with Durumu 0 and others with 1.
+            ' Cash and POS entries are stored with Durumu 0 and others with 1.
             ' Transfers are set back to 0 further down.
-            .Item("Durumu") = IIf(cbOdemeTipi.SelectedValue = 0 Or cbOdemeTipi.SelectedValue = 4, 0, 1)
+            .Item("Durumu") = IIf(cbOdemeTipi.SelectedValue = 1 Or cbOdemeTipi.SelectedValue = 4, 0, 1)
             .Item("OdemeTipi") = IIf(cbOdemeTipi.SelectedValue = 0, 1, cbOdemeTipi.SelectedValue)
             .Item("Vade") = mskTarih.Text
             .Item("Miktar") = CDec(lngMiktar)
@@ -284,7 +284,8 @@ Public Class frmKasaGelirGider
         If qu = MsgBoxResult.Yes Then
             PrepareReport()
         End If
-    End Sub
+        Return True
+    End Function
 
     Private Sub frmUyeTahsilat_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
         Select Case e.KeyChar

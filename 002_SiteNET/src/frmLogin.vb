@@ -168,12 +168,14 @@ Public Class frmLogin
         'USER CONTROL
         drFound = dsLogin.Tables("tblUsers").Select("UserID='" & cbUsers.Text.Replace("'", "''") & "'")
         If drFound.GetUpperBound(0) <> -1 Then
+            drFound(0)("RememberPass") = chkHatirla.Checked
+            drFound(0)("PassWord") = IIf(chkHatirla.Checked, ProtectedPassword(), "")
         Else
             drSelectedUser = dsLogin.Tables("tblUsers").NewRow
             drSelectedUser("UserID") = cbUsers.Text
             drSelectedUser("Default") = True
             drSelectedUser("RememberPass") = chkHatirla.Checked
-            drSelectedUser("PassWord") = IIf(chkHatirla.Checked, txtPassword.Text, "")
+            drSelectedUser("PassWord") = IIf(chkHatirla.Checked, ProtectedPassword(), "")
             dsLogin.Tables("tblUsers").Rows.Add(drSelectedUser)
         End If
 
@@ -223,6 +225,11 @@ Public Class frmLogin
 
     End Sub
 
+
+    ''' <summary>The password as the user's own protected data (Users.xml keeps no plain text).</summary>
+    Private Function ProtectedPassword() As String
+        Return Convert.ToBase64String(Security.Cryptography.ProtectedData.Protect(System.Text.Encoding.UTF8.GetBytes(txtPassword.Text), Nothing, Security.Cryptography.DataProtectionScope.CurrentUser))
+    End Function
 
     Private Sub frmLogin_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles MyBase.Paint
         e.Graphics.DrawLine(Pens.Gray, 15, 243, 393, 243)

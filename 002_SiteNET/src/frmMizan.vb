@@ -59,9 +59,9 @@ Public Class frmMizan
                 Dim i As Byte
                 Dim oChk As CheckBox
                 For i = 0 To dsMizan.Tables("tblGelir").Rows.Count - 1
-                   ' Only Gelir0 to Gelir7 exist, so at most eight income rows fit. A ninth row
-                   ' finds no control and the loop fails.
+                   ' Only Gelir0 to Gelir7 exist, so at most eight income rows fit.
                    oChk = Me.gbCriteria.Controls("Gelir" & i.ToString)
+                   If oChk Is Nothing Then Exit For
                    oChk.Tag = dsMizan.Tables("tblGelir").Rows(i)("GelirID")
                    oChk.Text = dsMizan.Tables("tblGelir").Rows(i)("Gelir")
                    oChk.Visible = True

@@ -48,7 +48,7 @@ Public Class frmPosKaydet
         SetDefaults()
         ' Stays True until the bank list is bound, so binding events do not query rates early.
         blnLoadMode = False
-        cbBanka.SelectedIndex = 0
+        If cbBanka.Items.Count > 0 Then cbBanka.SelectedIndex = 0
         KesintiHesapla()
     End Sub
 

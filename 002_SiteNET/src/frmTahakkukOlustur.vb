@@ -20,6 +20,8 @@ Public Class frmTahakkukOlustur
                     msg = MsgBox("Bilgilerde değişklik yapılmış ancak kaydedilmemiş. Değişiklikleri kaydetmek istermisiniz?", MsgBoxStyle.OkCancel + MsgBoxStyle.AbortRetryIgnore + MsgBoxStyle.Question)
                     If msg = MsgBoxResult.Cancel Then Exit Sub
                     If msg = MsgBoxResult.Yes Then HareketKaydet()
+                    ' A cancelled print question or a failed save leaves the changes unsaved, and the form open.
+                    If msg = MsgBoxResult.Yes And dsTahakkuk.HasChanges() Then Exit Sub
                 End If
                 Me.Close()
             Case Keys.F4
@@ -195,7 +197,7 @@ Public Class frmTahakkukOlustur
             Cursor.Current = Cursors.WaitCursor
             Dim mrTahakkuk As DataRow
             tsbBar.Maximum = tblEndex.Rows.Count
-            For intLoop As Byte = 0 To tblEndex.Rows.Count - 1
+            For intLoop As Integer = 0 To tblEndex.Rows.Count - 1
                 ' Only flats with a positive amount become charge rows, so zero-consumption flats
                 ' are skipped.
                 If tblEndex.Rows(intLoop).Item("Tutar") > 0 Then
@@ -281,7 +283,7 @@ Public Class frmTahakkukOlustur
 
     Private Sub TogglePrintButton(ByVal Status As Boolean)
         If tblEndex.Rows.Count = 0 Then Exit Sub
-        For intLoop As Byte = 0 To dgTahakkuk.Rows.Count - 1
+        For intLoop As Integer = 0 To dgTahakkuk.Rows.Count - 1
             dgTahakkuk.Item("Yazdir", intLoop).Value = Status
         Next
     End Sub
@@ -291,7 +293,7 @@ Public Class frmTahakkukOlustur
     ''' </summary>
     Private Sub nudGun_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nudGun.ValueChanged
         If dgTahakkuk.RowCount = 0 Then Exit Sub
-        For intLoop As Byte = 0 To dgTahakkuk.RowCount - 1
+        For intLoop As Integer = 0 To dgTahakkuk.RowCount - 1
             myDate = dgTahakkuk.Item("cTarih", intLoop).Value
             dgTahakkuk.Item("cSonOdeme", intLoop).Value = myDate.AddDays(Convert.ToDouble(nudGun.Value))
         Next

@@ -97,7 +97,7 @@ Public Class frmUpdate
             myObject = myList.Items.Item(i)
             If UCase(myObject.ToString) = "UPDATE.EXE" Or UCase(myObject.ToString) = "SITEAKTARIM.EXE" Then  'Update Dosyasını Root'a İndirir
                 myFTP.GetFile(My.Application.Info.DirectoryPath, myObject.ToString)
-            ElseIf UCase(myObject.ToString).Substring(myObject.ToString.Length - 7) = "NET.EXE" Then
+            ElseIf UCase(myObject.ToString).EndsWith("NET.EXE") Then
                 If IsNumeric(myObject.ToString.Substring(0, 3)) Then
                     If CType(myObject.ToString.Substring(0, 3), Integer) > myVersion.Revision Then
                         If Not File.Exists(myDirectory & "\" & myObject.ToString) Then
@@ -109,9 +109,9 @@ Public Class frmUpdate
                         End If
                     End If
                 End If
-            ElseIf UCase(myObject.ToString).Substring(myObject.ToString.Length - 3) = "SQL" Then
+            ElseIf UCase(myObject.ToString).EndsWith("SQL") Then
                 If UCase(myObject.ToString) <> "DATABASE.SQL" Then
-                    If CType(myObject.ToString.Substring(0, 3), Integer) > DatabaseVersion Then
+                    If IsNumeric(myObject.ToString.Substring(0, 3)) AndAlso CType(myObject.ToString.Substring(0, 3), Integer) > DatabaseVersion Then
                         If Not File.Exists(myDirectory & "\" & myObject.ToString) Then
                             If myFTP.GetFile(myDirectory, myObject.ToString) Then
                                 blnNewUpdates = True

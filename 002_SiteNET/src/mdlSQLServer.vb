@@ -161,8 +161,8 @@ Module mdlSQLServer
             ' DB_ID yields NULL, which comes back as DBNull, when no such database exists. The two
             ' warnings only appear when an existing company would be dropped.
             If Not IsDBNull(sCommandSql.ExecuteScalar()) Then
-                If MsgBox("Bu isimde daha önceden bir firma tanımlanmış. Devam ederseniz eski firma SİLİNECEK ve yeniden olşturulacaktır. Devam etmek istiyor musunuz?", MsgBoxStyle.Critical + MsgBoxStyle.YesNo, "Firma Onay") = MsgBoxResult.No Then Exit Function
-                If MsgBox("Firmanız SİLİNECEKTİR. Devam etmek istiyor musunuz?", MsgBoxStyle.Critical + MsgBoxStyle.YesNo, "Firma Onay") = MsgBoxResult.No Then Exit Function
+                If MsgBox("Bu isimde daha önceden bir firma tanımlanmış. Devam ederseniz eski firma SİLİNECEK ve yeniden olşturulacaktır. Devam etmek istiyor musunuz?", MsgBoxStyle.Critical + MsgBoxStyle.YesNo, "Firma Onay") = MsgBoxResult.No Then sConSql.Close() : Exit Function
+                If MsgBox("Firmanız SİLİNECEKTİR. Devam etmek istiyor musunuz?", MsgBoxStyle.Critical + MsgBoxStyle.YesNo, "Firma Onay") = MsgBoxResult.No Then sConSql.Close() : Exit Function
             End If
 
             stq = String.Format(stq, QuoteLiteral(strDb), QuoteName(strDb), QuoteName(dataNAME), QuoteLiteral(datFilePath), QuoteName(logNAME), QuoteLiteral(logFilePath))
@@ -433,8 +433,8 @@ Module mdlSQLServer
         sCommandSql.Parameters.AddWithValue("@name", FirmaTAG & DatabaseName)
 
         If Not IsDBNull(sCommandSql.ExecuteScalar()) Then
-            If MsgBox("Bu isimde daha önceden bir firma tanımlanmış. Devam ederseniz eski firma SİLİNECEK ve yeniden olşturulacaktır. Devam etmek istiyor musunuz?", MsgBoxStyle.Critical + MsgBoxStyle.YesNo, "Firma Onay") = MsgBoxResult.No Then Return False
-            If MsgBox("Firmanız SİLİNECEKTİR. Devam etmek istiyor musunuz?", MsgBoxStyle.Critical + MsgBoxStyle.YesNo, "Firma Onay") = MsgBoxResult.No Then Return False
+            If MsgBox("Bu isimde daha önceden bir firma tanımlanmış. Devam ederseniz eski firma SİLİNECEK ve yeniden olşturulacaktır. Devam etmek istiyor musunuz?", MsgBoxStyle.Critical + MsgBoxStyle.YesNo, "Firma Onay") = MsgBoxResult.No Then sConSql.Close() : Return False
+            If MsgBox("Firmanız SİLİNECEKTİR. Devam etmek istiyor musunuz?", MsgBoxStyle.Critical + MsgBoxStyle.YesNo, "Firma Onay") = MsgBoxResult.No Then sConSql.Close() : Return False
         End If
 
         If DatabaseName = frmMain.tssFirma.Text Then sConBag.Close()
@@ -447,7 +447,7 @@ Module mdlSQLServer
             stq = String.Format(stq, QuoteName(strDb), QuoteLiteral(BackupFile), QuoteLiteral(strDb & "_Data"), QuoteLiteral(datFilePath & ".mdf"), QuoteLiteral(strDb & "_log"), QuoteLiteral(datFilePath & ".ldf"))
 
             ' RESTORE with REPLACE needs no other connections in the target database, so sConBag
-            ' is closed first. It is reopened only when the restore succeeds.
+            ' is closed first, and opened again after the restore or its failure.
             sConBag.Close()
             sCommandSql.Parameters.Clear()
             sCommandSql.CommandText = stq
@@ -457,6 +457,8 @@ Module mdlSQLServer
             Return True
         Catch Ex As Exception
             Cursor.Current = Cursors.Default
+            sConSql.Close()
+            If sConBag.State = ConnectionState.Closed Then sConBag.Open()
             MsgBox(Ex.Message)
             Return False
         End Try

@@ -264,6 +264,10 @@ Public Module Ddl
         Dim name As String = t(2).Text
         Dim source As String = LocalPath(StringAfter(t, "DISK"))
         If Not IO.File.Exists(source) Then Throw New SqlError(3201, "Cannot open backup device '" & source & "'. Operating system error 2(The system cannot find the file specified.).")
+        ' A backup here is a database file (BACKUP writes one): any other file is refused.
+        Dim head(15) As Byte
+        Using f As FileStream = IO.File.OpenRead(source) : f.Read(head, 0, 16) : End Using
+        If System.Text.Encoding.ASCII.GetString(head) <> "SQLite format 3" & ChrW(0) Then Throw New SqlError(3241, "The media family on device '" & source & "' is incorrectly formed. SQL Server cannot process this media family.")
         Dim moveAt As Integer = t.FindIndex(Function(x) x.Is_("MOVE"))
         Dim target As String = Nothing
         If moveAt >= 0 Then
