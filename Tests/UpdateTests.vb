@@ -15,6 +15,8 @@ Public Class UpdateTests
         File.WriteAllText(Path.Combine(updates, "007Site.NET.exe"), "new program")
         File.WriteAllText(Path.Combine(updates, "006Site.NET.exe"), "older program")
         File.WriteAllText(Path.Combine(updates, "005Site.NET.exe"), "oldest program")
+        ' A program with no number is not installed, and the files after it are.
+        File.WriteAllText(Path.Combine(updates, "Eski.NET.exe"), "unnumbered program")
         File.WriteAllText(Path.Combine(updates, "logo.gif"), "image")
         File.WriteAllText(Path.Combine(updates, "DATABASE.SQL"), "script")
         File.WriteAllText(Path.Combine(updates, "007Ekle.sql"), "numbered script")
@@ -75,10 +77,10 @@ Public Class UpdateTests
         File.WriteAllText(Path.Combine(updates, "003Yonetici.sql"), "UPDATE tblBlok SET Yonetici = 'Ayşe Çağlar'", turkish)
         File.WriteAllText(Path.Combine(updates, "002Yonetici.sql"), "ALTER TABLE tblBlok ADD Yonetici varchar(50) NULL", turkish)
         File.WriteAllText(Path.Combine(updates, "Oku.txt"), "plain")
-        ' 3901 at version 1, 3902 at 3 (002 already added its column), 3903 with none.
-        For Each season As String() In {New String() {"3901", "1"}, New String() {"3902", "3"}, New String() {"3903", "NULL"}}
+        ' 3901 at version 1, 3902 at 3 (002 already added its column), 3903 with none, 3905 with no system row.
+        For Each season As String() In {New String() {"3901", "1"}, New String() {"3902", "3"}, New String() {"3903", "NULL"}, New String() {"3905", ""}}
             NewSeason(season(0))
-            Execute("cSite3" & season(0), "INSERT INTO tblSystem (SystemID, DatabaseVersion, AylikFaiz) VALUES (1, " & season(1) & ", 0)")
+            If season(1) <> "" Then Execute("cSite3" & season(0), "INSERT INTO tblSystem (SystemID, DatabaseVersion, AylikFaiz) VALUES (1, " & season(1) & ", 0)")
             Execute("cSite3" & season(0), "INSERT INTO tblBlok (BlokAdi) VALUES ('A Blok')")
         Next
         Execute("cSite33902", "ALTER TABLE tblBlok ADD Yonetici varchar(50) NULL")
@@ -90,9 +92,13 @@ Public Class UpdateTests
 
         Dim p As Process = StartProgram("Update.exe", folder)
         Try
-            ' The season with no version is skipped with the code's message, then the closing one.
+            ' The seasons with no version are skipped with the code's message each, then the closing one.
             Assert.NotEqual("", WaitForWindow("Hata", 90))
-            Assert.True(Click("OK"))
+            Dim finished As Date = Now.AddSeconds(60)
+            While Now < finished AndAlso Not WindowNames().Contains("Güncelleme")
+                If WindowNames().Contains("Hata") Then Click("OK")
+                Threading.Thread.Sleep(500)
+            End While
             Assert.NotEqual("", WaitForWindow("Güncelleme", 60))
             Assert.True(Click("OK"))
             Assert.True(p.WaitForExit(30000))
@@ -103,12 +109,13 @@ Public Class UpdateTests
             Assert.Equal("Eski", Scalar("cSite33902", "SELECT Yonetici FROM tblBlok"))
             Assert.Equal(1.0, CDbl(Scalar("cSite33902", "SELECT AylikFaiz FROM tblSystem")))
             Assert.Equal(0.0, CDbl(Scalar("cSite33903", "SELECT AylikFaiz FROM tblSystem")))
+            Assert.Throws(Of SqlClient.SqlException)(Function() Scalar("cSite33905", "SELECT Yonetici FROM tblBlok"))
             Assert.Equal(1, Scalar("Arsiv3904", "SELECT DatabaseVersion FROM tblSystem"))
             Assert.Equal("plain", File.ReadAllText(Path.Combine(folder, "Oku.txt")))
             Assert.False(File.Exists(Path.Combine(folder, "002Yonetici.sql")))
         Finally
             If Not p.HasExited Then p.Kill()
-            For Each season As String In {"3901", "3902", "3903"}
+            For Each season As String In {"3901", "3902", "3903", "3905"}
                 DropSeason(season)
             Next
             Execute("master", "DROP DATABASE Arsiv3904")

@@ -27,7 +27,8 @@ Public Class frmMain
         Try
             Dim sProccessImage As String = My.Application.Info.DirectoryPath & "\Graphics\Updating.gif"
             If File.Exists(sProccessImage) Then
-                pbProc.Image = Image.FromFile(sProccessImage)
+                ' Read into memory, so that the file stays free for an update to overwrite.
+                pbProc.Image = Image.FromStream(New MemoryStream(File.ReadAllBytes(sProccessImage)))
             End If
             lblVersion.Text = "Ver. " & My.Application.Info.Version.ToString
             tmrProc.Enabled = True
@@ -106,7 +107,7 @@ Public Class frmMain
                                 ' The first three characters are compared with the version in the
                                 ' registry. With Version 13, "014Site.NET.exe" is copied and
                                 ' renamed to Site.Net.exe.
-                                If CInt(myFile.Substring(0, 3)) > dVersion Then
+                                If IsNumeric(myFile.Substring(0, 3)) AndAlso CInt(myFile.Substring(0, 3)) > dVersion Then
                                     File.Copy(UpdateDirector & "\" & myFile, AppDirectory & "\Site.Net.exe", True)
                                 End If
                             ElseIf UCase(myFile.Substring(0, 6)) = "UPDATE" Then
@@ -117,7 +118,8 @@ Public Class frmMain
                         Else
                             File.Copy(UpdateDirector & "\" & myFile, AppDirectory & "\" & myFile, True)
                         End If
-                    Case "GIF", "JPEG", "BMP", "ICO"
+                    ' The last three letters: PEG for .jpeg.
+                    Case "GIF", "PEG", "BMP", "ICO"
                         File.Copy(UpdateDirector & "\" & myFile, AppDirectory & "\Graphics\" & myFile, True)
                     ' Only DATABASE.SQL is copied. Numbered scripts stay in Updates.
                     Case "SQL"
@@ -147,9 +149,9 @@ Public Class frmMain
         DestBag.ConnectionString = myString
         DestBag.Open()
         Dim myCommand As New SqlCommand("Select DatabaseVersion from tblSystem", DestBag)
-        ' A database whose DatabaseVersion is null is skipped, and the loop goes on to the next
-        ' database.
-        If IsDBNull(myCommand.ExecuteScalar) Then
+        ' A database whose DatabaseVersion is null or missing is skipped, and the loop goes on to
+        ' the next database.
+        If IsDBNull(myCommand.ExecuteScalar) OrElse IsNothing(myCommand.ExecuteScalar) Then
             MsgBox("Beklenmeyen bir hata oluştu. " & DatabaseName.Substring(5) & " veritabanın versiyon bilgisi bulunamadı. Bu yüzden bu veritabanı güncellenemedi.", MsgBoxStyle.Critical, "Hata")
             Exit Sub
         End If
