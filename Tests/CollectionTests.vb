@@ -184,7 +184,8 @@ Public Class CollectionTests
         NewSite()
         Open(False)
         Try
-            ' No such flat: nothing to collect against.
+            ' An empty flat code looks nothing up; no such flat: nothing to collect against.
+            LoadFlat("")
             LoadFlat("99")
             _ui.Run(Sub() Assert.Equal("", Cari.lblDaireSahibi.Text))
             PressF5()

@@ -66,9 +66,10 @@ Public Class WizardTests
             ClickCell(_ui, Function() _wizard.UcBlok.dgBlok, "cBlokAdi", 1)
             Assert.True(Click("Sil"))
             Assert.True(Click("Yes"))
-            ' A block of three floors; one floor of shops (Tek Kat, Dükkan ticked with the space bar).
+            ' A block of three floors from the ground floor (0); one floor of shops (Tek Kat, Dükkan
+            ' ticked with the space bar).
             ClickCell(_ui, Function() _wizard.UcBlok.dgBlok, "cKatSayisi", 0)
-            Keys("3 Return")
+            Keys("3 Tab 0 Return")
             ClickCell(_ui, Function() _wizard.UcBlok.dgBlok, "cKatSayisi", 1)
             Keys("1 Tab Tab Tab Tab space Tab space")
             Assert.True(Click("İleri >"))
@@ -158,9 +159,9 @@ Public Class WizardTests
 
         Assert.Equal("Gül Sitesi", Scalar("cSite33202", "SELECT SiteAdi FROM tblSite"))
         Assert.Equal(2, Scalar("cSite33202", "SELECT COUNT(*) FROM tblBlok"))
-        ' Door numbers run on across a block's floors: A has 3 floors of 2, B one floor of shops.
+        ' Door numbers run on across a block's floors: A has 3 floors of 2 (0 to 2), B one floor of shops.
         Assert.Equal(6, Scalar("cSite33202", "SELECT COUNT(*) FROM tblDaire d JOIN tblBlok b ON d.BlokID = b.BlokID WHERE BlokAdi = 'A Blok'"))
-        Assert.Equal("6", Scalar("cSite33202", "SELECT MAX(KapiNo) FROM tblDaire d JOIN tblBlok b ON d.BlokID = b.BlokID WHERE BlokAdi = 'A Blok' AND Kat = 3"))
+        Assert.Equal("6", Scalar("cSite33202", "SELECT MAX(KapiNo) FROM tblDaire d JOIN tblBlok b ON d.BlokID = b.BlokID WHERE BlokAdi = 'A Blok' AND Kat = 2"))
         Assert.Equal(2, Scalar("cSite33202", "SELECT COUNT(*) FROM tblDaire d JOIN tblBlok b ON d.BlokID = b.BlokID WHERE BlokAdi = 'B Blok' AND d.Dukkan = 1"))
         ' Every flat owes every due.
         Assert.Equal(3, Scalar("cSite33202", "SELECT COUNT(*) FROM tblUyeBorc"))

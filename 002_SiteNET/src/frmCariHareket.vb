@@ -424,6 +424,8 @@ Public Class frmCariHareket
     Public Sub txtCariKodu_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtDaireKodu.KeyDown
         If e.KeyCode <> Keys.Enter Then Exit Sub
         ClearFields()
+        ' A flat code is a number; anything else looks nothing up.
+        If Not IsNumeric(txtDaireKodu.Text) Then Exit Sub
         Me.Cursor = Cursors.WaitCursor
         myCommand.CommandText = "spFindDaireWithID"
         myCommand.CommandType = CommandType.StoredProcedure

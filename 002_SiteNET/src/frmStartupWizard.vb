@@ -266,20 +266,19 @@ Public Class frmStartupWizard
             Next
 
             summAppend.AppendLine(" ").AppendLine("Blok Bilgileri;")
-            Dim iRow As Byte
+            Dim iRow As Integer
             With UcBlok.dgBlok
                 ' The grid's last row is the empty new-row placeholder, so it is skipped. The
-                ' Rows.Count < 2 check before this step keeps Count - 2 from going negative. More
-                ' than 256 rows overflows the Byte counter.
-                For iRow = 0 To CByte(.Rows.Count - 2)
+                ' Rows.Count < 2 check before this step keeps Count - 2 from going negative.
+                For iRow = 0 To .Rows.Count - 2
                     summAppend.Append(.Item(0, iRow).Value & " ").Append(.Item(1, iRow).Value & " katlı. İlk Katı: ").Append(.Item(2, iRow).Value & _
                     ". Her katta ").Append(.Item(3, iRow).Value & " daire var. İlk kapı no :").Append(.Item(4, iRow).Value).AppendLine(" ")
                 Next
             End With
             summAppend.AppendLine(" ").AppendLine("Üye Aidat ve Borç Bilgileri;")
-            Dim iRow2 As Byte
+            Dim iRow2 As Integer
             With UcAidat.dgUyeBorc
-                For iRow2 = 0 To CByte(.Rows.Count - 2)
+                For iRow2 = 0 To .Rows.Count - 2
                     summAppend.Append(.Item(1, iRow2).Value & " Tarihli ").Append(.Item(5, iRow2).Value & " TL'lik aidat. ").Append(.Item(3, iRow2).Value).AppendLine(" ")
                 Next
             End With
@@ -304,10 +303,9 @@ Public Class frmStartupWizard
         UcAidat.taUyeBorc.Update(UcAidat.tblUyeBorc)
         Dim chgDepts As String = ""
         If Not IsNothing(chgRecords) Then
-            Dim iCount As Byte
+            Dim iCount As Integer
             ' chgRecords is non-Nothing only with at least one row, so Count - 1 is at least 0.
-            ' More than 256 rows overflows the Byte counter.
-            For iCount = 0 To CByte(chgRecords.Rows.Count - 1)
+            For iCount = 0 To chgRecords.Rows.Count - 1
                 chgDepts &= chgRecords.Rows(iCount).Item("BorcID").ToString & ", "
             Next
             ' Drops the trailing ", ", so IDs 3 and 7 give "3, 7" for @Depts.
@@ -329,20 +327,19 @@ Public Class frmStartupWizard
         Dim drNew As DataRow
         Dim myBloks As DataTable = bTemp.Tables("myBloks")
         If myBloks.Rows.Count = 0 Then Exit Sub
-        Dim iBlok As Byte
+        Dim iBlok As Integer
         Dim kapiNo As Integer
         Dim iKat As Byte
         Dim iHome As Byte
         With myBloks
-            For iBlok = 0 To CByte(.Rows.Count - 1)
+            For iBlok = 0 To .Rows.Count - 1
                 ' The door number resets for each block but keeps counting across that block's
                 ' floors. Null columns default to 1.
                 kapiNo = IIf(IsDBNull(.Rows(iBlok).Item("BaslangicKapiNo")), 1, .Rows(iBlok).Item("BaslangicKapiNo"))
-                ' Floors run from IlkKat up to katSayisi inclusive, so katSayisi works as the top
-                ' floor number. IlkKat 1, katSayisi 3, KatBasiDaire 2, BaslangicKapiNo 1 gives
-                ' floors 1 to 3 and doors 1 to 6. If IlkKat is above katSayisi, no apartments are
-                ' made. A negative floor, or any value over 255, throws in CByte.
-                For iKat = CByte(IIf(IsDBNull(.Rows(iBlok).Item("IlkKat")), 1, .Rows(iBlok).Item("IlkKat"))) To CByte(IIf(IsDBNull(.Rows(iBlok).Item("katSayisi")), 1, .Rows(iBlok).Item("katSayisi")))
+                ' katSayisi floors run from IlkKat up. IlkKat 1, katSayisi 3, KatBasiDaire 2,
+                ' BaslangicKapiNo 1 gives floors 1 to 3 and doors 1 to 6; IlkKat 0 gives floors 0
+                ' to 2. A negative floor, or any value over 255, throws in CByte.
+                For iKat = CByte(IIf(IsDBNull(.Rows(iBlok).Item("IlkKat")), 1, .Rows(iBlok).Item("IlkKat"))) To CByte(IIf(IsDBNull(.Rows(iBlok).Item("IlkKat")), 1, .Rows(iBlok).Item("IlkKat")) + IIf(IsDBNull(.Rows(iBlok).Item("katSayisi")), 1, .Rows(iBlok).Item("katSayisi")) - 1)
                     For iHome = 1 To CByte(IIf(IsDBNull(.Rows(iBlok).Item("KatBasiDaire")), 1, .Rows(iBlok).Item("KatBasiDaire")))
                         drNew = tblDaire.NewRow
                         drNew.Item("BlokID") = .Rows(iBlok).Item("BlokID")
