@@ -9,8 +9,8 @@ Public Class frmBankaHareket
 
     Private Sub frmBankaHareket_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
 
-        ' With no bank accounts the group is disabled and every key is ignored.
-        If gbBanka.Enabled = False Then Exit Sub
+        ' With no bank accounts the group is disabled and every key but Escape is ignored.
+        If gbBanka.Enabled = False And e.KeyCode <> Keys.Escape Then Exit Sub
         Cursor.Current = Cursors.WaitCursor
 
         Dim cmdSave As New SqlCommand("", sConBag)

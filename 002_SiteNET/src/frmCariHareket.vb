@@ -246,8 +246,7 @@ Public Class frmCariHareket
 
                 If cbOdemeTipi.SelectedValue = 2 Or cbOdemeTipi.SelectedValue = 3 Or cbOdemeTipi.SelectedValue = 5 Then
                     ' Values are read from the document dialog after it closes. It must not be
-                    ' disposed before this point; it is disposed further down, for types 2 and 3
-                    ' only.
+                    ' disposed before this point; it is disposed further down.
                     .Item("Vade") = frmBelgeKaydet.mskVade.Text
                     .Item("BelgeNo") = frmBelgeKaydet.txtEvrakNo.Text
                 End If
@@ -323,7 +322,7 @@ Public Class frmCariHareket
                 Next
             End If
 
-            If cbOdemeTipi.SelectedValue = 2 Or cbOdemeTipi.SelectedValue = 3 Then
+            If cbOdemeTipi.SelectedValue = 2 Or cbOdemeTipi.SelectedValue = 3 Or cbOdemeTipi.SelectedValue = 5 Then
                 frmBelgeKaydet.Dispose()
             End If
 

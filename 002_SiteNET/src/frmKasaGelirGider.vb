@@ -259,7 +259,7 @@ Public Class frmKasaGelirGider
 
         End If
 
-        If cbOdemeTipi.SelectedValue = 2 Or cbOdemeTipi.SelectedValue = 3 Then
+        If cbOdemeTipi.SelectedValue = 2 Or cbOdemeTipi.SelectedValue = 3 Or cbOdemeTipi.SelectedValue = 5 Then
             frmBelgeKaydet.Dispose()
         End If
 

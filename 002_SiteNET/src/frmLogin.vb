@@ -99,12 +99,14 @@ Public Class frmLogin
                 My.Application.DoEvents()
             End While
 
-            myConnectionString = "Data Source=" & cbSunucu.Text & ";Connection Timeout=15;Initial Catalog=cSite3" & cbFirma.Text & ";"
+            ' Each value goes in as itself, whatever characters it holds.
+            Dim csb As New SqlClient.SqlConnectionStringBuilder With {.DataSource = cbSunucu.Text, .ConnectTimeout = 15, .InitialCatalog = "cSite3" & cbFirma.Text}
             If cbAuth.SelectedIndex = 0 Then
-                myConnectionString += "uid=" & cbUsers.Text & ";password=" & txtPassword.Text & ";"
+                csb.UserID = cbUsers.Text : csb.Password = txtPassword.Text
             Else
-                myConnectionString += "integrated security=true;"
+                csb.IntegratedSecurity = True
             End If
+            myConnectionString = csb.ConnectionString
             btnIptal.Enabled = False
 
             Cursor.Current = Cursors.WaitCursor

@@ -146,7 +146,7 @@ Public Class frmMizan
         OnKeyDown(New KeyEventArgs(TagKey(e.ClickedItem.Tag)))
     End Sub
     Private Sub dgMizan_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgMizan.CellEnter
-        tssStatus.Text = CStr(e.RowIndex + 1) & " / " & tblMizan.Rows.Count
+        tssStatus.Text = CStr(e.RowIndex + 1) & " / " & dvMizan.Count
     End Sub
     Private Sub llTemizle_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles llTemizle.LinkClicked
         ' This raises SelectedIndexChanged, which reloads the list for all blocks. A bound combo box

@@ -22,7 +22,8 @@ Public Class frmUpdate
             If myFTP.ConnectToServer(ServerName, 21, Active, UserName, PassWord) = True Then
                 lblAciklama.Text = "Güncellemeler Kontrol Ediliyor..."
                 If Not myFTP.SetWorkingDir(UpdateDirectory) Then
-                    Me.Close()
+                    CloseNotice()
+                    Exit Sub
                 End If
                 lblAciklama.Text = "Güncellemeler Kontrol Ediliyor..."
                 lblAciklama.Refresh()
@@ -63,6 +64,8 @@ Public Class frmUpdate
         If strResponse.Contains("226") Then
             Exit Sub
         End If
+        ' The worker's responses stay off the label: the download loop shows its own text there.
+        If InvokeRequired Then Exit Sub
         On Error Resume Next
         If strResponse.Contains("250") Then
             strResponse = "Komut Tamamlandı."

@@ -78,9 +78,8 @@ Module mdlBindControlsToAdress
     Private Sub nuGotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim myNU As NumericUpDown = CType(sender, NumericUpDown)
         myNU.BackColor = mdlBindControlsToAdress.myColor
-        ' The selection length comes from Value.ToString, not from the displayed text; for
-        ' example, a value of 1234 selects 4 characters.
-        If myNU.CanSelect Then myNU.Select(0, myNU.Value.ToString.Length)
+        ' The whole displayed text is selected, so typing replaces the value.
+        If myNU.CanSelect Then myNU.Select(0, myNU.Text.Length)
     End Sub
     Private Sub nuLostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim mynu As NumericUpDown = CType(sender, NumericUpDown)
