@@ -27,6 +27,9 @@ Public Class AccrualTests
         Execute(Db, "INSERT INTO tblDaire (BlokID, Kat, KapiNo, DaireSahibi) VALUES (1, 1, '1', 'Ali Veli')")
         Execute(Db, "INSERT INTO tblDaire (BlokID, Kat, KapiNo, DaireSahibi) VALUES (1, 1, '2', 'Ayşe Kara')")
         Execute(Db, "INSERT INTO tblDaire (BlokID, Kat, KapiNo, DaireSahibi) VALUES (1, 1, '3', 'Can Ak')")
+        ' A block of more flats than a byte counts.
+        Execute(Db, "INSERT INTO tblBlok (BlokAdi, KatSayisi, IlkKat, KatBasiDaire, BaslangicKapiNo) VALUES ('B Blok', 1, 1, 257, 1)")
+        Execute(Db, String.Concat(Enumerable.Range(1, 257).Select(Function(i) "INSERT INTO tblDaire (BlokID, Kat, KapiNo, DaireSahibi) VALUES (2, 1, '" & i & "', 'Üye');")))
         Execute(Db, "INSERT INTO tblTahakkuk (Tahakkuk, BirimFiyat, Gun, Faiz) VALUES ('Elektrik', 2.35, 10, 0)")
         ' Last month's accrual of the first flat ended at 1200.
         Execute(Db, "INSERT INTO tblDaireTahakkuk (DaireID, TahakkukID, Tarih, IlkEndex, SonEndex, BirimFiyat, OdemeTarihi, Yazdir) VALUES (1, 1, '2026-11-01 00:00:00.000', 1000, 1200, 2, '2026-11-11 00:00:00.000', 0)")
@@ -90,6 +93,14 @@ Public Class AccrualTests
             Assert.DoesNotContain("Ayşe Kara", report)
             ' The list is read again: the next accrual starts at the readings just saved.
             ui.Run(Sub() Assert.Equal(1350L, f().tblEndex.Rows(0)("IlkEndex")))
+
+            ' The big block: its last flat's reading saved, without a slip.
+            ui.Run(Sub() f().cbBlok.SelectedValue = 2)
+            TypeReading(ui, 256, "10")
+            ClickTool(ui, Function() f().tssMain, "{F5}")
+            Answer("Yazıcı Onay", "Tab Return")
+            Answer("Tahakkuk Fişleri", "Return")
+            Assert.Equal(1, WaitForCount(Db, "SELECT COUNT(*) FROM tblDaireTahakkuk WHERE SonEndex = 10", 1))
         Finally
             Console.SetOut(output)
             ui.Close(Sub() Global.Site.NET.My.MyProject.Forms.frmMain.Dispose())
