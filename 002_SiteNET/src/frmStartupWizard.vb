@@ -329,7 +329,7 @@ Public Class frmStartupWizard
         If myBloks.Rows.Count = 0 Then Exit Sub
         Dim iBlok As Integer
         Dim kapiNo As Integer
-        Dim iKat As Byte
+        Dim iKat As Integer
         Dim iHome As Byte
         With myBloks
             For iBlok = 0 To .Rows.Count - 1
@@ -338,8 +338,9 @@ Public Class frmStartupWizard
                 kapiNo = IIf(IsDBNull(.Rows(iBlok).Item("BaslangicKapiNo")), 1, .Rows(iBlok).Item("BaslangicKapiNo"))
                 ' katSayisi floors run from IlkKat up. IlkKat 1, katSayisi 3, KatBasiDaire 2,
                 ' BaslangicKapiNo 1 gives floors 1 to 3 and doors 1 to 6; IlkKat 0 gives floors 0
-                ' to 2. A negative floor, or any value over 255, throws in CByte.
-                For iKat = CByte(IIf(IsDBNull(.Rows(iBlok).Item("IlkKat")), 1, .Rows(iBlok).Item("IlkKat"))) To CByte(IIf(IsDBNull(.Rows(iBlok).Item("IlkKat")), 1, .Rows(iBlok).Item("IlkKat")) + IIf(IsDBNull(.Rows(iBlok).Item("katSayisi")), 1, .Rows(iBlok).Item("katSayisi")) - 1)
+                ' to 2, and no floors makes no apartments. A negative first floor, or one over 255,
+                ' throws in CByte.
+                For iKat = CByte(IIf(IsDBNull(.Rows(iBlok).Item("IlkKat")), 1, .Rows(iBlok).Item("IlkKat"))) To CInt(IIf(IsDBNull(.Rows(iBlok).Item("IlkKat")), 1, .Rows(iBlok).Item("IlkKat")) + IIf(IsDBNull(.Rows(iBlok).Item("katSayisi")), 1, .Rows(iBlok).Item("katSayisi")) - 1)
                     For iHome = 1 To CByte(IIf(IsDBNull(.Rows(iBlok).Item("KatBasiDaire")), 1, .Rows(iBlok).Item("KatBasiDaire")))
                         drNew = tblDaire.NewRow
                         drNew.Item("BlokID") = .Rows(iBlok).Item("BlokID")
