@@ -171,13 +171,13 @@ Public Class frmLogin
         drFound = dsLogin.Tables("tblUsers").Select("UserID='" & cbUsers.Text.Replace("'", "''") & "'")
         If drFound.GetUpperBound(0) <> -1 Then
             drFound(0)("RememberPass") = chkHatirla.Checked
-            drFound(0)("PassWord") = IIf(chkHatirla.Checked, ProtectedPassword(), "")
+            drFound(0)("PassWord") = If(chkHatirla.Checked, ProtectedPassword(), "")
         Else
             drSelectedUser = dsLogin.Tables("tblUsers").NewRow
             drSelectedUser("UserID") = cbUsers.Text
             drSelectedUser("Default") = True
             drSelectedUser("RememberPass") = chkHatirla.Checked
-            drSelectedUser("PassWord") = IIf(chkHatirla.Checked, ProtectedPassword(), "")
+            drSelectedUser("PassWord") = If(chkHatirla.Checked, ProtectedPassword(), "")
             dsLogin.Tables("tblUsers").Rows.Add(drSelectedUser)
         End If
 

@@ -330,6 +330,7 @@ Public Class frmStartupWizard
         Dim iBlok As Integer
         Dim kapiNo As Integer
         Dim iKat As Integer
+        Dim ilkKat As Integer
         Dim iHome As Byte
         With myBloks
             For iBlok = 0 To .Rows.Count - 1
@@ -340,7 +341,8 @@ Public Class frmStartupWizard
                 ' BaslangicKapiNo 1 gives floors 1 to 3 and doors 1 to 6; IlkKat 0 gives floors 0
                 ' to 2, and no floors makes no apartments. A negative first floor, or one over 255,
                 ' throws in CByte.
-                For iKat = CByte(IIf(IsDBNull(.Rows(iBlok).Item("IlkKat")), 1, .Rows(iBlok).Item("IlkKat"))) To CInt(IIf(IsDBNull(.Rows(iBlok).Item("IlkKat")), 1, .Rows(iBlok).Item("IlkKat")) + IIf(IsDBNull(.Rows(iBlok).Item("katSayisi")), 1, .Rows(iBlok).Item("katSayisi")) - 1)
+                ilkKat = IIf(IsDBNull(.Rows(iBlok).Item("IlkKat")), 1, .Rows(iBlok).Item("IlkKat"))
+                For iKat = CByte(ilkKat) To ilkKat + IIf(IsDBNull(.Rows(iBlok).Item("katSayisi")), 1, .Rows(iBlok).Item("katSayisi")) - 1
                     For iHome = 1 To CByte(IIf(IsDBNull(.Rows(iBlok).Item("KatBasiDaire")), 1, .Rows(iBlok).Item("KatBasiDaire")))
                         drNew = tblDaire.NewRow
                         drNew.Item("BlokID") = .Rows(iBlok).Item("BlokID")
