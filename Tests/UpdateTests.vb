@@ -258,13 +258,13 @@ Public Class UpdateTests
         Dim ftp As Process = StartFtpServer(root, 10000)
         Dim p As Process = LogIn(folder, "3802")
         Try
-            ' Once the last file is under way (the notice works inside the login's Bağlan), İptal
-            ' asks, and Yes stops after the file being fetched; nothing is offered.
+            ' Once the last file is under way (the notice works inside the login's Bağlan, or after
+            ' it when its timer comes late), İptal asks, and Yes stops after the file being fetched;
+            ' nothing is offered.
             Dim until As Date = Now.AddSeconds(60)
             While Now < until AndAlso Not (Directory.Exists(Path.Combine(folder, "Updates")) AndAlso Directory.GetFiles(Path.Combine(folder, "Updates")).Length > 1)
                 Threading.Thread.Sleep(300)
             End While
-            Assert.Contains("Oturum Aç", WindowNames())
             Assert.True(Click("İ&ptal"))
             Assert.True(Click("Yes"))
             ' The notice closes after that file; an offer would come right after.
