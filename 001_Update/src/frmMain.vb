@@ -151,11 +151,12 @@ Public Class frmMain
         Dim myCommand As New SqlCommand("Select DatabaseVersion from tblSystem", DestBag)
         ' A database whose DatabaseVersion is null or missing is skipped, and the loop goes on to
         ' the next database.
-        If IsDBNull(myCommand.ExecuteScalar) OrElse IsNothing(myCommand.ExecuteScalar) Then
+        Dim version As Object = myCommand.ExecuteScalar
+        If IsDBNull(version) OrElse IsNothing(version) Then
             MsgBox("Beklenmeyen bir hata oluştu. " & DatabaseName.Substring(5) & " veritabanın versiyon bilgisi bulunamadı. Bu yüzden bu veritabanı güncellenemedi.", MsgBoxStyle.Critical, "Hata")
             Exit Sub
         End If
-        dVersion = myCommand.ExecuteScalar
+        dVersion = version
         ' The scripts are taken in the order of their names (Dir gives the file system's order).
         For Each myFile In Directory.GetFiles(UpdateDirector, "*.sql").Select(AddressOf Path.GetFileName).OrderBy(Function(name) name)
             ' Only scripts whose name starts with three digits and whose number is above the
