@@ -15,13 +15,13 @@ Public Class frmMain
     ''' </summary>
     Dim myAdapter As New SqlDataAdapter("sp_helpdb", sConBag)
 
-    Dim UpdateDirector As String = My.Application.Info.DirectoryPath & "\Updates"
+    Dim UpdateDirectory As String = My.Application.Info.DirectoryPath & "\Updates"
     Dim AppDirectory As String = My.Application.Info.DirectoryPath
 
     Dim myFile As String
     Dim dVersion As Integer
 
-    Dim IsServerIsExit As Boolean = False
+    Dim IsServerFound As Boolean = False
 
     Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
@@ -37,7 +37,7 @@ Public Class frmMain
         End Try
     End Sub
 
-    Private Function GetSqlServerDatabases(ByVal strServer As String) As Boolean
+    Private Function ConnectSqlServer(ByVal strServer As String) As Boolean
         Try
             ' The connection is closed before its ConnectionString is changed, because the string
             ' cannot be changed while the connection is open.
@@ -58,8 +58,8 @@ Public Class frmMain
         Try
             lblStatus.Text = "SQL Server'e bağlanılıyor.."
             My.Application.DoEvents()
-            If (GetSqlServerDatabases("(local)")) Then
-                IsServerIsExit = True
+            If (ConnectSqlServer("(local)")) Then
+                IsServerFound = True
             Else
                 MsgBox("Bu bilgisayarda SQL server bulunamadı. Bu güncellemeyi kayıtlarınızın bulunduğu ana bilgisayarda da yapmanız gerekiyor aksi halde sorunlarla karşılaşabilirsiniz.", MsgBoxStyle.Exclamation + Microsoft.VisualBasic.MsgBoxStyle.OkOnly, "Site.Net3 Güncelleme")
             End If
@@ -69,7 +69,7 @@ Public Class frmMain
             ' Site.NET.exe must not be running while it is overwritten.
             Processes_KillByExE("Site.NET.exe")
 
-            If IsServerIsExit Then
+            If IsServerFound Then
                 lblStatus.Text = "Gerekli veritabanı listesi alınıyor..."
                 myAdapter.SelectCommand.CommandType = CommandType.StoredProcedure
                 myAdapter.Fill(myDataset, "tblDatabase")
@@ -98,7 +98,7 @@ Public Class frmMain
 
             ' The files are taken in the order of their names (Dir gives the file system's
             ' order), so of several numbered programs the highest is copied last.
-            For Each myFile In Directory.GetFiles(UpdateDirector).Select(AddressOf Path.GetFileName).OrderBy(Function(name) name)
+            For Each myFile In Directory.GetFiles(UpdateDirectory).Select(AddressOf Path.GetFileName).OrderBy(Function(name) name)
                 Select Case UCase(myFile.Substring(myFile.Length - 3))
                     Case "EXE"
                         If myFile.Length > 7 Then
@@ -108,26 +108,26 @@ Public Class frmMain
                                 ' registry. With Version 13, "014Site.NET.exe" is copied and
                                 ' renamed to Site.Net.exe.
                                 If IsNumeric(myFile.Substring(0, 3)) AndAlso CInt(myFile.Substring(0, 3)) > dVersion Then
-                                    File.Copy(UpdateDirector & "\" & myFile, AppDirectory & "\Site.Net.exe", True)
+                                    File.Copy(UpdateDirectory & "\" & myFile, AppDirectory & "\Site.Net.exe", True)
                                 End If
                             ElseIf UCase(myFile.Substring(0, 6)) = "UPDATE" Then
 
                             Else
-                                File.Copy(UpdateDirector & "\" & myFile, AppDirectory & "\" & myFile, True)
+                                File.Copy(UpdateDirectory & "\" & myFile, AppDirectory & "\" & myFile, True)
                             End If
                         Else
-                            File.Copy(UpdateDirector & "\" & myFile, AppDirectory & "\" & myFile, True)
+                            File.Copy(UpdateDirectory & "\" & myFile, AppDirectory & "\" & myFile, True)
                         End If
                     ' The last three letters: PEG for .jpeg.
                     Case "GIF", "PEG", "BMP", "ICO"
-                        File.Copy(UpdateDirector & "\" & myFile, AppDirectory & "\Graphics\" & myFile, True)
+                        File.Copy(UpdateDirectory & "\" & myFile, AppDirectory & "\Graphics\" & myFile, True)
                     ' Only DATABASE.SQL is copied. Numbered scripts stay in Updates.
                     Case "SQL"
                         If myFile.ToUpper() = "DATABASE.SQL" Then
-                            File.Copy(UpdateDirector & "\" & myFile, AppDirectory & "\" & myFile, True)
+                            File.Copy(UpdateDirectory & "\" & myFile, AppDirectory & "\" & myFile, True)
                         End If
                     Case Else
-                        File.Copy(UpdateDirector & "\" & myFile, AppDirectory & "\" & myFile, True)
+                        File.Copy(UpdateDirectory & "\" & myFile, AppDirectory & "\" & myFile, True)
                 End Select
                 My.Application.DoEvents()
             Next
@@ -158,14 +158,14 @@ Public Class frmMain
         End If
         dVersion = version
         ' The scripts are taken in the order of their names (Dir gives the file system's order).
-        For Each myFile In Directory.GetFiles(UpdateDirector, "*.sql").Select(AddressOf Path.GetFileName).OrderBy(Function(name) name)
+        For Each myFile In Directory.GetFiles(UpdateDirectory, "*.sql").Select(AddressOf Path.GetFileName).OrderBy(Function(name) name)
             ' Only scripts whose name starts with three digits and whose number is above the
             ' stored version run. DatabaseVersion is set after each script, so an exception keeps
             ' the last script that succeeded. With version 12, "013x.sql" runs and the version
             ' becomes 13.
             If IsNumeric(myFile.Substring(0, 3)) AndAlso CInt(myFile.Substring(0, 3)) > dVersion Then
                 ' Scripts are read as Windows-1254 (Turkish) text.
-                strSqlCommand = File.ReadAllText(UpdateDirector & "\" & myFile, System.Text.Encoding.GetEncoding(1254))
+                strSqlCommand = File.ReadAllText(UpdateDirectory & "\" & myFile, System.Text.Encoding.GetEncoding(1254))
                 myCommand.CommandText = strSqlCommand
                 lblStatus.Text = myFile & " sorgusu işletiliyor.."
                 myCommand.ExecuteNonQuery()
@@ -176,7 +176,7 @@ Public Class frmMain
         Next
     End Sub
 
-    Sub Processes_KillByExE(ByVal kProcessID As String)
+    Sub Processes_KillByExE(ByVal ExeName As String)
         Dim FoundProcesses() As Object
         Dim FoundProcessesIteration As Diagnostics.Process
 
@@ -187,7 +187,7 @@ Public Class frmMain
             ' ProcessName has no ".exe", so it is added before a case-insensitive compare. A
             ' process that has ended since it was listed has no name and is passed over.
             Try
-                If UCase(FoundProcessesIteration.ProcessName) & ".EXE" = UCase(kProcessID) OrElse RunsProgram(FoundProcessesIteration.Id, kProcessID) Then
+                If UCase(FoundProcessesIteration.ProcessName) & ".EXE" = UCase(ExeName) OrElse RunsProgram(FoundProcessesIteration.Id, ExeName) Then
                     FoundProcessesIteration.Kill()
                 End If
             Catch ex As InvalidOperationException
@@ -200,9 +200,9 @@ Public Class frmMain
     ''' Whether the process runs the program file through Mono, whose process name is its own
     ''' (mono-sgen): the program's file is on its command line.
     ''' </summary>
-    Function RunsProgram(ByVal id As Integer, ByVal kProcessID As String) As Boolean
+    Function RunsProgram(ByVal id As Integer, ByVal ExeName As String) As Boolean
         Try
-            Return File.ReadAllText("/proc/" & id & "/cmdline").Split(ChrW(0)).Any(Function(arg) UCase(Path.GetFileName(arg)) = UCase(kProcessID))
+            Return File.ReadAllText("/proc/" & id & "/cmdline").Split(ChrW(0)).Any(Function(arg) UCase(Path.GetFileName(arg)) = UCase(ExeName))
         Catch ex As IOException
             Return False
         End Try
