@@ -143,7 +143,6 @@ Public Class frmMain
 
     Private Sub UpdateDatabase(ByVal DatabaseName As String)
         Dim myString As String = "Data Source=(local);Initial Catalog=" & DatabaseName & " ;Persist Security Info=True;Integrated Security=True;"
-        Dim strSqlCommand As String = ""
         ' This is closed for the same reason, because the connection is reused for each database.
         DestBag.Close()
         DestBag.ConnectionString = myString
@@ -165,8 +164,7 @@ Public Class frmMain
             ' becomes 13.
             If IsNumeric(myFile.Substring(0, 3)) AndAlso CInt(myFile.Substring(0, 3)) > dVersion Then
                 ' Scripts are read as Windows-1254 (Turkish) text.
-                strSqlCommand = File.ReadAllText(UpdateDirectory & "\" & myFile, System.Text.Encoding.GetEncoding(1254))
-                myCommand.CommandText = strSqlCommand
+                myCommand.CommandText = File.ReadAllText(UpdateDirectory & "\" & myFile, System.Text.Encoding.GetEncoding(1254))
                 lblStatus.Text = myFile & " sorgusu işletiliyor.."
                 myCommand.ExecuteNonQuery()
                 My.Application.DoEvents()
@@ -177,7 +175,7 @@ Public Class frmMain
     End Sub
 
     Sub Processes_KillByExE(ByVal ExeName As String)
-        Dim FoundProcesses() As Object
+        Dim FoundProcesses() As Diagnostics.Process
         Dim FoundProcessesIteration As Diagnostics.Process
 
         FoundProcesses = Diagnostics.Process.GetProcesses()
