@@ -194,7 +194,7 @@ Public Class frmBankaHesapDefteri
         OnKeyDown(New KeyEventArgs(TagKey(e.ClickedItem.Tag)))
     End Sub
 
-    Private Sub rbGiren_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbCekilenler.CheckedChanged, rbYatanlar.CheckedChanged, rbHepsi.CheckedChanged
+    Private Sub myCheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbCekilenler.CheckedChanged, rbYatanlar.CheckedChanged, rbHepsi.CheckedChanged
         Dim myName = sender.name
 
         If myName = "rbYatanlar" Then
@@ -209,11 +209,11 @@ Public Class frmBankaHesapDefteri
         GridSum()
     End Sub
 
-    Private Sub My_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbBanka.TextChanged
+    Private Sub cbBanka_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbBanka.TextChanged
         SuckDatas()
     End Sub
 
-    Private Sub dgDefter_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgBanka.CellEnter
+    Private Sub dgBanka_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgBanka.CellEnter
         tssLabel.Text = e.RowIndex + 1 & " / " & dgBanka.Rows.Count
     End Sub
 

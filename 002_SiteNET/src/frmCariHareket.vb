@@ -21,7 +21,7 @@ Public Class frmCariHareket
 
     Friend FormKaynak As String
 
-    Private Sub Me_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
+    Private Sub frmCariHareket_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
         Cursor.Current = Cursors.Default
     End Sub
 
@@ -159,7 +159,7 @@ Public Class frmCariHareket
                     ' debt, which the stored amount then overwrites.
                     txtDaireKodu.Text = .Item("CariID")
                     Dim myKeys As New KeyEventArgs(Keys.Enter)
-                    txtCariKodu_KeyDown(Me, myKeys)
+                    txtDaireKodu_KeyDown(Me, myKeys)
                     mskTarih.Text = CDate(IIf(IsDBNull(.Item("Tarih")), Now, .Item("tarih")))
                     If CBool(IIf(IsDBNull(.Item("Cikis")), False, .Item("Cikis"))) Then
                         blnTahsilat = False
@@ -371,7 +371,7 @@ Public Class frmCariHareket
         If e.KeyChar = Chr(Keys.Enter) Then e.Handled = True
     End Sub
 
-    Private Sub frmFaturaUst_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmCariHareket_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         SetDefaults()
         ' Loading waits for the timer, so the form appears before the lookup runs. The tick
         ' disables the timer, so the load runs once.
@@ -420,7 +420,7 @@ Public Class frmCariHareket
         OnKeyDown(New KeyEventArgs(TagKey(e.ClickedItem.Tag)))
     End Sub
 
-    Public Sub txtCariKodu_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtDaireKodu.KeyDown
+    Public Sub txtDaireKodu_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtDaireKodu.KeyDown
         If e.KeyCode <> Keys.Enter Then Exit Sub
         ClearFields()
         ' A flat code is a number; anything else looks nothing up.

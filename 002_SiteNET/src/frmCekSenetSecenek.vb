@@ -148,7 +148,7 @@ Public Class frmCekSenetSecenek
     ''' raises VisibleChanged as the designer adds the panels, before Load has stored the location:
     ''' they stay where the designer put them until then.
     ''' </summary>
-    Private Sub myGroup_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles gbTahsilat.VisibleChanged, gbCiro.VisibleChanged, gbBanka.VisibleChanged
+    Private Sub myGroup_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles gbTahsilat.VisibleChanged, gbCiro.VisibleChanged, gbBanka.VisibleChanged
         If myLocation.IsEmpty Then Exit Sub
         Dim GrupBox As GroupBox
         GrupBox = sender

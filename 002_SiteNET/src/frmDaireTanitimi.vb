@@ -26,7 +26,7 @@ Public Class frmDaireTanitimi
         BindControlsToAdress(gbDaire)
     End Sub
 
-    Private Sub frmBlokTanitimi_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub frmDaireTanitimi_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyCode
             ' Enter acts like Tab to step through the fields.
             Case Keys.Return
@@ -41,7 +41,7 @@ Public Class frmDaireTanitimi
     ''' receiving it, so the multiline note box gets no newline after KeyDown has already moved
     ''' focus.
     ''' </summary>
-    Private Sub frmBlokTanitimi_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
+    Private Sub frmDaireTanitimi_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
         If e.KeyChar = Chr(13) Then
             e.Handled = True
         End If

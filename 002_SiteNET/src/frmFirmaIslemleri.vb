@@ -86,7 +86,7 @@ Public Class frmFirmaIslemleri
         End Try
     End Sub
 
-    Private Sub frmYeniFirma_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub frmFirmaIslemleri_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyCode
             Case Keys.Escape
                 Me.Close()

@@ -20,7 +20,7 @@ Public Class frmKasaGelirGider
         End If
     End Sub
 
-    Private Sub frmUyeTahsilat_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub frmKasaGelirGider_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyCode
             Case Keys.Enter
                 ' KeyPreview routes Enter here to move focus. The KeyPress handler then marks it
@@ -287,14 +287,14 @@ Public Class frmKasaGelirGider
         Return True
     End Function
 
-    Private Sub frmUyeTahsilat_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
+    Private Sub frmKasaGelirGider_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
         Select Case e.KeyChar
             Case ChrW(Keys.Enter)
                 e.Handled = True
         End Select
     End Sub
 
-    Private Sub frmUyeTahsilat_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmKasaGelirGider_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Form load olduguda yapýlacak tüm iþlemler..
         Dim arIslemTipi As New ArrayList

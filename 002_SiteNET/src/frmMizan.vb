@@ -41,7 +41,7 @@ Public Class frmMizan
     End Sub
 
 
-    Private Sub frmTahsilatOdeme_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmMizan_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.SetDefaults()
         Me.WindowState = FormWindowState.Maximized
         blnLoadMode = False
@@ -140,7 +140,7 @@ Public Class frmMizan
            tssKalan.Text = Format(tblMizan.Compute("Sum(Kalan)", strCriteria), "N2")
         End If
     End Sub
-    Private Sub ToolStrip1_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles tssMain.ItemClicked
+    Private Sub tssMain_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles tssMain.ItemClicked
         ' Buttons replay their Tag as a keystroke. KeyPreview sends it to the form's KeyDown, so
         ' F9 and ESC do the work.
         OnKeyDown(New KeyEventArgs(TagKey(e.ClickedItem.Tag)))

@@ -3,7 +3,7 @@ Public Class frmPosKaydet
     Dim myDataset As New DataSet
     Dim myAdapter As New System.Data.SqlClient.SqlDataAdapter("", sConBag)
 
-    Private Sub frmBelgeKaydet_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
+    Private Sub frmPosKaydet_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         Select Case e.KeyCode
             Case Keys.Escape
                 Me.Close()
@@ -39,11 +39,11 @@ Public Class frmPosKaydet
         If myDataset.Tables("tblBanka").Rows.Count > 0 Then cbBanka.SelectedIndex = 0
     End Sub
 
-    Private Sub frmBelgeKaydet_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MyBase.KeyPress
+    Private Sub frmPosKaydet_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MyBase.KeyPress
         If e.KeyChar = Chr(13) Then e.Handled = True
     End Sub
 
-    Private Sub frmBelgeKaydet_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmPosKaydet_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         mskVade.Text = Now.ToShortDateString
         SetDefaults()
         ' Stays True until the bank list is bound, so binding events do not query rates early.
@@ -117,7 +117,7 @@ Public Class frmPosKaydet
         KesintiHesapla()
     End Sub
 
-    Private Sub chkVadeli_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkKomisyonlu.CheckedChanged
+    Private Sub chkKomisyonlu_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkKomisyonlu.CheckedChanged
         KesintiHesapla()
     End Sub
 

@@ -95,7 +95,7 @@ Public Class frmSiteIslemleri
                     .blnTahsilat = True
                     .Show()
                     .txtDaireKodu.Text = CStr(SelectedDaireID())
-                    .txtCariKodu_KeyDown(Me, New KeyEventArgs(Keys.Enter))
+                    .txtDaireKodu_KeyDown(Me, New KeyEventArgs(Keys.Enter))
                 End With
             Case Keys.F9
                 frmMizan.MdiParent = frmMain

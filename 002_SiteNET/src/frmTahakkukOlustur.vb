@@ -12,7 +12,7 @@ Public Class frmTahakkukOlustur
     Dim cbdTahakkuk As New SqlCommandBuilder(taTahakkuk)
     Dim blnLoadMode As Boolean = True 'bu değişken tutularak combolara veri girildiğinde değişikliklerin tahtaya işlemesini engeller..
 
-    Private Sub frmYeniTahakkuk_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub frmTahakkukOlustur_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyCode
             Case Keys.Escape
                 If dsTahakkuk.HasChanges() Then
@@ -36,7 +36,7 @@ Public Class frmTahakkukOlustur
         End Select
     End Sub
 
-    Private Sub frmYeniTahakkuk_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmTahakkukOlustur_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Creates the tblDaireTahakkuk table in the dataset, which HareketKaydet adds new charge
         ' rows to before one Update call.
         taTahakkuk.Fill(dsTahakkuk, "tblDaireTahakkuk")
@@ -264,9 +264,9 @@ Public Class frmTahakkukOlustur
         End Try
     End Sub
 
-    Private Sub ToolStrip1_ItemClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles tssMain.ItemClicked
+    Private Sub tssMain_ItemClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles tssMain.ItemClicked
         ' Each button replays its Tag key, so a click runs the same branch of
-        ' frmYeniTahakkuk_KeyDown. KeyPreview lets the form receive it.
+        ' frmTahakkukOlustur_KeyDown. KeyPreview lets the form receive it.
         OnKeyDown(New KeyEventArgs(TagKey(e.ClickedItem.Tag)))
     End Sub
 

@@ -197,7 +197,7 @@ Public Class frmTahsilatOdeme
         Return sGelir
     End Function
 
-    Private Sub ToolStrip1_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles tssMain.ItemClicked
+    Private Sub tssMain_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles tssMain.ItemClicked
         ' Toolbar buttons send their Tag as keystrokes. KeyPreview lets the form's KeyDown handle
         ' them.
         OnKeyDown(New KeyEventArgs(TagKey(e.ClickedItem.Tag)))
@@ -215,7 +215,7 @@ Public Class frmTahsilatOdeme
         SuckDatas()
     End Sub
 
-    Private Sub dgMizan_CellEnter(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgTahsilat.CellEnter
+    Private Sub dgTahsilat_CellEnter(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgTahsilat.CellEnter
         ' RowIndex is zero-based, hence the +1.
         tssStatus.Text = CStr(e.RowIndex + 1) & " / " & tblTahsilat.Rows.Count
     End Sub

@@ -17,7 +17,7 @@ Public Class frmUyeListesi
         If IsNothing(dgUyeler.CurrentRow) Then Exit Sub
         If SourceForm = "frmCariHareket" Then
             frmCariHareket.txtDaireKodu.Text = dgUyeler.CurrentRow.Cells("DaireID").Value.ToString
-            frmCariHareket.txtCariKodu_KeyDown(Me, New KeyEventArgs(Keys.Enter))
+            frmCariHareket.txtDaireKodu_KeyDown(Me, New KeyEventArgs(Keys.Enter))
         End If
         Me.Close()
     End Sub

@@ -15,7 +15,7 @@ Public Class ucElektrik
 
 #Region "Form Events"
 
-    Private Sub dgUyeBorc_DefaultValuesNeeded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dgTahakkuk.DefaultValuesNeeded
+    Private Sub dgTahakkuk_DefaultValuesNeeded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dgTahakkuk.DefaultValuesNeeded
         Try
             e.Row.Cells("cTahakkukAdi").Value = "ELEKTRİK"
             e.Row.Cells("cBirimFiyati").Value = 0.25
@@ -28,7 +28,7 @@ Public Class ucElektrik
         End Try
     End Sub
 
-    Private Sub dgUyeBorc_EditingControlShowing(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles dgTahakkuk.EditingControlShowing
+    Private Sub dgTahakkuk_EditingControlShowing(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles dgTahakkuk.EditingControlShowing
         Dim oTxt As TextBox = DirectCast(e.Control, TextBox)
         Select Case dgTahakkuk.Columns(dgTahakkuk.CurrentCell.ColumnIndex).Name
             Case "cBirimFiyati", "cFaiz"
