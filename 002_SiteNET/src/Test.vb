@@ -37,7 +37,7 @@ Public Class Test
 
         Dim smallNum As SizeF = e.Graphics.MeasureString("W", SmallFont)
 
-        Dim smallNum4 As SizeF = e.Graphics.MeasureString("W", MediumFont)
+        Dim mediumNum As SizeF = e.Graphics.MeasureString("W", MediumFont)
 
         Dim sfTopLeft As New StringFormat
 
@@ -51,7 +51,7 @@ Public Class Test
         sfBottomCenter.Alignment = StringAlignment.Center
 
         ' Widths follow the form's Width, not a page size.
-        Dim rcFooter As New RectangleF(10, 55, Me.Width - 40, smallNum4.Height)
+        Dim rcFooter As New RectangleF(10, 55, Me.Width - 40, mediumNum.Height)
 
         Dim rcDate As New RectangleF(10, 85, Me.Width - 60, smallNum.Height)
 
@@ -125,7 +125,7 @@ Public Class Test
 
         Dim CellY As Integer = 0
 
-        Dim BasX As Object = 165
+        Dim BasY As Object = 165
 
         With myDataset.Tables("tblPara")
             ' m is a Byte, so Rows.Count - 1 must fit 0 to 255; more than 256 rows overflows.
@@ -133,7 +133,7 @@ Public Class Test
 
                 ' Rows step by line height plus 15; with a height of 14, row 0 is at 179 and row 1
                 ' at 208.
-                CellY = BasX + ((m + 1) * Cell1.Height + (m + 1) * 15) - 15
+                CellY = BasY + ((m + 1) * Cell1.Height + (m + 1) * 15) - 15
 
                 '*--- Hücrenin genişliği ve dikey pozisyonunu ayarlıyoruz.
                 Cell2 = New RectangleF(Cell2.X, CellY, 200, Cell1.Height * 2)

@@ -26,7 +26,7 @@ Public Class frmCekSenetSecenek
 
                 Dim SQLString As String
                 Dim mycmd As SqlClient.SqlCommand
-                Dim myBIFID As Integer
+                Dim myBankaID As Integer
                 Cursor.Current = Cursors.WaitCursor
 
                 ' Status codes: 0 collected, 1 awaiting due date, 2 at bank, 3 endorsed, 4
@@ -64,13 +64,13 @@ Public Class frmCekSenetSecenek
                     mycmd.CommandText = "spConvertBankaToBankalar"
                     mycmd.Parameters.AddWithValue("@ParaID", frmVadedekiler.dgVadedekiler.Item("cParaID", frmVadedekiler.dgVadedekiler.CurrentRow.Index).Value)
                     ' If the procedure returns DBNull, bank ID 1 is used.
-                    myBIFID = IIf(IsDBNull(mycmd.ExecuteScalar), 1, mycmd.ExecuteScalar)
+                    myBankaID = IIf(IsDBNull(mycmd.ExecuteScalar), 1, mycmd.ExecuteScalar)
                     ' The endorsement is booked as a new outgoing row copying due date, amount,
                     ' payment type, document number and Kasasiz from the original row, tagged with
                     ' lngPrintID for the receipt.
                     SQLString = "INSERT INTO tblPara (IslemTipi, Tarih, Vade, Islem,Aciklama, Miktar, OdemeTipi, Cikis, PosID, Durumu, BelgeNo, BankaID, Kasasiz, PrintID) "
                     SQLString = SQLString + "SELECT 3, GetDate(), Vade, @Islem, @Aciklama,Miktar,OdemeTipi,1,0,1, " _
-                                          & "BelgeNo," & myBIFID & ", Kasasiz," & lngPrintID & " FROM tblPara Where ParaID=" & ParaID
+                                          & "BelgeNo," & myBankaID & ", Kasasiz," & lngPrintID & " FROM tblPara Where ParaID=" & ParaID
                     mycmd.Parameters.AddWithValue("@Islem", cbKasa.Text)
                     mycmd.Parameters.AddWithValue("@Aciklama", frmVadedekiler.dgVadedekiler.Item("cAdi", frmVadedekiler. _
                                                     dgVadedekiler.CurrentRow.Index).Value _

@@ -103,13 +103,13 @@ Public Class frmKasaGelirGider
         Dim intSayac As Integer = 0
         Dim bytSayac As Byte
         Dim intPosID As Integer
-        Dim sConVan As New SqlCommand("", sConBag)
-        Dim lngMiktar As Decimal
+        Dim sCommand As New SqlCommand("", sConBag)
+        Dim decMiktar As Decimal
         Dim qu As MsgBoxResult
 
         ' The entry amount is the collection when it is above zero, otherwise the paid amount. For
         ' example, Tahsilat 0,00 and Ödenen 150,00 gives 150 and Cikis = True.
-        lngMiktar = IIf(CDec(txtTahsilat.Text) > 0, CDec(txtTahsilat.Text), CDec(txtOdenen.Text)) 'Miktar
+        decMiktar = IIf(CDec(txtTahsilat.Text) > 0, CDec(txtTahsilat.Text), CDec(txtOdenen.Text)) 'Miktar
         ' OkCancel (1) Or AbortRetryIgnore (2) gives style 3, which is YesNoCancel. Cancel
         ' abandons the save, No saves without a receipt, and Yes saves and then prints.
         qu = MsgBox("Bu işlemin makbuzunu yazıcıdan çıkarmak istermisiniz?", MsgBoxStyle.OkCancel Or MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.Question, "İşlem Onay")
@@ -125,12 +125,12 @@ Public Class frmKasaGelirGider
         Dim sDAAnaPos As New SqlDataAdapter("SELECT top 1 PosID, Tarih, CariID, KartNo, BankaID, KesintiMiktari, TaksitAdedi,Tutar, Aciklama FROM tblPosUst", sConBag)
         Dim sDAAltPos As New SqlDataAdapter("SELECT top 1 PosAltID,PosID, Tarih, Miktar FROM tblPosAlt", sConBag)
 
-        sConVan.CommandText = "spFindMaxPrintID"
-        sConVan.CommandType = CommandType.StoredProcedure
-        If Not (IsDBNull(sConVan.ExecuteScalar) Or IsNothing(sConVan.ExecuteScalar)) Then
-            lngPrintID = sConVan.ExecuteScalar
+        sCommand.CommandText = "spFindMaxPrintID"
+        sCommand.CommandType = CommandType.StoredProcedure
+        If Not (IsDBNull(sCommand.ExecuteScalar) Or IsNothing(sCommand.ExecuteScalar)) Then
+            lngPrintID = sCommand.ExecuteScalar
         End If
-        sConVan.CommandType = CommandType.Text
+        sCommand.CommandType = CommandType.Text
 
         tssBar.Value = 30
         tssLabel.Text = "Kasa İşlemi Kaydediliyor.."
@@ -164,7 +164,7 @@ Public Class frmKasaGelirGider
             .Item("Durumu") = IIf(cbOdemeTipi.SelectedValue = 1 Or cbOdemeTipi.SelectedValue = 4, 0, 1)
             .Item("OdemeTipi") = IIf(cbOdemeTipi.SelectedValue = 0, 1, cbOdemeTipi.SelectedValue)
             .Item("Vade") = mskTarih.Text
-            .Item("Miktar") = CDec(lngMiktar)
+            .Item("Miktar") = CDec(decMiktar)
             .Item("Iskonto") = 0
             ' PrintID is what PrepareReport queries by to find this entry. If spFindMaxPrintID
             ' returns nothing, the previous value is kept.
@@ -184,9 +184,9 @@ Public Class frmKasaGelirGider
                 .Item("BankaID") = frmPosKaydet.cbBanka.SelectedValue
                 .Item("Vade") = frmPosKaydet.mskVade.Text
 
-                sConVan.CommandText = "spFindMaxPosUstID"
+                sCommand.CommandText = "spFindMaxPosUstID"
                 ' An empty POS table yields DBNull, so the first PosID becomes 1.
-                intPosID = IIf(IsDBNull(sConVan.ExecuteScalar), 1, sConVan.ExecuteScalar)
+                intPosID = IIf(IsDBNull(sCommand.ExecuteScalar), 1, sCommand.ExecuteScalar)
                 .Item("PosID") = intPosID
             End If
 
@@ -221,7 +221,7 @@ Public Class frmKasaGelirGider
                 .Item("BankaID") = frmPosKaydet.cbBanka.SelectedValue
                 .Item("KesintiMiktari") = CDec(frmPosKaydet.txtKesinti.Text)
                 .Item("TaksitAdedi") = IIf(frmPosKaydet.chkKomisyonlu.Checked, 1, frmPosKaydet.nuTaksit.Value)
-                .Item("Tutar") = lngMiktar
+                .Item("Tutar") = decMiktar
                 .Item("Aciklama") = frmPosKaydet.txtAciklama.Text
             End With
             dsSite.Tables("tblPosUst").Rows.Add(drAnaPos)
@@ -236,7 +236,7 @@ Public Class frmKasaGelirGider
             If Not frmPosKaydet.chkKomisyonlu.Checked Then
                 ' Each instalment gets the unrounded Decimal quotient, e.g. 1000 over 3
                 ' instalments is 333.3333… per row.
-                lngMiktar = lngMiktar / frmPosKaydet.nuTaksit.Value
+                decMiktar = decMiktar / frmPosKaydet.nuTaksit.Value
             End If
 
 
@@ -250,7 +250,7 @@ Public Class frmKasaGelirGider
                     ' it. AddMonths clamps to month end, so 31/01 is followed by the last day of
                     ' February.
                     .Item("Tarih") = CDate(frmPosKaydet.mskVade.Text).AddMonths(bytSayac - 1)
-                    .Item("Miktar") = lngMiktar
+                    .Item("Miktar") = decMiktar
 
                 End With
                 My.Application.DoEvents()
@@ -277,9 +277,9 @@ Public Class frmKasaGelirGider
         tssBar.Value = 0
         tssLabel.Text = ""
 
-        sConVan.CommandText = "Delete from tblPara Where ParaID=" & lngParaID
-        sConVan.CommandType = CommandType.Text
-        sConVan.ExecuteNonQuery()
+        sCommand.CommandText = "Delete from tblPara Where ParaID=" & lngParaID
+        sCommand.CommandType = CommandType.Text
+        sCommand.ExecuteNonQuery()
 
         If qu = MsgBoxResult.Yes Then
             PrepareReport()

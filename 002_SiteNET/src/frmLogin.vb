@@ -121,7 +121,7 @@ Public Class frmLogin
             frmMain.tssUser.Tag = txtPassword.Text
             Cursor.Current = Cursors.Default
 
-            UpdateDatabase()
+            UpdateLoginFiles()
 
             UnLockControls()
             Me.Close()
@@ -140,7 +140,7 @@ Public Class frmLogin
         Dim SqlCom As New SqlClient.SqlCommand("spInsertSystemItems", sConBag)
         SqlCom.ExecuteNonQuery()
     End Sub
-    Private Sub UpdateDatabase()
+    Private Sub UpdateLoginFiles()
         Dim drSelectedServer As DataRow
         Dim drSelectedUser As DataRow
         Dim drSelectedFirma As DataRow

@@ -128,8 +128,8 @@ Public Class frmTahsilatOdeme
             ' reload.
             gbCriteria.Enabled = False
             Cursor.Current = Cursors.WaitCursor
-            Dim sTahliyeTemp As New SqlDataAdapter(sTemp, sConBag)
-            With sTahliyeTemp.SelectCommand
+            Dim sDA As New SqlDataAdapter(sTemp, sConBag)
+            With sDA.SelectCommand
                 .Parameters.Clear()
                 .CommandType = CommandType.Text
                 .Parameters.Add("@Tarih1", SqlDbType.DateTime)
@@ -143,7 +143,7 @@ Public Class frmTahsilatOdeme
 
             ' Fill adds to whatever rows are already there, so the table is cleared first.
             tblTahsilat.Clear()
-            sTahliyeTemp.Fill(tblTahsilat)
+            sDA.Fill(tblTahsilat)
 
             tssAciklama.Text = tblTahsilat.Rows.Count.ToString & " kayıt listelendi."
             ' Compute returns DBNull on an empty table, so the zero totals are set directly.

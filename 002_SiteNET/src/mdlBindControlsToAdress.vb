@@ -4,13 +4,13 @@ Module mdlBindControlsToAdress
 
     Private myColor As System.Drawing.Color = Drawing.Color.FromArgb(253, 253, 172)
 
-    Public Sub BindControlsToAdress(ByVal BiningObject As Object)
+    Public Sub BindControlsToAdress(ByVal BindingObject As Object)
         Dim c As Control
 
         ' Only direct children are visited, so controls inside a panel or group box need their own
         ' call. The argument is late-bound and must expose Controls. Calling this twice on the
         ' same container attaches every handler twice.
-        For Each c In CType(BiningObject, Object).Controls
+        For Each c In CType(BindingObject, Object).Controls
             ' The full type name must match exactly, so subclasses of these controls are skipped.
             Select Case c.GetType.ToString
                 Case "System.Windows.Forms.TextBox"
