@@ -125,7 +125,7 @@ Public Class Test
 
         Dim CellY As Integer = 0
 
-        Dim BasY As Object = 165
+        Dim BasY As Integer = 165
 
         With myDataset.Tables("tblPara")
             ' m is a Byte, so Rows.Count - 1 must fit 0 to 255; more than 256 rows overflows.

@@ -80,7 +80,7 @@ Public Class frmBankaHareket
             .Item("Yatan") = CDec(txtYatan.Text)
             .Item("Cekilen") = CDec(txtCekilen.Text)
             .Item("Masraf") = CDec(txtKesinti.Text)
-            .Item("Aciklama") = txtAciklama.Text.ToString
+            .Item("Aciklama") = txtAciklama.Text
             .Item("Tipi") = cbIslem.SelectedValue
         End With
 

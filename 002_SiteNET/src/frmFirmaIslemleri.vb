@@ -122,11 +122,11 @@ Public Class frmFirmaIslemleri
 
     Private Sub cbFirma_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbFirma.SelectedIndexChanged
         ' Delete is offered only for an entry chosen from the list.
-        btnSil.Visible = IIf(cbFirma.SelectedIndex = -1, False, True)
+        btnSil.Visible = cbFirma.SelectedIndex <> -1
     End Sub
 
     Private Sub cbFirma_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbFirma.TextChanged
-        btnSil.Visible = IIf(cbFirma.SelectedIndex = -1, False, True)
+        btnSil.Visible = cbFirma.SelectedIndex <> -1
     End Sub
 
     Private Sub btnSil_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSil.Click

@@ -240,7 +240,7 @@ Public Class frmGunSonu
 
         sdaGunluk.SelectCommand.Parameters.Add("@Tarih", SqlDbType.DateTime)
         ' Amounts falling due depend only on the end date.
-        sdaGunluk.SelectCommand.Parameters("@Tarih").Value = CDate(dtTarih2.Value)
+        sdaGunluk.SelectCommand.Parameters("@Tarih").Value = dtTarih2.Value
 
         If dsSite.Tables.Contains("tblVadedekiler") Then
             dsSite.Tables("tblVadedekiler").Clear()
@@ -343,7 +343,7 @@ Public Class frmGunSonu
 
             ' tblSite is filled once in PrepareDatas.
             rptG.Database.Tables("tblSite").SetDataSource(dsSite.Tables("tblSite"))
-            formFields("TarihAraligi").Text = """" & CDate(dtTarih1.Value).ToShortDateString & " - " & CDate(dtTarih2.Value).ToShortDateString & """"
+            formFields("TarihAraligi").Text = """" & dtTarih1.Value.ToShortDateString & " - " & dtTarih2.Value.ToShortDateString & """"
             ' The report prints the label texts, that is, the totals from the last
             ' CalculateGridSum.
             formFields("fDevredenKasa").Text = """" & lblDevredenKasa.Text & """"

@@ -1,7 +1,6 @@
 Imports System.Data.SqlClient
 
 Public Class frmKasaGelirGider
-    Private intLastTahsilatID As Long
     Private blnLoadMode As Boolean = True
     Public bytLoadMode As Byte
     Public lngParaID As Long
@@ -47,7 +46,7 @@ Public Class frmKasaGelirGider
                 Dim frmBelge As frmBelgeKaydet = frmBelgeKaydet
 
                 If cbOdemeTipi.SelectedValue = 2 Or cbOdemeTipi.SelectedValue = 3 Then
-                    frmBelge.blnTahsilat = IIf(CDec(txtTahsilat.Text) > 0, True, False)
+                    frmBelge.blnTahsilat = CDec(txtTahsilat.Text) > 0
                     frmBelge.ShowDialog()
                     If Not frmBelge.blnEvrakOK Then Exit Sub
                 End If
@@ -100,7 +99,6 @@ Public Class frmKasaGelirGider
     End Sub
 
     Private Function HareketKaydet() As Boolean
-        Dim intSayac As Integer = 0
         Dim bytSayac As Byte
         Dim intPosID As Integer
         Dim sCommand As New SqlCommand("", sConBag)
@@ -156,7 +154,7 @@ Public Class frmKasaGelirGider
             .Item("Tarih") = mskTarih.Text
             .Item("IslemTipi") = 3
             .Item("Islem") = cbIslem.Text
-            .Item("Cikis") = Not IIf(CDec(txtTahsilat.Text) > 0, True, False)
+            .Item("Cikis") = Not (CDec(txtTahsilat.Text) > 0)
             .Item("Aciklama") = txtAciklama.Text
             .Item("Kasasiz") = 0
             ' Cash and POS entries are stored with Durumu 0 and others with 1.
@@ -164,7 +162,7 @@ Public Class frmKasaGelirGider
             .Item("Durumu") = IIf(cbOdemeTipi.SelectedValue = 1 Or cbOdemeTipi.SelectedValue = 4, 0, 1)
             .Item("OdemeTipi") = IIf(cbOdemeTipi.SelectedValue = 0, 1, cbOdemeTipi.SelectedValue)
             .Item("Vade") = mskTarih.Text
-            .Item("Miktar") = CDec(decMiktar)
+            .Item("Miktar") = decMiktar
             .Item("Iskonto") = 0
             ' PrintID is what PrepareReport queries by to find this entry. If spFindMaxPrintID
             ' returns nothing, the previous value is kept.
@@ -368,7 +366,7 @@ Public Class frmKasaGelirGider
 
                 rRapor.PrintOptions.PrinterName = pdDialog.PrinterSettings.PrinterName
 
-                rRapor.PrintToPrinter(CInt(pdDialog.PrinterSettings.Copies), True, 1, dsSite.Tables("tblSite").Rows.Count)
+                rRapor.PrintToPrinter(pdDialog.PrinterSettings.Copies, True, 1, dsSite.Tables("tblSite").Rows.Count)
             End If
 
         Catch ex As Exception

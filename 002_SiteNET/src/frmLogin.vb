@@ -159,10 +159,10 @@ Public Class frmLogin
 
 
         For Serverbytei = 0 To CByte(dsLogin.Tables("tblServer").Rows.Count - 1)
-            If dsLogin.Tables("tblServer").Rows(CInt(Serverbytei))("ServerName") <> cbSunucu.Text Then
-                dsLogin.Tables("tblServer").Rows(CInt(Serverbytei))("Default") = False
+            If dsLogin.Tables("tblServer").Rows(Serverbytei)("ServerName") <> cbSunucu.Text Then
+                dsLogin.Tables("tblServer").Rows(Serverbytei)("Default") = False
             Else
-                dsLogin.Tables("tblServer").Rows(CInt(Serverbytei))("Default") = True
+                dsLogin.Tables("tblServer").Rows(Serverbytei)("Default") = True
             End If
 
         Next
@@ -182,10 +182,10 @@ Public Class frmLogin
         End If
 
         For Userbytei = 0 To CByte(dsLogin.Tables("tblUsers").Rows.Count - 1)
-            If dsLogin.Tables("tblUsers").Rows(CInt(Userbytei))("UserID") <> cbUsers.Text Then
-                dsLogin.Tables("tblUsers").Rows(CInt(Userbytei))("Default") = False
+            If dsLogin.Tables("tblUsers").Rows(Userbytei)("UserID") <> cbUsers.Text Then
+                dsLogin.Tables("tblUsers").Rows(Userbytei)("Default") = False
             Else
-                dsLogin.Tables("tblUsers").Rows(CInt(Userbytei))("Default") = True
+                dsLogin.Tables("tblUsers").Rows(Userbytei)("Default") = True
             End If
 
         Next
@@ -198,10 +198,10 @@ Public Class frmLogin
             dsLogin.Tables("tblFirma").Rows.Add(drSelectedFirma)
         End If
         For Firmabytei = 0 To CByte(dsLogin.Tables("tblFirma").Rows.Count - 1)
-            If dsLogin.Tables("tblFirma").Rows(CInt(Firmabytei))("FirmaID") <> cbFirma.Text Then
-                dsLogin.Tables("tblFirma").Rows(CInt(Firmabytei))("Default") = False
+            If dsLogin.Tables("tblFirma").Rows(Firmabytei)("FirmaID") <> cbFirma.Text Then
+                dsLogin.Tables("tblFirma").Rows(Firmabytei)("Default") = False
             Else
-                dsLogin.Tables("tblFirma").Rows(CInt(Firmabytei))("Default") = True
+                dsLogin.Tables("tblFirma").Rows(Firmabytei)("Default") = True
             End If
 
         Next
@@ -264,8 +264,8 @@ Public Class frmLogin
     End Sub
 
     Private Sub cbAuth_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbAuth.SelectedIndexChanged
-        cbUsers.Enabled = IIf(cbAuth.SelectedIndex = 0, True, False)
-        txtPassword.Enabled = IIf(cbAuth.SelectedIndex = 0, True, False)
+        cbUsers.Enabled = cbAuth.SelectedIndex = 0
+        txtPassword.Enabled = cbAuth.SelectedIndex = 0
     End Sub
 
 

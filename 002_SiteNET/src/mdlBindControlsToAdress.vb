@@ -10,7 +10,7 @@ Module mdlBindControlsToAdress
         ' Only direct children are visited, so controls inside a panel or group box need their own
         ' call. The argument is late-bound and must expose Controls. Calling this twice on the
         ' same container attaches every handler twice.
-        For Each c In CType(BindingObject, Object).Controls
+        For Each c In BindingObject.Controls
             ' The full type name must match exactly, so subclasses of these controls are skipped.
             Select Case c.GetType.ToString
                 Case "System.Windows.Forms.TextBox"

@@ -50,7 +50,7 @@ Module mdlSQLServer
 
                 For Each keyName As String In keyNames
                     If keyName.StartsWith("MSSQL.") Then
-                        Using key As Microsoft.Win32.RegistryKey = products.OpenSubKey(keyName.ToString & "\Setup\", False)
+                        Using key As Microsoft.Win32.RegistryKey = products.OpenSubKey(keyName & "\Setup\", False)
                             If key.GetValue("Edition").ToString = "Express Edition" Then
                                 Return True
                             End If
