@@ -135,7 +135,7 @@ Public Class frmBankaHareket
 
     Private Sub frmBankaHareket_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
         ' Suppresses the Enter character that KeyDown has already turned into a Tab.
-        If e.KeyChar = Chr(13) Then e.Handled = True
+        If e.KeyChar = Chr(Keys.Enter) Then e.Handled = True
     End Sub
 
     ''' <summary>

@@ -46,7 +46,7 @@ Public Class frmBelgeKaydet
 
     Private Sub frmBelgeKaydet_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
         ' Enter is already turned into a Tab in KeyDown, so its character is swallowed here.
-        If e.KeyChar = Microsoft.VisualBasic.ChrW(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             'Bloke et
             e.Handled = True
         End If

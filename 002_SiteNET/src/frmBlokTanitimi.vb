@@ -38,7 +38,7 @@ Public Class frmBlokTanitimi
     Private Sub frmBlokTanitimi_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
         ' Enter was already turned into Tab in KeyDown; this keeps the focused control from also
         ' acting on it.
-        If e.KeyChar = Chr(13) Then e.Handled = True
+        If e.KeyChar = Chr(Keys.Enter) Then e.Handled = True
     End Sub
 
     Private Sub btnIptal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnIptal.Click

@@ -42,7 +42,7 @@ Public Class frmDaireTanitimi
     ''' focus.
     ''' </summary>
     Private Sub frmDaireTanitimi_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = Chr(Keys.Enter) Then
             e.Handled = True
         End If
     End Sub

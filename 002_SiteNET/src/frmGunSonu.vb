@@ -30,7 +30,7 @@ Public Class frmGunSonu
 
     Private Sub frmGunSonu_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MyBase.KeyPress
         ' Enter is swallowed so it triggers nothing on the form.
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             e.Handled = True
         End If
     End Sub

@@ -40,7 +40,7 @@ Public Class frmPosKaydet
     End Sub
 
     Private Sub frmPosKaydet_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MyBase.KeyPress
-        If e.KeyChar = Chr(13) Then e.Handled = True
+        If e.KeyChar = Chr(Keys.Enter) Then e.Handled = True
     End Sub
 
     Private Sub frmPosKaydet_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -7,14 +7,12 @@ Public Class ucAidat
             Dim dateVal As DateTime
             dateVal = Now()
             If IsDate(dgUyeBorc.CurrentCell.Value) Then
-                Dim i As Integer
                 Dim d As Date
                 dateVal = CDate(dgUyeBorc.CurrentCell.Value)
                 d = DateSerial(Year(dateVal), Month(dateVal) + 1, 1)
-                i = 4
-                ' Interval 4 is Day: the first of next month minus one day gives this month's last
-                ' day, and month 13 rolls into January.
-                dateVal = DateAdd(CType(i, DateInterval), -1, d)
+                ' The first of next month minus one day gives this month's last day, and month 13
+                ' rolls into January.
+                dateVal = DateAdd(DateInterval.Day, -1, d)
                 dgUyeBorc.Item("cVade", dgUyeBorc.CurrentRow.Index).Value = dateVal.ToString
                 dgUyeBorc.Item("cBorcAdi", dgUyeBorc.CurrentRow.Index).Value = MonthName(Month(dateVal)) & " Aidatı"
             End If
@@ -23,7 +21,6 @@ Public Class ucAidat
     Private Sub dgUyeBorc_DefaultValuesNeeded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dgUyeBorc.DefaultValuesNeeded
         Try
             Dim d As Date
-            Dim i As Integer
             ' Rows.Count includes the new row, so row n defaults to month n; a 13th row throws and
             ' the catch shows the error.
             e.Row.Cells("cTarih").Value = New Date(Year(Now()), dgUyeBorc.Rows.Count, 1)
@@ -31,9 +28,8 @@ Public Class ucAidat
             e.Row.Cells("cBorcAdi").Value = MonthName(dgUyeBorc.Rows.Count) & " Aidatı"
             e.Row.Cells("cAciklama").Value = "Aidat"
             e.Row.Cells("cMiktar").Value = "100"
-            i = 4
             d = DateSerial(Year(Now()), dgUyeBorc.Rows.Count + 1, 1)
-            e.Row.Cells("cVade").Value = DateAdd(CType(i, DateInterval), -1, d)
+            e.Row.Cells("cVade").Value = DateAdd(DateInterval.Day, -1, d)
             e.Row.Cells("cFaiz").Value = "0"
         Catch ex As Exception
             Cursor.Current = Cursors.Default

@@ -44,7 +44,7 @@ Public Class ucElektrik
 
     Private Sub txtEdit_Keypress(ByVal sender As Object, ByVal e As KeyPressEventArgs)
         ' Allows digits, backspace, dot and comma.
-        If Not IsNumeric(e.KeyChar.ToString) And e.KeyChar <> Chr(8) And e.KeyChar <> "." And e.KeyChar <> "," Then
+        If Not IsNumeric(e.KeyChar.ToString) And e.KeyChar <> ControlChars.Back And e.KeyChar <> "." And e.KeyChar <> "," Then
             e.Handled = True
         End If
     End Sub
