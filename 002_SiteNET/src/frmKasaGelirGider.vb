@@ -294,7 +294,7 @@ Public Class frmKasaGelirGider
 
     Private Sub frmKasaGelirGider_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        ' Form load olduguda yapýlacak tüm iþlemler..
+        ' Form load olduguda yapılacak tüm işlemler..
         Dim arIslemTipi As New ArrayList
         Dim sDA As New SqlDataAdapter("Select * from tblBanka Where Silindi=0 Order by DefaultPos Desc", sConBag)
 
