@@ -173,7 +173,7 @@ Public Class frmStartupWizard
     End Sub
 
     Private Sub btnBack_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBack.Click
-        If _currentStep.Name Is UcSiteBilgileri.Name Then
+        If _currentStep.Name = UcSiteBilgileri.Name Then
             _currentStep = UcGenelBakis
         ElseIf _currentStep.Name = UcBlok.Name Then
             _currentStep = UcSiteBilgileri
